@@ -1,0 +1,3 @@
+Partial Class dsMojodi
+
+End Class

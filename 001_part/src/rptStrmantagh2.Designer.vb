@@ -1,0 +1,183 @@
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.ReportSource
+Imports CrystalDecisions.Shared
+Imports System.ComponentModel
+
+Public Class rptStrmantagh2
+    Inherits ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "rptStrmantagh2.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return true
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "انبار.rptStrmantagh2.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section1() As Section
+        Get
+            Return Me.ReportDefinition.Sections(0)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section2() As Section
+        Get
+            Return Me.ReportDefinition.Sections(1)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section7() As Section
+        Get
+            Return Me.ReportDefinition.Sections(2)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section6() As Section
+        Get
+            Return Me.ReportDefinition.Sections(3)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section3() As Section
+        Get
+            Return Me.ReportDefinition.Sections(4)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section4() As Section
+        Get
+            Return Me.ReportDefinition.Sections(5)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section5() As Section
+        Get
+            Return Me.ReportDefinition.Sections(6)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section8() As Section
+        Get
+            Return Me.ReportDefinition.Sections(7)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Parameter_SystemName() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(0)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Parameter_pvAnbar() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(1)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Parameter_pvDateFrom() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(2)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Parameter_pvDateTo() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(3)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Parameter_pvZirnevis() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(4)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Parameter_pvBalanevis() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(5)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Parameter_pvSanad() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(6)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Parameter_sub_report() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(7)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Parameter_pvtitle() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(8)
+        End Get
+    End Property
+
+    <Browsable(false),  _
+     DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Parameter_K_Float() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(9)
+        End Get
+    End Property
+End Class

@@ -1,0 +1,7 @@
+Partial Class strKala
+    Inherits Fentedor.clsForm
+
+    Friend WithEvents txtForoshMsrf As Component_Library.MaskTextBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Private WithEvents PopupMenu As الماس.dlgAccMenuCode
+End Class

@@ -1,0 +1,65 @@
+Imports Component_Library
+Partial Class empKarkrd2
+    Inherits clsForm
+
+    Friend WithEvents grd1 As Component_Library.DataGridControl
+    Friend WithEvents grpDetail As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmbMonth As Component_Library.CustomComboBox
+    Friend WithEvents txtYear As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents colRadif1 As Component_Library.DataGridTextBoxColumnControl
+    Friend WithEvents colDate1 As Component_Library.DataGridTextBoxColumnControl
+    Friend WithEvents colStart1 As Component_Library.DataGridTextBoxColumnControl
+    Friend WithEvents colEnd1 As Component_Library.DataGridTextBoxColumnControl
+    Friend WithEvents colModat1 As Component_Library.DataGridTextBoxColumnControl
+    Friend WithEvents colStart2 As Component_Library.DataGridTextBoxColumnControl
+    Friend WithEvents colEnd2 As Component_Library.DataGridTextBoxColumnControl
+    Friend WithEvents colModat2 As Component_Library.DataGridTextBoxColumnControl
+    Friend WithEvents DataGridTableStyleControl1 As Component_Library.DataGridTableStyleControl
+    Friend WithEvents DataGridTableStyleControl2 As Component_Library.DataGridTableStyleControl
+    Friend WithEvents btnEdit As Component_Library.MaskButton
+    Friend WithEvents cmbPrson As Component_Library.PopupComboBox
+    Friend WithEvents lblTitle As Component_Library.CustomLabel
+    Friend WithEvents txtTitlePrson As System.Windows.Forms.Label
+    Friend WithEvents grd2 As Component_Library.DataGridControl
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents grpField As System.Windows.Forms.GroupBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents txtDate4 As Component_Library.PopupComboBox
+    Friend WithEvents txtMab4 As Component_Library.MaskTextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents txtNobatDay1 As Component_Library.MaskTextBox
+    Friend WithEvents txtEzafKar As Component_Library.MaskTextBox
+    Friend WithEvents txtDate1 As Component_Library.PopupComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txtDay As Component_Library.MaskTextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtKolMsd As System.Windows.Forms.Label
+    Friend WithEvents txtDate3 As Component_Library.PopupComboBox
+    Friend WithEvents txtDate2 As Component_Library.PopupComboBox
+    Friend WithEvents txtMab3 As Component_Library.MaskTextBox
+    Friend WithEvents txtMab2 As Component_Library.MaskTextBox
+    Friend WithEvents txtMab1 As Component_Library.MaskTextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtShabDay As Component_Library.MaskTextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents btnCancel As Component_Library.MaskButton
+    Friend WithEvents btnOK As Component_Library.MaskButton
+    Friend WithEvents btnRunKarkard As Component_Library.MaskButton
+    Friend WithEvents txtNobatDay3 As Component_Library.MaskTextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+End Class

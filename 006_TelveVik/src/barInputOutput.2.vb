@@ -1,0 +1,6 @@
+Imports System.Data.SqlClient 'Imported System.Data.SqlClient namespace
+Imports System.Drawing.Printing
+
+Partial Public Class barInputOutput
+    Inherits Fentedor_2.clsForm
+End Class

@@ -1,0 +1,7 @@
+Module CheckAccess
+
+    Public Sub Check()
+
+    End Sub
+
+End Module

@@ -1,0 +1,29 @@
+Partial Class CustomLabel
+
+	'Component overrides dispose to clean up the component list.
+	Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			If Not (components Is Nothing) Then
+				components.Dispose()
+			End If
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
+	'Required by the Component Designer
+	Private components As System.ComponentModel.IContainer
+
+	'NOTE: The following procedure is required by the Component Designer
+	'It can be modified using the Component Designer.
+	'Do not modify it using the code editor.
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+		Me.SuspendLayout()
+		'
+		'CustomLabel
+		'
+		Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+		Me.ResumeLayout(False)
+
+	End Sub
+
+End Class

@@ -1,0 +1,7 @@
+Partial Public Class RTLTabControl
+    Inherits System.Windows.Forms.TabControl
+
+    Private Sub InitializeComponent()
+    End Sub
+
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class dsMain
+End Class

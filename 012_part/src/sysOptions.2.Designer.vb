@@ -1,0 +1,57 @@
+Partial Class sysOptions
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnCancel As Component_Library.MaskButton
+    Friend WithEvents btnOK As Component_Library.MaskButton
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbNone As System.Windows.Forms.RadioButton
+    Friend WithEvents rbTreeAshar As System.Windows.Forms.RadioButton
+    Friend WithEvents rbTwoAshar As System.Windows.Forms.RadioButton
+    Friend WithEvents rbOneAshar As System.Windows.Forms.RadioButton
+    Friend WithEvents grpTVahed As System.Windows.Forms.GroupBox
+    Friend WithEvents rbTreeVahed As System.Windows.Forms.RadioButton
+    Friend WithEvents rbTwoVahed As System.Windows.Forms.RadioButton
+    Friend WithEvents rbOneVahed As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbDeAct As System.Windows.Forms.RadioButton
+    Friend WithEvents rbAct As System.Windows.Forms.RadioButton
+    Friend WithEvents cmbType As Component_Library.CustomComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents btnFont_Froms As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cmdName As Component_Library.CustomComboBox
+    Friend WithEvents chkTo2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkName2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTo As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSerial As System.Windows.Forms.CheckBox
+    Friend WithEvents chkNo As System.Windows.Forms.CheckBox
+    Friend WithEvents chkName As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShrh As System.Windows.Forms.CheckBox
+    Friend WithEvents txtShrh As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkNoCBN As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShrhCBN As System.Windows.Forms.CheckBox
+    Friend WithEvents txtShrhCBN As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents cmdNameCBN As Component_Library.CustomComboBox
+    Friend WithEvents acc_PM_F1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents str_PM_F4 As System.Windows.Forms.CheckBox
+    Friend WithEvents str_PM_F5 As System.Windows.Forms.CheckBox
+    Friend WithEvents str_PM_F15 As System.Windows.Forms.CheckBox
+    Friend WithEvents str_PM_F7 As System.Windows.Forms.CheckBox
+    Friend WithEvents str_PM_F6 As System.Windows.Forms.CheckBox
+    Friend WithEvents str_PM_F12 As System.Windows.Forms.CheckBox
+    Friend WithEvents str_PM_F8 As System.Windows.Forms.CheckBox
+End Class
