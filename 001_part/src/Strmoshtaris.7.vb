@@ -9,7 +9,7 @@ Imports System.Globalization.CultureInfo
 Imports Fentedor_Class.uFentedor_Class, System.Threading
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
-Imports midevio
+Imports الماس
 Partial Public Class strMoshtaris
     Inherits clsForm
 
@@ -23,7 +23,7 @@ Partial Public Class strMoshtaris
             Return Nothing
         Else
             Dim objImage As Image
-            objImage = Image.FromStream(strmPicture)
+            objImage = System.Drawing.Image.FromStream(strmPicture)
             Return objImage
         End If
     End Function
@@ -111,7 +111,7 @@ Partial Public Class strMoshtaris
             ' ignored. OpenReport clears it on both the success and the error path.
             If Not indxRpt Is Nothing Then Exit Sub
             If Not sysAccess.U_List Then
-                MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", MessageBox.MessageDlgType.ServerError)
+                MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", MessageBox.MessageDlgType.Error)
                 Exit Sub
             End If
             indxRpt = frmMain.StartLoadReport("گزارش اشخاص")
@@ -440,7 +440,7 @@ Partial Public Class strMoshtaris
     Private Sub btnExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcel.Click
         Try
             'create an instance of the Excel Application
-            Dim ExcelApp As Excel.Application = New Excel.ApplicationClass
+            Dim ExcelApp As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.ApplicationClass
 
             Dim CurrentCI As System.Globalization.CultureInfo = Thread.CurrentThread.CurrentCulture
             ' Excel interop calls can fail when the thread culture differs from en-US. The culture
@@ -450,9 +450,9 @@ Partial Public Class strMoshtaris
             'make it visible
             ExcelApp.Visible = True
             'generate a workbook
-            Dim WorkBook As Excel.Workbook = ExcelApp.Workbooks.Add
+            Dim WorkBook As Microsoft.Office.Interop.Excel.Workbook = ExcelApp.Workbooks.Add
             'generate a worksheet
-            Dim XlSheet As Excel.Worksheet = WorkBook.Worksheets.Add
+            Dim XlSheet As Microsoft.Office.Interop.Excel.Worksheet = WorkBook.Worksheets.Add
             'then add it to the worksheet
 
             DataTableToExcelSheet(dvMoshtari, XlSheet, 2, 0)

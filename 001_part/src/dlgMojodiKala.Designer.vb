@@ -77,7 +77,7 @@ Partial Class dlgMojodiKala
         Me.txtAdress.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAdress.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtAdress.Location = New System.Drawing.Point(15, 177)
-        Me.txtAdress.MaskType = Component_Library.MaskTextBox.Type.TextBox
+        Me.txtAdress.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAdress.MaxFixLength = 0
         Me.txtAdress.MaxFloatLength = 0
         Me.txtAdress.MaxLength = 30
@@ -118,7 +118,7 @@ Partial Class dlgMojodiKala
         Me.cmbtp2Anbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbtp2Anbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbtp2Anbar.Location = New System.Drawing.Point(156, 22)
-        Me.cmbtp2Anbar.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbtp2Anbar.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbtp2Anbar.MaxLength = 2
         Me.cmbtp2Anbar.MoveWithEnter = False
         Me.cmbtp2Anbar.Name = "cmbtp2Anbar"
@@ -177,7 +177,7 @@ Partial Class dlgMojodiKala
         Me.txtCode.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCode.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtCode.Location = New System.Drawing.Point(156, 51)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCode.MaxLength = 6
         Me.txtCode.MoveWithEnter = False
         Me.txtCode.Name = "txtCode"
@@ -299,7 +299,7 @@ Partial Class dlgMojodiKala
         Me.txtMoj.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMoj.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtMoj.Location = New System.Drawing.Point(9, 34)
-        Me.txtMoj.MaskType = Component_Library.MaskTextBox.Type.Float
+        Me.txtMoj.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMoj.MaxFixLength = 10
         Me.txtMoj.MaxFloatLength = 3
         Me.txtMoj.MaxLength = 14
@@ -330,7 +330,7 @@ Partial Class dlgMojodiKala
         Me.txtMojKoli.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMojKoli.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtMojKoli.Location = New System.Drawing.Point(9, 52)
-        Me.txtMojKoli.MaskType = Component_Library.MaskTextBox.Type.Float
+        Me.txtMojKoli.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMojKoli.MaxFixLength = 6
         Me.txtMojKoli.MaxFloatLength = 3
         Me.txtMojKoli.MaxLength = 10

@@ -93,7 +93,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc19.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc19.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc19.Location = New System.Drawing.Point(158, 24)
-        Me.cmbAcc19.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc19.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc19.MaxLength = 8
         Me.cmbAcc19.MoveWithEnter = False
         Me.cmbAcc19.Name = "cmbAcc19"
@@ -121,7 +121,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc22.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc22.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc22.Location = New System.Drawing.Point(158, 53)
-        Me.cmbAcc22.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc22.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc22.MaxLength = 8
         Me.cmbAcc22.MoveWithEnter = False
         Me.cmbAcc22.Name = "cmbAcc22"
@@ -206,7 +206,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc2.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc2.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc2.Location = New System.Drawing.Point(169, 53)
-        Me.cmbAcc2.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc2.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc2.MaxLength = 8
         Me.cmbAcc2.MoveWithEnter = False
         Me.cmbAcc2.Name = "cmbAcc2"
@@ -247,7 +247,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc24.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc24.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc24.Location = New System.Drawing.Point(169, 83)
-        Me.cmbAcc24.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc24.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc24.MaxLength = 8
         Me.cmbAcc24.MoveWithEnter = False
         Me.cmbAcc24.Name = "cmbAcc24"
@@ -288,7 +288,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc9.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc9.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc9.Location = New System.Drawing.Point(169, 24)
-        Me.cmbAcc9.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc9.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc9.MaxLength = 8
         Me.cmbAcc9.MoveWithEnter = False
         Me.cmbAcc9.Name = "cmbAcc9"
@@ -337,7 +337,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc16.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc16.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc16.Location = New System.Drawing.Point(161, 118)
-        Me.cmbAcc16.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc16.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc16.MaxLength = 8
         Me.cmbAcc16.MoveWithEnter = False
         Me.cmbAcc16.Name = "cmbAcc16"
@@ -391,7 +391,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc14.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc14.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc14.Location = New System.Drawing.Point(159, 86)
-        Me.cmbAcc14.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc14.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc14.MaxLength = 8
         Me.cmbAcc14.MoveWithEnter = False
         Me.cmbAcc14.Name = "cmbAcc14"
@@ -430,7 +430,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc12.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc12.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc12.Location = New System.Drawing.Point(159, 54)
-        Me.cmbAcc12.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc12.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc12.MaxLength = 8
         Me.cmbAcc12.MoveWithEnter = False
         Me.cmbAcc12.Name = "cmbAcc12"
@@ -470,7 +470,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc10.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc10.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc10.Location = New System.Drawing.Point(159, 22)
-        Me.cmbAcc10.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc10.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc10.MaxLength = 8
         Me.cmbAcc10.MoveWithEnter = False
         Me.cmbAcc10.Name = "cmbAcc10"
@@ -522,7 +522,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc7.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc7.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc7.Location = New System.Drawing.Point(169, 118)
-        Me.cmbAcc7.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc7.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc7.MaxLength = 8
         Me.cmbAcc7.MoveWithEnter = False
         Me.cmbAcc7.Name = "cmbAcc7"
@@ -563,7 +563,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc6.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc6.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc6.Location = New System.Drawing.Point(169, 86)
-        Me.cmbAcc6.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc6.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc6.MaxLength = 8
         Me.cmbAcc6.MoveWithEnter = False
         Me.cmbAcc6.Name = "cmbAcc6"
@@ -604,7 +604,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc3.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc3.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc3.Location = New System.Drawing.Point(169, 54)
-        Me.cmbAcc3.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc3.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc3.MaxLength = 8
         Me.cmbAcc3.MoveWithEnter = False
         Me.cmbAcc3.Name = "cmbAcc3"
@@ -647,7 +647,7 @@ Partial Class dlgStrAnbar
         Me.cmbAcc1.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAcc1.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAcc1.Location = New System.Drawing.Point(169, 22)
-        Me.cmbAcc1.MaskType = Component_Library.MaskTextBox.Type.Code
+        Me.cmbAcc1.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAcc1.MaxLength = 8
         Me.cmbAcc1.MoveWithEnter = False
         Me.cmbAcc1.Name = "cmbAcc1"

@@ -57,7 +57,7 @@ Partial Class dlgStrAvarezMaliat
         Me.btnCancel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnCancel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnCancel.Location = New System.Drawing.Point(93, 102)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.btExit
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Exit
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Rose
@@ -122,7 +122,7 @@ Partial Class dlgStrAvarezMaliat
         Me.txtMaliat.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMaliat.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtMaliat.Location = New System.Drawing.Point(57, 56)
-        Me.txtMaliat.MaskType = Component_Library.MaskTextBox.Type.msDecimal
+        Me.txtMaliat.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMaliat.MaxFixLength = 0
         Me.txtMaliat.MaxFloatLength = 2
         Me.txtMaliat.MaxLength = 5
@@ -151,7 +151,7 @@ Partial Class dlgStrAvarezMaliat
         Me.txtAvarez.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAvarez.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtAvarez.Location = New System.Drawing.Point(57, 29)
-        Me.txtAvarez.MaskType = Component_Library.MaskTextBox.Type.msDecimal
+        Me.txtAvarez.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAvarez.MaxFixLength = 0
         Me.txtAvarez.MaxFloatLength = 2
         Me.txtAvarez.MaxLength = 5

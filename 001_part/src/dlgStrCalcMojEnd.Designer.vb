@@ -149,7 +149,7 @@ Partial Class dlgStrCalcMojEnd
         '
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDate.Location = New System.Drawing.Point(35, 76)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 32767
         Me.txtDate.MoveWithEnter = True
         Me.txtDate.Name = "txtDate"
@@ -184,7 +184,7 @@ Partial Class dlgStrCalcMojEnd
         Me.txtAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtAnbar.Location = New System.Drawing.Point(407, 76)
-        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAnbar.MaxLength = 3
         Me.txtAnbar.MoveWithEnter = True
         Me.txtAnbar.Name = "txtAnbar"
@@ -284,7 +284,7 @@ Partial Class dlgStrCalcMojEnd
         Me.txtMojE.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMojE.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtMojE.Location = New System.Drawing.Point(244, 158)
-        Me.txtMojE.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMojE.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMojE.MaxLength = 8
         Me.txtMojE.MoveWithEnter = True
         Me.txtMojE.Name = "txtMojE"
@@ -318,7 +318,7 @@ Partial Class dlgStrCalcMojEnd
         Me.txtMojS.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMojS.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtMojS.Location = New System.Drawing.Point(244, 118)
-        Me.txtMojS.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMojS.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMojS.MaxLength = 8
         Me.txtMojS.MoveWithEnter = True
         Me.txtMojS.Name = "txtMojS"
@@ -343,7 +343,7 @@ Partial Class dlgStrCalcMojEnd
         Me.txtShrh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShrh.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtShrh.Location = New System.Drawing.Point(10, 258)
-        Me.txtShrh.MaskType = Component_Library.MaskTextBox.Type.Varchar
+        Me.txtShrh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtShrh.MaxFixLength = 0
         Me.txtShrh.MaxFloatLength = 0
         Me.txtShrh.MaxLength = 80
@@ -381,7 +381,7 @@ Partial Class dlgStrCalcMojEnd
         Me.txtAcc.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAcc.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtAcc.Location = New System.Drawing.Point(244, 209)
-        Me.txtAcc.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtAcc.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAcc.MaxLength = 8
         Me.txtAcc.MoveWithEnter = True
         Me.txtAcc.Name = "txtAcc"

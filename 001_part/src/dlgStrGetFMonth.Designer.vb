@@ -122,7 +122,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth12.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth12.Location = New System.Drawing.Point(11, 101)
-        Me.txtFMonth12.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth12.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth12.MaxFixLength = 0
         Me.txtFMonth12.MaxFloatLength = 2
         Me.txtFMonth12.MaxLength = 8
@@ -148,7 +148,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth11.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth11.Location = New System.Drawing.Point(131, 101)
-        Me.txtFMonth11.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth11.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth11.MaxFixLength = 0
         Me.txtFMonth11.MaxFloatLength = 2
         Me.txtFMonth11.MaxLength = 8
@@ -174,7 +174,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth10.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth10.Location = New System.Drawing.Point(266, 101)
-        Me.txtFMonth10.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth10.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth10.MaxFixLength = 0
         Me.txtFMonth10.MaxFloatLength = 2
         Me.txtFMonth10.MaxLength = 8
@@ -200,7 +200,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth9.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth9.Location = New System.Drawing.Point(11, 74)
-        Me.txtFMonth9.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth9.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth9.MaxFixLength = 0
         Me.txtFMonth9.MaxFloatLength = 2
         Me.txtFMonth9.MaxLength = 8
@@ -226,7 +226,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth8.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth8.Location = New System.Drawing.Point(131, 74)
-        Me.txtFMonth8.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth8.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth8.MaxFixLength = 0
         Me.txtFMonth8.MaxFloatLength = 2
         Me.txtFMonth8.MaxLength = 8
@@ -252,7 +252,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth7.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth7.Location = New System.Drawing.Point(266, 74)
-        Me.txtFMonth7.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth7.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth7.MaxFixLength = 0
         Me.txtFMonth7.MaxFloatLength = 2
         Me.txtFMonth7.MaxLength = 8
@@ -278,7 +278,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth6.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth6.Location = New System.Drawing.Point(11, 47)
-        Me.txtFMonth6.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth6.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth6.MaxFixLength = 0
         Me.txtFMonth6.MaxFloatLength = 2
         Me.txtFMonth6.MaxLength = 8
@@ -304,7 +304,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth5.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth5.Location = New System.Drawing.Point(131, 47)
-        Me.txtFMonth5.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth5.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth5.MaxFixLength = 0
         Me.txtFMonth5.MaxFloatLength = 2
         Me.txtFMonth5.MaxLength = 8
@@ -330,7 +330,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth4.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth4.Location = New System.Drawing.Point(266, 47)
-        Me.txtFMonth4.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth4.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth4.MaxFixLength = 0
         Me.txtFMonth4.MaxFloatLength = 2
         Me.txtFMonth4.MaxLength = 8
@@ -356,7 +356,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth3.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth3.Location = New System.Drawing.Point(11, 20)
-        Me.txtFMonth3.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth3.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth3.MaxFixLength = 0
         Me.txtFMonth3.MaxFloatLength = 2
         Me.txtFMonth3.MaxLength = 8
@@ -382,7 +382,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth2.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth2.Location = New System.Drawing.Point(131, 20)
-        Me.txtFMonth2.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth2.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth2.MaxFixLength = 0
         Me.txtFMonth2.MaxFloatLength = 2
         Me.txtFMonth2.MaxLength = 8
@@ -408,7 +408,7 @@ Partial Class dlgStrGetFMonth
         Me.txtFMonth1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFMonth1.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFMonth1.Location = New System.Drawing.Point(266, 20)
-        Me.txtFMonth1.MaskType = Component_Library.MaskTextBox.Type.NumberFloat
+        Me.txtFMonth1.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFMonth1.MaxFixLength = 0
         Me.txtFMonth1.MaxFloatLength = 2
         Me.txtFMonth1.MaxLength = 8

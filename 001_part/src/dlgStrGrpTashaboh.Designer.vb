@@ -51,7 +51,7 @@ Partial Class dlgStrGrpTashaboh
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Ver
         Me.txtCode.Location = New System.Drawing.Point(162, 15)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Long
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 3

@@ -89,7 +89,7 @@ Partial Class dlgStrInputValue
         Me.txtDarsad.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtDarsad.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtDarsad.Location = New System.Drawing.Point(52, 86)
-        Me.txtDarsad.MaskType = Component_Library.MaskTextBox.Type.Fraction
+        Me.txtDarsad.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtDarsad.MaxFixLength = 2
         Me.txtDarsad.MaxFloatLength = 1
         Me.txtDarsad.MaxLength = 5
@@ -128,7 +128,7 @@ Partial Class dlgStrInputValue
         Me.txtFix.Enabled = False
         Me.txtFix.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtFix.Location = New System.Drawing.Point(52, 113)
-        Me.txtFix.MaskType = Component_Library.MaskTextBox.Type.Price
+        Me.txtFix.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtFix.MaxFixLength = 0
         Me.txtFix.MaxFloatLength = 0
         Me.txtFix.MaxLength = 13

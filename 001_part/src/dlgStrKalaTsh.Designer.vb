@@ -93,7 +93,7 @@ Partial Class dlgStrKalaTsh
         Me.cmbKala.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbKala.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbKala.Location = New System.Drawing.Point(223, 48)
-        Me.cmbKala.MaskType = Component_Library.MaskTextBox.Type.NumericInteger
+        Me.cmbKala.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbKala.MaxLength = 6
         Me.cmbKala.MoveWithEnter = True
         Me.cmbKala.Name = "cmbKala"

@@ -35,7 +35,7 @@ Public Class dlgStrKalaTsh
         Try
             Dim myCom As New SqlCommand
 
-            myCom.Connection = clsGeneralModule.DBYear
+            myCom.Connection = الماس.clsGeneralModule.DBYear
             ' There is no column list, so the values must follow the table's column order: group
             ' code first, then item code.
             myCom.CommandText = "INSERT INTO Tashaboh VALUES (@TCode, @KCode)"
@@ -94,7 +94,7 @@ Public Class dlgStrKalaTsh
     End Sub
 
     Private Sub Ins2CmbTsh()
-        Dim cmd As New SqlCommand("SELECT  T_Code,T_Name FROM GorohT ", clsGeneralModule.DBYear)
+        Dim cmd As New SqlCommand("SELECT  T_Code,T_Name FROM GorohT ", الماس.clsGeneralModule.DBYear)
         Dim dr As SqlDataReader = cmd.ExecuteReader
         Try
             Do While dr.Read
@@ -129,7 +129,7 @@ Public Class dlgStrKalaTsh
             Exit Sub
         End If
 
-        Dim cmd As New SqlCommand("SELECT  K_Code, K_Name FROM Kala WHERE K_Code = @KCode", clsGeneralModule.DBYear)
+        Dim cmd As New SqlCommand("SELECT  K_Code, K_Name FROM Kala WHERE K_Code = @KCode", الماس.clsGeneralModule.DBYear)
         cmd.Parameters.AddWithValue("@KCode", cmbKala.Text)
         Dim dr As SqlDataReader = cmd.ExecuteReader
         Try

@@ -66,7 +66,7 @@ Partial Class dlgStrParamtr
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Office2007
         Me.txtCode.Location = New System.Drawing.Point(199, 24)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 2
@@ -82,7 +82,7 @@ Partial Class dlgStrParamtr
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Office2007
         Me.txtName.Location = New System.Drawing.Point(8, 54)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.T
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 8

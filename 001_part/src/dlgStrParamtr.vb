@@ -55,10 +55,10 @@ Public Class dlgStrParamtr
 
     Private Function CheckInformation() As Boolean
         If txtCode.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد " & frmParamtr.grd.CaptionText), Class_Library.MessageBox.MessageDlgType.Stop)
+            Class_Library.MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد " & frmParamtr.grd.CaptionText), Class_Library.MessageBox.MessageDlgType.Error)
             txtCode.Focus()
         ElseIf txtName.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(الماس.clsMessages.EnterX("عنوان " & frmParamtr.grd.CaptionText), Class_Library.MessageBox.MessageDlgType.Stop)
+            Class_Library.MessageBox.ShowMessage(الماس.clsMessages.EnterX("عنوان " & frmParamtr.grd.CaptionText), Class_Library.MessageBox.MessageDlgType.Error)
             txtName.Focus()
         Else
             Return True
@@ -99,10 +99,10 @@ Public Class dlgStrParamtr
                 ' 2627 is SQL Server's unique or primary key violation, so either the code or the
                 ' name is already taken.
                 Case 2627
-                    Class_Library.MessageBox.ShowMessage(".کد و یا نام تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Stop)
+                    Class_Library.MessageBox.ShowMessage(".کد و یا نام تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Error)
                     txtCode.Focus()
                 Case Else
-                    Class_Library.MessageBox.ShowMessage(ex.Number & ":" & ex.Message, Class_Library.MessageBox.MessageDlgType.Stop)
+                    Class_Library.MessageBox.ShowMessage(ex.Number & ":" & ex.Message, Class_Library.MessageBox.MessageDlgType.Error)
             End Select
             Return False
         End Try
@@ -120,10 +120,10 @@ Public Class dlgStrParamtr
         Catch ex As SqlException
             Select Case ex.Number
                 Case 2627
-                    Class_Library.MessageBox.ShowMessage(".نام وارد شده، تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Stop)
+                    Class_Library.MessageBox.ShowMessage(".نام وارد شده، تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Error)
                     txtName.Focus()
                 Case Else
-                    Class_Library.MessageBox.ShowMessage(ex.Number & ":" & ex.Message, Class_Library.MessageBox.MessageDlgType.Stop)
+                    Class_Library.MessageBox.ShowMessage(ex.Number & ":" & ex.Message, Class_Library.MessageBox.MessageDlgType.Error)
             End Select
             Return False
         End Try

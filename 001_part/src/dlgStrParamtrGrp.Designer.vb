@@ -87,7 +87,7 @@ Partial Class dlgStrParamtrGrp
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtName.Location = New System.Drawing.Point(8, 54)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 8

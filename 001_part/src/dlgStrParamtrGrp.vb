@@ -1,6 +1,6 @@
 Imports Component_Library
 Imports Class_Library
-Imports midevio
+Imports الماس
 Imports System.Data.SqlClient
 Public Class dlgStrParamtrGrp
 

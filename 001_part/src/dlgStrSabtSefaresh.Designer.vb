@@ -38,7 +38,7 @@ Partial Class dlgStrSabtSefaresh
         Me.btnOK.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
         Me.btnOK.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnOK.Location = New System.Drawing.Point(190, 142)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Okay
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Green
@@ -138,7 +138,7 @@ Partial Class dlgStrSabtSefaresh
         Me.txtDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDate.Location = New System.Drawing.Point(19, 57)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.ToDate
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 44767
         Me.txtDate.MoveWithEnter = True
         Me.txtDate.Name = "txtDate"

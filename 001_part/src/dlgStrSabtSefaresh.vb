@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Imports midevio
+Imports الماس
 Public Class dlgStrSabtSefaresh
     ''' <summary>
     ''' Set by the caller: no and radif pick the Sefaresh2 row; num is the ordered quantity.

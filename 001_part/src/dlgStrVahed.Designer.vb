@@ -97,7 +97,7 @@ Partial Class dlgStrVahed
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.System
         Me.txtName.Location = New System.Drawing.Point(8, 54)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.FreeText
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 20

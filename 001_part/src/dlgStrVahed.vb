@@ -1,6 +1,6 @@
 Imports Class_Library
 Imports System.Data.SqlClient
-Imports midevio
+Imports الماس
 
 Public Class dlgStrVahed
 

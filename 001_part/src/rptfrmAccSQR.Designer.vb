@@ -158,7 +158,7 @@ Partial Class rptfrmAccSQR
         Me.btnOK.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.btnOK.ForeColor = System.Drawing.Color.Navy
         Me.btnOK.Location = New System.Drawing.Point(545, 363)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Approve
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Scottish
@@ -340,7 +340,7 @@ Partial Class rptfrmAccSQR
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAnbar.Location = New System.Drawing.Point(538, 16)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Farsi
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"

@@ -163,7 +163,7 @@ Public Class rptfrmAccSQR
                 ' An empty result clears the loading marker before returning, so the next click
                 ' can start again.
                 If dsReport.Tables(0).Rows.Count = 0 Then
-                    Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Info)
+                    Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
                     frmMain.EndLoadReport(indxRpt)
                     indxRpt = Nothing
                     newThread = Nothing
@@ -394,7 +394,7 @@ Public Class rptfrmAccSQR
             dvrptSQR.Sort = "Code"
         Else
             chkInText.Enabled = True
-            txtValue.MaskType = Component_Library.MaskTextBox.Type.Farsi
+            txtValue.MaskType = Component_Library.MaskTextBox.Type.None
             txtValue.MaxLength = 30
 
         End If

@@ -103,7 +103,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateFrom.Location = New System.Drawing.Point(134, 21)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Number_AD
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -116,7 +116,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateTo.Location = New System.Drawing.Point(17, 21)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Number_AD
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -140,7 +140,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAnbar.Location = New System.Drawing.Point(132, 17)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -185,7 +185,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.txtFromPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtFromPrsn.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromPrsn.Location = New System.Drawing.Point(132, 23)
-        Me.txtFromPrsn.MaskType = Component_Library.MaskTextBox.Type.CapitalLetter
+        Me.txtFromPrsn.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtFromPrsn.MaxLength = 3
         Me.txtFromPrsn.MoveWithEnter = False
         Me.txtFromPrsn.Name = "txtFromPrsn"
@@ -200,7 +200,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.txtToPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtToPrsn.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToPrsn.Location = New System.Drawing.Point(132, 50)
-        Me.txtToPrsn.MaskType = Component_Library.MaskTextBox.Type.CapitalLetter
+        Me.txtToPrsn.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtToPrsn.MaxLength = 3
         Me.txtToPrsn.MoveWithEnter = False
         Me.txtToPrsn.Name = "txtToPrsn"
@@ -251,7 +251,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnCancel.Location = New System.Drawing.Point(54, 255)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Close
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Exit
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Violet
@@ -291,7 +291,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.cmbMarkaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbMarkaz.Location = New System.Drawing.Point(132, 47)
-        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.CapitalLetter
+        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbMarkaz.MaxLength = 2
         Me.cmbMarkaz.MoveWithEnter = False
         Me.cmbMarkaz.Name = "cmbMarkaz"
@@ -347,7 +347,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(133, 27)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.CapitalLetter
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -362,7 +362,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(133, 55)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.CapitalLetter
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"

@@ -85,7 +85,7 @@ Partial Class rptfrmStrAmarKalaPrsn
         Me.cmbPrsn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatExtend
         Me.cmbPrsn.Location = New System.Drawing.Point(195, 14)
-        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.Text_Box
+        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbPrsn.MaxLength = 6
         Me.cmbPrsn.MoveWithEnter = False
         Me.cmbPrsn.Name = "cmbPrsn"
@@ -166,7 +166,7 @@ Partial Class rptfrmStrAmarKalaPrsn
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatExtend
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(170, 29)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric_Box
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromGrp.MaxLength = 6
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -181,7 +181,7 @@ Partial Class rptfrmStrAmarKalaPrsn
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatExtend
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(170, 59)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric_Box
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToGrp.MaxLength = 6
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -253,7 +253,7 @@ Partial Class rptfrmStrAmarKalaPrsn
         Me.cmbMarkaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatExtend
         Me.cmbMarkaz.Location = New System.Drawing.Point(199, 14)
-        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Numeric_Box
+        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbMarkaz.MaxLength = 2
         Me.cmbMarkaz.MoveWithEnter = False
         Me.cmbMarkaz.Name = "cmbMarkaz"
@@ -322,7 +322,7 @@ Partial Class rptfrmStrAmarKalaPrsn
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatExtend
         Me.cmbAnbar.Location = New System.Drawing.Point(199, 14)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Text_Box
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -362,7 +362,7 @@ Partial Class rptfrmStrAmarKalaPrsn
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatExtend
         Me.txtDateFrom.Location = New System.Drawing.Point(146, 22)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date_Box
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -375,7 +375,7 @@ Partial Class rptfrmStrAmarKalaPrsn
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatExtend
         Me.txtDateTo.Location = New System.Drawing.Point(16, 22)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date_Box
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -494,7 +494,7 @@ Partial Class rptfrmStrAmarKalaPrsn
         Me.cmbAcc.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAcc.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatExtend
         Me.cmbAcc.Location = New System.Drawing.Point(195, 42)
-        Me.cmbAcc.MaskType = Component_Library.MaskTextBox.Type.Text_Box
+        Me.cmbAcc.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbAcc.MaxLength = 8
         Me.cmbAcc.MoveWithEnter = False
         Me.cmbAcc.Name = "cmbAcc"
@@ -523,7 +523,7 @@ Partial Class rptfrmStrAmarKalaPrsn
         Me.txtNoTo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNoTo.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtNoTo.Location = New System.Drawing.Point(24, 19)
-        Me.txtNoTo.MaskType = Component_Library.MaskTextBox.Type.Numeric_Box
+        Me.txtNoTo.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtNoTo.MaxFixLength = 0
         Me.txtNoTo.MaxFloatLength = 0
         Me.txtNoTo.MaxLength = 8
@@ -540,7 +540,7 @@ Partial Class rptfrmStrAmarKalaPrsn
         Me.txtNoFrom.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNoFrom.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtNoFrom.Location = New System.Drawing.Point(122, 19)
-        Me.txtNoFrom.MaskType = Component_Library.MaskTextBox.Type.Numeric_Box
+        Me.txtNoFrom.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtNoFrom.MaxFixLength = 0
         Me.txtNoFrom.MaxFloatLength = 0
         Me.txtNoFrom.MaxLength = 8

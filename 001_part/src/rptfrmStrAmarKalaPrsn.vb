@@ -152,7 +152,7 @@ Public Class rptfrmStrAmarKalaPrsn
                 frmMain.EndLoadReport(indxRpt)
                 newThread = Nothing
                 indxRpt = Nothing
-                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Exclamation)
+                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Warning)
                 Exit Sub
             End If
             Dim CrParamValues As New ParameterValues

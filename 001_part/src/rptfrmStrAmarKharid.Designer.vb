@@ -65,7 +65,7 @@ Partial Class rptfrmStrAmarKharid
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAnbar.Location = New System.Drawing.Point(155, 17)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Num2
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -110,7 +110,7 @@ Partial Class rptfrmStrAmarKharid
         Me.txtFromPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtFromPrsn.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromPrsn.Location = New System.Drawing.Point(124, 20)
-        Me.txtFromPrsn.MaskType = Component_Library.MaskTextBox.Type.Num2
+        Me.txtFromPrsn.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromPrsn.MaxLength = 3
         Me.txtFromPrsn.MoveWithEnter = False
         Me.txtFromPrsn.Name = "txtFromPrsn"
@@ -125,7 +125,7 @@ Partial Class rptfrmStrAmarKharid
         Me.txtToPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtToPrsn.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToPrsn.Location = New System.Drawing.Point(124, 48)
-        Me.txtToPrsn.MaskType = Component_Library.MaskTextBox.Type.Num2
+        Me.txtToPrsn.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToPrsn.MaxLength = 3
         Me.txtToPrsn.MoveWithEnter = False
         Me.txtToPrsn.Name = "txtToPrsn"
@@ -217,7 +217,7 @@ Partial Class rptfrmStrAmarKharid
         Me.cmbMarkaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbMarkaz.Location = New System.Drawing.Point(154, 13)
-        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Num2
+        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbMarkaz.MaxLength = 2
         Me.cmbMarkaz.MoveWithEnter = False
         Me.cmbMarkaz.Name = "cmbMarkaz"
@@ -273,7 +273,7 @@ Partial Class rptfrmStrAmarKharid
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(122, 20)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Num2
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -288,7 +288,7 @@ Partial Class rptfrmStrAmarKharid
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(122, 48)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Num2
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -402,7 +402,7 @@ Partial Class rptfrmStrAmarKharid
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateTo.Location = New System.Drawing.Point(5, 17)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -426,7 +426,7 @@ Partial Class rptfrmStrAmarKharid
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateFrom.Location = New System.Drawing.Point(119, 17)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"

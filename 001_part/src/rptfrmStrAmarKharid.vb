@@ -1,20 +1,20 @@
 Imports Class_Library
 Imports System.Data.SqlClient
-Imports midevio
+Imports الماس
 
 Partial Public Class rptfrmStrAmarKharid
     Dim indxRpt As ToolStripItem
     Dim newThread As System.Threading.Thread
     ''کلید های منوی دسترسی سریع
-    Private WithEvents PopupMenuFGrp As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuTGrp As midevio.dlgAccMenuCode
+    Private WithEvents PopupMenuFGrp As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuTGrp As الماس.dlgAccMenuCode
 
-    Private WithEvents PopupMenuFPrsn As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuTPrsn As midevio.dlgAccMenuCode
+    Private WithEvents PopupMenuFPrsn As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuTPrsn As الماس.dlgAccMenuCode
 
-    Private WithEvents PopupMenu As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuKala As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuMarkaz As midevio.dlgAccMenuCode
+    Private WithEvents PopupMenu As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuKala As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuMarkaz As الماس.dlgAccMenuCode
 
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnReport.Click
         ' A non-Nothing indxRpt means a report is already loading, so repeat clicks are ignored.
@@ -201,7 +201,7 @@ Partial Public Class rptfrmStrAmarKharid
     End Sub
 
     Private Sub cmbMarkaz_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbMarkaz.DropDown
-        PopupMenuMarkaz = New midevio.dlgAccMenuCode(midevio.dlgAccMenuCode.BankName.Markaz, "", 2, cmbMarkaz)
+        PopupMenuMarkaz = New الماس.dlgAccMenuCode(الماس.dlgAccMenuCode.BankName.Markaz, "", 2, cmbMarkaz)
     End Sub
     ''' <summary>
     ''' A fresh popup is built on every drop-down and disposed here once it closes. A cancelled pick
@@ -238,7 +238,7 @@ Partial Public Class rptfrmStrAmarKharid
 
 
     Private Sub txtCodeK_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAnbar.DropDown
-        PopupMenu = New midevio.dlgAccMenuCode(midevio.dlgAccMenuCode.BankName.Anbar, "", 2, cmbAnbar)
+        PopupMenu = New الماس.dlgAccMenuCode(الماس.dlgAccMenuCode.BankName.Anbar, "", 2, cmbAnbar)
     End Sub
     Private Sub PopupMenu_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenu.Closed
         If PopupMenu.returnCode <> "" Then
@@ -311,10 +311,10 @@ Partial Public Class rptfrmStrAmarKharid
         CheckForAnbarCount()
     End Sub
     Private Sub txtFromGrp_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFromGrp.DropDown
-        PopupMenuFGrp = New midevio.dlgAccMenuCode(midevio.dlgAccMenuCode.BankName.GorohK, "", 2, txtFromGrp)
+        PopupMenuFGrp = New الماس.dlgAccMenuCode(الماس.dlgAccMenuCode.BankName.GorohK, "", 2, txtFromGrp)
     End Sub
     Private Sub txtToGrp_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtToGrp.DropDown
-        PopupMenuTGrp = New midevio.dlgAccMenuCode(midevio.dlgAccMenuCode.BankName.GorohK, "", 8, txtToGrp)
+        PopupMenuTGrp = New الماس.dlgAccMenuCode(الماس.dlgAccMenuCode.BankName.GorohK, "", 8, txtToGrp)
     End Sub
     Private Sub PopupMenuFPrsn_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuFGrp.Closed
         If PopupMenuFGrp.returnCode <> "" Then
@@ -371,10 +371,10 @@ Partial Public Class rptfrmStrAmarKharid
     End Sub
 
     Private Sub txtFromPrsn_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFromPrsn.DropDown
-        PopupMenuFPrsn = New midevio.dlgAccMenuCode(midevio.dlgAccMenuCode.BankName.GorohM, "", 2, txtFromPrsn)
+        PopupMenuFPrsn = New الماس.dlgAccMenuCode(الماس.dlgAccMenuCode.BankName.GorohM, "", 2, txtFromPrsn)
     End Sub
     Private Sub txtToPrsn_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtToPrsn.DropDown
-        PopupMenuTPrsn = New midevio.dlgAccMenuCode(midevio.dlgAccMenuCode.BankName.GorohM, "", 8, txtToPrsn)
+        PopupMenuTPrsn = New الماس.dlgAccMenuCode(الماس.dlgAccMenuCode.BankName.GorohM, "", 8, txtToPrsn)
     End Sub
     Private Sub PopupMenuK_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuFPrsn.Closed
         If PopupMenuFPrsn.returnCode <> "" Then

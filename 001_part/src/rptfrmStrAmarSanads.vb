@@ -22,7 +22,7 @@ Public Class rptfrmStrAmarSanads
         End If
         ' Printing is refused unless the user has the U_List right.
         If Not sysAccess.U_List Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Error_)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         indxRpt = frmMain.StartLoadReport _
@@ -61,11 +61,11 @@ Public Class rptfrmStrAmarSanads
         Try
             rpt.Database.Tables(0).SetDataSource(dsRpt.Tables(0))
 
-            cryDiscreteValue.Value = clsGeneralModule.KindVahed.K_Float
+            cryDiscreteValue.Value = الماس.clsGeneralModule.KindVahed.K_Float
             cryParamValues.Add(cryDiscreteValue)
             rpt.DataDefinition.ParameterFields("K_Float").ApplyCurrentValues(cryParamValues)
 
-            cryDiscreteValue.Value = clsGeneralModule.KindVahed.K_RGHM
+            cryDiscreteValue.Value = الماس.clsGeneralModule.KindVahed.K_RGHM
             cryParamValues.Add(cryDiscreteValue)
             rpt.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(cryParamValues)
 

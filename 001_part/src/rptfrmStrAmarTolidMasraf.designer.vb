@@ -58,7 +58,7 @@ Partial Class rptfrmStrAmarTolidMasraf
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatStyle
         Me.txtDateTo.Location = New System.Drawing.Point(10, 27)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.MixedDate
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -70,7 +70,7 @@ Partial Class rptfrmStrAmarTolidMasraf
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatStyle
         Me.txtDateFrom.Location = New System.Drawing.Point(154, 27)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.MixedDate
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = True
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -120,7 +120,7 @@ Partial Class rptfrmStrAmarTolidMasraf
         Me.btnOK.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
         Me.btnOK.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnOK.Location = New System.Drawing.Point(220, 174)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Accept
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Green
@@ -175,7 +175,7 @@ Partial Class rptfrmStrAmarTolidMasraf
         Me.txtAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatStyle
         Me.txtAnbar.Location = New System.Drawing.Point(169, 57)
-        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Decimal
+        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAnbar.MaxLength = 6
         Me.txtAnbar.MoveWithEnter = True
         Me.txtAnbar.Name = "txtAnbar"
@@ -211,7 +211,7 @@ Partial Class rptfrmStrAmarTolidMasraf
         Me.txtKala.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtKala.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatStyle
         Me.txtKala.Location = New System.Drawing.Point(169, 29)
-        Me.txtKala.MaskType = Component_Library.MaskTextBox.Type.Decimal
+        Me.txtKala.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtKala.MaxLength = 6
         Me.txtKala.MoveWithEnter = True
         Me.txtKala.Name = "txtKala"

@@ -59,7 +59,7 @@ Public Class rptfrmStrAnbar
         ' index 0, so a kind is required here.
         If RadioButton2.Checked Then
             If cmbKindSanad.SelectedIndex < 1 Then
-                Class_Library.MessageBox.ShowMessage("نوع سند انتخاب نشده است", Class_Library.MessageBox.MessageDlgType.Alarm)
+                Class_Library.MessageBox.ShowMessage("نوع سند انتخاب نشده است", Class_Library.MessageBox.MessageDlgType.Warning)
                 frmMain.EndLoadReport(indxRpt)
                 newThread = Nothing
                 indxRpt = Nothing
@@ -124,7 +124,7 @@ Public Class rptfrmStrAnbar
 
         ' An empty result ends the progress item and returns without building the report.
         If ds.Tables(0).Rows.Count = 0 Then
-            Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Alarm)
+            Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Warning)
             frmMain.EndLoadReport(indxRpt)
             newThread = Nothing
             indxRpt = Nothing
@@ -243,7 +243,7 @@ Public Class rptfrmStrAnbar
             Dim Radif As Integer = 0
             da.Fill(ds)
             If ds.Tables(0).Rows.Count = 0 Then
-                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Alarm)
+                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Warning)
                 frmMain.EndLoadReport(indxRpt)
                 newThread = Nothing
                 indxRpt = Nothing

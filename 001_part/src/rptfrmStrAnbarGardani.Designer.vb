@@ -57,7 +57,7 @@ Partial Class rptfrmStrAnbarGardani
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Combo
         Me.cmbAnbar.Location = New System.Drawing.Point(119, 15)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -230,7 +230,7 @@ Partial Class rptfrmStrAnbarGardani
         Me.txtDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.Combo
         Me.txtDate.Location = New System.Drawing.Point(2, 17)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.DateStr
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 6
         Me.txtDate.MoveWithEnter = False
         Me.txtDate.Name = "txtDate"

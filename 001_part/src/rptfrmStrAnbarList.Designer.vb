@@ -56,7 +56,7 @@ Partial Class rptfrmStrAnbarList
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.style02
         Me.cmbAnbar.Location = New System.Drawing.Point(118, 17)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.NumberType
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -207,7 +207,7 @@ Partial Class rptfrmStrAnbarList
         Me.txtDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.style02
         Me.txtDate.Location = New System.Drawing.Point(4, 17)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.DateType
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 6
         Me.txtDate.MoveWithEnter = False
         Me.txtDate.Name = "txtDate"

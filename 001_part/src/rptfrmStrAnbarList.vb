@@ -10,7 +10,7 @@ Public Class rptfrmStrAnbarList
     Dim newThread As System.Threading.Thread
     Private Function CheckInf() As Boolean
         If cmbAnbar.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(".عنوان انبار را وارد نمایید", Class_Library.MessageBox.MessageDlgType.Critical)
+            Class_Library.MessageBox.ShowMessage(".عنوان انبار را وارد نمایید", Class_Library.MessageBox.MessageDlgType.Error)
             cmbAnbar.Focus()
             Return False
         End If
@@ -23,7 +23,7 @@ Public Class rptfrmStrAnbarList
         If indxRpt IsNot Nothing Then Exit Sub
 
         If Not sysAccess.U_List Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Critical)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Return
         End If
         If Not CheckInf() Then Exit Sub
@@ -71,7 +71,7 @@ Public Class rptfrmStrAnbarList
         vv.Fill(ds)
         ' On no rows, release the loading entry and clear indxRpt, or the button stays blocked.
         If ds.Tables(0).Rows.Count = 0 Then
-            Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Info)
+            Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
 
             frmMain.EndLoadReport(indxRpt)
             newThread = Nothing

@@ -115,7 +115,7 @@ Partial Class rptfrmStrAsnadAnbar
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.flat
         Me.txtDateTo.Location = New System.Drawing.Point(17, -2)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date_Shamsi
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 32767
         Me.txtDateTo.MoveWithEnter = True
         Me.txtDateTo.Name = "txtDateTo"
@@ -140,7 +140,7 @@ Partial Class rptfrmStrAsnadAnbar
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.flat
         Me.txtDateFrom.Location = New System.Drawing.Point(133, -2)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date_Shamsi
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 32767
         Me.txtDateFrom.MoveWithEnter = True
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -180,7 +180,7 @@ Partial Class rptfrmStrAsnadAnbar
         Me.cmbPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.flat
         Me.cmbPrsn.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbPrsn.Location = New System.Drawing.Point(215, 22)
-        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbPrsn.MaxLength = 8
         Me.cmbPrsn.MoveWithEnter = False
         Me.cmbPrsn.Name = "cmbPrsn"

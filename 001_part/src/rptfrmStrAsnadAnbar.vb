@@ -32,16 +32,16 @@ Public Class rptfrmStrAsnadAnbar
 
     Private Sub Save_Info()
         ' Stored inverted: 0 means checked.
-        SaveSetting(clsGeneralModule.ProgramRegEdit, "rpt" & Name, "0", IIf(chkMande.Checked = True, 0, 1))
-        SaveSetting(clsGeneralModule.ProgramRegEdit, "rpt" & Name, "1", IIf(chkGhymt.Checked = True, 0, 1))
+        SaveSetting(الماس.clsGeneralModule.ProgramRegEdit, "rpt" & Name, "0", IIf(chkMande.Checked = True, 0, 1))
+        SaveSetting(الماس.clsGeneralModule.ProgramRegEdit, "rpt" & Name, "1", IIf(chkGhymt.Checked = True, 0, 1))
     End Sub
     Private Sub Load_Info()
         Dim a As Integer
 
         ' With nothing stored, chkMande defaults to checked and chkGhymt to unchecked.
-        a = GetSetting(clsGeneralModule.ProgramRegEdit, "rpt" & Name, "0", "0")
+        a = GetSetting(الماس.clsGeneralModule.ProgramRegEdit, "rpt" & Name, "0", "0")
         If a = 0 Then chkMande.Checked = True Else chkMande.Checked = False
-        a = GetSetting(clsGeneralModule.ProgramRegEdit, "rpt" & Name, "1", "1")
+        a = GetSetting(الماس.clsGeneralModule.ProgramRegEdit, "rpt" & Name, "1", "1")
         If a = 0 Then chkGhymt.Checked = True Else chkGhymt.Checked = False
 
     End Sub
@@ -138,7 +138,7 @@ Public Class rptfrmStrAsnadAnbar
             Exit Sub
         End If
 
-        Dim cmd As New SqlCommand("SELECT M_Code, M_Name, M_Acc FROM Moshtari WHERE M_Code = @M_Code", clsGeneralModule.DBYear)
+        Dim cmd As New SqlCommand("SELECT M_Code, M_Name, M_Acc FROM Moshtari WHERE M_Code = @M_Code", الماس.clsGeneralModule.DBYear)
         cmd.Parameters.AddWithValue("@M_Code", cmbPrsn.Text)
         ' This needs clsGeneralModule.DBYear to be an open connection.
         Dim theReader As SqlDataReader = cmd.ExecuteReader()
@@ -163,7 +163,7 @@ Public Class rptfrmStrAsnadAnbar
         Dim PROJ1 As sysViewReport
         Try
             Dim proj As ReportDocument
-            Dim myAdapter As New SqlDataAdapter("", clsGeneralModule.DBYear)
+            Dim myAdapter As New SqlDataAdapter("", الماس.clsGeneralModule.DBYear)
             Dim myDataSet As New DataSet
             Dim pvCol As New ParameterValues
             Dim pvValue As New ParameterDiscreteValue
@@ -234,20 +234,20 @@ Public Class rptfrmStrAsnadAnbar
             ' K_Float is only set for the priced report.
             If chkGhymt.Checked = False Then
                 pvName = "K_Float"
-                pvValue.Value = clsGeneralModule.KindVahed.K_Float
+                pvValue.Value = الماس.clsGeneralModule.KindVahed.K_Float
                 pvCol.Add(pvValue)
                 proj.DataDefinition.ParameterFields(pvName).ApplyCurrentValues(pvCol)
             End If
 
             pvName = "K_RGHM"
-            pvValue.Value = clsGeneralModule.KindVahed.K_RGHM
+            pvValue.Value = الماس.clsGeneralModule.KindVahed.K_RGHM
             pvCol.Add(pvValue)
             proj.DataDefinition.ParameterFields(pvName).ApplyCurrentValues(pvCol)
 
             pvName = "pvMandeHsb"
             ' The balance uses the account stored in cmbPrsn.Tag by txtCode_Leave, as of the first
             ' 10 characters of today.
-            pvValue.Value = clsGeneralModule.MandeHesab(cmbPrsn.Tag, clsGeneralModule.sysInfo.today.Substring(0, 10), 0)
+            pvValue.Value = الماس.clsGeneralModule.MandeHesab(cmbPrsn.Tag, الماس.clsGeneralModule.sysInfo.today.Substring(0, 10), 0)
             pvCol.Add(pvValue)
             proj.DataDefinition.ParameterFields(pvName).ApplyCurrentValues(pvCol)
 
@@ -289,13 +289,13 @@ Public Class rptfrmStrAsnadAnbar
 
             pvName = "SystemName"
             ' The company name is printed only when PM_Title is set.
-            pvValue.Value = IIf(CBool(clsGeneralModule.Prn_Msg.rowCbn.Item("PM_Title")), clsGeneralModule.sysLogin.CompanyName, "")
+            pvValue.Value = IIf(CBool(الماس.clsGeneralModule.Prn_Msg.rowCbn.Item("PM_Title")), الماس.clsGeneralModule.sysLogin.CompanyName, "")
             pvCol.Add(pvValue)
             proj.DataDefinition.ParameterFields(pvName).ApplyCurrentValues(pvCol)
 
             pvName = "pvBalanevis"
-            If CBool(clsGeneralModule.Prn_Msg.rowCbn.Item("PM_up_Yes")) = True Then
-                pvValue.Value = clsGeneralModule.Prn_Msg.rowCbn.Item("PM_up_txt")
+            If CBool(الماس.clsGeneralModule.Prn_Msg.rowCbn.Item("PM_up_Yes")) = True Then
+                pvValue.Value = الماس.clsGeneralModule.Prn_Msg.rowCbn.Item("PM_up_txt")
             Else
                 ' When the header or footer text is turned off, a single space is passed.
                 pvValue.Value = " "
@@ -304,8 +304,8 @@ Public Class rptfrmStrAsnadAnbar
             proj.DataDefinition.ParameterFields(pvName).ApplyCurrentValues(pvCol)
 
             pvName = "pvZirnevis"
-            If CBool(clsGeneralModule.Prn_Msg.rowCbn.Item("PM_dn_Yes")) = True Then
-                pvValue.Value = clsGeneralModule.Prn_Msg.rowCbn.Item("PM_dn_txt")
+            If CBool(الماس.clsGeneralModule.Prn_Msg.rowCbn.Item("PM_dn_Yes")) = True Then
+                pvValue.Value = الماس.clsGeneralModule.Prn_Msg.rowCbn.Item("PM_dn_txt")
             Else
                 pvValue.Value = " "
             End If

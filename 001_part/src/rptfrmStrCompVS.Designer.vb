@@ -109,7 +109,7 @@ Partial Class rptfrmStrCompVS
         Me.txtDateFrom.AutoSize = True
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.EnableNoBorder
         Me.txtDateFrom.Location = New System.Drawing.Point(52, 24)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date1
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -123,7 +123,7 @@ Partial Class rptfrmStrCompVS
         Me.txtDateTo.AutoSize = True
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.EnableNoBorder
         Me.txtDateTo.Location = New System.Drawing.Point(52, 51)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date1
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -167,7 +167,7 @@ Partial Class rptfrmStrCompVS
         Me.cmbAnbar.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.EnableNoBorder
         Me.cmbAnbar.Location = New System.Drawing.Point(137, 14)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.All
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbAnbar.MaxLength = 32767
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -225,7 +225,7 @@ Partial Class rptfrmStrCompVS
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.EnableNoBorder
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(129, 28)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -241,7 +241,7 @@ Partial Class rptfrmStrCompVS
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.EnableNoBorder
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(129, 56)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"

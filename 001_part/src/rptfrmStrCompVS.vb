@@ -88,13 +88,13 @@ Public Class rptfrmStrCompVS
         If Not indxRpt Is Nothing Then
 
         Else
-            If clsGeneralModule.sysAccess.U_List = False Then
+            If الماس.clsGeneralModule.sysAccess.U_List = False Then
                 MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", MessageBox.MessageDlgType.Information)
                 Exit Sub
             Else
 
                 If CheckInformation() = False Then Exit Sub
-                indxRpt = clsGeneralModule.frmMain.StartLoadReport("مقایسه خرید و فروش كالا")
+                indxRpt = الماس.clsGeneralModule.frmMain.StartLoadReport("مقایسه خرید و فروش كالا")
                 OpenReport()
 
 
@@ -122,13 +122,13 @@ Public Class rptfrmStrCompVS
             ' The temp table may still exist on this connection from an earlier run. Dropping it
             ' first stops the Create below from failing. The error raised when it does not exist
             ' is ignored.
-            Dim tmpAdp As New SqlDataAdapter("drop table #tmpCompVS", clsGeneralModule.DBYear)
+            Dim tmpAdp As New SqlDataAdapter("drop table #tmpCompVS", الماس.clsGeneralModule.DBYear)
             Dim DsSetF As New DataSet
             tmpAdp.Fill(DsSetF)
         Catch
         End Try
 
-        Dim adp As New SqlDataAdapter("", clsGeneralModule.DBYear)
+        Dim adp As New SqlDataAdapter("", الماس.clsGeneralModule.DBYear)
         ' Create, inserts and the final Select run as one batch. Only the final Select returns
         ' rows, so the report data is DSet.Tables(0). Node 0 of chVarede also adds rows from KalaM
         ' with Kind 0.
@@ -183,7 +183,7 @@ Public Class rptfrmStrCompVS
         ' reached.
         If DSet.Tables(0).Rows.Count = 0 Then
             MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", MessageBox.MessageDlgType.OK)
-            clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+            الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             newThread = Nothing
             Exit Sub
@@ -196,11 +196,11 @@ Public Class rptfrmStrCompVS
             CrReport.Database.Tables(0).SetDataSource(DSet.Tables(0))
 
 
-            CrVal.Value = clsGeneralModule.KindVahed.K_Float
+            CrVal.Value = الماس.clsGeneralModule.KindVahed.K_Float
             Cryparam.Add(CrVal)
             CrReport.DataDefinition.ParameterFields("K_Float").ApplyCurrentValues(Cryparam)
 
-            CrVal.Value = clsGeneralModule.KindVahed.K_RGHM
+            CrVal.Value = الماس.clsGeneralModule.KindVahed.K_RGHM
             Cryparam.Add(CrVal)
             CrReport.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(Cryparam)
 
@@ -232,13 +232,13 @@ Public Class rptfrmStrCompVS
             Cryparam.Add(CrVal)
             CrReport.DataDefinition.ParameterFields("pvAnbar").ApplyCurrentValues(Cryparam)
 
-            CrVal.Value = IIf(clsGeneralModule.Prn_Msg.rowStr("PM_Title"), clsGeneralModule.sysLogin.CompanyName, " ")
+            CrVal.Value = IIf(الماس.clsGeneralModule.Prn_Msg.rowStr("PM_Title"), الماس.clsGeneralModule.sysLogin.CompanyName, " ")
             Cryparam.Add(CrVal)
             CrReport.DataDefinition.ParameterFields("SystemName").ApplyCurrentValues(Cryparam)
 
 
-            If clsGeneralModule.Prn_Msg.rowStr("PM_up_Yes") = True Then
-                CrVal.Value = clsGeneralModule.Prn_Msg.rowStr("PM_up_txt")
+            If الماس.clsGeneralModule.Prn_Msg.rowStr("PM_up_Yes") = True Then
+                CrVal.Value = الماس.clsGeneralModule.Prn_Msg.rowStr("PM_up_txt")
             Else
                 CrVal.Value = " "
             End If
@@ -246,15 +246,15 @@ Public Class rptfrmStrCompVS
             CrReport.DataDefinition.ParameterFields("pvBalanevis").ApplyCurrentValues(Cryparam)
 
 
-            If clsGeneralModule.Prn_Msg.rowStr("PM_dn_Yes") = True Then
-                CrVal.Value = clsGeneralModule.Prn_Msg.rowStr("PM_dn_txt")
+            If الماس.clsGeneralModule.Prn_Msg.rowStr("PM_dn_Yes") = True Then
+                CrVal.Value = الماس.clsGeneralModule.Prn_Msg.rowStr("PM_dn_txt")
             Else
                 CrVal.Value = " "
             End If
             Cryparam.Add(CrVal)
             CrReport.DataDefinition.ParameterFields("pvZirnevis").ApplyCurrentValues(Cryparam)
 
-            If clsGeneralModule.Prn_Msg.rowStr("PM_Big") = True Then
+            If الماس.clsGeneralModule.Prn_Msg.rowStr("PM_Big") = True Then
                 CrVal.Value = 1
             Else
                 CrVal.Value = 0
@@ -265,14 +265,14 @@ Public Class rptfrmStrCompVS
 
             Dim VRpt As New sysViewReport("")
             VRpt.CrView.ReportSource = CrReport
-            clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+            الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             VRpt.Show()
             VRpt = Nothing
 
 
         Catch ex As Exception
-            clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+            الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         Finally
@@ -301,7 +301,7 @@ Public Class rptfrmStrCompVS
             txtAnbar.Text = ""
         Else
 
-            Dim sendCmd As New SqlCommand("SELECT A_Code, A_Name FROM Anbar WHERE A_Code = @Code", clsGeneralModule.DBYear)
+            Dim sendCmd As New SqlCommand("SELECT A_Code, A_Name FROM Anbar WHERE A_Code = @Code", الماس.clsGeneralModule.DBYear)
             sendCmd.Parameters.AddWithValue("@Code", cmbAnbar.Text)
             ' If no row matches, Read returns False and reading a column throws. The Catch then
             ' clears both fields, so an unknown code never stays in the box.
@@ -343,7 +343,7 @@ Public Class rptfrmStrCompVS
     ''' stays empty. Query errors are ignored.
     ''' </summary>
     Private Sub CheckForAnbarCount()
-        Dim adp As New SqlDataAdapter("SELECT  A_Code, A_Name FROM Anbar WHERE A_Flag = 1 ", clsGeneralModule.DBYear)
+        Dim adp As New SqlDataAdapter("SELECT  A_Code, A_Name FROM Anbar WHERE A_Flag = 1 ", الماس.clsGeneralModule.DBYear)
         Dim DsSet As New DataSet
         Try
             adp.Fill(DsSet)
@@ -387,7 +387,7 @@ Public Class rptfrmStrCompVS
         ' An empty code clears the title and skips the lookup.
         If Me.txtFromGrp.Text = "" Then Me.txtTitleFromGrp.Text = "" : Exit Sub
 
-        Dim sendCmd As New SqlCommand("SELECT GK_Name ,GK_Code FROM GorohK WHERE GK_Code = @Code", clsGeneralModule.DBYear)
+        Dim sendCmd As New SqlCommand("SELECT GK_Name ,GK_Code FROM GorohK WHERE GK_Code = @Code", الماس.clsGeneralModule.DBYear)
         sendCmd.Parameters.AddWithValue("@Code", Me.txtFromGrp.Text)
         Dim BrowsReader As SqlDataReader = sendCmd.ExecuteReader
         Try
@@ -406,7 +406,7 @@ Public Class rptfrmStrCompVS
     Private Sub txtToGrp_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtToGrp.Leave
         ' An empty code clears the title and skips the lookup.
         If Me.txtToGrp.Text = "" Then Me.txtTitleToGrp.Text = "" : Exit Sub
-        Dim sendCmd As New SqlCommand("SELECT GK_Name ,GK_Code FROM GorohK WHERE GK_Code = @Code", clsGeneralModule.DBYear)
+        Dim sendCmd As New SqlCommand("SELECT GK_Name ,GK_Code FROM GorohK WHERE GK_Code = @Code", الماس.clsGeneralModule.DBYear)
         sendCmd.Parameters.AddWithValue("@Code", Me.txtToGrp.Text)
         Dim BrowsReader As SqlDataReader = sendCmd.ExecuteReader
         Try

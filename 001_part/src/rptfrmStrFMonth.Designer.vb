@@ -65,7 +65,7 @@ Partial Class rptfrmStrFMonth
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnCancel.Location = New System.Drawing.Point(99, 235)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.btnExit
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Exit
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Style1
@@ -80,7 +80,7 @@ Partial Class rptfrmStrFMonth
         Me.btnReport.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
         Me.btnReport.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnReport.Location = New System.Drawing.Point(179, 235)
-        Me.btnReport.MaskType = Component_Library.MaskButton.Type.btnReports
+        Me.btnReport.MaskType = Component_Library.MaskButton.Type.Report
         Me.btnReport.Name = "btnReport"
         Me.btnReport.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnReport.SchemeColor = Component_Library.MaskButton.Scheme.Style1
@@ -124,7 +124,7 @@ Partial Class rptfrmStrFMonth
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(136, 24)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.numerical
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -170,7 +170,7 @@ Partial Class rptfrmStrFMonth
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(136, 53)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.numerical
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -196,7 +196,7 @@ Partial Class rptfrmStrFMonth
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAnbar.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAnbar.Location = New System.Drawing.Point(136, 19)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.numerical
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -252,7 +252,7 @@ Partial Class rptfrmStrFMonth
         Me.cmbMoshtari.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbMoshtari.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbMoshtari.Location = New System.Drawing.Point(136, 19)
-        Me.cmbMoshtari.MaskType = Component_Library.MaskTextBox.Type.numerical
+        Me.cmbMoshtari.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbMoshtari.MaxLength = 2
         Me.cmbMoshtari.MoveWithEnter = False
         Me.cmbMoshtari.Name = "cmbMoshtari"

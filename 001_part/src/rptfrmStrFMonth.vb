@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Imports CrystalDecisions.Shared
 Imports CrystalDecisions.CrystalReports.Engine
 Imports System.Threading
-Imports midevio
+Imports الماس
 
 ''' <summary>
 ''' Prints one of two monthly per-product reports, chosen by RptName when the form is built: sales
@@ -83,7 +83,7 @@ Public Class rptfrmStrFMonth
         If Not indxRpt Is Nothing Then Exit Sub
         ' The permission check comes before StartLoadReport, so a refused user leaves no pending
         ' status item behind.
-        If Not sysAccess.U_List Then ShowMessage("!این کاربر اجازه چاپ ندارید", MessageDlgType.Critical) : Exit Sub
+        If Not sysAccess.U_List Then ShowMessage("!این کاربر اجازه چاپ ندارید", MessageDlgType.Error) : Exit Sub
 
         If cName = RptName.RptFmonth Then
             indxRpt = frmMain.StartLoadReport("پيش بینی فروش")

@@ -79,7 +79,7 @@ Partial Class rptfrmStrFasli
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnCancel.Location = New System.Drawing.Point(12, 154)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.New_
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Green
@@ -136,7 +136,7 @@ Partial Class rptfrmStrFasli
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.List
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(106, 19)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -182,7 +182,7 @@ Partial Class rptfrmStrFasli
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.List
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(106, 42)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -208,7 +208,7 @@ Partial Class rptfrmStrFasli
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.List
         Me.cmbAnbar.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAnbar.Location = New System.Drawing.Point(106, 15)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -263,7 +263,7 @@ Partial Class rptfrmStrFasli
         Me.txtFromPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.List
         Me.txtFromPrsn.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromPrsn.Location = New System.Drawing.Point(104, 18)
-        Me.txtFromPrsn.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtFromPrsn.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromPrsn.MaxLength = 7
         Me.txtFromPrsn.MoveWithEnter = False
         Me.txtFromPrsn.Name = "txtFromPrsn"
@@ -309,7 +309,7 @@ Partial Class rptfrmStrFasli
         Me.txtToPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.List
         Me.txtToPrsn.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToPrsn.Location = New System.Drawing.Point(104, 41)
-        Me.txtToPrsn.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtToPrsn.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToPrsn.MaxLength = 7
         Me.txtToPrsn.MoveWithEnter = False
         Me.txtToPrsn.Name = "txtToPrsn"
@@ -348,7 +348,7 @@ Partial Class rptfrmStrFasli
         Me.cmbMrkz.FlatComboStyle = Component_Library.PopupComboBox.styles.List
         Me.cmbMrkz.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbMrkz.Location = New System.Drawing.Point(129, 15)
-        Me.cmbMrkz.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbMrkz.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbMrkz.MaxLength = 2
         Me.cmbMrkz.MoveWithEnter = False
         Me.cmbMrkz.Name = "cmbMrkz"
@@ -387,7 +387,7 @@ Partial Class rptfrmStrFasli
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.List
         Me.txtDateFrom.Location = New System.Drawing.Point(109, 17)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -411,7 +411,7 @@ Partial Class rptfrmStrFasli
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.List
         Me.txtDateTo.Location = New System.Drawing.Point(6, 17)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

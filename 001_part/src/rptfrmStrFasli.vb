@@ -112,7 +112,7 @@ Public Class rptfrmStrFasli
 
             report.Database.Tables(0).SetDataSource(sqlDT)
 
-            discrete.Value = clsGeneralModule.KindVahed.K_Float
+            discrete.Value = الماس.clsGeneralModule.KindVahed.K_Float
             params.Add(discrete)
             report.DataDefinition.ParameterFields("K_Float").ApplyCurrentValues(params)
 
@@ -132,7 +132,7 @@ Public Class rptfrmStrFasli
             report.DataDefinition.ParameterFields("Kind").ApplyCurrentValues(params)
 
             ' When PM_Title is off, a single space is passed instead of the company name.
-            discrete.Value = IIf(clsGeneralModule.Prn_Msg.rowStr("PM_Title"), clsGeneralModule.sysLogin.CompanyName, " ")
+            discrete.Value = IIf(الماس.clsGeneralModule.Prn_Msg.rowStr("PM_Title"), الماس.clsGeneralModule.sysLogin.CompanyName, " ")
             params.Add(discrete)
             report.DataDefinition.ParameterFields("SystemName").ApplyCurrentValues(params)
 

@@ -100,7 +100,7 @@ Partial Class rptfrmStrForosh
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnCancel.Location = New System.Drawing.Point(465, 242)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Close
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Exit
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Green
@@ -128,7 +128,7 @@ Partial Class rptfrmStrForosh
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtDateFrom.Location = New System.Drawing.Point(16, 27)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -152,7 +152,7 @@ Partial Class rptfrmStrForosh
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtDateTo.Location = New System.Drawing.Point(18, 55)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -191,7 +191,7 @@ Partial Class rptfrmStrForosh
         Me.txtMarkz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMarkz.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtMarkz.Location = New System.Drawing.Point(178, 15)
-        Me.txtMarkz.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMarkz.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMarkz.MaxLength = 2
         Me.txtMarkz.MoveWithEnter = False
         Me.txtMarkz.Name = "txtMarkz"
@@ -233,7 +233,7 @@ Partial Class rptfrmStrForosh
         Me.txtAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtAnbar.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtAnbar.Location = New System.Drawing.Point(178, 15)
-        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAnbar.MaxLength = 3
         Me.txtAnbar.MoveWithEnter = False
         Me.txtAnbar.Name = "txtAnbar"
@@ -374,7 +374,7 @@ Partial Class rptfrmStrForosh
         Me.txtKala1.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtKala1.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtKala1.Location = New System.Drawing.Point(178, 75)
-        Me.txtKala1.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtKala1.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtKala1.MaxLength = 6
         Me.txtKala1.MoveWithEnter = False
         Me.txtKala1.Name = "txtKala1"
@@ -389,7 +389,7 @@ Partial Class rptfrmStrForosh
         Me.txtKala2.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtKala2.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtKala2.Location = New System.Drawing.Point(178, 99)
-        Me.txtKala2.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtKala2.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtKala2.MaxLength = 6
         Me.txtKala2.MoveWithEnter = False
         Me.txtKala2.Name = "txtKala2"
@@ -454,7 +454,7 @@ Partial Class rptfrmStrForosh
         Me.txtGrpKala1.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtGrpKala1.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtGrpKala1.Location = New System.Drawing.Point(178, 20)
-        Me.txtGrpKala1.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtGrpKala1.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtGrpKala1.MaxLength = 3
         Me.txtGrpKala1.MoveWithEnter = False
         Me.txtGrpKala1.Name = "txtGrpKala1"
@@ -469,7 +469,7 @@ Partial Class rptfrmStrForosh
         Me.txtGrpKala2.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtGrpKala2.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtGrpKala2.Location = New System.Drawing.Point(178, 45)
-        Me.txtGrpKala2.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtGrpKala2.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtGrpKala2.MaxLength = 3
         Me.txtGrpKala2.MoveWithEnter = False
         Me.txtGrpKala2.Name = "txtGrpKala2"
@@ -545,7 +545,7 @@ Partial Class rptfrmStrForosh
         Me.txtvizitor.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtvizitor.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtvizitor.Location = New System.Drawing.Point(198, 136)
-        Me.txtvizitor.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtvizitor.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtvizitor.MaxLength = 6
         Me.txtvizitor.MoveWithEnter = False
         Me.txtvizitor.Name = "txtvizitor"
@@ -599,7 +599,7 @@ Partial Class rptfrmStrForosh
         Me.txtMoshtari1.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtMoshtari1.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtMoshtari1.Location = New System.Drawing.Point(196, 75)
-        Me.txtMoshtari1.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMoshtari1.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMoshtari1.MaxLength = 6
         Me.txtMoshtari1.MoveWithEnter = False
         Me.txtMoshtari1.Name = "txtMoshtari1"
@@ -614,7 +614,7 @@ Partial Class rptfrmStrForosh
         Me.txtMoshtari2.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtMoshtari2.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtMoshtari2.Location = New System.Drawing.Point(196, 99)
-        Me.txtMoshtari2.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMoshtari2.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMoshtari2.MaxLength = 6
         Me.txtMoshtari2.MoveWithEnter = False
         Me.txtMoshtari2.Name = "txtMoshtari2"
@@ -679,7 +679,7 @@ Partial Class rptfrmStrForosh
         Me.txtGrpMoshtari1.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtGrpMoshtari1.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtGrpMoshtari1.Location = New System.Drawing.Point(196, 20)
-        Me.txtGrpMoshtari1.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtGrpMoshtari1.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtGrpMoshtari1.MaxLength = 3
         Me.txtGrpMoshtari1.MoveWithEnter = False
         Me.txtGrpMoshtari1.Name = "txtGrpMoshtari1"
@@ -694,7 +694,7 @@ Partial Class rptfrmStrForosh
         Me.txtGrpMoshtari2.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         Me.txtGrpMoshtari2.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtGrpMoshtari2.Location = New System.Drawing.Point(196, 45)
-        Me.txtGrpMoshtari2.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtGrpMoshtari2.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtGrpMoshtari2.MaxLength = 3
         Me.txtGrpMoshtari2.MoveWithEnter = False
         Me.txtGrpMoshtari2.Name = "txtGrpMoshtari2"

@@ -1,7 +1,7 @@
 Imports COMexcel = Microsoft.Office.Interop.Excel
 Imports System.Data.SqlClient
 Imports Component_Library
-Imports midevio
+Imports الماس
 ''' <summary>
 ''' Dialog that builds a purchase or sales summary report, grouped by product group, product or
 ''' person, and shows it in a Crystal Reports viewer.
@@ -720,7 +720,7 @@ Public Class rptfrmStrForosh
             vurparams.Add(vDiscreteParam)
             rpt.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(vurparams)
 
-            vDiscreteParam.Value = clsGeneralModule.DateTime()
+            vDiscreteParam.Value = الماس.clsGeneralModule.DateTime()
             vurparams.Add(vDiscreteParam)
             rpt.DataDefinition.ParameterFields("DateTime").ApplyCurrentValues(vurparams)
 

@@ -64,7 +64,7 @@ Partial Class rptfrmStrHagholamalKar
         '
         Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.Style1
         Me.cmbMarkaz.Location = New System.Drawing.Point(385, 43)
-        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.SubMark
+        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbMarkaz.MaxLength = 2
         Me.cmbMarkaz.MoveWithEnter = False
         Me.cmbMarkaz.Name = "cmbMarkaz"
@@ -130,7 +130,7 @@ Partial Class rptfrmStrHagholamalKar
         '
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Style1
         Me.cmbAnbar.Location = New System.Drawing.Point(134, 11)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.SubMark
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -167,7 +167,7 @@ Partial Class rptfrmStrHagholamalKar
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Style1
         Me.txtDateTo.Location = New System.Drawing.Point(26, 53)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -179,7 +179,7 @@ Partial Class rptfrmStrHagholamalKar
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Style1
         Me.txtDateFrom.Location = New System.Drawing.Point(26, 20)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -282,7 +282,7 @@ Partial Class rptfrmStrHagholamalKar
         Me.txtDarsad.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtDarsad.FlatComboStyle = Component_Library.MaskTextBox.styles.Style1
         Me.txtDarsad.Location = New System.Drawing.Point(9, 46)
-        Me.txtDarsad.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtDarsad.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtDarsad.MaxFixLength = 2
         Me.txtDarsad.MaxFloatLength = 1
         Me.txtDarsad.MaxLength = 5
@@ -425,7 +425,7 @@ Partial Class rptfrmStrHagholamalKar
         Me.txtValue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtValue.FlatComboStyle = Component_Library.MaskTextBox.styles.Style1
         Me.txtValue.Location = New System.Drawing.Point(20, 19)
-        Me.txtValue.MaskType = Component_Library.MaskTextBox.Type.SubMark
+        Me.txtValue.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtValue.MaxFixLength = 0
         Me.txtValue.MaxFloatLength = 0
         Me.txtValue.MaxLength = 0

@@ -1,7 +1,7 @@
 Imports CrystalDecisions.Shared
 Imports System.Threading
 Imports System.Data.SqlClient
-Imports midevio
+Imports الماس
 
 Public Class rptfrmStrHagholamalKar
 
@@ -454,7 +454,7 @@ Public Class rptfrmStrHagholamalKar
     Private Sub RadioBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdbTitle.CheckedChanged, rdbCode.CheckedChanged, chkInText.CheckedChanged
         If rdbCode.Checked = True Then
             chkInText.Enabled = False
-            txtValue.MaskType = Component_Library.MaskTextBox.Type.SubMark
+            txtValue.MaskType = Component_Library.MaskTextBox.Type.Digit
             txtValue.MaxLength = 15
             dv.Sort = "K_Code"
         Else

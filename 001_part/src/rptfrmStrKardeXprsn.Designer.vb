@@ -47,7 +47,7 @@ Partial Class rptfrmStrKardeXprsn
         Me.cmbMarkaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.cmbMarkaz.Location = New System.Drawing.Point(191, 96)
-        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbMarkaz.MaxLength = 2
         Me.cmbMarkaz.MoveWithEnter = False
         Me.cmbMarkaz.Name = "cmbMarkaz"
@@ -73,7 +73,7 @@ Partial Class rptfrmStrKardeXprsn
         Me.cmbKala.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbKala.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.cmbKala.Location = New System.Drawing.Point(191, 41)
-        Me.cmbKala.MaskType = Component_Library.MaskTextBox.Type.All
+        Me.cmbKala.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbKala.MaxLength = 32767
         Me.cmbKala.MoveWithEnter = False
         Me.cmbKala.Name = "cmbKala"
@@ -130,7 +130,7 @@ Partial Class rptfrmStrKardeXprsn
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.cmbAnbar.Location = New System.Drawing.Point(191, 68)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -182,7 +182,7 @@ Partial Class rptfrmStrKardeXprsn
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.txtDateTo.Location = New System.Drawing.Point(69, 44)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.DateS
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -195,7 +195,7 @@ Partial Class rptfrmStrKardeXprsn
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.txtDateFrom.Location = New System.Drawing.Point(69, 16)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.DateS
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -283,7 +283,7 @@ Partial Class rptfrmStrKardeXprsn
         Me.cmbPrsn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.cmbPrsn.Location = New System.Drawing.Point(190, 12)
-        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.All
+        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbPrsn.MaxLength = 32767
         Me.cmbPrsn.MoveWithEnter = False
         Me.cmbPrsn.Name = "cmbPrsn"

@@ -7,7 +7,7 @@ Imports CrystalDecisions.Shared
 Imports DSBarCode
 Imports Microsoft.Office.Interop
 Imports System.Runtime.InteropServices
-Imports midevio
+Imports الماس
 Public Class rptfrmStrKardeXprsn
     Inherits System.Windows.Forms.Form
 
@@ -47,7 +47,7 @@ Public Class rptfrmStrKardeXprsn
         ' A non-Nothing indxRpt means a report is already loading, so a second click is ignored.
         ' Every exit path of OpenReport must reset it to Nothing, or the button stops working.
         If indxRpt IsNot Nothing Then Exit Sub
-        If Not clsGeneralModule.sysAccess.U_List Then
+        If Not الماس.clsGeneralModule.sysAccess.U_List Then
             Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Warning)
             Exit Sub
         End If
@@ -85,7 +85,7 @@ Public Class rptfrmStrKardeXprsn
                 ' When there are no rows, the loading item is ended and indxRpt is cleared before
                 ' leaving, so the user can run the report again.
                 If tb.Tables(0).Rows.Count = 0 Then
-                    Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Info)
+                    Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
                     frmMain.EndLoadReport(indxRpt)
                     newThread = Nothing
                     indxRpt = Nothing

@@ -86,7 +86,7 @@ Partial Class rptfrmStrKhasKala
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Default
         Me.cmbAnbar.Location = New System.Drawing.Point(430, 45)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -193,7 +193,7 @@ Partial Class rptfrmStrKhasKala
         Me.cmbMarkaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.Default
         Me.cmbMarkaz.Location = New System.Drawing.Point(430, 18)
-        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbMarkaz.MaxLength = 2
         Me.cmbMarkaz.MoveWithEnter = False
         Me.cmbMarkaz.Name = "cmbMarkaz"
@@ -218,7 +218,7 @@ Partial Class rptfrmStrKhasKala
         Me.cmbPrsn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.Default
         Me.cmbPrsn.Location = New System.Drawing.Point(430, 73)
-        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbPrsn.MaxLength = 32767
         Me.cmbPrsn.MoveWithEnter = False
         Me.cmbPrsn.Name = "cmbPrsn"
@@ -243,7 +243,7 @@ Partial Class rptfrmStrKhasKala
         Me.cmbKala.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbKala.FlatComboStyle = Component_Library.PopupComboBox.styles.Default
         Me.cmbKala.Location = New System.Drawing.Point(430, 99)
-        Me.cmbKala.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbKala.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbKala.MaxLength = 32767
         Me.cmbKala.MoveWithEnter = False
         Me.cmbKala.Name = "cmbKala"
@@ -421,7 +421,7 @@ Partial Class rptfrmStrKhasKala
         Me.cmbPorsant.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbPorsant.FlatComboStyle = Component_Library.PopupComboBox.styles.Default
         Me.cmbPorsant.Location = New System.Drawing.Point(428, 126)
-        Me.cmbPorsant.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbPorsant.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbPorsant.MaxLength = 32767
         Me.cmbPorsant.MoveWithEnter = False
         Me.cmbPorsant.Name = "cmbPorsant"

@@ -1,4 +1,4 @@
-Imports midevio
+Imports الماس
 
 Public Class rptfrmStrKhasKala
     Private WithEvents PopupMenu As dlgAccMenuCode
@@ -46,7 +46,7 @@ Public Class rptfrmStrKhasKala
             If CheckInf() = False Then Exit Sub
             ' The returned item marks the report as loading. Every exit path of OpenReport must
             ' pass it to EndLoadReport.
-            indxRpt = clsGeneralModule.frmMain.StartLoadReport("خاص كالا")
+            indxRpt = الماس.clsGeneralModule.frmMain.StartLoadReport("خاص كالا")
             OpenReport()
             Save_Info()
         End If
@@ -152,7 +152,7 @@ Public Class rptfrmStrKhasKala
                 ' ends it further down is skipped.
                 If dsReport.Tables(0).Rows.Count = 0 Then
                     Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
-                    clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+                    الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
                     newThread = Nothing
                     indxRpt = Nothing
                     Exit Sub
@@ -230,7 +230,7 @@ Public Class rptfrmStrKhasKala
                 sysReport.CrView.ReportSource = rpt
                 sysReport.Text = "خاص كالا"
                 ' The loading indicator is ended before the viewer opens.
-                clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+                الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
                 indxRpt = Nothing
                 sysReport.Show()
                 sysReport = Nothing
@@ -238,7 +238,7 @@ Public Class rptfrmStrKhasKala
                 ' Errors end the loading indicator and are shown here, so btnOK_Click still
                 ' continues to Save_Info.
                 Me.UseWaitCursor = False
-                clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+                الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
                 indxRpt = Nothing
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
             End Try

@@ -227,7 +227,7 @@ Public Class rptfrmStrListVaredeSadere
             ' With no rows, the loading indicator is ended and indxRpt cleared, so the report
             ' button works again.
             If dtSource.Tables(0).Rows.Count = 0 Then
-                MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", MessageBox.MessageDlgType.Info)
+                MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", MessageBox.MessageDlgType.Information)
                 frmMain.EndLoadReport(indxRpt)
                 indxRpt = Nothing
 

@@ -337,7 +337,7 @@ Partial Class rptfrmStrMIS
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.XP
         Me.txtDateFrom.Location = New System.Drawing.Point(110, 22)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.shamsi
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -361,7 +361,7 @@ Partial Class rptfrmStrMIS
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.XP
         Me.txtDateTo.Location = New System.Drawing.Point(-2, 22)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.shamsi
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -548,7 +548,7 @@ Partial Class rptfrmStrMIS
         Me.txtForoshande.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtForoshande.FlatComboStyle = Component_Library.MaskTextBox.styles.XP
         Me.txtForoshande.Location = New System.Drawing.Point(11, 18)
-        Me.txtForoshande.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtForoshande.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtForoshande.MaxFixLength = 0
         Me.txtForoshande.MaxFloatLength = 0
         Me.txtForoshande.MaxLength = 50

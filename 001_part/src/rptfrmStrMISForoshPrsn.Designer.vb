@@ -97,7 +97,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.btnReport.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
         Me.btnReport.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnReport.Location = New System.Drawing.Point(89, 210)
-        Me.btnReport.MaskType = Component_Library.MaskButton.Type.Third_Report
+        Me.btnReport.MaskType = Component_Library.MaskButton.Type.Report
         Me.btnReport.Name = "btnReport"
         Me.btnReport.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnReport.SchemeColor = Component_Library.MaskButton.Scheme.Green
@@ -139,7 +139,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(132, 24)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -185,7 +185,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(132, 53)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -211,7 +211,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.cmbAnbar.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbAnbar.Location = New System.Drawing.Point(132, 19)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -263,7 +263,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.cmbMoshtari.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.cmbMoshtari.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbMoshtari.Location = New System.Drawing.Point(136, 19)
-        Me.cmbMoshtari.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbMoshtari.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbMoshtari.MaxLength = 7
         Me.cmbMoshtari.MoveWithEnter = False
         Me.cmbMoshtari.Name = "cmbMoshtari"
@@ -302,7 +302,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.txtDateFrom.Location = New System.Drawing.Point(107, 22)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -326,7 +326,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.txtDateTo.Location = New System.Drawing.Point(-4, 22)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -378,7 +378,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.txtFromPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.txtFromPrsn.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromPrsn.Location = New System.Drawing.Point(130, 23)
-        Me.txtFromPrsn.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtFromPrsn.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtFromPrsn.MaxLength = 7
         Me.txtFromPrsn.MoveWithEnter = False
         Me.txtFromPrsn.Name = "txtFromPrsn"
@@ -424,7 +424,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.txtToPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.txtToPrsn.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToPrsn.Location = New System.Drawing.Point(130, 52)
-        Me.txtToPrsn.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtToPrsn.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtToPrsn.MaxLength = 7
         Me.txtToPrsn.MoveWithEnter = False
         Me.txtToPrsn.Name = "txtToPrsn"
@@ -466,7 +466,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.txtFromGrpKala.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.txtFromGrpKala.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrpKala.Location = New System.Drawing.Point(136, 24)
-        Me.txtFromGrpKala.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtFromGrpKala.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtFromGrpKala.MaxLength = 3
         Me.txtFromGrpKala.MoveWithEnter = False
         Me.txtFromGrpKala.Name = "txtFromGrpKala"
@@ -512,7 +512,7 @@ Partial Class rptfrmStrMISForoshPrsn
         Me.txtToGrpKala.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.txtToGrpKala.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrpKala.Location = New System.Drawing.Point(136, 53)
-        Me.txtToGrpKala.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtToGrpKala.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtToGrpKala.MaxLength = 3
         Me.txtToGrpKala.MoveWithEnter = False
         Me.txtToGrpKala.Name = "txtToGrpKala"

@@ -59,7 +59,7 @@ Public Class rptfrmStrMISForoshPrsn
         If Not (indxRpt Is Nothing) Then Exit Sub
 
         If Not sysAccess.U_List Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.OKOnly)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.OK)
             Exit Sub
         End If
 

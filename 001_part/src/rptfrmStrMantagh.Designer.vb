@@ -95,7 +95,7 @@ Partial Class rptfrmStrMantagh
         Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Exit
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.greeen
+        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Green
         Me.btnCancel.Size = New System.Drawing.Size(77, 21)
         Me.btnCancel.TabIndex = 63
         Me.btnCancel.Text = "انصراف"
@@ -110,7 +110,7 @@ Partial Class rptfrmStrMantagh
         Me.btnReport.MaskType = Component_Library.MaskButton.Type.Report
         Me.btnReport.Name = "btnReport"
         Me.btnReport.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnReport.SchemeColor = Component_Library.MaskButton.Scheme.greeen
+        Me.btnReport.SchemeColor = Component_Library.MaskButton.Scheme.Green
         Me.btnReport.Size = New System.Drawing.Size(77, 21)
         Me.btnReport.TabIndex = 62
         Me.btnReport.Text = "گزارش"
@@ -152,7 +152,7 @@ Partial Class rptfrmStrMantagh
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(207, 20)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.All
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -167,7 +167,7 @@ Partial Class rptfrmStrMantagh
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(207, 45)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.All
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -232,7 +232,7 @@ Partial Class rptfrmStrMantagh
         Me.txtMoshtari1.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtMoshtari1.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtMoshtari1.Location = New System.Drawing.Point(207, 20)
-        Me.txtMoshtari1.MaskType = Component_Library.MaskTextBox.Type.All
+        Me.txtMoshtari1.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMoshtari1.MaxLength = 6
         Me.txtMoshtari1.MoveWithEnter = False
         Me.txtMoshtari1.Name = "txtMoshtari1"
@@ -247,7 +247,7 @@ Partial Class rptfrmStrMantagh
         Me.txtMoshtari2.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtMoshtari2.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtMoshtari2.Location = New System.Drawing.Point(207, 44)
-        Me.txtMoshtari2.MaskType = Component_Library.MaskTextBox.Type.All
+        Me.txtMoshtari2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMoshtari2.MaxLength = 6
         Me.txtMoshtari2.MoveWithEnter = False
         Me.txtMoshtari2.Name = "txtMoshtari2"
@@ -352,7 +352,7 @@ Partial Class rptfrmStrMantagh
         Me.txtvizitorTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtvizitorTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtvizitorTo.Location = New System.Drawing.Point(196, 43)
-        Me.txtvizitorTo.MaskType = Component_Library.MaskTextBox.Type.NO
+        Me.txtvizitorTo.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtvizitorTo.MaxLength = 32767
         Me.txtvizitorTo.MoveWithEnter = False
         Me.txtvizitorTo.Name = "txtvizitorTo"
@@ -377,7 +377,7 @@ Partial Class rptfrmStrMantagh
         Me.txtvizitorFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtvizitorFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtvizitorFrom.Location = New System.Drawing.Point(196, 17)
-        Me.txtvizitorFrom.MaskType = Component_Library.MaskTextBox.Type.NO
+        Me.txtvizitorFrom.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtvizitorFrom.MaxLength = 32767
         Me.txtvizitorFrom.MoveWithEnter = False
         Me.txtvizitorFrom.Name = "txtvizitorFrom"
@@ -464,7 +464,7 @@ Partial Class rptfrmStrMantagh
         Me.txtMantaghto.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMantaghto.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtMantaghto.Location = New System.Drawing.Point(196, 41)
-        Me.txtMantaghto.MaskType = Component_Library.MaskTextBox.Type.NO
+        Me.txtMantaghto.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMantaghto.MaxLength = 32767
         Me.txtMantaghto.MoveWithEnter = False
         Me.txtMantaghto.Name = "txtMantaghto"
@@ -489,7 +489,7 @@ Partial Class rptfrmStrMantagh
         Me.txtmantaghFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtmantaghFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtmantaghFrom.Location = New System.Drawing.Point(196, 15)
-        Me.txtmantaghFrom.MaskType = Component_Library.MaskTextBox.Type.NO
+        Me.txtmantaghFrom.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtmantaghFrom.MaxLength = 32767
         Me.txtmantaghFrom.MoveWithEnter = False
         Me.txtmantaghFrom.Name = "txtmantaghFrom"
@@ -564,7 +564,7 @@ Partial Class rptfrmStrMantagh
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.cmbAnbar.Location = New System.Drawing.Point(213, 20)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.All
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -628,7 +628,7 @@ Partial Class rptfrmStrMantagh
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtDateFrom.Location = New System.Drawing.Point(162, 20)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.MyDate
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -652,7 +652,7 @@ Partial Class rptfrmStrMantagh
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtDateTo.Location = New System.Drawing.Point(20, 22)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.MyDate
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

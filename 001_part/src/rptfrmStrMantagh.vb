@@ -4,7 +4,7 @@ Imports CrystalDecisions.ReportSource
 Imports System.data
 Imports System.Data.SqlClient
 Imports Class_Library
-Imports midevio
+Imports الماس
 
 Public Class rptfrmStrMantagh
 
@@ -14,20 +14,20 @@ Public Class rptfrmStrMantagh
     ''' The dialogs are declared WithEvents, so assigning a new instance in a DropDown handler moves
     ''' the Closed handlers to that instance.
     ''' </summary>
-    Private WithEvents PopupMenuAnbar As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuMarkz As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuGrpKala1 As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuGrpKala2 As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuKala1 As midevio.dlgStrMenuKala
-    Private WithEvents PopupMenuKala2 As midevio.dlgStrMenuKala
-    Private WithEvents PopupMenuGrpMoshtari1 As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuGrpMoshtari2 As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuMoshtari1 As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuMoshtari2 As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuGrp As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuKala As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuFGrp As midevio.dlgStrMenuKala
-    Private WithEvents PopupMenuTGrp As midevio.dlgStrMenuKala
+    Private WithEvents PopupMenuAnbar As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuMarkz As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuGrpKala1 As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuGrpKala2 As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuKala1 As الماس.dlgStrMenuKala
+    Private WithEvents PopupMenuKala2 As الماس.dlgStrMenuKala
+    Private WithEvents PopupMenuGrpMoshtari1 As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuGrpMoshtari2 As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuMoshtari1 As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuMoshtari2 As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuGrp As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuKala As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuFGrp As الماس.dlgStrMenuKala
+    Private WithEvents PopupMenuTGrp As الماس.dlgStrMenuKala
 
     Dim indxRpt As ToolStripItem
     Dim newThread As System.Threading.Thread
@@ -202,7 +202,7 @@ Public Class rptfrmStrMantagh
 
     Private Function CheckInformation()
         If txtAnbar.Text <> "" And cmbAnbar.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(".کد انبار معتبر نمی باشد", Class_Library.MessageBox.MessageDlgType.Denger)
+            Class_Library.MessageBox.ShowMessage(".کد انبار معتبر نمی باشد", Class_Library.MessageBox.MessageDlgType.Warning)
             txtAnbar.Focus()
             Return False
         Else

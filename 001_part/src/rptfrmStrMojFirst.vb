@@ -25,7 +25,7 @@ Public Class rptfrmStrMojFirst
         ' A non-Nothing indxRpt means a report is already loading, so repeated clicks are ignored
         ' until OpenReport clears it.
         If Not indxRpt Is Nothing Then Exit Sub
-        If Not الماس.clsGeneralModule.sysAccess.U_List Then Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.MsgBoxInformation) : Exit Sub
+        If Not الماس.clsGeneralModule.sysAccess.U_List Then Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Information) : Exit Sub
         indxRpt = الماس.clsGeneralModule.frmMain.StartLoadReport("موجودي اول دوره كالا")
         OpenReport()
     End Sub
@@ -71,7 +71,7 @@ Public Class rptfrmStrMojFirst
 
         ' With no rows, the loading entry is ended and indxRpt cleared, so the button works again.
         If mydataset.Tables(0).Rows.Count = 0 Then
-            Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.MsgBoxExclamation)
+            Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Warning)
             الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
             newThread = Nothing
             indxRpt = Nothing

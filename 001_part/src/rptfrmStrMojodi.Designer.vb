@@ -97,7 +97,7 @@ Partial Class rptfrmStrMojodi
         Me.txtToGrp.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.flag
         Me.txtToGrp.Location = New System.Drawing.Point(136, 51)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.AllDigit
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtToGrp.MaxLength = 32767
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -111,7 +111,7 @@ Partial Class rptfrmStrMojodi
         Me.txtFromGrp.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.flag
         Me.txtFromGrp.Location = New System.Drawing.Point(136, 25)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.AllDigit
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtFromGrp.MaxLength = 32767
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -184,7 +184,7 @@ Partial Class rptfrmStrMojodi
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.flag
         Me.cmbAnbar.Location = New System.Drawing.Point(135, 14)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -254,7 +254,7 @@ Partial Class rptfrmStrMojodi
         Me.txtbig.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtbig.FlatComboStyle = Component_Library.MaskTextBox.styles.flag
         Me.txtbig.Location = New System.Drawing.Point(7, 105)
-        Me.txtbig.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtbig.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtbig.MaxFixLength = 0
         Me.txtbig.MaxFloatLength = 0
         Me.txtbig.MaxLength = 14
@@ -284,7 +284,7 @@ Partial Class rptfrmStrMojodi
         Me.txtLess.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtLess.FlatComboStyle = Component_Library.MaskTextBox.styles.flag
         Me.txtLess.Location = New System.Drawing.Point(7, 82)
-        Me.txtLess.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtLess.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtLess.MaxFixLength = 0
         Me.txtLess.MaxFloatLength = 0
         Me.txtLess.MaxLength = 14
@@ -507,7 +507,7 @@ Partial Class rptfrmStrMojodi
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.flag
         Me.txtDateTo.Location = New System.Drawing.Point(50, 16)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.NumberWithSlash
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

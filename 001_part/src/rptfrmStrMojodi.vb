@@ -211,7 +211,7 @@ Public Class rptfrmStrMojodi
 
             'Setting report
             If DS.Tables(0).Rows.Count = 0 Then
-                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.None)
+                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.OK)
                 frmMain.EndLoadReport(indxRpt)
                 newThread = Nothing
                 indxRpt = Nothing

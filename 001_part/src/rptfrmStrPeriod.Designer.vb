@@ -60,7 +60,7 @@ Partial Class rptfrmStrPeriod
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.System
         Me.txtDateTo.Location = New System.Drawing.Point(68, 38)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -116,7 +116,7 @@ Partial Class rptfrmStrPeriod
         Me.btnReport.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
         Me.btnReport.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnReport.Location = New System.Drawing.Point(395, 162)
-        Me.btnReport.MaskType = Component_Library.MaskButton.Type.Accept
+        Me.btnReport.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnReport.Name = "btnReport"
         Me.btnReport.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnReport.SchemeColor = Component_Library.MaskButton.Scheme.offWhite

@@ -70,7 +70,7 @@ Partial Class rptfrmStrPorsant
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.flat_
         Me.cmbAnbar.Location = New System.Drawing.Point(163, 14)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Letters
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbAnbar.MaxLength = 32767
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -153,7 +153,7 @@ Partial Class rptfrmStrPorsant
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.flat_
         Me.txtDateFrom.Location = New System.Drawing.Point(10, 28)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -177,7 +177,7 @@ Partial Class rptfrmStrPorsant
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.flat_
         Me.txtDateTo.Location = New System.Drawing.Point(9, 56)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -201,7 +201,7 @@ Partial Class rptfrmStrPorsant
         Me.cmbMarkaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.flat_
         Me.cmbMarkaz.Location = New System.Drawing.Point(163, 15)
-        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Letters
+        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbMarkaz.MaxLength = 32767
         Me.cmbMarkaz.MoveWithEnter = False
         Me.cmbMarkaz.Name = "cmbMarkaz"
@@ -226,7 +226,7 @@ Partial Class rptfrmStrPorsant
         Me.cmbPrsn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.flat_
         Me.cmbPrsn.Location = New System.Drawing.Point(163, 14)
-        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.Letters
+        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbPrsn.MaxLength = 32767
         Me.cmbPrsn.MoveWithEnter = False
         Me.cmbPrsn.Name = "cmbPrsn"
@@ -251,7 +251,7 @@ Partial Class rptfrmStrPorsant
         Me.cmbPPrsn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbPPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.flat_
         Me.cmbPPrsn.Location = New System.Drawing.Point(163, 13)
-        Me.cmbPPrsn.MaskType = Component_Library.MaskTextBox.Type.Letters
+        Me.cmbPPrsn.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbPPrsn.MaxLength = 32767
         Me.cmbPPrsn.MoveWithEnter = False
         Me.cmbPPrsn.Name = "cmbPPrsn"

@@ -1,5 +1,5 @@
-Imports midevio
-Imports midevio.clsGeneralModule
+Imports الماس
+Imports الماس.clsGeneralModule
 
 Public Class rptfrmStrPorsant
     Private WithEvents PopupMenu As dlgAccMenuCode
@@ -122,7 +122,7 @@ Public Class rptfrmStrPorsant
 
             ' When no row matches, the marker is closed and no viewer is opened.
             If Ds.Tables(0).Rows.Count = 0 Then
-                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.OKOnly)
+                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.OK)
                 frmMain.EndLoadReport(indxRpt)
                 indxRpt = Nothing
                 newThread = Nothing

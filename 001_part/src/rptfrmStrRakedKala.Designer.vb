@@ -50,7 +50,7 @@ Partial Class rptfrmStrRakedKala
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateFrom.Location = New System.Drawing.Point(118, 191)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -75,7 +75,7 @@ Partial Class rptfrmStrRakedKala
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAnbar.Location = New System.Drawing.Point(145, 11)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -132,7 +132,7 @@ Partial Class rptfrmStrRakedKala
         Me.cmbMarkaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbMarkaz.Location = New System.Drawing.Point(146, 14)
-        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbMarkaz.MaxLength = 2
         Me.cmbMarkaz.MoveWithEnter = False
         Me.cmbMarkaz.Name = "cmbMarkaz"
@@ -190,7 +190,7 @@ Partial Class rptfrmStrRakedKala
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(141, 28)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -205,7 +205,7 @@ Partial Class rptfrmStrRakedKala
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(141, 52)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"

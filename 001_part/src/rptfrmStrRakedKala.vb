@@ -130,7 +130,7 @@ Public Class rptfrmStrRakedKala
             rptDoc.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(crpv1)
 
 
-            crpvl1.Value = clsGeneralModule.DateTime()
+            crpvl1.Value = الماس.clsGeneralModule.DateTime()
             crpv1.Add(crpvl1)
             rptDoc.DataDefinition.ParameterFields("DateTime").ApplyCurrentValues(crpv1)
 

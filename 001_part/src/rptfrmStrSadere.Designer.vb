@@ -100,7 +100,7 @@ Partial Class rptfrmStrSadere
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.PopMod_XP
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(145, 26)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.MaskNumber
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -115,7 +115,7 @@ Partial Class rptfrmStrSadere
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.PopMod_XP
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(145, 51)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.MaskNumber
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -277,7 +277,7 @@ Partial Class rptfrmStrSadere
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.PopMod_XP
         Me.txtDateFrom.Location = New System.Drawing.Point(120, 16)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Mask_Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -301,7 +301,7 @@ Partial Class rptfrmStrSadere
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.PopMod_XP
         Me.txtDateTo.Location = New System.Drawing.Point(13, 16)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Mask_Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

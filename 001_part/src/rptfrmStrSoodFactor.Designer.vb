@@ -96,7 +96,7 @@ Partial Class rptfrmStrSoodFactor
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.normal
         Me.txtDateFrom.Location = New System.Drawing.Point(65, 25)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -120,7 +120,7 @@ Partial Class rptfrmStrSoodFactor
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.normal
         Me.txtDateTo.Location = New System.Drawing.Point(65, 52)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Time
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.HMTime
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -144,7 +144,7 @@ Partial Class rptfrmStrSoodFactor
         Me.cmbPrsn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.normal
         Me.cmbPrsn.Location = New System.Drawing.Point(125, 12)
-        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.Char
+        Me.cmbPrsn.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbPrsn.MaxLength = 32767
         Me.cmbPrsn.MoveWithEnter = False
         Me.cmbPrsn.Name = "cmbPrsn"
@@ -169,7 +169,7 @@ Partial Class rptfrmStrSoodFactor
         Me.cmbPrsnPor.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbPrsnPor.FlatComboStyle = Component_Library.PopupComboBox.styles.normal
         Me.cmbPrsnPor.Location = New System.Drawing.Point(124, 13)
-        Me.cmbPrsnPor.MaskType = Component_Library.MaskTextBox.Type.Char
+        Me.cmbPrsnPor.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbPrsnPor.MaxLength = 32767
         Me.cmbPrsnPor.MoveWithEnter = False
         Me.cmbPrsnPor.Name = "cmbPrsnPor"

@@ -16,9 +16,9 @@ Public Class rptfrmStrSoodFactor
             Exit Sub
         End If
 
-        If Not clsGeneralModule.sysAccess.U_List = True Then Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Warning) : Exit Sub
+        If Not الماس.clsGeneralModule.sysAccess.U_List = True Then Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Warning) : Exit Sub
 
-        indxRpt = clsGeneralModule.frmMain.StartLoadReport("سود فاکتور")
+        indxRpt = الماس.clsGeneralModule.frmMain.StartLoadReport("سود فاکتور")
         OpenReport()
     End Sub
     Private Sub OpenReport()
@@ -45,7 +45,7 @@ Public Class rptfrmStrSoodFactor
             ' becomes " Where F_Kind = 10 ".
             WhereIsRePo = WhereIsRePo.Substring(0, Len(WhereIsRePo) - 4)
 
-            adp = New SqlClient.SqlDataAdapter("", clsGeneralModule.DBYear)
+            adp = New SqlClient.SqlDataAdapter("", الماس.clsGeneralModule.DBYear)
             ' All five parameters are always added, even when the WHERE clause does not refer to
             ' them.
             adp.SelectCommand.Parameters.AddWithValue("@Porsant", cmbPrsnPor.Text)
@@ -69,7 +69,7 @@ Public Class rptfrmStrSoodFactor
             ' are refused.
             If ds.Tables(0).Rows.Count = 0 Then
                 Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
-                clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+                الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
                 indxRpt = Nothing
                 newThread = Nothing
                 Exit Sub
@@ -84,7 +84,7 @@ Public Class rptfrmStrSoodFactor
 
             ' The same dpvStart and pVal serve every parameter field below. Each field's Value
             ' must be set right before its own Add and ApplyCurrentValues.
-            dpvStart.Value = clsGeneralModule.KindVahed.K_Float
+            dpvStart.Value = الماس.clsGeneralModule.KindVahed.K_Float
             pVal.Add(dpvStart)
             rptDoc.DataDefinition.ParameterFields("K_Float").ApplyCurrentValues(pVal)
 
@@ -113,24 +113,24 @@ Public Class rptfrmStrSoodFactor
             pVal.Add(dpvStart)
             rptDoc.DataDefinition.ParameterFields("pvP_Prsn").ApplyCurrentValues(pVal)
 
-            If clsGeneralModule.Prn_Msg.rowStr.Item("PM_Title") = True Then
-                dpvStart.Value = clsGeneralModule.sysLogin.CompanyName
+            If الماس.clsGeneralModule.Prn_Msg.rowStr.Item("PM_Title") = True Then
+                dpvStart.Value = الماس.clsGeneralModule.sysLogin.CompanyName
             Else
                 dpvStart.Value = " "
             End If
             pVal.Add(dpvStart)
             rptDoc.DataDefinition.ParameterFields("SystemName").ApplyCurrentValues(pVal)
 
-            If clsGeneralModule.Prn_Msg.rowStr.Item("PM_up_Yes") = True Then
-                dpvStart.Value = clsGeneralModule.Prn_Msg.rowStr.Item("PM_up_txt")
+            If الماس.clsGeneralModule.Prn_Msg.rowStr.Item("PM_up_Yes") = True Then
+                dpvStart.Value = الماس.clsGeneralModule.Prn_Msg.rowStr.Item("PM_up_txt")
             Else
                 dpvStart.Value = " "
             End If
             pVal.Add(dpvStart)
             rptDoc.DataDefinition.ParameterFields("pvBalanevis").ApplyCurrentValues(pVal)
 
-            If clsGeneralModule.Prn_Msg.rowStr.Item("PM_dn_Yes") = True Then
-                dpvStart.Value = clsGeneralModule.Prn_Msg.rowStr.Item("PM_dn_txt")
+            If الماس.clsGeneralModule.Prn_Msg.rowStr.Item("PM_dn_Yes") = True Then
+                dpvStart.Value = الماس.clsGeneralModule.Prn_Msg.rowStr.Item("PM_dn_txt")
             Else
                 dpvStart.Value = " "
             End If
@@ -138,7 +138,7 @@ Public Class rptfrmStrSoodFactor
             rptDoc.DataDefinition.ParameterFields("pvZirnevis").ApplyCurrentValues(pVal)
 
             ' The Bold parameter receives 1 or 0, taken from the PM_Big setting.
-            If clsGeneralModule.Prn_Msg.rowStr.Item("PM_Big") = True Then
+            If الماس.clsGeneralModule.Prn_Msg.rowStr.Item("PM_Big") = True Then
                 dpvStart.Value = 1
             Else
                 dpvStart.Value = 0
@@ -150,7 +150,7 @@ Public Class rptfrmStrSoodFactor
             frm.CrView.ReportSource = rptDoc
             frm.Text = "سود فاکتور"
 
-            clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+            الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
 
             frm.Show()
@@ -159,7 +159,7 @@ Public Class rptfrmStrSoodFactor
         Catch ex As Exception
             ' The load indicator is released here as well, so a failed report does not block the
             ' next request.
-            clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+            الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
 
@@ -194,7 +194,7 @@ Public Class rptfrmStrSoodFactor
         Dim Sql As SqlClient.SqlCommand
         Dim DrCode As SqlClient.SqlDataReader
 
-        Sql = New SqlClient.SqlCommand("SELECT M_Code, M_Name FROM Moshtari WHERE M_Code = @Code", clsGeneralModule.DBYear)
+        Sql = New SqlClient.SqlCommand("SELECT M_Code, M_Name FROM Moshtari WHERE M_Code = @Code", الماس.clsGeneralModule.DBYear)
         Sql.Parameters.AddWithValue("@Code", cmbPrsn.Text)
         DrCode = Sql.ExecuteReader
         Try
@@ -228,7 +228,7 @@ Public Class rptfrmStrSoodFactor
         Dim DrCodeP As SqlClient.SqlDataReader
 
         ' The visitor code is looked up in the same Moshtari table as the customer.
-        Sql = New SqlClient.SqlCommand("SELECT M_Code, M_Name FROM Moshtari WHERE M_Code = @Code", clsGeneralModule.DBYear)
+        Sql = New SqlClient.SqlCommand("SELECT M_Code, M_Name FROM Moshtari WHERE M_Code = @Code", الماس.clsGeneralModule.DBYear)
         Sql.Parameters.AddWithValue("@Code", cmbPrsnPor.Text)
         DrCodeP = Sql.ExecuteReader
         Try
@@ -267,7 +267,7 @@ Public Class rptfrmStrSoodFactor
             Dim DrCode As SqlClient.SqlDataReader
 
             ' Column 0 is the name and column 1 is the code, the reverse of the Moshtari lookups.
-            Sql = New SqlClient.SqlCommand("SELECT  A_Name,A_Code FROM Anbar WHERE A_Code = @Code", clsGeneralModule.DBYear)
+            Sql = New SqlClient.SqlCommand("SELECT  A_Name,A_Code FROM Anbar WHERE A_Code = @Code", الماس.clsGeneralModule.DBYear)
             Sql.Parameters.AddWithValue("@Code", cmbAnbar.Text)
             DrCode = Sql.ExecuteReader
             Try

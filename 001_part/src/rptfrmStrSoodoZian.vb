@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports CrystalDecisions.Shared
-Imports midevio
+Imports الماس
 Public Class rptfrmStrSoodoZian
     Private str As String
     Private indxRpt As ToolStripItem
@@ -12,7 +12,7 @@ Public Class rptfrmStrSoodoZian
     ''' </summary>
     Private Function CheckInf() As Boolean
         If cmbAnbar.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(".عنوان انبار را وارد نمایید", Class_Library.MessageBox.MessageDlgType.Critical)
+            Class_Library.MessageBox.ShowMessage(".عنوان انبار را وارد نمایید", Class_Library.MessageBox.MessageDlgType.Error)
             cmbAnbar.Focus()
             Return False
         End If
@@ -24,7 +24,7 @@ Public Class rptfrmStrSoodoZian
         If indxRpt IsNot Nothing Then Exit Sub
         ' Users without U_List access cannot produce the report.
         If sysAccess.U_List = False Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Critical)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         If CheckInf() = False Then Exit Sub
@@ -76,7 +76,7 @@ Public Class rptfrmStrSoodoZian
             ' With no rows, the loading entry is closed and indxRpt is cleared so the button works
             ' again.
             If DtTmp.Rows.Count = 0 Then
-                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Info)
+                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
                 frmMain.EndLoadReport(indxRpt)
                 indxRpt = Nothing
                 newThread = Nothing

@@ -50,7 +50,7 @@ Partial Class rptfrmStrUnderSefaresh
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.SO2007Silver
         Me.txtDateFrom.Location = New System.Drawing.Point(12, 16)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Datee
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"

@@ -15,7 +15,7 @@ Public Class rptfrmStrUnderSefaresh
     ''' </summary>
     Private Function checkInf() As Boolean
         If cmbAnbar.Text = "" Then
-            MessageBox.ShowMessage(".كد انبار را وارد نمایید", MessageBox.MessageDlgType.Message)
+            MessageBox.ShowMessage(".كد انبار را وارد نمایید", MessageBox.MessageDlgType.OK)
             cmbAnbar.Focus()
             Return False
         End If
@@ -27,7 +27,7 @@ Public Class rptfrmStrUnderSefaresh
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReport.Click
         If Not checkInf() Then Exit Sub
         If sysAccess.U_List = False Then
-            MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", MessageBox.MessageDlgType.Message)
+            MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", MessageBox.MessageDlgType.OK)
             Exit Sub
         End If
         ' The indicator is started only after input and print permission pass.

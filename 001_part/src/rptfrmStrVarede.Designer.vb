@@ -93,7 +93,7 @@ Partial Class rptfrmStrVarede
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.generic
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(147, 30)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.NUMBER
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -108,7 +108,7 @@ Partial Class rptfrmStrVarede
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.generic
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(147, 54)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.NUMBER
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -169,7 +169,7 @@ Partial Class rptfrmStrVarede
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.generic
         Me.cmbAnbar.Location = New System.Drawing.Point(154, 13)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.NUMBER
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 2
         Me.cmbAnbar.MoveWithEnter = False
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -229,7 +229,7 @@ Partial Class rptfrmStrVarede
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.generic
         Me.txtDateTo.Location = New System.Drawing.Point(73, 49)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.DATE_
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -253,7 +253,7 @@ Partial Class rptfrmStrVarede
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.generic
         Me.txtDateFrom.Location = New System.Drawing.Point(73, 22)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.DATE_
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"

@@ -139,7 +139,7 @@ Public Class rptfrmStrVarede
 
             ' On an empty result the progress entry and indxRpt must be cleared here. Otherwise
             ' btnOK_Click would ignore every later click.
-            If ds.Tables(0).Rows.Count = 0 Then MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", MessageBox.MessageDlgType.Info) : frmMain.EndLoadReport(Me.indxRpt) : Me.indxRpt = Nothing : newThread = Nothing : Return
+            If ds.Tables(0).Rows.Count = 0 Then MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", MessageBox.MessageDlgType.Information) : frmMain.EndLoadReport(Me.indxRpt) : Me.indxRpt = Nothing : newThread = Nothing : Return
 
             newpvc = New CrystalDecisions.Shared.ParameterValues
             newdv = New CrystalDecisions.Shared.ParameterDiscreteValue

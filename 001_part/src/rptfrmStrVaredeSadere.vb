@@ -380,7 +380,7 @@ Public Class rptfrmStrVaredeSadere
             PD.Value = KindVahed.K_RGHM
             PV.Add(PD)
             rptAcc.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(PV)
-            PD.Value = clsGeneralModule.DateTime()
+            PD.Value = الماس.clsGeneralModule.DateTime()
             PV.Add(PD)
             rptAcc.DataDefinition.ParameterFields("DateTime").ApplyCurrentValues(PV)
 

@@ -92,7 +92,7 @@ Partial Class strAnalizTolid
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Font", My.MySettings.Default, "tFont", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("TextAlign", My.MySettings.Default, "tAlign", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Raised
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Raised01
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
         Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Horizontal
@@ -241,7 +241,7 @@ Partial Class strAnalizTolid
         Me.txtTTolid.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTTolid.FlatComboStyle = Component_Library.MaskTextBox.styles.VS2005
         Me.txtTTolid.Location = New System.Drawing.Point(131, 22)
-        Me.txtTTolid.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtTTolid.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtTTolid.MaxFixLength = 0
         Me.txtTTolid.MaxFloatLength = 0
         Me.txtTTolid.MaxLength = 6
@@ -291,7 +291,7 @@ Partial Class strAnalizTolid
         Me.txtKala.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtKala.FlatComboStyle = Component_Library.PopupComboBox.styles.VS2005
         Me.txtKala.Location = New System.Drawing.Point(575, 22)
-        Me.txtKala.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtKala.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtKala.MaxLength = 6
         Me.txtKala.MoveWithEnter = True
         Me.txtKala.Name = "txtKala"
@@ -349,7 +349,7 @@ Partial Class strAnalizTolid
         Me.txtSarbar.FlatComboStyle = Component_Library.MaskTextBox.styles.VS2005
         Me.txtSarbar.ForeColor = System.Drawing.SystemColors.ControlText
         Me.txtSarbar.Location = New System.Drawing.Point(7, 44)
-        Me.txtSarbar.MaskType = Component_Library.MaskTextBox.Type.Real
+        Me.txtSarbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtSarbar.MaxFixLength = 0
         Me.txtSarbar.MaxFloatLength = 0
         Me.txtSarbar.MaxLength = 15
@@ -367,7 +367,7 @@ Partial Class strAnalizTolid
         Me.txtHTolid.FlatComboStyle = Component_Library.MaskTextBox.styles.VS2005
         Me.txtHTolid.ForeColor = System.Drawing.SystemColors.ControlText
         Me.txtHTolid.Location = New System.Drawing.Point(7, 17)
-        Me.txtHTolid.MaskType = Component_Library.MaskTextBox.Type.Real
+        Me.txtHTolid.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtHTolid.MaxFixLength = 0
         Me.txtHTolid.MaxFloatLength = 0
         Me.txtHTolid.MaxLength = 15
@@ -729,10 +729,10 @@ Partial Class strAnalizTolid
         Me.btnNew.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnNew.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnNew.Location = New System.Drawing.Point(657, 478)
-        Me.btnNew.MaskType = Component_Library.MaskButton.Type.Ins
+        Me.btnNew.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnNew.Name = "btnNew"
         Me.btnNew.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnNew.SchemeColor = Component_Library.MaskButton.Scheme.Standar
+        Me.btnNew.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnNew.Size = New System.Drawing.Size(122, 25)
         Me.btnNew.TabIndex = 1
         Me.btnNew.Text = "جدید : Insert"
@@ -754,10 +754,10 @@ Partial Class strAnalizTolid
         Me.btnRowDel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnRowDel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnRowDel.Location = New System.Drawing.Point(521, 478)
-        Me.btnRowDel.MaskType = Component_Library.MaskButton.Type.Ins
+        Me.btnRowDel.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnRowDel.Name = "btnRowDel"
         Me.btnRowDel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnRowDel.SchemeColor = Component_Library.MaskButton.Scheme.Standar
+        Me.btnRowDel.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnRowDel.Size = New System.Drawing.Size(131, 25)
         Me.btnRowDel.TabIndex = 2
         Me.btnRowDel.Text = "حذف رديف"
@@ -770,10 +770,10 @@ Partial Class strAnalizTolid
         Me.btnRowNew.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnRowNew.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnRowNew.Location = New System.Drawing.Point(656, 478)
-        Me.btnRowNew.MaskType = Component_Library.MaskButton.Type.Ins
+        Me.btnRowNew.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnRowNew.Name = "btnRowNew"
         Me.btnRowNew.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnRowNew.SchemeColor = Component_Library.MaskButton.Scheme.Standar
+        Me.btnRowNew.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnRowNew.Size = New System.Drawing.Size(122, 25)
         Me.btnRowNew.TabIndex = 1
         Me.btnRowNew.Text = "رديف جديد"
@@ -790,7 +790,7 @@ Partial Class strAnalizTolid
         Me.btnDelete.MaskType = Component_Library.MaskButton.Type.Delete
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnDelete.SchemeColor = Component_Library.MaskButton.Scheme.Standar
+        Me.btnDelete.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnDelete.Size = New System.Drawing.Size(122, 25)
         Me.btnDelete.TabIndex = 3
         Me.btnDelete.Text = "حذف: Ctrl+Delete"
@@ -806,7 +806,7 @@ Partial Class strAnalizTolid
         Me.btnEdit.MaskType = Component_Library.MaskButton.Type.Edit
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.Standar
+        Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnEdit.Size = New System.Drawing.Size(131, 25)
         Me.btnEdit.TabIndex = 2
         Me.btnEdit.Text = "ویرایش: Ctrl+Enter"
@@ -822,7 +822,7 @@ Partial Class strAnalizTolid
         Me.btnSave.MaskType = Component_Library.MaskButton.Type.Save
         Me.btnSave.Name = "btnSave"
         Me.btnSave.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnSave.SchemeColor = Component_Library.MaskButton.Scheme.Standar
+        Me.btnSave.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnSave.Size = New System.Drawing.Size(122, 25)
         Me.btnSave.TabIndex = 3
         Me.btnSave.Text = "تایید"
@@ -835,10 +835,10 @@ Partial Class strAnalizTolid
         Me.btnCancel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnCancel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnCancel.Location = New System.Drawing.Point(248, 478)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Canc
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Cancel
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Standar
+        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnCancel.Size = New System.Drawing.Size(124, 25)
         Me.btnCancel.TabIndex = 4
         Me.btnCancel.Text = "انصراف"

@@ -205,7 +205,7 @@ Public Class strAnalizTolid
     '-------------------------------------------------------------------------------------------------------------
 
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
-        If clsGeneralModule.sysAccess.U_ADD = False Then ShowMessage("!این کاربر اجازه افزودن ندارید") : Exit Sub
+        If الماس.clsGeneralModule.sysAccess.U_ADD = False Then ShowMessage("!این کاربر اجازه افزودن ندارید") : Exit Sub
         ClearForm()
         status = Type.New
         EnabledForm()
@@ -437,7 +437,7 @@ Public Class strAnalizTolid
 
     Public Overrides Sub btnPrint_Click()
         If btnPrintEnabled = False Then Exit Sub
-        If clsGeneralModule.sysAccess.U_List = False Then ShowMessage("!این کاربر اجازه چاپ ندارید") : Exit Sub
+        If الماس.clsGeneralModule.sysAccess.U_List = False Then ShowMessage("!این کاربر اجازه چاپ ندارید") : Exit Sub
         If Not indxRpt Is Nothing Then Exit Sub
         indxRpt = frmMain.StartLoadReport("آنالیز تولید")
         pCode = CType(IIf(TabPage.SelectedIndex = 0, grdHdr.CurrentItem(0), txtKala.Text), String)
@@ -474,16 +474,16 @@ Public Class strAnalizTolid
             Cols.Add(dis)
             rpt.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(Cols)
 
-            dis.Value = clsGeneralModule.DateTime()
+            dis.Value = الماس.clsGeneralModule.DateTime()
             Cols.Add(dis)
             rpt.DataDefinition.ParameterFields("DateTime").ApplyCurrentValues(Cols)
 
-            dis.Value = (IIf(CBool(clsGeneralModule.Prn_Msg.rowStr("PM_Title")), sysLogin.CompanyName, ""))
+            dis.Value = (IIf(CBool(الماس.clsGeneralModule.Prn_Msg.rowStr("PM_Title")), sysLogin.CompanyName, ""))
             Cols.Add(dis)
             rpt.DataDefinition.ParameterFields("SystemName").ApplyCurrentValues(Cols)
 
-            If CBool(clsGeneralModule.Prn_Msg.rowStr("PM_up_Yes")) Then
-                dis.Value = clsGeneralModule.Prn_Msg.rowStr("PM_up_txt")
+            If CBool(الماس.clsGeneralModule.Prn_Msg.rowStr("PM_up_Yes")) Then
+                dis.Value = الماس.clsGeneralModule.Prn_Msg.rowStr("PM_up_txt")
             Else
                 dis.Value = " "
             End If
@@ -694,12 +694,12 @@ Public Class strAnalizTolid
 
     Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If btnDelete.Enabled = False Or dsHdr.Tables(0).Rows.Count = 0 Then Exit Sub
-        If clsGeneralModule.sysAccess.U_Del = False Then ShowMessage("!این کاربر اجازه حذف ندارید") : Exit Sub
-        If clsGeneralModule.IsClosedYear Then Exit Sub
+        If الماس.clsGeneralModule.sysAccess.U_Del = False Then ShowMessage("!این کاربر اجازه حذف ندارید") : Exit Sub
+        If الماس.clsGeneralModule.IsClosedYear Then Exit Sub
         Dim RowDelete As Integer = CInt(grdHdr.CurrentItem(0))
         Dim CodeTxt As String = CStr(grdHdr.CurrentItem(1))
 
-        If ShowMessage(clsMessages.Question_Del("آنالیز کالای " & CodeTxt), MessageDlgType.YesNo) = DialogResult.OK Then
+        If ShowMessage(clsMessages.Question_Del("آنالیز کالای " & CodeTxt), MessageDlgType.Question) = DialogResult.OK Then
             Dim Command As New SqlCommand("", DBYear)
             Dim SqlTran As SqlTransaction = DBYear.BeginTransaction
             Command.Transaction = SqlTran
@@ -721,7 +721,7 @@ Public Class strAnalizTolid
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        If clsGeneralModule.sysAccess.U_Edit = False Then ShowMessage("!این کاربر اجازه اصلاح ندارید") : Exit Sub
+        If الماس.clsGeneralModule.sysAccess.U_Edit = False Then ShowMessage("!این کاربر اجازه اصلاح ندارید") : Exit Sub
         status = Type.Edit
         EnabledForm()
 

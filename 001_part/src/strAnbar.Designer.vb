@@ -916,7 +916,7 @@ Partial Class strAnbar
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Normal
         Me.txtName.Location = New System.Drawing.Point(218, 65)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 30
@@ -933,7 +933,7 @@ Partial Class strAnbar
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Normal
         Me.txtCode.Location = New System.Drawing.Point(559, 38)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Num
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 2
@@ -974,7 +974,7 @@ Partial Class strAnbar
         Me.txtNameA.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNameA.FlatComboStyle = Component_Library.MaskTextBox.styles.Normal
         Me.txtNameA.Location = New System.Drawing.Point(218, 92)
-        Me.txtNameA.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtNameA.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtNameA.MaxFixLength = 0
         Me.txtNameA.MaxFloatLength = 0
         Me.txtNameA.MaxLength = 40
@@ -1018,7 +1018,7 @@ Partial Class strAnbar
         Me.btnNew.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnNew.Name = "btnNew"
         Me.btnNew.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnNew.SchemeColor = Component_Library.MaskButton.Scheme.Normal
+        Me.btnNew.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnNew.Size = New System.Drawing.Size(103, 26)
         Me.btnNew.TabIndex = 17
         Me.btnNew.Text = " جديد: Insert"
@@ -1035,7 +1035,7 @@ Partial Class strAnbar
         Me.btnEdit.MaskType = Component_Library.MaskButton.Type.Edit
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.Normal
+        Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnEdit.Size = New System.Drawing.Size(141, 26)
         Me.btnEdit.TabIndex = 18
         Me.btnEdit.Text = "ويرايش: Ctrl+Enter"
@@ -1052,7 +1052,7 @@ Partial Class strAnbar
         Me.btnDelete.MaskType = Component_Library.MaskButton.Type.Delete
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnDelete.SchemeColor = Component_Library.MaskButton.Scheme.Normal
+        Me.btnDelete.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnDelete.Size = New System.Drawing.Size(109, 26)
         Me.btnDelete.TabIndex = 19
         Me.btnDelete.Text = "حذف: Ctrl+Del"
@@ -1069,7 +1069,7 @@ Partial Class strAnbar
         Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Normal
+        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnCancel.Size = New System.Drawing.Size(104, 23)
         Me.btnCancel.TabIndex = 21
         Me.btnCancel.Text = "انصراف"
@@ -1086,7 +1086,7 @@ Partial Class strAnbar
         Me.btnOK.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Normal
+        Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnOK.Size = New System.Drawing.Size(104, 23)
         Me.btnOK.TabIndex = 20
         Me.btnOK.Text = "تاييد"
@@ -1103,7 +1103,7 @@ Partial Class strAnbar
         Me.btnCodeAnbar.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnCodeAnbar.Name = "btnCodeAnbar"
         Me.btnCodeAnbar.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnCodeAnbar.SchemeColor = Component_Library.MaskButton.Scheme.Normal
+        Me.btnCodeAnbar.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnCodeAnbar.Size = New System.Drawing.Size(133, 27)
         Me.btnCodeAnbar.TabIndex = 23
         Me.btnCodeAnbar.Text = "تعیین کدینگ انبار"

@@ -137,7 +137,7 @@ Public Class strAnbar
         strCode = dsAnbar.Tables(0).Rows(grdAnbar.CurrentRowIndex).Item("A_Code")
 
         If MessageBox.ShowMessage(clsMessages.Question_DelAnbar(strCode), _
-                                    MessageBox.MessageDlgType.OkCancel) = Windows.Forms.DialogResult.OK Then
+                                    MessageBox.MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
             Try
 
                 ' Any failure of the delete is reported as the warehouse having movements.

@@ -36,7 +36,7 @@ Public Class strCalcMojEnd
         Else
             lblTitle.Text = "موجودي پايان دوره انبار " & data.AnbarName
         End If
-        cmdInsHdr.Connection = clsGeneralModule.DBYear
+        cmdInsHdr.Connection = الماس.clsGeneralModule.DBYear
     End Sub
     Private Sub SetDataTable()
         With dt
@@ -54,7 +54,7 @@ Public Class strCalcMojEnd
         dv.AllowDelete = False
         dv.AllowNew = False
         grd.DataSource = dv
-        grd.TableStylesIndex = clsGeneralModule.KindVahed.K_Vahed - 1
+        grd.TableStylesIndex = الماس.clsGeneralModule.KindVahed.K_Vahed - 1
         grd.TableStyles(0).MappingName = dv.Table.TableName
         grd.SetColumnSize = 0
         grd.Width -= 1
@@ -62,14 +62,14 @@ Public Class strCalcMojEnd
             ' The valuation functions swap places by mode. KM_EndArzesh holds the chosen method
             ' and KM_EndArzesh2 holds the other one.
             Dim da As New SqlClient.SqlDataAdapter("Select 0 As Radif, KM_Anbar, A_Name, K_Code, K_Name, " & _
-                                                   "Round(dbo.GetMojodi(KM_Code, KM_Anbar, @ToDate), " & clsGeneralModule.KindVahed.K_RGHM & ") As KM_EndMoj, " & _
+                                                   "Round(dbo.GetMojodi(KM_Code, KM_Anbar, @ToDate), " & الماس.clsGeneralModule.KindVahed.K_RGHM & ") As KM_EndMoj, " & _
                                                    "Round(" & IIf(data.IsLastKharid, "dbo.GetLastKharid", "dbo.AvgVazni") & "(KM_Code, KM_Anbar" & _
-                                                   ", @ToDate), " & clsGeneralModule.KindVahed.K_Float & ") As KM_EndArzesh, " & _
+                                                   ", @ToDate), " & الماس.clsGeneralModule.KindVahed.K_Float & ") As KM_EndArzesh, " & _
                                                    "Round(" & IIf(data.IsLastKharid, "dbo.AvgVazni", "dbo.GetLastKharid") & "(KM_Code, KM_Anbar" & _
-                                                    ", @ToDate), " & clsGeneralModule.KindVahed.K_Float & ") As KM_EndArzesh2, " & _
+                                                    ", @ToDate), " & الماس.clsGeneralModule.KindVahed.K_Float & ") As KM_EndArzesh2, " & _
                                                    "Case When K_Zarib is null Then 0 Else K_Zarib End As K_Zarib " & _
                                                    " From KalaM Inner Join Kala On KM_Code = K_Code Inner Join Anbar On KM_Anbar = A_Code " & _
-                                                   IIf(data.AnbarCode = "-1", "", " Where KM_Anbar = @AnbarCode"), clsGeneralModule.DBYear)
+                                                   IIf(data.AnbarCode = "-1", "", " Where KM_Anbar = @AnbarCode"), الماس.clsGeneralModule.DBYear)
             ' A Nothing value would leave the parameter unsent, so it is replaced with an empty
             ' string.
             da.SelectCommand.Parameters.AddWithValue("@ToDate", If(data.ToDate, ""))
@@ -88,17 +88,17 @@ Public Class strCalcMojEnd
                 sum += dr.Item("KM_EndArzeshKol")
                 sumMoj += dr.Item("KM_EndMoj")
             Next
-            lblSumArzesh.Text = Float2Money(Math.Round(sum, clsGeneralModule.KindVahed.K_Float))
-            lblMoj.Text = Math.Round(sumMoj, clsGeneralModule.KindVahed.K_RGHM)
+            lblSumArzesh.Text = Float2Money(Math.Round(sum, الماس.clsGeneralModule.KindVahed.K_Float))
+            lblMoj.Text = Math.Round(sumMoj, الماس.clsGeneralModule.KindVahed.K_RGHM)
         Catch ex As Exception
             MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Error)
         End Try
-        colEndMoj.MaxFloatLength = clsGeneralModule.KindVahed.K_RGHM
-        If clsGeneralModule.KindVahed.K_Float Then
+        colEndMoj.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_RGHM
+        If الماس.clsGeneralModule.KindVahed.K_Float Then
             colEndArzesh.MaskType = Component_Library.DataGridTextBoxColumnControl.Type.Float
             colArzeshKol.MaskType = Component_Library.DataGridTextBoxColumnControl.Type.Float
-            colEndArzesh.MaxFloatLength = clsGeneralModule.KindVahed.K_Float
-            colArzeshKol.MaxFloatLength = clsGeneralModule.KindVahed.K_Float
+            colEndArzesh.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
+            colArzeshKol.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
 
         End If
     End Sub
@@ -106,7 +106,7 @@ Public Class strCalcMojEnd
         Me.Cursor = Cursors.WaitCursor
         SetForm()
         SetDataTable()
-        grd.Tip = clsGeneralModule.Tip
+        grd.Tip = الماس.clsGeneralModule.Tip
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -141,19 +141,19 @@ Public Class strCalcMojEnd
         Else
             Dim dtAnbar As New DataTable
             ' sumMabAccAvalDore is the Bed minus Bes balance of each store's A_Acc9 account.
-            Dim da As New SqlClient.SqlDataAdapter("Select *, (Select Sum(Bed-Bes) From SanadITM Where Acc = A_Acc9) As sumMabAccAvalDore From Anbar " & IIf(data.AnbarCode = "-1", "", " Where A_Code = @AnbarCode"), clsGeneralModule.DBYear)
+            Dim da As New SqlClient.SqlDataAdapter("Select *, (Select Sum(Bed-Bes) From SanadITM Where Acc = A_Acc9) As sumMabAccAvalDore From Anbar " & IIf(data.AnbarCode = "-1", "", " Where A_Code = @AnbarCode"), الماس.clsGeneralModule.DBYear)
             da.SelectCommand.Parameters.AddWithValue("@AnbarCode", If(data.AnbarCode, ""))
             da.Fill(dtAnbar)
-            Dim cmd As New SqlClient.SqlCommand("", clsGeneralModule.DBYear)
+            Dim cmd As New SqlClient.SqlCommand("", الماس.clsGeneralModule.DBYear)
             ' Every command on this connection must carry the transaction, including cmdInsHdr and
             ' both commands below.
-            Dim tr As SqlClient.SqlTransaction = clsGeneralModule.DBYear.BeginTransaction
+            Dim tr As SqlClient.SqlTransaction = الماس.clsGeneralModule.DBYear.BeginTransaction
             cmd.Transaction = tr
             cmdInsHdr.Transaction = tr
             Try
-                cmdInsHdr.Parameters("@S_Date").Value = clsGeneralModule.sysLogin.DateE
-                cmdInsHdr.Parameters("@S_Markz").Value = clsGeneralModule.sysLogin.MarkzCode
-                cmdInsHdr.Parameters("@S_User").Value = clsGeneralModule.sysLogin.UserID
+                cmdInsHdr.Parameters("@S_Date").Value = الماس.clsGeneralModule.sysLogin.DateE
+                cmdInsHdr.Parameters("@S_Markz").Value = الماس.clsGeneralModule.sysLogin.MarkzCode
+                cmdInsHdr.Parameters("@S_User").Value = الماس.clsGeneralModule.sysLogin.UserID
                 cmdInsHdr.ExecuteNonQuery()
                 ' Parameter 0 is @RETURN_VALUE, which is the new voucher number used on every
                 ' line.
@@ -161,7 +161,7 @@ Public Class strCalcMojEnd
 
                 Dim cmdUpd As New SqlClient.SqlCommand("Update KalaM Set KM_EndMoj = @EndMoj, KM_EndArzesh = @EndArzesh, " & _
                                                        "KM_LastArzesh = @LastArzesh, KM_EndMojKol = @EndMojKol " & _
-                                                       "Where KM_Code = @Code and KM_Anbar = @Anbar", clsGeneralModule.DBYear, tr)
+                                                       "Where KM_Code = @Code and KM_Anbar = @Anbar", الماس.clsGeneralModule.DBYear, tr)
                 For Each dr As DataRow In dt.Rows
                     ' One command is reused for all rows, so the parameters of the previous row
                     ' are cleared first.
@@ -173,7 +173,7 @@ Public Class strCalcMojEnd
                     cmdUpd.Parameters.AddWithValue("@LastArzesh", IIf(data.IsLastKharid, dr.Item("KM_EndArzesh"), dr.Item("KM_EndArzesh2")))
                     ' This is filled only when K_Vahed is 2 and the factor is non-zero. For
                     ' example, 120 with a factor of 12 gives 10; otherwise it is "0".
-                    cmdUpd.Parameters.AddWithValue("@EndMojKol", IIf(clsGeneralModule.KindVahed.K_Vahed = 2 And dr.Item("K_Zarib") <> 0, Math.Round(dr.Item("KM_EndMoj") / dr.Item("K_Zarib"), 0), "0"))
+                    cmdUpd.Parameters.AddWithValue("@EndMojKol", IIf(الماس.clsGeneralModule.KindVahed.K_Vahed = 2 And dr.Item("K_Zarib") <> 0, Math.Round(dr.Item("KM_EndMoj") / dr.Item("K_Zarib"), 0), "0"))
                     cmdUpd.Parameters.AddWithValue("@Code", dr.Item("K_Code"))
                     cmdUpd.Parameters.AddWithValue("@Anbar", dr.Item("KM_Anbar"))
                     cmdUpd.ExecuteNonQuery()

@@ -265,7 +265,7 @@ Partial Class strKAFactor
         Me.txtSabet.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSabet.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtSabet.Location = New System.Drawing.Point(59, 50)
-        Me.txtSabet.MaskType = Component_Library.MaskTextBox.Type.Currency
+        Me.txtSabet.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtSabet.MaxFixLength = 0
         Me.txtSabet.MaxFloatLength = 0
         Me.txtSabet.MaxLength = 13
@@ -281,7 +281,7 @@ Partial Class strKAFactor
         Me.txtDarsad.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtDarsad.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtDarsad.Location = New System.Drawing.Point(59, 22)
-        Me.txtDarsad.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtDarsad.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtDarsad.MaxFixLength = 0
         Me.txtDarsad.MaxFloatLength = 0
         Me.txtDarsad.MaxLength = 5
@@ -333,7 +333,7 @@ Partial Class strKAFactor
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtName.Location = New System.Drawing.Point(294, 55)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.NoMask
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 25
@@ -350,7 +350,7 @@ Partial Class strKAFactor
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtCode.Location = New System.Drawing.Point(455, 28)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.digit
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 2
@@ -425,7 +425,7 @@ Partial Class strKAFactor
         Me.txtCodeT.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtCodeT.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeT.Location = New System.Drawing.Point(432, 77)
-        Me.txtCodeT.MaskType = Component_Library.MaskTextBox.Type.digit
+        Me.txtCodeT.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeT.MaxLength = 4
         Me.txtCodeT.MoveWithEnter = False
         Me.txtCodeT.Name = "txtCodeT"
@@ -468,7 +468,7 @@ Partial Class strKAFactor
         Me.txtCodeK.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtCodeK.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeK.Location = New System.Drawing.Point(432, 21)
-        Me.txtCodeK.MaskType = Component_Library.MaskTextBox.Type.digit
+        Me.txtCodeK.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeK.MaxLength = 2
         Me.txtCodeK.MoveWithEnter = False
         Me.txtCodeK.Name = "txtCodeK"
@@ -495,7 +495,7 @@ Partial Class strKAFactor
         Me.txtCodeM.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtCodeM.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeM.Location = New System.Drawing.Point(432, 49)
-        Me.txtCodeM.MaskType = Component_Library.MaskTextBox.Type.digit
+        Me.txtCodeM.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeM.MaxLength = 2
         Me.txtCodeM.MoveWithEnter = False
         Me.txtCodeM.Name = "txtCodeM"

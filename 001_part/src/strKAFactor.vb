@@ -23,7 +23,7 @@ Public Class strKAFactor
         ' A nonzero K_Float switches the fixed amount to a decimal mask with that many fraction
         ' digits.
         If KindVahed.K_Float <> 0 Then
-            txtSabet.MaskType = Component_Library.MaskTextBox.Type.FloatCurrency
+            txtSabet.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
             txtSabet.MaxFloatLength = KindVahed.K_Float
         End If
         SetData()

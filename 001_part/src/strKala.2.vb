@@ -21,14 +21,14 @@ Partial Public Class strKala
         cm = Me.BindingContext(dvKala)
 
         If الماس.clsGeneralModule.KindVahed.K_Float <> 0 Then
-            Me.txtForoshH.MaskType = Component_Library.MaskTextBox.Type.FloatMoney
-            Me.txtForoshM.MaskType = Component_Library.MaskTextBox.Type.FloatMoney
-            Me.txtOmde.MaskType = Component_Library.MaskTextBox.Type.FloatMoney
-            Me.txtForoshN.MaskType = Component_Library.MaskTextBox.Type.FloatMoney
-            Me.txtForoshMd.MaskType = Component_Library.MaskTextBox.Type.FloatMoney
-            Me.txtForoshMsrf.MaskType = Component_Library.MaskTextBox.Type.FloatMoney
-            Me.txtMax.MaskType = Component_Library.MaskTextBox.Type.FloatMoney
-            Me.txtMin.MaskType = Component_Library.MaskTextBox.Type.FloatMoney
+            Me.txtForoshH.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
+            Me.txtForoshM.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
+            Me.txtOmde.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
+            Me.txtForoshN.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
+            Me.txtForoshMd.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
+            Me.txtForoshMsrf.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
+            Me.txtMax.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
+            Me.txtMin.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
 
             Me.txtForoshH.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
             Me.txtForoshM.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
@@ -52,19 +52,19 @@ Partial Public Class strKala
         If الماس.clsGeneralModule.KindVahed.K_RGHM = 0 Then
             Me.txtZarib.MaxLength = 5
             Me.txtZarib.MaxFloatLength = 0
-            Me.txtZarib.MaskType = Component_Library.MaskTextBox.Type.Number
+            Me.txtZarib.MaskType = Component_Library.MaskTextBox.Type.Numeric
         ElseIf الماس.clsGeneralModule.KindVahed.K_RGHM = 1 Then
             Me.txtZarib.MaxLength = 7
             Me.txtZarib.MaxFloatLength = 1
-            Me.txtZarib.MaskType = Component_Library.MaskTextBox.Type.Float
+            Me.txtZarib.MaskType = Component_Library.MaskTextBox.Type.Numeric
         ElseIf الماس.clsGeneralModule.KindVahed.K_RGHM = 2 Then
             Me.txtZarib.MaxLength = 8
             Me.txtZarib.MaxFloatLength = 2
-            Me.txtZarib.MaskType = Component_Library.MaskTextBox.Type.Float
+            Me.txtZarib.MaskType = Component_Library.MaskTextBox.Type.Numeric
         ElseIf الماس.clsGeneralModule.KindVahed.K_RGHM = 3 Then
             Me.txtZarib.MaxLength = 9
             Me.txtZarib.MaxFloatLength = 3
-            Me.txtZarib.MaskType = Component_Library.MaskTextBox.Type.Float
+            Me.txtZarib.MaskType = Component_Library.MaskTextBox.Type.Numeric
         End If
     End Sub
     Private Sub SetData()

@@ -1,5 +1,5 @@
 Partial Class strKala
-    Inherits Fentedor.clsForm
+    Inherits clsForm
 
     Friend WithEvents txtForoshMsrf As Component_Library.MaskTextBox
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox

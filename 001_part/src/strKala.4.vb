@@ -1,5 +1,5 @@
 Imports Class_Library
-Imports midevio
+Imports الماس
 
 Partial Public Class strKala
     Inherits clsForm

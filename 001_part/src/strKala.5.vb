@@ -500,12 +500,12 @@ Partial Public Class strKala
                 dvKala.Sort = "K_Code"
             Case 1
                 chkInText.Enabled = True
-                txtSearch.MaskType = Component_Library.MaskTextBox.Type.Normal
+                txtSearch.MaskType = Component_Library.MaskTextBox.Type.None
                 txtSearch.MaxLength = 30
                 dvKala.Sort = "K_Name"
             Case 2
                 chkInText.Enabled = True
-                txtSearch.MaskType = Component_Library.MaskTextBox.Type.Normal
+                txtSearch.MaskType = Component_Library.MaskTextBox.Type.None
                 txtSearch.MaxLength = 20
                 dvKala.Sort = "K_Fani"
         End Select

@@ -98,7 +98,7 @@ Partial Public Class strKala
 
     Private Sub btnMaliat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMaliat.Click
         ' The user must confirm before any product is changed.
-        If Class_Library.MessageBox.ShowMessage("آیا مایل به انتخاب عوارض و مالیات برای کلیه کالاها می باشید؟", Class_Library.MessageBox.MessageDlgType.YesNo) <> DialogResult.OK Then Exit Sub
+        If Class_Library.MessageBox.ShowMessage("آیا مایل به انتخاب عوارض و مالیات برای کلیه کالاها می باشید؟", Class_Library.MessageBox.MessageDlgType.Question) <> DialogResult.OK Then Exit Sub
 
         Dim dlg As New dlgStrAvarezMaliat
 
@@ -130,7 +130,7 @@ Partial Public Class strKala
     End Sub
 
     Private Sub btnMaliatNot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMaliatNot.Click
-        If Class_Library.MessageBox.ShowMessage("آیا مایل به حذف عوارض و مالیات از کلیه کالاها می باشید؟", Class_Library.MessageBox.MessageDlgType.YesNo) = DialogResult.OK Then
+        If Class_Library.MessageBox.ShowMessage("آیا مایل به حذف عوارض و مالیات از کلیه کالاها می باشید؟", Class_Library.MessageBox.MessageDlgType.Question) = DialogResult.OK Then
             ' This clears tax and duty on every product. The year-level rates are not touched.
             Dim cmd As New SqlClient.SqlCommand("Update Kala Set K_MaliatIs = 0, K_Maliat = null, K_AvarezIs = 0, K_Avarez = null ", DBYear)
             cmd.ExecuteNonQuery()

@@ -2,7 +2,7 @@ Imports Component_Library
 
 
 Partial Class strKala
-    Inherits Component_Library.clsForm
+    Inherits clsForm
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -201,7 +201,7 @@ Partial Class strKala
         Me.MaskButton1.Location = New System.Drawing.Point(567, 530)
         Me.MaskButton1.MaskType = Component_Library.MaskButton.Type.Registration
         Me.MaskButton1.Name = "MaskButton1"
-        Me.MaskButton1.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.MaskButton1.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.MaskButton1.Size = New System.Drawing.Size(217, 24)
         Me.MaskButton1.TabIndex = 17
         Me.MaskButton1.Text = "افزایش قیمت"
@@ -226,7 +226,7 @@ Partial Class strKala
         Me.btnMaliat.Location = New System.Drawing.Point(295, 530)
         Me.btnMaliat.MaskType = Component_Library.MaskButton.Type.Registration
         Me.btnMaliat.Name = "btnMaliat"
-        Me.btnMaliat.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnMaliat.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnMaliat.Size = New System.Drawing.Size(267, 24)
         Me.btnMaliat.TabIndex = 15
         Me.btnMaliat.Text = "انتخاب عوارض و مالیات برای کلیه کالاها"
@@ -240,7 +240,7 @@ Partial Class strKala
         Me.btnMaliatNot.Location = New System.Drawing.Point(10, 530)
         Me.btnMaliatNot.MaskType = Component_Library.MaskButton.Type.Registration
         Me.btnMaliatNot.Name = "btnMaliatNot"
-        Me.btnMaliatNot.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnMaliatNot.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnMaliatNot.Size = New System.Drawing.Size(279, 24)
         Me.btnMaliatNot.TabIndex = 14
         Me.btnMaliatNot.Text = "برداشتن عوارض و مالیات برای کلیه کالاها"
@@ -266,7 +266,7 @@ Partial Class strKala
         Me.btnSearch.Location = New System.Drawing.Point(412, 467)
         Me.btnSearch.MaskType = Component_Library.MaskButton.Type.Registration
         Me.btnSearch.Name = "btnSearch"
-        Me.btnSearch.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnSearch.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnSearch.Size = New System.Drawing.Size(84, 24)
         Me.btnSearch.TabIndex = 4
         Me.btnSearch.Text = "جستجو"
@@ -291,7 +291,7 @@ Partial Class strKala
         Me.txtSearch.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSearch.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtSearch.Location = New System.Drawing.Point(502, 468)
-        Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtSearch.MaxFixLength = 0
         Me.txtSearch.MaxFloatLength = 0
         Me.txtSearch.MaxValue = Nothing
@@ -572,7 +572,7 @@ Partial Class strKala
         Me.cmbtp1GrpKala.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbtp1GrpKala.FlatComboStyle = Component_Library.PopupComboBox.styles.Hover
         Me.cmbtp1GrpKala.Location = New System.Drawing.Point(703, 15)
-        Me.cmbtp1GrpKala.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbtp1GrpKala.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbtp1GrpKala.MaxLength = 32767
         Me.cmbtp1GrpKala.MoveWithEnter = False
         Me.cmbtp1GrpKala.Name = "cmbtp1GrpKala"
@@ -647,7 +647,7 @@ Partial Class strKala
         Me.txtArzMab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtArzMab.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtArzMab.Location = New System.Drawing.Point(13, 55)
-        Me.txtArzMab.MaskType = Component_Library.MaskTextBox.Type.Currency
+        Me.txtArzMab.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtArzMab.MaxFixLength = 0
         Me.txtArzMab.MaxFloatLength = 0
         Me.txtArzMab.MaxLength = 14
@@ -662,7 +662,7 @@ Partial Class strKala
         '
         Me.cmbArz.FlatComboStyle = Component_Library.PopupComboBox.styles.Hover
         Me.cmbArz.Location = New System.Drawing.Point(131, 24)
-        Me.cmbArz.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbArz.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbArz.MaxLength = 1
         Me.cmbArz.MoveWithEnter = False
         Me.cmbArz.Name = "cmbArz"
@@ -724,7 +724,7 @@ Partial Class strKala
         Me.txtFani.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFani.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtFani.Location = New System.Drawing.Point(-23, 21)
-        Me.txtFani.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtFani.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtFani.MaxFixLength = 0
         Me.txtFani.MaxFloatLength = 0
         Me.txtFani.MaxLength = 15
@@ -742,7 +742,7 @@ Partial Class strKala
         Me.txtFani2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFani2.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtFani2.Location = New System.Drawing.Point(-23, 49)
-        Me.txtFani2.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtFani2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtFani2.MaxFixLength = 0
         Me.txtFani2.MaxFloatLength = 0
         Me.txtFani2.MaxLength = 15
@@ -760,7 +760,7 @@ Partial Class strKala
         Me.txtNameL.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNameL.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtNameL.Location = New System.Drawing.Point(-23, 75)
-        Me.txtNameL.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtNameL.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtNameL.MaxFixLength = 0
         Me.txtNameL.MaxFloatLength = 0
         Me.txtNameL.MaxLength = 30
@@ -834,7 +834,7 @@ Partial Class strKala
         Me.txtVazn.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtVazn.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtVazn.Location = New System.Drawing.Point(11, 15)
-        Me.txtVazn.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtVazn.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtVazn.MaxFixLength = 5
         Me.txtVazn.MaxFloatLength = 3
         Me.txtVazn.MaxLength = 9
@@ -878,7 +878,7 @@ Partial Class strKala
         Me.txtMax.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMax.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtMax.Location = New System.Drawing.Point(13, 52)
-        Me.txtMax.MaskType = Component_Library.MaskTextBox.Type.LimitCurrency
+        Me.txtMax.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtMax.MaxFixLength = 0
         Me.txtMax.MaxFloatLength = 0
         Me.txtMax.MaxLength = 13
@@ -894,7 +894,7 @@ Partial Class strKala
         Me.txtMin.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMin.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtMin.Location = New System.Drawing.Point(13, 25)
-        Me.txtMin.MaskType = Component_Library.MaskTextBox.Type.LimitCurrency
+        Me.txtMin.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtMin.MaxFixLength = 0
         Me.txtMin.MaxFloatLength = 0
         Me.txtMin.MaxLength = 13
@@ -957,7 +957,7 @@ Partial Class strKala
         Me.txtPorsant.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtPorsant.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtPorsant.Location = New System.Drawing.Point(13, 44)
-        Me.txtPorsant.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtPorsant.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtPorsant.MaxFixLength = 0
         Me.txtPorsant.MaxFloatLength = 0
         Me.txtPorsant.MaxLength = 3
@@ -985,7 +985,7 @@ Partial Class strKala
         Me.txtDarsad.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtDarsad.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtDarsad.Location = New System.Drawing.Point(13, 17)
-        Me.txtDarsad.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtDarsad.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtDarsad.MaxFixLength = 0
         Me.txtDarsad.MaxFloatLength = 0
         Me.txtDarsad.MaxLength = 3
@@ -1034,7 +1034,7 @@ Partial Class strKala
         Me.txtForoshN.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtForoshN.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtForoshN.Location = New System.Drawing.Point(15, 109)
-        Me.txtForoshN.MaskType = Component_Library.MaskTextBox.Type.LimitCurrency
+        Me.txtForoshN.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtForoshN.MaxFixLength = 13
         Me.txtForoshN.MaxFloatLength = 2
         Me.txtForoshN.MaxLength = 16
@@ -1050,7 +1050,7 @@ Partial Class strKala
         Me.txtForoshMsrf.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtForoshMsrf.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtForoshMsrf.Location = New System.Drawing.Point(15, 163)
-        Me.txtForoshMsrf.MaskType = Component_Library.MaskTextBox.Type.LimitCurrency
+        Me.txtForoshMsrf.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtForoshMsrf.MaxFixLength = 13
         Me.txtForoshMsrf.MaxFloatLength = 2
         Me.txtForoshMsrf.MaxLength = 16
@@ -1087,7 +1087,7 @@ Partial Class strKala
         Me.txtForoshMd.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtForoshMd.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtForoshMd.Location = New System.Drawing.Point(15, 136)
-        Me.txtForoshMd.MaskType = Component_Library.MaskTextBox.Type.LimitCurrency
+        Me.txtForoshMd.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtForoshMd.MaxFixLength = 13
         Me.txtForoshMd.MaxFloatLength = 2
         Me.txtForoshMd.MaxLength = 16
@@ -1113,7 +1113,7 @@ Partial Class strKala
         Me.txtForoshM.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtForoshM.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtForoshM.Location = New System.Drawing.Point(15, 28)
-        Me.txtForoshM.MaskType = Component_Library.MaskTextBox.Type.LimitCurrency
+        Me.txtForoshM.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtForoshM.MaxFixLength = 13
         Me.txtForoshM.MaxFloatLength = 2
         Me.txtForoshM.MaxLength = 16
@@ -1129,7 +1129,7 @@ Partial Class strKala
         Me.txtOmde.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtOmde.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtOmde.Location = New System.Drawing.Point(15, 82)
-        Me.txtOmde.MaskType = Component_Library.MaskTextBox.Type.LimitCurrency
+        Me.txtOmde.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtOmde.MaxFixLength = 13
         Me.txtOmde.MaxFloatLength = 2
         Me.txtOmde.MaxLength = 16
@@ -1166,7 +1166,7 @@ Partial Class strKala
         Me.txtForoshH.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtForoshH.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtForoshH.Location = New System.Drawing.Point(15, 55)
-        Me.txtForoshH.MaskType = Component_Library.MaskTextBox.Type.LimitCurrency
+        Me.txtForoshH.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtForoshH.MaxFixLength = 13
         Me.txtForoshH.MaxFloatLength = 2
         Me.txtForoshH.MaxLength = 16
@@ -1248,7 +1248,7 @@ Partial Class strKala
         Me.txtMaliat.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMaliat.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtMaliat.Location = New System.Drawing.Point(200, 19)
-        Me.txtMaliat.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMaliat.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMaliat.MaxFixLength = 0
         Me.txtMaliat.MaxFloatLength = 0
         Me.txtMaliat.MaxLength = 3
@@ -1277,7 +1277,7 @@ Partial Class strKala
         Me.txtAvarez.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAvarez.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtAvarez.Location = New System.Drawing.Point(438, 20)
-        Me.txtAvarez.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtAvarez.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAvarez.MaxFixLength = 0
         Me.txtAvarez.MaxFloatLength = 0
         Me.txtAvarez.MaxLength = 3
@@ -1300,7 +1300,7 @@ Partial Class strKala
         Me.btnFMonth.MaskType = Component_Library.MaskButton.Type.FixedMonth
         Me.btnFMonth.Name = "btnFMonth"
         Me.btnFMonth.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnFMonth.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnFMonth.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnFMonth.Size = New System.Drawing.Size(298, 24)
         Me.btnFMonth.TabIndex = 4
         Me.btnFMonth.Text = "پیش بینی فروش ماهانه"
@@ -1317,7 +1317,7 @@ Partial Class strKala
         Me.btnMojodi.MaskType = Component_Library.MaskButton.Type.FixedMonth
         Me.btnMojodi.Name = "btnMojodi"
         Me.btnMojodi.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnMojodi.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnMojodi.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnMojodi.Size = New System.Drawing.Size(298, 24)
         Me.btnMojodi.TabIndex = 3
         Me.btnMojodi.Text = "تعیین موجودی اولیه کالا"
@@ -1438,7 +1438,7 @@ Partial Class strKala
         Me.txtMali.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMali.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtMali.Location = New System.Drawing.Point(191, 53)
-        Me.txtMali.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtMali.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMali.MaxFixLength = 0
         Me.txtMali.MaxFloatLength = 0
         Me.txtMali.MaxLength = 13
@@ -1505,7 +1505,7 @@ Partial Class strKala
         Me.txtBarcode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtBarcode.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtBarcode.Location = New System.Drawing.Point(240, 107)
-        Me.txtBarcode.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtBarcode.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtBarcode.MaxFixLength = 0
         Me.txtBarcode.MaxFloatLength = 0
         Me.txtBarcode.MaxLength = 40
@@ -1522,7 +1522,7 @@ Partial Class strKala
         Me.cmbVahed.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbVahed.FlatComboStyle = Component_Library.PopupComboBox.styles.Hover
         Me.cmbVahed.Location = New System.Drawing.Point(441, 107)
-        Me.cmbVahed.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.cmbVahed.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbVahed.MaxLength = 2
         Me.cmbVahed.MoveWithEnter = False
         Me.cmbVahed.Name = "cmbVahed"
@@ -1537,7 +1537,7 @@ Partial Class strKala
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtName.Location = New System.Drawing.Point(240, 80)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 60
@@ -1588,7 +1588,7 @@ Partial Class strKala
         Me.cmbVahed2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbVahed2.FlatComboStyle = Component_Library.PopupComboBox.styles.Hover
         Me.cmbVahed2.Location = New System.Drawing.Point(210, 4)
-        Me.cmbVahed2.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.cmbVahed2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbVahed2.MaxLength = 2
         Me.cmbVahed2.MoveWithEnter = False
         Me.cmbVahed2.Name = "cmbVahed2"
@@ -1602,7 +1602,7 @@ Partial Class strKala
         Me.txtZarib.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtZarib.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtZarib.Location = New System.Drawing.Point(9, 4)
-        Me.txtZarib.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtZarib.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtZarib.MaxFixLength = 5
         Me.txtZarib.MaxFloatLength = 2
         Me.txtZarib.MaxLength = 8
@@ -1640,7 +1640,7 @@ Partial Class strKala
         Me.cmbGrp.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Hover
         Me.cmbGrp.Location = New System.Drawing.Point(465, 25)
-        Me.cmbGrp.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbGrp.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbGrp.MaxLength = 3
         Me.cmbGrp.MoveWithEnter = False
         Me.cmbGrp.Name = "cmbGrp"
@@ -1654,7 +1654,7 @@ Partial Class strKala
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Hover
         Me.txtCode.Location = New System.Drawing.Point(465, 53)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 3
@@ -1746,7 +1746,7 @@ Partial Class strKala
         Me.btnNew.MaskType = Component_Library.MaskButton.Type.Registration
         Me.btnNew.Name = "btnNew"
         Me.btnNew.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnNew.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnNew.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnNew.Size = New System.Drawing.Size(111, 25)
         Me.btnNew.TabIndex = 17
         Me.btnNew.Text = " جديد: Insert"
@@ -1763,7 +1763,7 @@ Partial Class strKala
         Me.btnEdit.MaskType = Component_Library.MaskButton.Type.Enter
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnEdit.Size = New System.Drawing.Size(154, 25)
         Me.btnEdit.TabIndex = 18
         Me.btnEdit.Text = "ويرايش: Ctrl+Enter"
@@ -1780,7 +1780,7 @@ Partial Class strKala
         Me.btnDelete.MaskType = Component_Library.MaskButton.Type.FixedMonth
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnDelete.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnDelete.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnDelete.Size = New System.Drawing.Size(127, 25)
         Me.btnDelete.TabIndex = 19
         Me.btnDelete.Text = "حذف: Ctrl+Del"
@@ -1797,7 +1797,7 @@ Partial Class strKala
         Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Registration
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnCancel.Size = New System.Drawing.Size(104, 23)
         Me.btnCancel.TabIndex = 21
         Me.btnCancel.Text = "انصراف"
@@ -1814,7 +1814,7 @@ Partial Class strKala
         Me.btnOK.MaskType = Component_Library.MaskButton.Type.Registration
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnOK.Size = New System.Drawing.Size(104, 23)
         Me.btnOK.TabIndex = 20
         Me.btnOK.Text = "تاييد"
@@ -1840,7 +1840,7 @@ Partial Class strKala
         Me.btnExcel.MaskType = Component_Library.MaskButton.Type.Excel
         Me.btnExcel.Name = "btnExcel"
         Me.btnExcel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnExcel.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnExcel.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnExcel.Size = New System.Drawing.Size(126, 25)
         Me.btnExcel.TabIndex = 22
         Me.btnExcel.Text = "خروجی اکسل"

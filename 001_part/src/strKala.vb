@@ -5,7 +5,7 @@ Imports DSBarCode
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class strKala
-    Inherits الماس.clsForm
+    Inherits clsForm
 
     Public Sub New()
         MyBase.New()

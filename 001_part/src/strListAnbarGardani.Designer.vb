@@ -147,7 +147,7 @@ Partial Class strListAnbarGardani
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(184, 3)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromGrp.MaxLength = 3
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -162,7 +162,7 @@ Partial Class strListAnbarGardani
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(184, 30)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToGrp.MaxLength = 3
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -245,7 +245,7 @@ Partial Class strListAnbarGardani
         Me.txtAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
         Me.txtAnbar.Location = New System.Drawing.Point(714, 7)
-        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAnbar.MaxLength = 3
         Me.txtAnbar.MoveWithEnter = True
         Me.txtAnbar.Name = "txtAnbar"
@@ -672,10 +672,10 @@ Partial Class strListAnbarGardani
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Size", My.MySettings.Default, "tSize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Font", My.MySettings.Default, "tFont", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Embossed
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Raised01
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.GlossHeavy
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -725,7 +725,7 @@ Partial Class strListAnbarGardani
         Me.txtMAvg.FlatComboStyle = Component_Library.MaskTextBox.styles.[New]
         Me.txtMAvg.ForeColor = System.Drawing.Color.SaddleBrown
         Me.txtMAvg.Location = New System.Drawing.Point(3, 6)
-        Me.txtMAvg.MaskType = Component_Library.MaskTextBox.Type.NoMask
+        Me.txtMAvg.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMAvg.MaxFixLength = 0
         Me.txtMAvg.MaxFloatLength = 0
         Me.txtMAvg.MaxValue = Nothing
@@ -744,7 +744,7 @@ Partial Class strListAnbarGardani
         Me.txtNAvg.FlatComboStyle = Component_Library.MaskTextBox.styles.[New]
         Me.txtNAvg.ForeColor = System.Drawing.Color.SaddleBrown
         Me.txtNAvg.Location = New System.Drawing.Point(244, 6)
-        Me.txtNAvg.MaskType = Component_Library.MaskTextBox.Type.NoMask
+        Me.txtNAvg.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtNAvg.MaxFixLength = 0
         Me.txtNAvg.MaxFloatLength = 0
         Me.txtNAvg.MaxValue = Nothing
@@ -836,7 +836,7 @@ Partial Class strListAnbarGardani
         Me.txtSearch.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSearch.FlatComboStyle = Component_Library.MaskTextBox.styles.[New]
         Me.txtSearch.Location = New System.Drawing.Point(514, 33)
-        Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.NoMask
+        Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtSearch.MaxFixLength = 0
         Me.txtSearch.MaxFloatLength = 0
         Me.txtSearch.MaxValue = Nothing

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports Class_Library
-Imports midevio
+Imports الماس
 Public Class strListAnbarGardani
 
     Dim sdaSelectITM As New SqlDataAdapter("", DBYear)

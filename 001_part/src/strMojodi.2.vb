@@ -1,4 +1,4 @@
-Imports midevio
+Imports الماس
 Imports Component_Library
 Imports Class_Library
 
@@ -21,7 +21,7 @@ Partial Public Class strMojodi
     Private Sub CheckForAnbarCount()
         'find if there is only one anbar, default it.
         Dim sqlAdapter As New SqlClient.SqlDataAdapter("SELECT A_Code, A_Name " & _
-                    "FROM Anbar WHERE A_Flag = 1 ", clsGeneralModule.DBYear)
+                    "FROM Anbar WHERE A_Flag = 1 ", الماس.clsGeneralModule.DBYear)
         Dim ds As New DataSet
         Try
 
@@ -61,11 +61,11 @@ Partial Public Class strMojodi
         WindowState = FormWindowState.Maximized
         SetData()
         ' With K_Float = 0 the designer's mask on txtArzesh is kept.
-        If clsGeneralModule.KindVahed.K_Float <> 0 Then
-            txtArzesh.MaskType = MaskTextBox.Type.Float
-            txtArzesh.MaxFloatLength = clsGeneralModule.KindVahed.K_Float
+        If الماس.clsGeneralModule.KindVahed.K_Float <> 0 Then
+            txtArzesh.MaskType = MaskTextBox.Type.Numeric
+            txtArzesh.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
         End If
-        grdMojodi.Tip = clsGeneralModule.Tip
+        grdMojodi.Tip = الماس.clsGeneralModule.Tip
         status = Type.Show
         DefineZarib()
         ' This runs after SetData, so a warehouse chosen by default does not filter the list or
@@ -79,18 +79,18 @@ Partial Public Class strMojodi
     Private Sub DefineZarib()
         ' K_RGHM sets the decimal places, from 0 up to 3. Any value other than 0, 1 or 2 falls to
         ' 3 decimals and a length of 14.
-        If clsGeneralModule.KindVahed.K_RGHM = 0 Then
+        If الماس.clsGeneralModule.KindVahed.K_RGHM = 0 Then
             txtMojKoli.MaxLength = 10
             txtMojKoli.MaxFloatLength = 0
-            txtMojKoli.MaskType = MaskTextBox.Type.Int
+            txtMojKoli.MaskType = MaskTextBox.Type.Digit
 
             txtMoj.MaxLength = 10
             txtMoj.MaxFloatLength = 0
-            txtMoj.MaskType = MaskTextBox.Type.Int
+            txtMoj.MaskType = MaskTextBox.Type.Digit
             txtArzArzesh.MaxFloatLength = 0
-            txtArzArzesh.MaskType = MaskTextBox.Type.Number
+            txtArzArzesh.MaskType = MaskTextBox.Type.Numeric
 
-        ElseIf clsGeneralModule.KindVahed.K_RGHM = 1 Then
+        ElseIf الماس.clsGeneralModule.KindVahed.K_RGHM = 1 Then
             txtMojKoli.MaxLength = 12
             txtMojKoli.MaxFloatLength = 1
             txtMojKoli.MaskType = MaskTextBox.Type.Money
@@ -99,9 +99,9 @@ Partial Public Class strMojodi
             txtMoj.MaxFloatLength = 1
             txtMoj.MaskType = MaskTextBox.Type.Money
             txtArzArzesh.MaxFloatLength = 1
-            txtArzArzesh.MaskType = MaskTextBox.Type.Float
+            txtArzArzesh.MaskType = MaskTextBox.Type.Numeric
 
-        ElseIf clsGeneralModule.KindVahed.K_RGHM = 2 Then
+        ElseIf الماس.clsGeneralModule.KindVahed.K_RGHM = 2 Then
             txtMojKoli.MaxLength = 13
             txtMojKoli.MaxFloatLength = 2
             txtMojKoli.MaskType = MaskTextBox.Type.Money
@@ -111,7 +111,7 @@ Partial Public Class strMojodi
             txtMoj.MaskType = MaskTextBox.Type.Money
 
             txtArzArzesh.MaxFloatLength = 2
-            txtArzArzesh.MaskType = MaskTextBox.Type.Float
+            txtArzArzesh.MaskType = MaskTextBox.Type.Numeric
 
         Else
             txtMojKoli.MaxLength = 14
@@ -122,7 +122,7 @@ Partial Public Class strMojodi
             txtMoj.MaxFloatLength = 3
             txtMoj.MaskType = MaskTextBox.Type.Money
             txtArzArzesh.MaxFloatLength = 3
-            txtArzArzesh.MaskType = MaskTextBox.Type.Float
+            txtArzArzesh.MaskType = MaskTextBox.Type.Numeric
 
         End If
     End Sub
@@ -130,7 +130,7 @@ Partial Public Class strMojodi
     Private Sub SetData()
         adMojodi.SelectCommand.CommandText = "SELECT *,(KalaM.KM_Code) as KM_Code, Kala.K_Name, Kala.K_VahedKoli, KalaM.KM_MojKol, KalaM.KM_Moj, KalaM.KM_Arzesh ,  KalaM.KM_Sefaresh  , Kala.K_Goroh, K_Code As KCode  FROM Kala INNER JOIN KalaM ON Kala.K_Code = KalaM.KM_Code "
 
-        If clsGeneralModule.KindVahed.K_Vahed = 2 Then
+        If الماس.clsGeneralModule.KindVahed.K_Vahed = 2 Then
             grdMojodi.SetColumnSize = 1
             pnlVahed2.Visible = True
         Else
@@ -147,7 +147,7 @@ Partial Public Class strMojodi
         dvMojodi.Table = dsMojodi.Tables(0)
         Try
 
-            If clsGeneralModule.KindVahed.K_Vahed = 2 Then
+            If الماس.clsGeneralModule.KindVahed.K_Vahed = 2 Then
                 DGrdTbst2.MappingName = dvMojodi.Table.TableName
             Else
                 DGrdTbSt.MappingName = dvMojodi.Table.TableName
@@ -185,7 +185,7 @@ Partial Public Class strMojodi
 
         ' The CASE turns a NULL sum into 0 when no rows match, and COUNT(*) with no GROUP BY
         ' always returns exactly one row, so the single Read below has a row.
-        cmdNumArzesh = New SqlClient.SqlCommand("Select Count(*), case  when sum(KM_Moj * KM_Arzesh) is null then 0 else sum(KM_Moj * KM_Arzesh) end  From KalaM INNER Join Kala On K_Code = KM_Code ", clsGeneralModule.DBYear)
+        cmdNumArzesh = New SqlClient.SqlCommand("Select Count(*), case  when sum(KM_Moj * KM_Arzesh) is null then 0 else sum(KM_Moj * KM_Arzesh) end  From KalaM INNER Join Kala On K_Code = KM_Code ", الماس.clsGeneralModule.DBYear)
 
         If s <> " WHERE " Then
             ' When only the warehouse is set, the clause ends in " and", so those four characters
@@ -204,7 +204,7 @@ Partial Public Class strMojodi
             lblNum.Text = rdrNumArzesh.Item(0)
             ' The total is rounded to K_Float decimals before formatting; with K_Float = 2,
             ' 1234.567 shows as 1234.57.
-            lblArzesh.Text = Functions.Float2Money(Math.Round(rdrNumArzesh.Item(1), clsGeneralModule.KindVahed.K_Float))
+            lblArzesh.Text = Functions.Float2Money(Math.Round(rdrNumArzesh.Item(1), الماس.clsGeneralModule.KindVahed.K_Float))
         Catch ex As Exception
         End Try
 

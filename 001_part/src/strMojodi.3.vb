@@ -125,12 +125,12 @@ Partial Public Class strMojodi
         ' The name boxes are filled only when a code lookup finds a row, so this rejects codes
         ' that were typed but not found, not just empty codes.
         If txttp2NameAnbar.Text = "" Then
-            MessageBox.ShowMessage(".كد انبار را وارد نمایید", MessageBox.MessageDlgType.getOk)
+            MessageBox.ShowMessage(".كد انبار را وارد نمایید", MessageBox.MessageDlgType.OK)
             cmbtp2Anbar.Focus()
             Return False
         End If
         If txtName.Text = "" Then
-            MessageBox.ShowMessage(".كد كالا را وارد نمایید", MessageBox.MessageDlgType.getOk)
+            MessageBox.ShowMessage(".كد كالا را وارد نمایید", MessageBox.MessageDlgType.OK)
             txtCode.Focus()
             Return False
         End If
@@ -142,7 +142,7 @@ Partial Public Class strMojodi
 
     Public Sub btnNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNew.Click
         If Not sysAccess.U_ADD Then
-            MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", MessageBox.MessageDlgType.getOk)
+            MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", MessageBox.MessageDlgType.OK)
             Exit Sub
         End If
 
@@ -168,7 +168,7 @@ Partial Public Class strMojodi
 
     Private Sub btnEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If Not sysAccess.U_Edit Then
-            MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", MessageBox.MessageDlgType.getOk)
+            MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", MessageBox.MessageDlgType.OK)
             Exit Sub
         End If
 
@@ -212,7 +212,7 @@ Partial Public Class strMojodi
     Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
 
         If Not sysAccess.U_Del Then
-            MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", MessageBox.MessageDlgType.getOk)
+            MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", MessageBox.MessageDlgType.OK)
             Exit Sub
         End If
 
@@ -221,7 +221,7 @@ Partial Public Class strMojodi
         Dim intDialog As Integer = dvMojodi.Item(grdMojodi.CurrentCell.RowNumber).Item("KM_Code")
 
 
-        If MessageBox.ShowMessage(Question_DelMojodi(intDialog), MessageBox.MessageDlgType.getYesNo) = System.Windows.Forms.DialogResult.OK Then
+        If MessageBox.ShowMessage(Question_DelMojodi(intDialog), MessageBox.MessageDlgType.Question) = System.Windows.Forms.DialogResult.OK Then
 
 
             Try
@@ -350,10 +350,10 @@ Partial Public Class strMojodi
                 ' Error 2627 is SQL Server's duplicate-key violation; it is reported as the item
                 ' already being recorded in this warehouse, and focus goes back to the item code.
                 Case 2627
-                    MessageBox.ShowMessage(".كالا در این انبار وجود دارد", MessageBox.MessageDlgType.getOk)
+                    MessageBox.ShowMessage(".كالا در این انبار وجود دارد", MessageBox.MessageDlgType.OK)
                     txtCode.Focus()
                 Case Else
-                    MessageBox.ShowMessage(sqlE.Number & " : " & sqlE.Message, MessageBox.MessageDlgType.getOk)
+                    MessageBox.ShowMessage(sqlE.Number & " : " & sqlE.Message, MessageBox.MessageDlgType.OK)
             End Select
         End Try
 
@@ -602,7 +602,7 @@ Partial Public Class strMojodi
         If Not indxRpt Is Nothing Then Exit Sub
 
         If Not sysAccess.U_List Then
-            MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", MessageBox.MessageDlgType.getOk)
+            MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", MessageBox.MessageDlgType.OK)
             Exit Sub
         End If
 

@@ -1,11 +1,11 @@
 Imports Component_Library
 Imports Class_Library
-Imports midevio
+Imports الماس
 
 Partial Public Class strMojodi
     Inherits clsForm
 
-    Private Declare Function LoadKeyboardLayout Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+    'Private Declare Function LoadKeyboardLayout Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
 
     ''' <summary>
     ''' Runs with a report-loading indicator, identified by indxRpt, already started. Both the
@@ -124,19 +124,19 @@ Partial Public Class strMojodi
         Select Case cmbSearch.SelectedIndex
             Case 0
                 chkInText.Enabled = False
-                txtSearch.MaskType = Component_Library.MaskTextBox.Type.NumInt
+                txtSearch.MaskType = Component_Library.MaskTextBox.Type.Digit
                 txtSearch.MaxLength = 6
                 ' dvMojodi.Find in the search handlers looks up by this sort key. The sort column
                 ' must match the column being searched, or Find returns the wrong row or none.
                 dvMojodi.Sort = "KCode"
             Case 1
                 chkInText.Enabled = True
-                txtSearch.MaskType = Component_Library.MaskTextBox.Type.Text
+                txtSearch.MaskType = Component_Library.MaskTextBox.Type.None
                 txtSearch.MaxLength = 30
                 dvMojodi.Sort = "K_Name"
             Case 2
                 chkInText.Enabled = True
-                txtSearch.MaskType = Component_Library.MaskTextBox.Type.Text
+                txtSearch.MaskType = Component_Library.MaskTextBox.Type.None
                 txtSearch.MaxLength = 20
                 dvMojodi.Sort = "K_Fani"
         End Select

@@ -161,7 +161,7 @@ Partial Class strMojodi
         Me.btnSearch.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
         Me.btnSearch.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnSearch.Location = New System.Drawing.Point(156, 23)
-        Me.btnSearch.MaskType = Component_Library.MaskButton.Type.NormalButton
+        Me.btnSearch.MaskType = Component_Library.MaskButton.Type.None
         Me.btnSearch.Name = "btnSearch"
         Me.btnSearch.SchemeColor = Component_Library.MaskButton.Scheme.System
         Me.btnSearch.Size = New System.Drawing.Size(84, 24)
@@ -187,7 +187,7 @@ Partial Class strMojodi
         Me.txtSearch.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSearch.FlatComboStyle = Component_Library.MaskTextBox.styles.HighLight
         Me.txtSearch.Location = New System.Drawing.Point(246, 24)
-        Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.NormalText
+        Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtSearch.MaxFixLength = 0
         Me.txtSearch.MaxFloatLength = 0
         Me.txtSearch.MaxValue = Nothing
@@ -295,7 +295,7 @@ Partial Class strMojodi
         Me.cmbtp1GrpKala.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbtp1GrpKala.FlatComboStyle = Component_Library.PopupComboBox.styles.HighLight
         Me.cmbtp1GrpKala.Location = New System.Drawing.Point(475, 7)
-        Me.cmbtp1GrpKala.MaskType = Component_Library.MaskTextBox.Type.NumericText
+        Me.cmbtp1GrpKala.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbtp1GrpKala.MaxLength = 3
         Me.cmbtp1GrpKala.MoveWithEnter = False
         Me.cmbtp1GrpKala.Name = "cmbtp1GrpKala"
@@ -544,7 +544,7 @@ Partial Class strMojodi
         Me.cmbtp1Anbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbtp1Anbar.FlatComboStyle = Component_Library.PopupComboBox.styles.HighLight
         Me.cmbtp1Anbar.Location = New System.Drawing.Point(474, 33)
-        Me.cmbtp1Anbar.MaskType = Component_Library.MaskTextBox.Type.NumericText
+        Me.cmbtp1Anbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbtp1Anbar.MaxLength = 2
         Me.cmbtp1Anbar.MoveWithEnter = False
         Me.cmbtp1Anbar.Name = "cmbtp1Anbar"
@@ -627,7 +627,7 @@ Partial Class strMojodi
         Me.txtArzArzesh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtArzArzesh.FlatComboStyle = Component_Library.MaskTextBox.styles.HighLight
         Me.txtArzArzesh.Location = New System.Drawing.Point(331, 2)
-        Me.txtArzArzesh.MaskType = Component_Library.MaskTextBox.Type.MoneyDecimal
+        Me.txtArzArzesh.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
         Me.txtArzArzesh.MaxFixLength = 13
         Me.txtArzArzesh.MaxFloatLength = 3
         Me.txtArzArzesh.MaxLength = 17
@@ -669,7 +669,7 @@ Partial Class strMojodi
         Me.cmbtp2Anbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbtp2Anbar.FlatComboStyle = Component_Library.PopupComboBox.styles.HighLight
         Me.cmbtp2Anbar.Location = New System.Drawing.Point(171, 21)
-        Me.cmbtp2Anbar.MaskType = Component_Library.MaskTextBox.Type.NumericText
+        Me.cmbtp2Anbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbtp2Anbar.MaxLength = 2
         Me.cmbtp2Anbar.MoveWithEnter = False
         Me.cmbtp2Anbar.Name = "cmbtp2Anbar"
@@ -730,7 +730,7 @@ Partial Class strMojodi
         Me.txtCode.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCode.FlatComboStyle = Component_Library.PopupComboBox.styles.HighLight
         Me.txtCode.Location = New System.Drawing.Point(171, 50)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.NumericText
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtCode.MaxLength = 6
         Me.txtCode.MoveWithEnter = False
         Me.txtCode.Name = "txtCode"
@@ -761,7 +761,7 @@ Partial Class strMojodi
         Me.txtArzesh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtArzesh.FlatComboStyle = Component_Library.MaskTextBox.styles.HighLight
         Me.txtArzesh.Location = New System.Drawing.Point(332, 7)
-        Me.txtArzesh.MaskType = Component_Library.MaskTextBox.Type.DigitsText
+        Me.txtArzesh.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtArzesh.MaxFixLength = 0
         Me.txtArzesh.MaxFloatLength = 3
         Me.txtArzesh.MaxLength = 13
@@ -778,7 +778,7 @@ Partial Class strMojodi
         Me.txtSefaresh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSefaresh.FlatComboStyle = Component_Library.MaskTextBox.styles.HighLight
         Me.txtSefaresh.Location = New System.Drawing.Point(332, 34)
-        Me.txtSefaresh.MaskType = Component_Library.MaskTextBox.Type.DigitsText
+        Me.txtSefaresh.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtSefaresh.MaxFixLength = 0
         Me.txtSefaresh.MaxFloatLength = 0
         Me.txtSefaresh.MaxLength = 13
@@ -849,7 +849,7 @@ Partial Class strMojodi
         Me.txtMoj.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMoj.FlatComboStyle = Component_Library.MaskTextBox.styles.HighLight
         Me.txtMoj.Location = New System.Drawing.Point(60, 34)
-        Me.txtMoj.MaskType = Component_Library.MaskTextBox.Type.DigitsText
+        Me.txtMoj.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMoj.MaxFixLength = 10
         Me.txtMoj.MaxFloatLength = 3
         Me.txtMoj.MaxLength = 14
@@ -878,7 +878,7 @@ Partial Class strMojodi
         Me.txtMojKoli.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMojKoli.FlatComboStyle = Component_Library.MaskTextBox.styles.HighLight
         Me.txtMojKoli.Location = New System.Drawing.Point(62, 52)
-        Me.txtMojKoli.MaskType = Component_Library.MaskTextBox.Type.DecimalText
+        Me.txtMojKoli.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMojKoli.MaxFixLength = 6
         Me.txtMojKoli.MaxFloatLength = 3
         Me.txtMojKoli.MaxLength = 10
@@ -969,7 +969,7 @@ Partial Class strMojodi
         Me.txtMax.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMax.FlatComboStyle = Component_Library.MaskTextBox.styles.HighLight
         Me.txtMax.Location = New System.Drawing.Point(67, 30)
-        Me.txtMax.MaskType = Component_Library.MaskTextBox.Type.DigitsText
+        Me.txtMax.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMax.MaxFixLength = 0
         Me.txtMax.MaxFloatLength = 0
         Me.txtMax.MaxLength = 13
@@ -998,7 +998,7 @@ Partial Class strMojodi
         Me.txtAdress.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAdress.FlatComboStyle = Component_Library.MaskTextBox.styles.HighLight
         Me.txtAdress.Location = New System.Drawing.Point(64, 59)
-        Me.txtAdress.MaskType = Component_Library.MaskTextBox.Type.NormalText
+        Me.txtAdress.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAdress.MaxFixLength = 0
         Me.txtAdress.MaxFloatLength = 0
         Me.txtAdress.MaxLength = 30
@@ -1015,7 +1015,7 @@ Partial Class strMojodi
         Me.txtMin.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMin.FlatComboStyle = Component_Library.MaskTextBox.styles.HighLight
         Me.txtMin.Location = New System.Drawing.Point(337, 30)
-        Me.txtMin.MaskType = Component_Library.MaskTextBox.Type.DigitsText
+        Me.txtMin.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMin.MaxFixLength = 0
         Me.txtMin.MaxFloatLength = 0
         Me.txtMin.MaxLength = 13
@@ -1056,7 +1056,7 @@ Partial Class strMojodi
         Me.btnNew.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnNew.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnNew.Location = New System.Drawing.Point(520, 404)
-        Me.btnNew.MaskType = Component_Library.MaskButton.Type.NormalButton
+        Me.btnNew.MaskType = Component_Library.MaskButton.Type.None
         Me.btnNew.Name = "btnNew"
         Me.btnNew.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnNew.SchemeColor = Component_Library.MaskButton.Scheme.System
@@ -1073,7 +1073,7 @@ Partial Class strMojodi
         Me.btnEdit.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnEdit.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnEdit.Location = New System.Drawing.Point(357, 404)
-        Me.btnEdit.MaskType = Component_Library.MaskButton.Type.EditButton
+        Me.btnEdit.MaskType = Component_Library.MaskButton.Type.Edit
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.System
@@ -1090,7 +1090,7 @@ Partial Class strMojodi
         Me.btnDelete.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnDelete.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnDelete.Location = New System.Drawing.Point(226, 404)
-        Me.btnDelete.MaskType = Component_Library.MaskButton.Type.DeleteButton
+        Me.btnDelete.MaskType = Component_Library.MaskButton.Type.Delete
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnDelete.SchemeColor = Component_Library.MaskButton.Scheme.System
@@ -1107,7 +1107,7 @@ Partial Class strMojodi
         Me.btnCancel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnCancel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnCancel.Location = New System.Drawing.Point(412, 404)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.NormalButton
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.None
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.System
@@ -1124,7 +1124,7 @@ Partial Class strMojodi
         Me.btnOK.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnOK.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnOK.Location = New System.Drawing.Point(527, 404)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.NormalButton
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.System

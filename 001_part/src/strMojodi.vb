@@ -46,7 +46,7 @@ Partial Public Class strMojodi
     ''' constructor body, so clsGeneralModule.DBYear must already be set when this form is created.
     ''' SelectCommand text has to be assigned before any Fill.
     ''' </summary>
-    Dim adMojodi As New SqlDataAdapter("", clsGeneralModule.DBYear)
+    Dim adMojodi As New SqlDataAdapter("", الماس.clsGeneralModule.DBYear)
     Public CodeKala As Integer = -1
     ''' <summary>
     ''' Type here is not System.Type, which has no New member; it resolves through the imports. New

@@ -39,7 +39,7 @@ Partial Public Class strMoshtaris
 
         ' Must run after SetData, because PopulateTree reads customers from dsMoshtari.
         CreateTree()
-        grdMoshtari.Tip = clsGeneralModule.Tip
+        grdMoshtari.Tip = الماس.clsGeneralModule.Tip
         WindowState = FormWindowState.Maximized
         UseWaitCursor = False
     End Sub
@@ -49,7 +49,7 @@ Partial Public Class strMoshtaris
     ''' </summary>
     Public Sub CreateTree()
         Dim dParentBrand As DataRow
-        Dim daParent As New SqlDataAdapter("Select * From GorohM", clsGeneralModule.DBYear)
+        Dim daParent As New SqlDataAdapter("Select * From GorohM", الماس.clsGeneralModule.DBYear)
         Dim dParent As New DataTable("GorohM")
 
         daParent.Fill(dParent)
@@ -118,7 +118,7 @@ Partial Public Class strMoshtaris
 
         ' Restored from the registry under this program's key, section "InTxT", key "2", default
         ' False.
-        chkInText.Checked = CBool(GetSetting(clsGeneralModule.ProgramRegEdit, "InTxT", "2", False))
+        chkInText.Checked = CBool(GetSetting(الماس.clsGeneralModule.ProgramRegEdit, "InTxT", "2", False))
 
         i = 0
 

@@ -103,7 +103,7 @@ Partial Public Class strMoshtaris
         End If
 
         ' Cancel stops here, before any database access.
-        If MessageBox.ShowMessage(Question_DelMoshtari(M_Code), MessageBox.MessageDlgType.OKCancel) <> System.Windows.Forms.DialogResult.OK Then
+        If MessageBox.ShowMessage(Question_DelMoshtari(M_Code), MessageBox.MessageDlgType.Question) <> System.Windows.Forms.DialogResult.OK Then
 
             Exit Sub
         End If

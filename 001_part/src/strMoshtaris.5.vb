@@ -28,18 +28,18 @@ Partial Public Class strMoshtaris
         ' Int compares the values as numbers, so group "05" and moein code "5" count as equal. A
         ' mismatch only asks the user, and saving goes on unless the dialog returns Cancel.
         If Int(cmbtp2GrpMoshtari.Text) <> Int(txtCodeM.Text) Then
-            If MessageBox.ShowMessage(" خطا :--> گروه شخص با کد معین مغایرت دارد. اطلاعات شخص ثبت گردد؟", MessageBox.MessageDlgType.YesNo) = Windows.Forms.DialogResult.Cancel Then Return
+            If MessageBox.ShowMessage(" خطا :--> گروه شخص با کد معین مغایرت دارد. اطلاعات شخص ثبت گردد؟", MessageBox.MessageDlgType.Question) = Windows.Forms.DialogResult.Cancel Then Return
         End If
         ' This is a plain string comparison, so "12" and "0012" count as different.
         If txtCode.Text <> txtCodeT.Text Then
-            If MessageBox.ShowMessage("  خطا :-->  کد شخص با کد تفصیلی مغایرت دارد. اطلاعات شخص ثبت گردد؟", MessageBox.MessageDlgType.YesNo) = Windows.Forms.DialogResult.Cancel Then Return
+            If MessageBox.ShowMessage("  خطا :-->  کد شخص با کد تفصیلی مغایرت دارد. اطلاعات شخص ثبت گردد؟", MessageBox.MessageDlgType.Question) = Windows.Forms.DialogResult.Cancel Then Return
         End If
 
         ' The same two mismatches are checked again. When the PM_F40 setting is true, they block
         ' the save whatever the user answered above.
         If Int(cmbtp2GrpMoshtari.Text) <> Int(txtCodeM.Text) Or txtCode.Text <> txtCodeT.Text Then
             If Prn_Msg.rowStr("PM_F40") Then
-                Class_Library.MessageBox.ShowMessage("به دلیل مغایرت کد حسابداری(معین یا تفصیلی) نمیتوان ثبت نمود", Class_Library.MessageBox.MessageDlgType.YesNo)
+                Class_Library.MessageBox.ShowMessage("به دلیل مغایرت کد حسابداری(معین یا تفصیلی) نمیتوان ثبت نمود", Class_Library.MessageBox.MessageDlgType.Question)
                 Exit Sub
             End If
         End If

@@ -11,7 +11,7 @@ Partial Public Class strMoshtaris
     Public Function Show_PM(ByVal cod As String, ByVal nam As String) As Boolean
         ' Returns True after warning on the first duplicate found, so the name is checked only
         ' once the code passes.
-        Dim CMND As New SqlCommand("SELECT count(M_Code) From Moshtari WHERE M_code = @cod", clsGeneralModule.DBYear)
+        Dim CMND As New SqlCommand("SELECT count(M_Code) From Moshtari WHERE M_code = @cod", الماس.clsGeneralModule.DBYear)
         CMND.Parameters.AddWithValue("@cod", cod)
         Dim RED As SqlDataReader = CMND.ExecuteReader
         While RED.Read
@@ -27,7 +27,7 @@ Partial Public Class strMoshtaris
         RED.Close()
 
         ' LIKE lets % or _ typed in the name match other names as patterns.
-        Dim CMND1 As New SqlCommand("SELECT count(M_name) From Moshtari WHERE M_name like @nam", clsGeneralModule.DBYear)
+        Dim CMND1 As New SqlCommand("SELECT count(M_name) From Moshtari WHERE M_name like @nam", الماس.clsGeneralModule.DBYear)
         CMND1.Parameters.AddWithValue("@nam", nam)
         Dim RED1 As SqlDataReader = CMND1.ExecuteReader
         While RED1.Read
@@ -47,7 +47,7 @@ Partial Public Class strMoshtaris
     ''' </summary>
     Public Function serch_MoshtatiTakmili(ByVal where As String) As Boolean
 
-        Dim CmdMoshtari As New SqlCommand("select * from MoshtariTkmili where M_CodeM=@where", clsGeneralModule.DBYear)
+        Dim CmdMoshtari As New SqlCommand("select * from MoshtariTkmili where M_CodeM=@where", الماس.clsGeneralModule.DBYear)
         CmdMoshtari.Parameters.AddWithValue("@where", where)
         Dim RedMoshtari As SqlDataReader = CmdMoshtari.ExecuteReader
         ' The reader is closed before the insert runs, because the same connection cannot execute
@@ -55,7 +55,7 @@ Partial Public Class strMoshtaris
         If Not RedMoshtari.Read Then
             RedMoshtari.Close()
             Dim Cmd As New SqlCommand()
-            Cmd.Connection = clsGeneralModule.DBYear
+            Cmd.Connection = الماس.clsGeneralModule.DBYear
             Cmd.CommandText = " Insert Into MoshtariTkmili " & _
                         " (M_CodeM, M_Father, M_Tavalod, M_Sadere, M_Shnasnameh, M_AddressMnzl, " & _
                         " M_AddressKar, M_Vsighe, M_DateFirst, M_DateEnd, M_Zmn1, M_Zmn1CodeMli, " & _
@@ -112,7 +112,7 @@ Partial Public Class strMoshtaris
             ' not create an entry.
             If txtTel1.Text <> "" Or txtTel2.Text <> "" Or txtTel3.Text <> "" Or txtTel4.Text <> "" Or txtMobil.Text <> "" Or txtMobil2.Text <> "" Or txtAdress.Text <> "" Or txtPost.Text <> "" Or txtEmail.Text <> "" Then
                 ' GrpID is always 0 for entries created here.
-                Dim cmd11 As New SqlCommand(" Insert Into Phone (GrpID, Name, Tel1, Tel2, Mobile, Tel3, Tel4, Mobile2, Address, Post, Email, Tel_SMS) Values ( 0, @Name, @Tel1, @Tel2, @Mobile, @Tel3, @Tel4, @Mobile2, @Address, @Post, @Email, @Tel_SMS)", clsGeneralModule.DBBase)
+                Dim cmd11 As New SqlCommand(" Insert Into Phone (GrpID, Name, Tel1, Tel2, Mobile, Tel3, Tel4, Mobile2, Address, Post, Email, Tel_SMS) Values ( 0, @Name, @Tel1, @Tel2, @Mobile, @Tel3, @Tel4, @Mobile2, @Address, @Post, @Email, @Tel_SMS)", الماس.clsGeneralModule.DBBase)
                 cmd11.Parameters.AddWithValue("@Name", txtName.Text)
                 cmd11.Parameters.AddWithValue("@Tel1", txtTel1.Text)
                 cmd11.Parameters.AddWithValue("@Tel2", txtTel2.Text)
@@ -128,7 +128,7 @@ Partial Public Class strMoshtaris
             End If
         Catch
             If txtTel1.Text <> "" Or txtTel2.Text <> "" Or txtTel3.Text <> "" Or txtTel4.Text <> "" Or txtMobil.Text <> "" Or txtMobil2.Text <> "" Or txtAdress.Text <> "" Or txtPost.Text <> "" Or txtEmail.Text <> "" Then
-                Dim cmd11 As New SqlCommand(" Update Phone Set Name = @Name , Tel1= @Tel1 , Tel2 = @Tel2 , Mobile = @Mobile , Tel3= @Tel3 , Tel4 = @Tel4 , Mobile2 = @Mobile2 , Address = @Address, Post = @Post, Email = @Email, Tel_SMS = @Tel_SMS Where Name = @OldName", clsGeneralModule.DBBase)
+                Dim cmd11 As New SqlCommand(" Update Phone Set Name = @Name , Tel1= @Tel1 , Tel2 = @Tel2 , Mobile = @Mobile , Tel3= @Tel3 , Tel4 = @Tel4 , Mobile2 = @Mobile2 , Address = @Address, Post = @Post, Email = @Email, Tel_SMS = @Tel_SMS Where Name = @OldName", الماس.clsGeneralModule.DBBase)
                 cmd11.Parameters.AddWithValue("@Name", txtName.Text)
                 cmd11.Parameters.AddWithValue("@Tel1", txtTel1.Text)
                 cmd11.Parameters.AddWithValue("@Tel2", txtTel2.Text)
@@ -192,7 +192,7 @@ Partial Public Class strMoshtaris
             txtGrp.Text = ""
             Exit Sub
         End If
-        Dim cmndDoreh As New SqlCommand("SELECT GM_Code, GM_Name FROM GorohM WHERE GM_Code = @GM_Code", clsGeneralModule.DBYear)
+        Dim cmndDoreh As New SqlCommand("SELECT GM_Code, GM_Name FROM GorohM WHERE GM_Code = @GM_Code", الماس.clsGeneralModule.DBYear)
         cmndDoreh.Parameters.AddWithValue("@GM_Code", cmbtp2GrpMoshtari.Text)
         Dim redDoreh As SqlDataReader = cmndDoreh.ExecuteReader
         Try
@@ -236,7 +236,7 @@ Partial Public Class strMoshtaris
             dvMoshtari.RowFilter = ""
             ClearForm()
         Else
-            Dim cmndDoreh As New SqlCommand("SELECT GM_Code, GM_Name FROM GorohM WHERE GM_Code = @GM_Code", clsGeneralModule.DBYear)
+            Dim cmndDoreh As New SqlCommand("SELECT GM_Code, GM_Name FROM GorohM WHERE GM_Code = @GM_Code", الماس.clsGeneralModule.DBYear)
             cmndDoreh.Parameters.AddWithValue("@GM_Code", cmbtp1GrpMoshtari.Text)
             Dim redDoreh As SqlDataReader = cmndDoreh.ExecuteReader
             Try
@@ -271,7 +271,7 @@ Partial Public Class strMoshtaris
             txtCodeK.Text = Class_Library.Functions.SetCode(txtCodeK.Text, 2)
             ' Only accounts with O_Kind = 10 are accepted at the first level, matching the "10"
             ' filter of its picker.
-            Dim cmnd As New SqlCommand("SELECT O_Name, O_Goroh, O_Kind FROM Onvan WHERE O_Acc = @O_Acc and O_Kind = 10", clsGeneralModule.DBYear)
+            Dim cmnd As New SqlCommand("SELECT O_Name, O_Goroh, O_Kind FROM Onvan WHERE O_Acc = @O_Acc and O_Kind = 10", الماس.clsGeneralModule.DBYear)
             cmnd.Parameters.AddWithValue("@O_Acc", txtCodeK.Text)
             Dim red As SqlDataReader = cmnd.ExecuteReader
             txtTitleK.Text = ""
@@ -315,7 +315,7 @@ Partial Public Class strMoshtaris
             txtTitleM.Text = ""
         Else
             txtCodeM.Text = Class_Library.Functions.SetCode(txtCodeM.Text, 2)
-            Dim cmnd As New SqlCommand("SELECT O_Name FROM Onvan WHERE O_Acc = @O_Acc", clsGeneralModule.DBYear)
+            Dim cmnd As New SqlCommand("SELECT O_Name FROM Onvan WHERE O_Acc = @O_Acc", الماس.clsGeneralModule.DBYear)
             ' The full account code is the levels joined: two characters, then two, then four. For
             ' example, "10" & "05" & "0012" gives "10050012".
             cmnd.Parameters.AddWithValue("@O_Acc", txtCodeK.Text & txtCodeM.Text)
@@ -346,7 +346,7 @@ Partial Public Class strMoshtaris
         Else
             txtCodeT.Text = Class_Library.Functions.SetCode(txtCodeT.Text, 4)
 
-            Dim cmnd As New SqlCommand("SELECT O_Name FROM Onvan WHERE O_Acc = @O_Acc", clsGeneralModule.DBYear)
+            Dim cmnd As New SqlCommand("SELECT O_Name FROM Onvan WHERE O_Acc = @O_Acc", الماس.clsGeneralModule.DBYear)
             cmnd.Parameters.AddWithValue("@O_Acc", txtCodeK.Text & txtCodeM.Text & txtCodeT.Text)
             Dim red As SqlDataReader = cmnd.ExecuteReader
             Try

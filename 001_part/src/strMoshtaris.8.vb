@@ -8,9 +8,9 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 
 Imports Microsoft
-Imports midevio
+Imports الماس
 Partial Public Class strMoshtaris
-    Inherits Component_Library.clsForm
+    Inherits clsForm
 
     Public Sub DataTableToExcelSheet(ByVal dv As DataView, ByVal objSheet As Microsoft.Office.Interop.Excel.Worksheet, ByVal nStartRow As Integer, ByVal nStartCol As Integer)
         ' Headers always go to row 1 whatever nStartRow is, so a nStartRow of 1 would overwrite
@@ -69,7 +69,7 @@ Partial Public Class strMoshtaris
         mantagh_click = True
         ' The dialog is bound to PopupComboBox1 and kept in a WithEvents field so that its events
         ' can be handled.
-        Me.PopupMenuGrp = New midevio.dlgAccMenuCode(midevio.dlgAccMenuCode.BankName.Mantagh, "", 4, PopupComboBox1)
+        Me.PopupMenuGrp = New الماس.dlgAccMenuCode(الماس.dlgAccMenuCode.BankName.Mantagh, "", 4, PopupComboBox1)
     End Sub
 
 
@@ -147,7 +147,7 @@ Partial Public Class strMoshtaris
     Private Sub txtmantaghFrom_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtmantaghFrom.DropDown
 
 
-        Me.Popupmantaghe = New midevio.dlgAccMenuCode(midevio.dlgAccMenuCode.BankName.Mantagh, "", 4, sender)
+        Me.Popupmantaghe = New الماس.dlgAccMenuCode(الماس.dlgAccMenuCode.BankName.Mantagh, "", 4, sender)
     End Sub
 
     Private Sub Popupmantaghe_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Popupmantaghe.Closed

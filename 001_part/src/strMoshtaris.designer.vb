@@ -276,9 +276,9 @@ Partial Class strMoshtaris
         'txtmantaghFrom
         '
         Me.txtmantaghFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtmantaghFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.txtmantaghFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtmantaghFrom.Location = New System.Drawing.Point(232, 15)
-        Me.txtmantaghFrom.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtmantaghFrom.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtmantaghFrom.MaxLength = 32767
         Me.txtmantaghFrom.MoveWithEnter = False
         Me.txtmantaghFrom.Name = "txtmantaghFrom"
@@ -317,9 +317,9 @@ Partial Class strMoshtaris
         '
         Me.txtSearch.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtSearch.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtSearch.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtSearch.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtSearch.Location = New System.Drawing.Point(339, 474)
-        Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtSearch.MaxFixLength = 0
         Me.txtSearch.MaxFloatLength = 0
         Me.txtSearch.MaxValue = Nothing
@@ -365,7 +365,7 @@ Partial Class strMoshtaris
         'cmbtp1GrpMoshtari
         '
         Me.cmbtp1GrpMoshtari.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.cmbtp1GrpMoshtari.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.cmbtp1GrpMoshtari.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.cmbtp1GrpMoshtari.Location = New System.Drawing.Point(594, 16)
         Me.cmbtp1GrpMoshtari.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbtp1GrpMoshtari.MaxLength = 3
@@ -571,7 +571,7 @@ Partial Class strMoshtaris
         '
         Me.txtMobil2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMobil2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtMobil2.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtMobil2.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtMobil2.Location = New System.Drawing.Point(339, 33)
         Me.txtMobil2.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMobil2.MaxFixLength = 0
@@ -612,7 +612,7 @@ Partial Class strMoshtaris
         '
         Me.txtTel4.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtTel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtTel4.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtTel4.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtTel4.Location = New System.Drawing.Point(339, 64)
         Me.txtTel4.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtTel4.MaxFixLength = 0
@@ -641,7 +641,7 @@ Partial Class strMoshtaris
         '
         Me.txtTel3.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtTel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtTel3.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtTel3.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtTel3.Location = New System.Drawing.Point(527, 64)
         Me.txtTel3.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtTel3.MaxFixLength = 0
@@ -680,7 +680,7 @@ Partial Class strMoshtaris
         '
         Me.txtMobil.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMobil.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtMobil.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtMobil.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtMobil.Location = New System.Drawing.Point(339, 2)
         Me.txtMobil.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMobil.MaxFixLength = 0
@@ -718,9 +718,9 @@ Partial Class strMoshtaris
         'txtNameL
         '
         Me.txtNameL.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtNameL.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtNameL.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtNameL.Location = New System.Drawing.Point(6, 53)
-        Me.txtNameL.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtNameL.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtNameL.MaxFixLength = 0
         Me.txtNameL.MaxFloatLength = 0
         Me.txtNameL.MaxLength = 30
@@ -747,7 +747,7 @@ Partial Class strMoshtaris
         '
         Me.txtTel2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtTel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtTel2.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtTel2.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtTel2.Location = New System.Drawing.Point(528, 33)
         Me.txtTel2.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtTel2.MaxFixLength = 0
@@ -776,7 +776,7 @@ Partial Class strMoshtaris
         '
         Me.txtTel1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtTel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtTel1.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtTel1.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtTel1.Location = New System.Drawing.Point(527, 2)
         Me.txtTel1.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtTel1.MaxFixLength = 0
@@ -814,9 +814,9 @@ Partial Class strMoshtaris
         Me.txtAdress.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAdress.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtAdress.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtAdress.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtAdress.Location = New System.Drawing.Point(15, 64)
-        Me.txtAdress.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtAdress.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAdress.MaxFixLength = 0
         Me.txtAdress.MaxFloatLength = 0
         Me.txtAdress.MaxLength = 100
@@ -831,9 +831,9 @@ Partial Class strMoshtaris
         '
         Me.txtEmail.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtEmail.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtEmail.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtEmail.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtEmail.Location = New System.Drawing.Point(275, 36)
-        Me.txtEmail.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtEmail.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtEmail.MaxFixLength = 0
         Me.txtEmail.MaxFloatLength = 0
         Me.txtEmail.MaxLength = 70
@@ -848,9 +848,9 @@ Partial Class strMoshtaris
         '
         Me.txtCity.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCity.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtCity.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtCity.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtCity.Location = New System.Drawing.Point(502, 10)
-        Me.txtCity.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtCity.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtCity.MaxFixLength = 0
         Me.txtCity.MaxFloatLength = 0
         Me.txtCity.MaxLength = 30
@@ -889,7 +889,7 @@ Partial Class strMoshtaris
         '
         Me.txtPost.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtPost.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtPost.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtPost.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtPost.Location = New System.Drawing.Point(3, 10)
         Me.txtPost.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtPost.MaxFixLength = 0
@@ -942,9 +942,9 @@ Partial Class strMoshtaris
         '
         Me.txtOstan.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtOstan.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtOstan.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtOstan.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtOstan.Location = New System.Drawing.Point(275, 10)
-        Me.txtOstan.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtOstan.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtOstan.MaxFixLength = 0
         Me.txtOstan.MaxFloatLength = 0
         Me.txtOstan.MaxLength = 30
@@ -1086,9 +1086,9 @@ Partial Class strMoshtaris
         '
         Me.txtAtbar.Anchor = System.Windows.Forms.AnchorStyles.Right
         Me.txtAtbar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtAtbar.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtAtbar.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtAtbar.Location = New System.Drawing.Point(267, 144)
-        Me.txtAtbar.MaskType = Component_Library.MaskTextBox.Type.Currency
+        Me.txtAtbar.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtAtbar.MaxFixLength = 0
         Me.txtAtbar.MaxFloatLength = 0
         Me.txtAtbar.MaxLength = 13
@@ -1102,9 +1102,9 @@ Partial Class strMoshtaris
         'txtMeli
         '
         Me.txtMeli.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtMeli.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtMeli.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtMeli.Location = New System.Drawing.Point(8, 114)
-        Me.txtMeli.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtMeli.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMeli.MaxFixLength = 0
         Me.txtMeli.MaxFloatLength = 0
         Me.txtMeli.MaxLength = 30
@@ -1129,9 +1129,9 @@ Partial Class strMoshtaris
         '
         Me.txtSabt.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtSabt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtSabt.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtSabt.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtSabt.Location = New System.Drawing.Point(267, 116)
-        Me.txtSabt.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtSabt.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtSabt.MaxFixLength = 0
         Me.txtSabt.MaxFloatLength = 0
         Me.txtSabt.MaxLength = 24
@@ -1146,7 +1146,7 @@ Partial Class strMoshtaris
         '
         Me.PopupComboBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.PopupComboBox1.AutoSize = True
-        Me.PopupComboBox1.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.PopupComboBox1.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.PopupComboBox1.ForeColor = System.Drawing.Color.Chocolate
         Me.PopupComboBox1.Location = New System.Drawing.Point(109, 25)
         Me.PopupComboBox1.MaskType = Component_Library.MaskTextBox.Type.Numeric
@@ -1173,7 +1173,7 @@ Partial Class strMoshtaris
         'txtEconomy
         '
         Me.txtEconomy.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtEconomy.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtEconomy.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtEconomy.Location = New System.Drawing.Point(9, 144)
         Me.txtEconomy.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtEconomy.MaxFixLength = 0
@@ -1202,9 +1202,9 @@ Partial Class strMoshtaris
         '
         Me.txtName.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtName.Location = New System.Drawing.Point(63, 85)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 40
@@ -1219,7 +1219,7 @@ Partial Class strMoshtaris
         '
         Me.txtCode.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtCode.Location = New System.Drawing.Point(392, 57)
         Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtCode.MaxFixLength = 0
@@ -1305,7 +1305,7 @@ Partial Class strMoshtaris
         '
         Me.cmbtp2GrpMoshtari.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbtp2GrpMoshtari.AutoSize = True
-        Me.cmbtp2GrpMoshtari.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.cmbtp2GrpMoshtari.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.cmbtp2GrpMoshtari.ForeColor = System.Drawing.Color.Chocolate
         Me.cmbtp2GrpMoshtari.Location = New System.Drawing.Point(392, 27)
         Me.cmbtp2GrpMoshtari.MaskType = Component_Library.MaskTextBox.Type.Numeric
@@ -1511,7 +1511,7 @@ Partial Class strMoshtaris
         '
         Me.txtCodeT.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCodeT.AutoSize = True
-        Me.txtCodeT.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.txtCodeT.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtCodeT.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeT.Location = New System.Drawing.Point(601, 96)
         Me.txtCodeT.MaskType = Component_Library.MaskTextBox.Type.Numeric
@@ -1567,7 +1567,7 @@ Partial Class strMoshtaris
         '
         Me.txtCodeM.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCodeM.AutoSize = True
-        Me.txtCodeM.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.txtCodeM.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtCodeM.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeM.Location = New System.Drawing.Point(601, 63)
         Me.txtCodeM.MaskType = Component_Library.MaskTextBox.Type.Numeric
@@ -1583,7 +1583,7 @@ Partial Class strMoshtaris
         '
         Me.txtCodeK.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCodeK.AutoSize = True
-        Me.txtCodeK.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.txtCodeK.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtCodeK.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeK.Location = New System.Drawing.Point(601, 31)
         Me.txtCodeK.MaskType = Component_Library.MaskTextBox.Type.Numeric
@@ -1726,9 +1726,9 @@ Partial Class strMoshtaris
         Me.txtZmn3Address.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn3Address.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn3Address.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn3Address.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn3Address.Location = New System.Drawing.Point(19, 49)
-        Me.txtZmn3Address.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn3Address.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn3Address.MaxFixLength = 0
         Me.txtZmn3Address.MaxFloatLength = 0
         Me.txtZmn3Address.MaxLength = 100
@@ -1756,9 +1756,9 @@ Partial Class strMoshtaris
         Me.txtZmn3Tel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn3Tel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn3Tel.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn3Tel.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn3Tel.Location = New System.Drawing.Point(19, 20)
-        Me.txtZmn3Tel.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn3Tel.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn3Tel.MaxFixLength = 0
         Me.txtZmn3Tel.MaxFloatLength = 0
         Me.txtZmn3Tel.MaxLength = 15
@@ -1785,9 +1785,9 @@ Partial Class strMoshtaris
         '
         Me.txtZmn3CodeMli.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn3CodeMli.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn3CodeMli.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn3CodeMli.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn3CodeMli.Location = New System.Drawing.Point(190, 20)
-        Me.txtZmn3CodeMli.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn3CodeMli.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn3CodeMli.MaxFixLength = 0
         Me.txtZmn3CodeMli.MaxFloatLength = 0
         Me.txtZmn3CodeMli.MaxLength = 15
@@ -1814,9 +1814,9 @@ Partial Class strMoshtaris
         '
         Me.txtZmn3.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn3.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn3.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn3.Location = New System.Drawing.Point(435, 20)
-        Me.txtZmn3.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn3.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn3.MaxFixLength = 0
         Me.txtZmn3.MaxFloatLength = 0
         Me.txtZmn3.MaxLength = 15
@@ -1944,9 +1944,9 @@ Partial Class strMoshtaris
         Me.txtZmn2Address.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn2Address.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn2Address.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn2Address.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn2Address.Location = New System.Drawing.Point(19, 49)
-        Me.txtZmn2Address.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn2Address.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn2Address.MaxFixLength = 0
         Me.txtZmn2Address.MaxFloatLength = 0
         Me.txtZmn2Address.MaxLength = 100
@@ -1974,9 +1974,9 @@ Partial Class strMoshtaris
         Me.txtZmn2Tel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn2Tel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn2Tel.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn2Tel.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn2Tel.Location = New System.Drawing.Point(19, 20)
-        Me.txtZmn2Tel.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn2Tel.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn2Tel.MaxFixLength = 0
         Me.txtZmn2Tel.MaxFloatLength = 0
         Me.txtZmn2Tel.MaxLength = 15
@@ -2003,9 +2003,9 @@ Partial Class strMoshtaris
         '
         Me.txtZmn2CodeMli.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn2CodeMli.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn2CodeMli.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn2CodeMli.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn2CodeMli.Location = New System.Drawing.Point(190, 20)
-        Me.txtZmn2CodeMli.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn2CodeMli.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn2CodeMli.MaxFixLength = 0
         Me.txtZmn2CodeMli.MaxFloatLength = 0
         Me.txtZmn2CodeMli.MaxLength = 15
@@ -2032,9 +2032,9 @@ Partial Class strMoshtaris
         '
         Me.txtZmn2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn2.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn2.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn2.Location = New System.Drawing.Point(435, 20)
-        Me.txtZmn2.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn2.MaxFixLength = 0
         Me.txtZmn2.MaxFloatLength = 0
         Me.txtZmn2.MaxLength = 15
@@ -2162,9 +2162,9 @@ Partial Class strMoshtaris
         Me.txtZmn1Address.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn1Address.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn1Address.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn1Address.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn1Address.Location = New System.Drawing.Point(19, 49)
-        Me.txtZmn1Address.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn1Address.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn1Address.MaxFixLength = 0
         Me.txtZmn1Address.MaxFloatLength = 0
         Me.txtZmn1Address.MaxLength = 100
@@ -2192,9 +2192,9 @@ Partial Class strMoshtaris
         Me.txtZmn1Tel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn1Tel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn1Tel.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn1Tel.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn1Tel.Location = New System.Drawing.Point(19, 20)
-        Me.txtZmn1Tel.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn1Tel.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn1Tel.MaxFixLength = 0
         Me.txtZmn1Tel.MaxFloatLength = 0
         Me.txtZmn1Tel.MaxLength = 15
@@ -2221,9 +2221,9 @@ Partial Class strMoshtaris
         '
         Me.txtZmn1CodeMli.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn1CodeMli.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn1CodeMli.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn1CodeMli.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn1CodeMli.Location = New System.Drawing.Point(190, 20)
-        Me.txtZmn1CodeMli.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn1CodeMli.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn1CodeMli.MaxFixLength = 0
         Me.txtZmn1CodeMli.MaxFloatLength = 0
         Me.txtZmn1CodeMli.MaxLength = 15
@@ -2250,9 +2250,9 @@ Partial Class strMoshtaris
         '
         Me.txtZmn1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtZmn1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtZmn1.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtZmn1.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtZmn1.Location = New System.Drawing.Point(435, 20)
-        Me.txtZmn1.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtZmn1.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZmn1.MaxFixLength = 0
         Me.txtZmn1.MaxFloatLength = 0
         Me.txtZmn1.MaxLength = 15
@@ -2312,9 +2312,9 @@ Partial Class strMoshtaris
         'txtDateEnd
         '
         Me.txtDateEnd.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtDateEnd.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.txtDateEnd.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtDateEnd.Location = New System.Drawing.Point(56, 59)
-        Me.txtDateEnd.MaskType = Component_Library.MaskTextBox.Type.DateShamsi
+        Me.txtDateEnd.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateEnd.MaxLength = 6
         Me.txtDateEnd.MoveWithEnter = False
         Me.txtDateEnd.Name = "txtDateEnd"
@@ -2336,9 +2336,9 @@ Partial Class strMoshtaris
         'txtDateFirst
         '
         Me.txtDateFirst.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtDateFirst.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.txtDateFirst.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtDateFirst.Location = New System.Drawing.Point(287, 59)
-        Me.txtDateFirst.MaskType = Component_Library.MaskTextBox.Type.DateShamsi
+        Me.txtDateFirst.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFirst.MaxLength = 6
         Me.txtDateFirst.MoveWithEnter = False
         Me.txtDateFirst.Name = "txtDateFirst"
@@ -2436,9 +2436,9 @@ Partial Class strMoshtaris
         Me.txtAddressKar.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAddressKar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtAddressKar.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtAddressKar.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtAddressKar.Location = New System.Drawing.Point(19, 119)
-        Me.txtAddressKar.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtAddressKar.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAddressKar.MaxFixLength = 0
         Me.txtAddressKar.MaxFloatLength = 0
         Me.txtAddressKar.MaxLength = 100
@@ -2466,9 +2466,9 @@ Partial Class strMoshtaris
         Me.txtAddressMnzl.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAddressMnzl.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtAddressMnzl.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtAddressMnzl.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtAddressMnzl.Location = New System.Drawing.Point(19, 90)
-        Me.txtAddressMnzl.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtAddressMnzl.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAddressMnzl.MaxFixLength = 0
         Me.txtAddressMnzl.MaxFloatLength = 0
         Me.txtAddressMnzl.MaxLength = 100
@@ -2495,9 +2495,9 @@ Partial Class strMoshtaris
         '
         Me.txtSadere.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtSadere.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtSadere.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtSadere.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtSadere.Location = New System.Drawing.Point(269, 27)
-        Me.txtSadere.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtSadere.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtSadere.MaxFixLength = 0
         Me.txtSadere.MaxFloatLength = 0
         Me.txtSadere.MaxLength = 15
@@ -2523,9 +2523,9 @@ Partial Class strMoshtaris
         'txtTavalod
         '
         Me.txtTavalod.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtTavalod.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.txtTavalod.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtTavalod.Location = New System.Drawing.Point(523, 59)
-        Me.txtTavalod.MaskType = Component_Library.MaskTextBox.Type.DateShamsi
+        Me.txtTavalod.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtTavalod.MaxLength = 6
         Me.txtTavalod.MoveWithEnter = False
         Me.txtTavalod.Name = "txtTavalod"
@@ -2548,9 +2548,9 @@ Partial Class strMoshtaris
         '
         Me.txtShnasnameh.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtShnasnameh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtShnasnameh.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtShnasnameh.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtShnasnameh.Location = New System.Drawing.Point(506, 27)
-        Me.txtShnasnameh.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtShnasnameh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtShnasnameh.MaxFixLength = 0
         Me.txtShnasnameh.MaxFloatLength = 0
         Me.txtShnasnameh.MaxLength = 15
@@ -2577,9 +2577,9 @@ Partial Class strMoshtaris
         '
         Me.txtFather.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtFather.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtFather.FlatComboStyle = Component_Library.MaskTextBox.styles.Blue
+        Me.txtFather.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtFather.Location = New System.Drawing.Point(19, 27)
-        Me.txtFather.MaskType = Component_Library.MaskTextBox.Type.Full
+        Me.txtFather.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtFather.MaxFixLength = 0
         Me.txtFather.MaxFloatLength = 0
         Me.txtFather.MaxLength = 15
@@ -2638,7 +2638,7 @@ Partial Class strMoshtaris
         Me.btnNew.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnNew.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnNew.Location = New System.Drawing.Point(663, 552)
-        Me.btnNew.MaskType = Component_Library.MaskButton.Type.Insert
+        Me.btnNew.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnNew.Name = "btnNew"
         Me.btnNew.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnNew.SchemeColor = Component_Library.MaskButton.Scheme.Admin
@@ -2655,7 +2655,7 @@ Partial Class strMoshtaris
         Me.btnEdit.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnEdit.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnEdit.Location = New System.Drawing.Point(498, 552)
-        Me.btnEdit.MaskType = Component_Library.MaskButton.Type.Modify
+        Me.btnEdit.MaskType = Component_Library.MaskButton.Type.Edit
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.Admin

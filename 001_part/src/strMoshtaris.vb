@@ -3,10 +3,10 @@ Imports Fentedor_COI.BRS_COI
 Imports System.data.SqlClient
 Imports System.IO
 Imports Microsoft.Office.Interop
-Imports midevio
+Imports الماس
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class strMoshtaris
-    Inherits midevio.clsForm
+    Inherits clsForm
 
     ''' <summary>
     ''' Components added to this container are disposed together with the form in Dispose below.
@@ -103,8 +103,8 @@ Partial Public Class strMoshtaris
     ''' that moment, and keep that value if DBYear is later replaced. Their select text is empty, so
     ''' it must be set before any Fill.
     ''' </summary>
-    Dim dsMoshtari As New DataSet, adMoshtari As New SqlDataAdapter("", clsGeneralModule.DBYear)
-    Dim dsMoshtariInf As New DataSet, adMoshtariInf As New SqlDataAdapter("", clsGeneralModule.DBYear)
+    Dim dsMoshtari As New DataSet, adMoshtari As New SqlDataAdapter("", الماس.clsGeneralModule.DBYear)
+    Dim dsMoshtariInf As New DataSet, adMoshtariInf As New SqlDataAdapter("", الماس.clsGeneralModule.DBYear)
     Dim cm As CurrencyManager
 
     ''' <summary>

@@ -269,7 +269,7 @@ Partial Class strMoveMojodi
         Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Draw3D
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.TopButtom
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes

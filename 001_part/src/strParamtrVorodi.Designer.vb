@@ -172,7 +172,7 @@ Partial Class strParamtrVorodi
         Me.txtSearch.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSearch.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtSearch.Location = New System.Drawing.Point(243, 298)
-        Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtSearch.MaxFixLength = 0
         Me.txtSearch.MaxFloatLength = 0
         Me.txtSearch.MaxValue = Nothing
@@ -256,7 +256,7 @@ Partial Class strParamtrVorodi
         Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Style6
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Pink_Black
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes

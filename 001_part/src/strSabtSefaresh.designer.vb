@@ -72,7 +72,7 @@ Partial Class strSabtSefaresh
         Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Drop
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.ByballoonUpperLeft
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.ForwardDiagonal
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -230,7 +230,7 @@ Partial Class strSabtSefaresh
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Encart
         Me.txtDateTo.Location = New System.Drawing.Point(18, 66)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 32767
         Me.txtDateTo.MoveWithEnter = True
         Me.txtDateTo.Name = "txtDateTo"
@@ -256,7 +256,7 @@ Partial Class strSabtSefaresh
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Encart
         Me.txtDateFrom.Location = New System.Drawing.Point(18, 32)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 32767
         Me.txtDateFrom.MoveWithEnter = True
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -436,7 +436,7 @@ Partial Class strSabtSefaresh
         Me.txtKala.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtKala.FlatComboStyle = Component_Library.PopupComboBox.styles.Encart
         Me.txtKala.Location = New System.Drawing.Point(275, 25)
-        Me.txtKala.MaskType = Component_Library.MaskTextBox.Type.Codes
+        Me.txtKala.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtKala.MaxLength = 6
         Me.txtKala.MoveWithEnter = True
         Me.txtKala.Name = "txtKala"

@@ -310,7 +310,7 @@ Public Class strSabtSefaresh
             crParam.Add(crParamDiscVal)
             rptForm.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(crParam)
 
-            crParamDiscVal.Value = clsGeneralModule.DateTime()
+            crParamDiscVal.Value = الماس.clsGeneralModule.DateTime()
             crParam.Add(crParamDiscVal)
             rptForm.DataDefinition.ParameterFields("DateTime").ApplyCurrentValues(crParam)
 

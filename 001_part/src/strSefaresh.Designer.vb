@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class strSefaresh
-    Inherits الماس.clsForm
+    Inherits clsForm
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -101,7 +101,7 @@ Partial Class strSefaresh
         Me.txtForoshande.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtForoshande.FlatComboStyle = Component_Library.MaskTextBox.styles.Style2
         Me.txtForoshande.Location = New System.Drawing.Point(331, 85)
-        Me.txtForoshande.MaskType = Component_Library.MaskTextBox.Type.C_Char
+        Me.txtForoshande.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtForoshande.MaxFixLength = 0
         Me.txtForoshande.MaxFloatLength = 0
         Me.txtForoshande.MaxLength = 80
@@ -166,7 +166,7 @@ Partial Class strSefaresh
         Me.txtVahed.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtVahed.FlatComboStyle = Component_Library.MaskTextBox.styles.Style2
         Me.txtVahed.Location = New System.Drawing.Point(331, 58)
-        Me.txtVahed.MaskType = Component_Library.MaskTextBox.Type.C_Char
+        Me.txtVahed.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtVahed.MaxFixLength = 0
         Me.txtVahed.MaxFloatLength = 0
         Me.txtVahed.MaxLength = 80
@@ -206,7 +206,7 @@ Partial Class strSefaresh
         Me.txtDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.txtDate.Location = New System.Drawing.Point(261, 20)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.C_Date
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 32767
         Me.txtDate.MoveWithEnter = True
         Me.txtDate.Name = "txtDate"
@@ -263,7 +263,7 @@ Partial Class strSefaresh
         Me.txtNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNo.FlatComboStyle = Component_Library.MaskTextBox.styles.Style2
         Me.txtNo.Location = New System.Drawing.Point(464, 20)
-        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.C_Int
+        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtNo.MaxFixLength = 0
         Me.txtNo.MaxFloatLength = 0
         Me.txtNo.MaxLength = 6
@@ -436,10 +436,10 @@ Partial Class strSefaresh
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("TextAlign", My.MySettings.Default, "tAlign", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Size", My.MySettings.Default, "tSize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Etch
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Carved
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.BottomTop
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes

@@ -307,7 +307,7 @@ Public Class strSefaresh
         Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
         Try
             If Not dr.Read Then
-                MessageBox.ShowMessage(".این فرم درخواست وجود ندارد", MessageBox.MessageDlgType.Stop)
+                MessageBox.ShowMessage(".این فرم درخواست وجود ندارد", MessageBox.MessageDlgType.Error)
                 dr.Close()
                 Exit Sub
             Else
@@ -660,7 +660,7 @@ Public Class strSefaresh
         If Not Prn_Msg.rowStr("PM_F22") Then Return False
         For i As Integer = 0 To dtITM.Rows.Count - 1
             If i <> rowIndx AndAlso dtITM.Rows(i).Item("S2_Kala") = codeKala Then
-                MessageBox.ShowMessage(".کالا تکراری است", MessageBox.MessageDlgType.Stop)
+                MessageBox.ShowMessage(".کالا تکراری است", MessageBox.MessageDlgType.Error)
                 dtITM.Rows(rowIndx).Item("S2_Kala") = ""
                 colKala.txt = ""
                 Return True
@@ -769,7 +769,7 @@ Public Class strSefaresh
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         If Not btnNew.Enabled Or Not btnNew.Visible Then Exit Sub
         If Not sysAccess.U_ADD Then
-            MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", MessageBox.MessageDlgType.Stop)
+            MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         NewSanad()
@@ -781,7 +781,7 @@ Public Class strSefaresh
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If Not btnEdit.Enabled Or Not btnEdit.Visible Then Exit Sub
         If Not sysAccess.U_Edit Then
-            MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", MessageBox.MessageDlgType.Stop)
+            MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         ' The closed year and date window checks run before the lock is requested, so a refused
@@ -805,7 +805,7 @@ Public Class strSefaresh
             txtNo.Focus()
 
         ElseIf a = 0 Then
-            MessageBox.ShowMessage("!این فاکتور در حال ویرایش توسط کاربری دیگر می باشد", MessageBox.MessageDlgType.Stop)
+            MessageBox.ShowMessage("!این فاکتور در حال ویرایش توسط کاربری دیگر می باشد", MessageBox.MessageDlgType.Error)
         End If
     End Sub
 
@@ -817,11 +817,11 @@ Public Class strSefaresh
         CalcSum_txtLeave(Nothing, Nothing)
         ' The date must be complete (no "_" placeholders) and must not contain "0000".
         If InStr(txtDate.Text, "_") > 0 Or InStr(txtDate.Text, "0000") > 0 Then
-            MessageBox.ShowMessage(".تاریخ فاکتور را وارد نمایید", MessageBox.MessageDlgType.Stop)
+            MessageBox.ShowMessage(".تاریخ فاکتور را وارد نمایید", MessageBox.MessageDlgType.Error)
             txtDate.Focus()
             Return False
         ElseIf txtDate.Text > sysLogin.DateE Or txtDate.Text < sysLogin.DateF Then
-            MessageBox.ShowMessage(".محدوده تاریخ وارد شده، خارج از سال مالی می باشد", MessageBox.MessageDlgType.Stop)
+            MessageBox.ShowMessage(".محدوده تاریخ وارد شده، خارج از سال مالی می باشد", MessageBox.MessageDlgType.Error)
             txtDate.Focus()
             Return False
         Else
@@ -836,17 +836,17 @@ Public Class strSefaresh
                     dtITM.Rows(i).Item("S2_Num") = "0"
                 End If
                 If dtITM.Rows(i).Item("S2_Kala").ToString = "" Then
-                    MessageBox.ShowMessage(".كد كالا را وارد نمایید", MessageBox.MessageDlgType.Stop)
+                    MessageBox.ShowMessage(".كد كالا را وارد نمایید", MessageBox.MessageDlgType.Error)
                     grdITM.FocusCell(i, 1)
                     Return False
                 End If
                 If dtITM.Rows(i).Item("K_Name").ToString = "" Then
-                    MessageBox.ShowMessage(clsMessages.NotValidX("کد کالا"), MessageBox.MessageDlgType.Stop)
+                    MessageBox.ShowMessage(clsMessages.NotValidX("کد کالا"), MessageBox.MessageDlgType.Error)
                     grdITM.FocusCell(i, 1)
                     Return False
                 End If
                 If dtITM.Rows(i).Item("S2_Num").ToString = "" Or dtITM.Rows(i).Item("S2_Num") = "0" Then
-                    MessageBox.ShowMessage(clsMessages.EnterX("مقدار"), MessageBox.MessageDlgType.Stop)
+                    MessageBox.ShowMessage(clsMessages.EnterX("مقدار"), MessageBox.MessageDlgType.Error)
                     grdITM.FocusCell(i, 4)
                     Return False
                 End If
@@ -927,7 +927,7 @@ Public Class strSefaresh
                 ' 2627 is SQL Server's unique key violation, which here means the order number is
                 ' already taken.
                 Case 2627
-                    MessageBox.ShowMessage(".شماره سند تکراری است", MessageBox.MessageDlgType.Stop)
+                    MessageBox.ShowMessage(".شماره سند تکراری است", MessageBox.MessageDlgType.Error)
                     txtNo.Focus()
                     tr.Rollback()
 
@@ -936,7 +936,7 @@ Public Class strSefaresh
                 Case 50000
                     tr.Rollback()
                     grdITM.Focus()
-                    MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Stop)
+                    MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Error)
                 Case Else
                     MsgBox(ex.Number & ":" & ex.Message)
             End Select
@@ -958,7 +958,7 @@ Public Class strSefaresh
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If Not btnDelete.Enabled Or Not btnDelete.Visible Then Exit Sub
         If Not sysAccess.U_Del Then
-            MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", MessageBox.MessageDlgType.Stop)
+            MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         If IsClosedYear() Then Exit Sub
@@ -977,11 +977,11 @@ Public Class strSefaresh
             Catch ex As SqlClient.SqlException
                 Select Case ex.Number
                     Case 547
-                        MessageBox.ShowMessage("!این فاکتور در حال ویرایش توسط کاربری دیگر می باشد", MessageBox.MessageDlgType.Stop)
+                        MessageBox.ShowMessage("!این فاکتور در حال ویرایش توسط کاربری دیگر می باشد", MessageBox.MessageDlgType.Error)
                     Case 50000
-                        MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Stop)
+                        MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Error)
                     Case Else
-                        MessageBox.ShowMessage(ex.Number & ex.Message, MessageBox.MessageDlgType.Stop)
+                        MessageBox.ShowMessage(ex.Number & ex.Message, MessageBox.MessageDlgType.Error)
                 End Select
                 tr.Rollback()
             Finally
@@ -1004,7 +1004,7 @@ Public Class strSefaresh
     Public Overrides Sub btnPrint_Click()
         If Not btnPrintEnabled Then Exit Sub
         If Not sysAccess.U_List Then
-            MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", MessageBox.MessageDlgType.Stop)
+            MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
 
@@ -1036,7 +1036,7 @@ Public Class strSefaresh
             paramFields.Add(paramField)
             rpt.DataDefinition.ParameterFields("Kind1").ApplyCurrentValues(paramFields)
 
-            paramField.Value = clsGeneralModule.DateTime()
+            paramField.Value = الماس.clsGeneralModule.DateTime()
             paramFields.Add(paramField)
             rpt.DataDefinition.ParameterFields("DateTime").ApplyCurrentValues(paramFields)
 

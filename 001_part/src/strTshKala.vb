@@ -107,7 +107,7 @@ Public Class strTshKala
 #Region "Tsh"
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsTsh.Click
         If Not sysAccess.U_ADD Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", Class_Library.MessageBox.MessageDlgType.Forbidden)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         status = "Insert"
@@ -123,7 +123,7 @@ Public Class strTshKala
         ' CurrentCell and CurrentItem need at least one row.
         If dsTsh.Tables(0).Rows.Count = 0 Then Exit Sub
         If Not sysAccess.U_Edit Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", Class_Library.MessageBox.MessageDlgType.Forbidden)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         ' Cleared after the dialog closes, so a later insert does not see this code.
@@ -143,7 +143,7 @@ Public Class strTshKala
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelTsh.Click
         If dsTsh.Tables(0).Rows.Count = 0 Then Exit Sub
         If Not sysAccess.U_Del Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.Forbidden)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         If Class_Library.MessageBox.ShowMessage("جهت حذف نمودن، مطمئن هستید؟", Class_Library.MessageBox.MessageDlgType.Question) = DialogResult.OK Then
@@ -161,7 +161,7 @@ Public Class strTshKala
                 btnRefresh_Click()
             Catch
                 trTsh.Rollback()
-                Class_Library.MessageBox.ShowMessage("!تشابه کالا دارای گردش می باشد، نمی توان آن را حذف نمود", Class_Library.MessageBox.MessageDlgType.Forbidden)
+                Class_Library.MessageBox.ShowMessage("!تشابه کالا دارای گردش می باشد، نمی توان آن را حذف نمود", Class_Library.MessageBox.MessageDlgType.Error)
             End Try
         End If
     End Sub
@@ -184,7 +184,7 @@ Public Class strTshKala
 
     Private Sub btnInsTshK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsTshK.Click
         If Not sysAccess.U_ADD Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", Class_Library.MessageBox.MessageDlgType.Forbidden)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         status = "Insert"
@@ -202,7 +202,7 @@ Public Class strTshKala
     Private Sub btnDelTshK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelTshK.Click
         If dsTshKala.Tables(0).Rows.Count = 0 Then Exit Sub
         If Not sysAccess.U_Del Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.Forbidden)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         If Class_Library.MessageBox.ShowMessage("جهت حذف نمودن، مطمئن هستید؟", Class_Library.MessageBox.MessageDlgType.Question) = DialogResult.OK Then
@@ -221,7 +221,7 @@ Public Class strTshKala
                 btnRefreshTsh_Click()
             Catch
                 trTsh.Rollback()
-                Class_Library.MessageBox.ShowMessage("!تشابه کالا دارای گردش می باشد، نمی توان آن را حذف نمود", Class_Library.MessageBox.MessageDlgType.Forbidden)
+                Class_Library.MessageBox.ShowMessage("!تشابه کالا دارای گردش می باشد، نمی توان آن را حذف نمود", Class_Library.MessageBox.MessageDlgType.Error)
             End Try
         End If
     End Sub

@@ -827,7 +827,7 @@ Partial Class cbnCheckStatus
         Me.txtAcc2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAcc2.FlatComboStyle = Component_Library.PopupComboBox.styles.Smoke3D
         Me.txtAcc2.Location = New System.Drawing.Point(534, 45)
-        Me.txtAcc2.MaskType = Component_Library.MaskTextBox.Type.NumericString
+        Me.txtAcc2.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAcc2.MaxLength = 8
         Me.txtAcc2.MoveWithEnter = False
         Me.txtAcc2.Name = "txtAcc2"
@@ -850,7 +850,7 @@ Partial Class cbnCheckStatus
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Smoke3D
         Me.txtDateTo.Location = New System.Drawing.Point(33, 45)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.ShamsiDate
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 32767
         Me.txtDateTo.MoveWithEnter = True
         Me.txtDateTo.Name = "txtDateTo"
@@ -897,7 +897,7 @@ Partial Class cbnCheckStatus
         Me.txtNoJary.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNoJary.FlatComboStyle = Component_Library.MaskTextBox.styles.SmartFrame
         Me.txtNoJary.Location = New System.Drawing.Point(468, 101)
-        Me.txtNoJary.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtNoJary.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtNoJary.MaxFixLength = 0
         Me.txtNoJary.MaxFloatLength = 0
         Me.txtNoJary.MaxLength = 15
@@ -913,7 +913,7 @@ Partial Class cbnCheckStatus
         Me.txtAcc1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAcc1.FlatComboStyle = Component_Library.PopupComboBox.styles.Smoke3D
         Me.txtAcc1.Location = New System.Drawing.Point(534, 17)
-        Me.txtAcc1.MaskType = Component_Library.MaskTextBox.Type.NumericString
+        Me.txtAcc1.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAcc1.MaxLength = 8
         Me.txtAcc1.MoveWithEnter = True
         Me.txtAcc1.Name = "txtAcc1"
@@ -947,7 +947,7 @@ Partial Class cbnCheckStatus
         Me.txtMab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMab.FlatComboStyle = Component_Library.MaskTextBox.styles.SmartFrame
         Me.txtMab.Location = New System.Drawing.Point(6, 101)
-        Me.txtMab.MaskType = Component_Library.MaskTextBox.Type.ThousandSeparated
+        Me.txtMab.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtMab.MaxFixLength = 0
         Me.txtMab.MaxFloatLength = 0
         Me.txtMab.MaxLength = 15
@@ -994,7 +994,7 @@ Partial Class cbnCheckStatus
         Me.txtCheck.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCheck.FlatComboStyle = Component_Library.MaskTextBox.styles.SmartFrame
         Me.txtCheck.Location = New System.Drawing.Point(6, 73)
-        Me.txtCheck.MaskType = Component_Library.MaskTextBox.Type.NumericString
+        Me.txtCheck.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtCheck.MaxFixLength = 0
         Me.txtCheck.MaxFloatLength = 0
         Me.txtCheck.MaxLength = 15
@@ -1030,7 +1030,7 @@ Partial Class cbnCheckStatus
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Smoke3D
         Me.txtDateFrom.Location = New System.Drawing.Point(33, 17)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.ShamsiDate
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 32767
         Me.txtDateFrom.MoveWithEnter = True
         Me.txtDateFrom.Name = "txtDateFrom"

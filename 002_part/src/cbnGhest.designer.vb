@@ -226,9 +226,9 @@ Partial Class cbnGhest
         'txtMoshtari
         '
         Me.txtMoshtari.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtMoshtari.FlatComboStyle = Component_Library.PopupComboBox.styles.green
+        Me.txtMoshtari.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatGreen
         Me.txtMoshtari.Location = New System.Drawing.Point(522, 44)
-        Me.txtMoshtari.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtMoshtari.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMoshtari.MaxLength = 6
         Me.txtMoshtari.MoveWithEnter = False
         Me.txtMoshtari.Name = "txtMoshtari"
@@ -533,10 +533,10 @@ Partial Class cbnGhest
         'txtHsbV
         '
         Me.txtHsbV.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtHsbV.FlatComboStyle = Component_Library.PopupComboBox.styles.green
+        Me.txtHsbV.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatGreen
         Me.txtHsbV.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtHsbV.Location = New System.Drawing.Point(-92, 18)
-        Me.txtHsbV.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtHsbV.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtHsbV.MaxLength = 8
         Me.txtHsbV.MoveWithEnter = False
         Me.txtHsbV.Name = "txtHsbV"
@@ -580,7 +580,7 @@ Partial Class cbnGhest
         Me.txtMeliV.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMeliV.FlatComboStyle = Component_Library.MaskTextBox.styles.yellow
         Me.txtMeliV.Location = New System.Drawing.Point(520, 20)
-        Me.txtMeliV.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtMeliV.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMeliV.MaxFixLength = CType(0, Short)
         Me.txtMeliV.MaxFloatLength = CType(0, Short)
         Me.txtMeliV.MaxLength = 10
@@ -630,9 +630,9 @@ Partial Class cbnGhest
         'txtDateV
         '
         Me.txtDateV.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtDateV.FlatComboStyle = Component_Library.PopupComboBox.styles.green
+        Me.txtDateV.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatGreen
         Me.txtDateV.Location = New System.Drawing.Point(313, 18)
-        Me.txtDateV.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateV.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateV.MaxLength = 32767
         Me.txtDateV.MoveWithEnter = True
         Me.txtDateV.Name = "txtDateV"

@@ -368,7 +368,7 @@ Public Class cbnGhest
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If btnEdit.Enabled = False Then Exit Sub
         If clsGeneralModule.sysAccess.U_Edit = False Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", Class_Library.MessageBox.MessageDlgType.ErrorMessage)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         If IsClosedYear() Then Exit Sub
@@ -381,7 +381,7 @@ Public Class cbnGhest
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If btnDelete.Enabled = False Or txtMoshtari.Text = "" Then Exit Sub
         If clsGeneralModule.sysAccess.U_Del = False Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.ErrorMessage)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         ' Administrators may delete in a closed year. Everyone else is stopped by IsClosedYear.
@@ -389,7 +389,7 @@ Public Class cbnGhest
             If IsClosedYear() Then Exit Sub
         End If
 
-        If Class_Library.MessageBox.ShowMessage(clsMessages.Question_DelGhests(txtMoshtari.Text), Class_Library.MessageBox.MessageDlgType.QuestionMessage) <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If Class_Library.MessageBox.ShowMessage(clsMessages.Question_DelGhests(txtMoshtari.Text), Class_Library.MessageBox.MessageDlgType.Question) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Dim cmd As New SqlClient.SqlCommand("Delete From Ghest Where GH_Moshtari = @Moshtari", clsGeneralModule.DBYear)
         cmd.Parameters.AddWithValue("@Moshtari", txtMoshtari.Text)
         Dim tr As SqlClient.SqlTransaction = clsGeneralModule.DBYear.BeginTransaction
@@ -403,9 +403,9 @@ Public Class cbnGhest
             ' so only the message is shown. Other errors are shown with their number in front.
             Select Case ex.Number
                 Case 50000
-                    Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.ErrorMessage)
+                    Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Error)
                 Case Else
-                    Class_Library.MessageBox.ShowMessage(ex.Number & ex.Message, Class_Library.MessageBox.MessageDlgType.ErrorMessage)
+                    Class_Library.MessageBox.ShowMessage(ex.Number & ex.Message, Class_Library.MessageBox.MessageDlgType.Error)
             End Select
 
             tr.Rollback()
@@ -463,11 +463,11 @@ Public Class cbnGhest
                 cmd.ExecuteNonQuery()
             Next
             tr.Commit()
-            Class_Library.MessageBox.ShowMessage("!اطلاعات قسط ذخیره شد", Class_Library.MessageBox.MessageDlgType.InformationMessage)
+            Class_Library.MessageBox.ShowMessage("!اطلاعات قسط ذخیره شد", Class_Library.MessageBox.MessageDlgType.Information)
             EnableForm(FormStatus.Show)
         Catch ex As Exception
             tr.Rollback()
-            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.ErrorMessage)
+            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Error)
         Finally
             tr.Dispose()
         End Try
@@ -476,7 +476,7 @@ Public Class cbnGhest
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         If btnNew.Enabled = False Or btnNew.Visible = False Then Exit Sub
         If clsGeneralModule.sysAccess.U_ADD = False Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", Class_Library.MessageBox.MessageDlgType.ErrorMessage)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
         NewSanad()
@@ -585,7 +585,7 @@ Public Class cbnGhest
             ' date and an amount. Choosing Yes with invalid data cancels the close. Any exception
             ' here is ignored and the form closes.
             If grd.ReadOnly = False AndAlso grd.Item(0, nDate).ToString <> "____/__/__" AndAlso grd.Item(0, nMab).ToString <> "0" Then
-                Select Case Class_Library.MessageBox.ShowMessage("اطلاعات وارد شده ذخیره شود؟", Class_Library.MessageBox.MessageDlgType.YesNoCancelMessage)
+                Select Case Class_Library.MessageBox.ShowMessage("اطلاعات وارد شده ذخیره شود؟", Class_Library.MessageBox.MessageDlgType.YesNoCancel)
                     Case DialogResult.Yes
                         If CheckInformation() = False Then
                             e.Cancel = True

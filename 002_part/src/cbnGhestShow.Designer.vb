@@ -143,7 +143,7 @@ Imports Component_Library
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateTo.Location = New System.Drawing.Point(5, 48)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 32767
         Me.txtDateTo.MoveWithEnter = True
         Me.txtDateTo.Name = "txtDateTo"
@@ -155,7 +155,7 @@ Imports Component_Library
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateFrom.Location = New System.Drawing.Point(5, 19)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 32767
         Me.txtDateFrom.MoveWithEnter = True
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -373,10 +373,10 @@ Imports Component_Library
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Size", My.MySettings.Default, "tSize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("TextAlign", My.MySettings.Default, "tAlign", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Sinken1
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Carved01
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.PapayaWhip
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical2
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes

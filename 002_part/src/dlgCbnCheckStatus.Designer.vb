@@ -36,7 +36,7 @@ Partial Class dlgCbnCheckStatus
         Me.btnOK.BackColor = System.Drawing.Color.MistyRose
         Me.btnOK.ForeColor = System.Drawing.Color.MediumVioletRed
         Me.btnOK.Location = New System.Drawing.Point(253, 119)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Button
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Style3
@@ -52,7 +52,7 @@ Partial Class dlgCbnCheckStatus
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.MediumVioletRed
         Me.btnCancel.Location = New System.Drawing.Point(149, 119)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Button
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.None
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Style3
@@ -79,7 +79,7 @@ Partial Class dlgCbnCheckStatus
         '
         Me.txtDateV.FlatComboStyle = Component_Library.PopupComboBox.styles.Style3
         Me.txtDateV.Location = New System.Drawing.Point(63, 64)
-        Me.txtDateV.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateV.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateV.MaxLength = 32767
         Me.txtDateV.MoveWithEnter = True
         Me.txtDateV.Name = "txtDateV"

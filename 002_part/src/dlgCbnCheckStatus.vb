@@ -3,7 +3,7 @@ Imports Component_Library
 Imports Class_Library.MessageBox
 Imports System.Windows.Forms
 Imports System.Data
-Imports midevio
+Imports الماس
 
 Public Class dlgCbnCheckStatus
     Dim frmParent As cbnCheckStatus
@@ -28,7 +28,7 @@ Public Class dlgCbnCheckStatus
             Exit Sub
         Else
 
-            If ShowMessage("آیا مایل به تغییر وضعیت چک '" & (frmParent.grd.CurrentItem(3)) & "' می باشید؟", MessageDlgType.confirm) = Windows.Forms.DialogResult.OK Then
+            If ShowMessage("آیا مایل به تغییر وضعیت چک '" & (frmParent.grd.CurrentItem(3)) & "' می باشید؟", MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
                 Dim SqlC As SqlCommand
 
                 Try

@@ -43,7 +43,7 @@ Partial Class dlgGetDate
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.MediumVioletRed
         Me.btnCancel.Location = New System.Drawing.Point(51, 92)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Close
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Exit
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.DarkPink
@@ -81,7 +81,7 @@ Partial Class dlgGetDate
         '
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.Offic
         Me.txtDate.Location = New System.Drawing.Point(46, 40)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.notEmpty_Date
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 6
         Me.txtDate.MoveWithEnter = False
         Me.txtDate.Name = "txtDate"

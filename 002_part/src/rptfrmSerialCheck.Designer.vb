@@ -64,7 +64,7 @@ Partial Class rptfrmSerialCheck
         Me.btnOK.BackColor = System.Drawing.Color.MistyRose
         Me.btnOK.ForeColor = System.Drawing.Color.MediumVioletRed
         Me.btnOK.Location = New System.Drawing.Point(265, 166)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Gozaresh
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Report
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Pink
@@ -177,7 +177,7 @@ Partial Class rptfrmSerialCheck
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Normal
         Me.txtDateFrom.Location = New System.Drawing.Point(146, 11)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Ô_Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 32767
         Me.txtDateFrom.MoveWithEnter = True
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -189,7 +189,7 @@ Partial Class rptfrmSerialCheck
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Normal
         Me.txtDateTo.Location = New System.Drawing.Point(16, 11)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Ô_Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 32767
         Me.txtDateTo.MoveWithEnter = True
         Me.txtDateTo.Name = "txtDateTo"

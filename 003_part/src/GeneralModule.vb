@@ -1,6 +1,6 @@
 Option Explicit On
 
-Imports midevio.clsGeneralModule
+Imports الماس.clsGeneralModule
 
 Public Module GeneralModule
     Private yearActive, monthActive As Integer

@@ -1,4 +1,4 @@
-Imports midevio.clsGeneralModule
+Imports الماس.clsGeneralModule
 
 Partial Public Class clsForm
     Inherits Form

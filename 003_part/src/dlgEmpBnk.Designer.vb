@@ -103,7 +103,7 @@ Partial Class dlgEmpBnk
         Me.txtShbe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShbe.FlatComboStyle = Component_Library.MaskTextBox.styles.Code
         Me.txtShbe.Location = New System.Drawing.Point(156, 79)
-        Me.txtShbe.MaskType = Component_Library.MaskTextBox.Type.Add
+        Me.txtShbe.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtShbe.MaxFixLength = 0
         Me.txtShbe.MaxFloatLength = 0
         Me.txtShbe.MaxLength = 15
@@ -128,7 +128,7 @@ Partial Class dlgEmpBnk
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Code
         Me.txtCode.Location = New System.Drawing.Point(198, 21)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 2
@@ -144,7 +144,7 @@ Partial Class dlgEmpBnk
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Code
         Me.txtName.Location = New System.Drawing.Point(7, 51)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Add
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 40
@@ -203,7 +203,7 @@ Partial Class dlgEmpBnk
         Me.txtCodeT.FlatComboStyle = Component_Library.PopupComboBox.styles.Code
         Me.txtCodeT.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeT.Location = New System.Drawing.Point(204, 168)
-        Me.txtCodeT.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtCodeT.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtCodeT.MaxLength = 4
         Me.txtCodeT.MoveWithEnter = False
         Me.txtCodeT.Name = "txtCodeT"
@@ -255,7 +255,7 @@ Partial Class dlgEmpBnk
         Me.txtCodeM.FlatComboStyle = Component_Library.PopupComboBox.styles.Code
         Me.txtCodeM.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeM.Location = New System.Drawing.Point(204, 137)
-        Me.txtCodeM.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtCodeM.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtCodeM.MaxLength = 2
         Me.txtCodeM.MoveWithEnter = False
         Me.txtCodeM.Name = "txtCodeM"
@@ -271,7 +271,7 @@ Partial Class dlgEmpBnk
         Me.txtCodeK.FlatComboStyle = Component_Library.PopupComboBox.styles.Code
         Me.txtCodeK.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeK.Location = New System.Drawing.Point(204, 107)
-        Me.txtCodeK.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtCodeK.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtCodeK.MaxLength = 2
         Me.txtCodeK.MoveWithEnter = False
         Me.txtCodeK.Name = "txtCodeK"

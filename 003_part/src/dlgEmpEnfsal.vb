@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Imports midevio
+Imports الماس
 
 Public Class dlgEmpEnfsal
 
@@ -32,7 +32,7 @@ Public Class dlgEmpEnfsal
 
         If Not CheckInformation() Then Exit Sub
 
-        If Class_Library.MessageBox.ShowMessage("آیا مایل به انفصال '" & txtPName.Text & "'  با شماره پرسنلی " & txtPCode.Text & " می باشید؟", Class_Library.MessageBox.MessageDlgType.YesNo) = DialogResult.OK Then
+        If Class_Library.MessageBox.ShowMessage("آیا مایل به انفصال '" & txtPName.Text & "'  با شماره پرسنلی " & txtPCode.Text & " می باشید؟", Class_Library.MessageBox.MessageDlgType.Question) = DialogResult.OK Then
 
             Dim Command As New SqlCommand("", clsGeneralModule.DBEMP)
             Dim Transaction As SqlClient.SqlTransaction = clsGeneralModule.DBEMP.BeginTransaction

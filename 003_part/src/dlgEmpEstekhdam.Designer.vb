@@ -140,7 +140,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtCode.Location = New System.Drawing.Point(510, 22)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.WithOutSpecialChar
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 2
@@ -320,7 +320,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtZribBes.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtZribBes.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtZribBes.Location = New System.Drawing.Point(481, 214)
-        Me.txtZribBes.MaskType = Component_Library.MaskTextBox.Type.WithOutSpecialChar
+        Me.txtZribBes.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtZribBes.MaxFixLength = 0
         Me.txtZribBes.MaxFloatLength = 0
         Me.txtZribBes.MaxLength = 1
@@ -352,7 +352,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtMaxEzaf.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMaxEzaf.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtMaxEzaf.Location = New System.Drawing.Point(36, 186)
-        Me.txtMaxEzaf.MaskType = Component_Library.MaskTextBox.Type.WithOutSpecialChar
+        Me.txtMaxEzaf.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMaxEzaf.MaxFixLength = 0
         Me.txtMaxEzaf.MaxFloatLength = 0
         Me.txtMaxEzaf.MaxLength = 3
@@ -384,7 +384,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtMaxMor.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMaxMor.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtMaxMor.Location = New System.Drawing.Point(36, 214)
-        Me.txtMaxMor.MaskType = Component_Library.MaskTextBox.Type.WithOutSpecialChar
+        Me.txtMaxMor.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMaxMor.MaxFixLength = 0
         Me.txtMaxMor.MaxFloatLength = 0
         Me.txtMaxMor.MaxLength = 3
@@ -574,7 +574,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtMinHogh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMinHogh.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtMinHogh.Location = New System.Drawing.Point(481, 130)
-        Me.txtMinHogh.MaskType = Component_Library.MaskTextBox.Type.FixPointNumberGreaterThanZero
+        Me.txtMinHogh.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMinHogh.MaxFixLength = 0
         Me.txtMinHogh.MaxFloatLength = 0
         Me.txtMinHogh.MaxLength = 15
@@ -655,7 +655,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtMaxBimeh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMaxBimeh.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtMaxBimeh.Location = New System.Drawing.Point(481, 102)
-        Me.txtMaxBimeh.MaskType = Component_Library.MaskTextBox.Type.FixPointNumberGreaterThanZero
+        Me.txtMaxBimeh.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMaxBimeh.MaxFixLength = 0
         Me.txtMaxBimeh.MaxFloatLength = 0
         Me.txtMaxBimeh.MaxLength = 15
@@ -682,7 +682,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtMinBimeh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMinBimeh.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtMinBimeh.Location = New System.Drawing.Point(481, 74)
-        Me.txtMinBimeh.MaskType = Component_Library.MaskTextBox.Type.FixPointNumberGreaterThanZero
+        Me.txtMinBimeh.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMinBimeh.MaxFixLength = 0
         Me.txtMinBimeh.MaxFloatLength = 0
         Me.txtMinBimeh.MaxLength = 15
@@ -728,7 +728,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtName.Location = New System.Drawing.Point(26, 22)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 30
@@ -760,7 +760,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtMaxKar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMaxKar.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtMaxKar.Location = New System.Drawing.Point(26, 22)
-        Me.txtMaxKar.MaskType = Component_Library.MaskTextBox.Type.WithOutSpecialChar
+        Me.txtMaxKar.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMaxKar.MaxFixLength = 0
         Me.txtMaxKar.MaxFloatLength = 0
         Me.txtMaxKar.MaxLength = 3
@@ -786,7 +786,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtMoafMaliat.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMoafMaliat.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtMoafMaliat.Location = New System.Drawing.Point(217, 22)
-        Me.txtMoafMaliat.MaskType = Component_Library.MaskTextBox.Type.FixPointNumberGreaterThanZero
+        Me.txtMoafMaliat.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMoafMaliat.MaxFixLength = 0
         Me.txtMoafMaliat.MaxFloatLength = 0
         Me.txtMoafMaliat.MaxLength = 15
@@ -814,7 +814,7 @@ Partial Class dlgEmpEstekhdam
         Me.txtMaxEdi.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMaxEdi.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsFrom
         Me.txtMaxEdi.Location = New System.Drawing.Point(481, 22)
-        Me.txtMaxEdi.MaskType = Component_Library.MaskTextBox.Type.FixPointNumberGreaterThanZero
+        Me.txtMaxEdi.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMaxEdi.MaxFixLength = 0
         Me.txtMaxEdi.MaxFloatLength = 0
         Me.txtMaxEdi.MaxLength = 15

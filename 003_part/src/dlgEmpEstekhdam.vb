@@ -27,15 +27,15 @@ Public Class dlgEmpEstekhdam
         ' they keep the designer's whole-number mask.
         If الماس.clsGeneralModule.KindVahed.K_Float <> 0 Then
             With Me
-                .txtMinBimeh.MaskType = Component_Library.MaskTextBox.Type.NonZeroFixPointNumber
+                .txtMinBimeh.MaskType = Component_Library.MaskTextBox.Type.Numeric
                 .txtMinBimeh.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
-                .txtMaxBimeh.MaskType = Component_Library.MaskTextBox.Type.NonZeroFixPointNumber
+                .txtMaxBimeh.MaskType = Component_Library.MaskTextBox.Type.Numeric
                 .txtMaxBimeh.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
-                .txtMinHogh.MaskType = Component_Library.MaskTextBox.Type.NonZeroFixPointNumber
+                .txtMinHogh.MaskType = Component_Library.MaskTextBox.Type.Numeric
                 .txtMinHogh.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
-                .txtMaxEdi.MaskType = Component_Library.MaskTextBox.Type.NonZeroFixPointNumber
+                .txtMaxEdi.MaskType = Component_Library.MaskTextBox.Type.Numeric
                 .txtMaxEdi.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
-                .txtMoafMaliat.MaskType = Component_Library.MaskTextBox.Type.NonZeroFixPointNumber
+                .txtMoafMaliat.MaskType = Component_Library.MaskTextBox.Type.Numeric
                 .txtMoafMaliat.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
             End With
         End If
@@ -108,16 +108,16 @@ Public Class dlgEmpEstekhdam
     ''' </summary>
     Private Function CheckInformation() As Boolean
         If Me.txtCode.Text = "" Then
-            MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد استخدام"), MessageBox.MessageDlgType.Confirmation)
+            MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد استخدام"), MessageBox.MessageDlgType.Question)
             Me.txtCode.Focus()
         ElseIf Me.txtName.Text = "" Then
-            MessageBox.ShowMessage(الماس.clsMessages.EnterX("عنوان استخدام"), MessageBox.MessageDlgType.Confirmation)
+            MessageBox.ShowMessage(الماس.clsMessages.EnterX("عنوان استخدام"), MessageBox.MessageDlgType.Question)
             Me.txtName.Focus()
         ElseIf Me.txtMinHogh.Text = "" Then
-            MessageBox.ShowMessage(الماس.clsMessages.EnterX("مبلغ حداقل حقوق روزانه"), MessageBox.MessageDlgType.Confirmation)
+            MessageBox.ShowMessage(الماس.clsMessages.EnterX("مبلغ حداقل حقوق روزانه"), MessageBox.MessageDlgType.Question)
             Me.txtMinHogh.Focus()
         ElseIf Me.txtKolKar.Text = "" Then
-            MessageBox.ShowMessage(الماس.clsMessages.EnterX("کل ساعت کارکرد ماهانه"), MessageBox.MessageDlgType.Confirmation)
+            MessageBox.ShowMessage(الماس.clsMessages.EnterX("کل ساعت کارکرد ماهانه"), MessageBox.MessageDlgType.Question)
             Me.txtKolKar.Focus()
         Else
             Return True
@@ -189,10 +189,10 @@ Public Class dlgEmpEstekhdam
                 ' Error 2627 is SQL Server's unique-key violation. On insert, either the code or
                 ' the name can cause it.
                 Case 2627
-                    MessageBox.ShowMessage(".کد و یا نام تکراری می باشد", MessageBox.MessageDlgType.Confirmation)
+                    MessageBox.ShowMessage(".کد و یا نام تکراری می باشد", MessageBox.MessageDlgType.Question)
                     Me.txtCode.Focus()
                 Case Else
-                    MessageBox.ShowMessage(exp.Number & ":" & exp.Message, MessageBox.MessageDlgType.Confirmation)
+                    MessageBox.ShowMessage(exp.Number & ":" & exp.Message, MessageBox.MessageDlgType.Question)
             End Select
             Return False
         End Try
@@ -240,10 +240,10 @@ Public Class dlgEmpEstekhdam
                 ' Because the code does not change on edit, a 2627 error here is reported as a
                 ' duplicate name and the name field gets the focus.
                 Case 2627
-                    MessageBox.ShowMessage(".نام وارد شده، تکراری می باشد", MessageBox.MessageDlgType.Confirmation)
+                    MessageBox.ShowMessage(".نام وارد شده، تکراری می باشد", MessageBox.MessageDlgType.Question)
                     Me.txtName.Focus()
                 Case Else
-                    MessageBox.ShowMessage(exp.Number & ":" & exp.Message, MessageBox.MessageDlgType.Confirmation)
+                    MessageBox.ShowMessage(exp.Number & ":" & exp.Message, MessageBox.MessageDlgType.Question)
             End Select
             Return False
         End Try

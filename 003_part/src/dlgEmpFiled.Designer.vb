@@ -127,7 +127,7 @@ Partial Class dlgEmpFiled
         Me.txtMab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMab.FlatComboStyle = Component_Library.MaskTextBox.styles.yekTaraf
         Me.txtMab.Location = New System.Drawing.Point(149, 149)
-        Me.txtMab.MaskType = Component_Library.MaskTextBox.Type.عدد_صحيح
+        Me.txtMab.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMab.MaxFixLength = 0
         Me.txtMab.MaxFloatLength = 0
         Me.txtMab.MaxLength = 12
@@ -195,7 +195,7 @@ Partial Class dlgEmpFiled
         Me.txtOnvan.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtOnvan.FlatComboStyle = Component_Library.MaskTextBox.styles.yekTaraf
         Me.txtOnvan.Location = New System.Drawing.Point(19, 53)
-        Me.txtOnvan.MaskType = Component_Library.MaskTextBox.Type.متن
+        Me.txtOnvan.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtOnvan.MaxFixLength = 0
         Me.txtOnvan.MaxFloatLength = 0
         Me.txtOnvan.MaxLength = 40
@@ -224,7 +224,7 @@ Partial Class dlgEmpFiled
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.yekTaraf
         Me.txtCode.Location = New System.Drawing.Point(214, 21)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.کد
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 2

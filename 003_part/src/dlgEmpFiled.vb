@@ -21,7 +21,7 @@ Public Class dlgEmpFiled
 
     Private Sub dlgEmpMaliyat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If KindVahed.K_Float <> 0 Then
-            txtMab.MaskType = Component_Library.MaskTextBox.Type.عدد_اعشاري
+            txtMab.MaskType = Component_Library.MaskTextBox.Type.Numeric
             txtMab.MaxFloatLength = KindVahed.K_Float
         End If
         ' Edit mode needs the parent showing fields with a code selected. Otherwise a new item

@@ -86,7 +86,7 @@ Partial Class dlgEmpKarkard1
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.Maroon
         Me.btnCancel.Location = New System.Drawing.Point(336, 356)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Close
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Exit
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Red
@@ -318,7 +318,7 @@ Partial Class dlgEmpKarkard1
         Me.txtDate4.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.txtDate4.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDate4.Location = New System.Drawing.Point(2, 215)
-        Me.txtDate4.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDate4.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate4.MaxLength = 32767
         Me.txtDate4.MoveWithEnter = False
         Me.txtDate4.Name = "txtDate4"
@@ -450,7 +450,7 @@ Partial Class dlgEmpKarkard1
         Me.txtDate1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.txtDate1.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDate1.Location = New System.Drawing.Point(3, 125)
-        Me.txtDate1.MaskType = Component_Library.MaskTextBox.Type.PersianNumeric
+        Me.txtDate1.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtDate1.MaxLength = 32767
         Me.txtDate1.MoveWithEnter = False
         Me.txtDate1.Name = "txtDate1"
@@ -622,7 +622,7 @@ Partial Class dlgEmpKarkard1
         Me.txtDate3.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.txtDate3.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDate3.Location = New System.Drawing.Point(2, 185)
-        Me.txtDate3.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDate3.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate3.MaxLength = 32767
         Me.txtDate3.MoveWithEnter = False
         Me.txtDate3.Name = "txtDate3"
@@ -636,7 +636,7 @@ Partial Class dlgEmpKarkard1
         Me.txtDate2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.txtDate2.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDate2.Location = New System.Drawing.Point(2, 155)
-        Me.txtDate2.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDate2.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate2.MaxLength = 32767
         Me.txtDate2.MoveWithEnter = False
         Me.txtDate2.Name = "txtDate2"

@@ -1,4 +1,4 @@
-Imports midevio
+Imports الماس
 Imports Component_Library
 
 Public Class dlgEmpKarkard1
@@ -38,13 +38,13 @@ Public Class dlgEmpKarkard1
         ' When the currency unit has decimal places, the four amount fields accept that many
         ' decimals instead of whole money values.
         If KindVahed.K_Float <> 0 Then
-            txtMab1.MaskType = MaskTextBox.Type.Float
+            txtMab1.MaskType = MaskTextBox.Type.Numeric
             txtMab1.MaxFloatLength = KindVahed.K_Float
-            txtMab2.MaskType = MaskTextBox.Type.Float
+            txtMab2.MaskType = MaskTextBox.Type.Numeric
             txtMab2.MaxFloatLength = KindVahed.K_Float
-            txtMab3.MaskType = MaskTextBox.Type.Float
+            txtMab3.MaskType = MaskTextBox.Type.Numeric
             txtMab3.MaxFloatLength = KindVahed.K_Float
-            txtMab4.MaskType = MaskTextBox.Type.Float
+            txtMab4.MaskType = MaskTextBox.Type.Numeric
             txtMab4.MaxFloatLength = KindVahed.K_Float
         End If
 

@@ -113,7 +113,7 @@ Partial Class dlgEmpMaliyat
         Me.txtEsCode.FlatComboStyle = Component_Library.PopupComboBox.styles.UltraFlat
         Me.txtEsCode.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtEsCode.Location = New System.Drawing.Point(200, 53)
-        Me.txtEsCode.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtEsCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtEsCode.MaxLength = 5
         Me.txtEsCode.MoveWithEnter = False
         Me.txtEsCode.Name = "txtEsCode"

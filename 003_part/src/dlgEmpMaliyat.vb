@@ -10,9 +10,9 @@ Public Class dlgEmpMaliyat
         ' A non-zero K_Float allows that many decimal places in both salary fields. At zero they
         ' keep the Money mask with no fraction.
         If الماس.clsGeneralModule.KindVahed.K_Float <> 0 Then
-            txtFromHgh.MaskType = Component_Library.MaskTextBox.Type.Float
+            txtFromHgh.MaskType = Component_Library.MaskTextBox.Type.Numeric
             txtFromHgh.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
-            txtToHgh.MaskType = Component_Library.MaskTextBox.Type.Float
+            txtToHgh.MaskType = Component_Library.MaskTextBox.Type.Numeric
             txtToHgh.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
         End If
 
@@ -59,12 +59,12 @@ Public Class dlgEmpMaliyat
     End Sub
     Private Function CheckInformation()
         If txtYear.Text = "" Then
-            MessageBox.ShowMessage(الماس.clsMessages.EnterX("سال "), Class_Library.MessageBox.MessageDlgType.Warrning)
+            MessageBox.ShowMessage(الماس.clsMessages.EnterX("سال "), Class_Library.MessageBox.MessageDlgType.Warning)
             txtYear.Focus()
             Return False
         End If
         If txtEsCode.Text = "" Then
-            MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد استخدام "), Class_Library.MessageBox.MessageDlgType.Warrning)
+            MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد استخدام "), Class_Library.MessageBox.MessageDlgType.Warning)
             txtEsCode.Focus()
             Return False
         End If
@@ -87,10 +87,10 @@ Public Class dlgEmpMaliyat
             Select Case exp.Number
                 ' 2627 is SQL Server's duplicate-key error.
                 Case 2627
-                    MessageBox.ShowMessage(".سال وارد شده، تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Warrning)
+                    MessageBox.ShowMessage(".سال وارد شده، تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Warning)
                     txtYear.Focus()
                 Case Else
-                    MessageBox.ShowMessage(exp.Number & ":" & exp.Message, Class_Library.MessageBox.MessageDlgType.Warrning)
+                    MessageBox.ShowMessage(exp.Number & ":" & exp.Message, Class_Library.MessageBox.MessageDlgType.Warning)
             End Select
             Return False
         End Try
@@ -117,10 +117,10 @@ Public Class dlgEmpMaliyat
             Select Case exp.Number
                 Case 2627
 
-                    MessageBox.ShowMessage(".سال وارد شده، تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Warrning)
+                    MessageBox.ShowMessage(".سال وارد شده، تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Warning)
                     txtYear.Focus()
                 Case Else
-                    MessageBox.ShowMessage(exp.Number & ":" & exp.Message, Class_Library.MessageBox.MessageDlgType.Warrning)
+                    MessageBox.ShowMessage(exp.Number & ":" & exp.Message, Class_Library.MessageBox.MessageDlgType.Warning)
             End Select
             Return False
         End Try

@@ -106,7 +106,7 @@ Partial Class dlgEmpMamoriat
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat2
         Me.txtCode.Location = New System.Drawing.Point(175, 26)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 2
@@ -122,7 +122,7 @@ Partial Class dlgEmpMamoriat
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat2
         Me.txtName.Location = New System.Drawing.Point(8, 54)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 40
@@ -157,7 +157,7 @@ Partial Class dlgEmpMamoriat
         Me.btnOK.BackColor = System.Drawing.Color.Salmon
         Me.btnOK.ForeColor = System.Drawing.Color.Maroon
         Me.btnOK.Location = New System.Drawing.Point(244, 157)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.ForestGump
@@ -173,7 +173,7 @@ Partial Class dlgEmpMamoriat
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.Maroon
         Me.btnCancel.Location = New System.Drawing.Point(140, 157)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.None
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.ForestGump

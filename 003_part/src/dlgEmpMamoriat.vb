@@ -18,7 +18,7 @@ Public Class dlgEmpMamoriat
     Private Sub dlgEmpParamtr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A non-zero K_Float lets the amount take that many decimal digits.
         If KindVahed.K_Float <> 0 Then
-            txtMab.MaskType = Component_Library.MaskTextBox.Type.MoneyFloat
+            txtMab.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric
             txtMab.MaxFloatLength = KindVahed.K_Float
         End If
         ' A non-empty code means edit mode. The fields come from the grid's current row in the

@@ -55,7 +55,7 @@ Partial Class dlgEmpMarkz
         Me.btnOK.BackColor = System.Drawing.Color.Salmon
         Me.btnOK.ForeColor = System.Drawing.Color.Maroon
         Me.btnOK.Location = New System.Drawing.Point(350, 333)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.New_Item
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Orange
@@ -71,7 +71,7 @@ Partial Class dlgEmpMarkz
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.Maroon
         Me.btnCancel.Location = New System.Drawing.Point(246, 333)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.New_Item
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Orange
@@ -103,7 +103,7 @@ Partial Class dlgEmpMarkz
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtCode.Location = New System.Drawing.Point(188, 21)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.ComboOrNumeric
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 2
@@ -180,7 +180,7 @@ Partial Class dlgEmpMarkz
         Me.txtCodeT.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtCodeT.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeT.Location = New System.Drawing.Point(204, 285)
-        Me.txtCodeT.MaskType = Component_Library.MaskTextBox.Type.ComboOrNumeric
+        Me.txtCodeT.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeT.MaxLength = 4
         Me.txtCodeT.MoveWithEnter = False
         Me.txtCodeT.Name = "txtCodeT"
@@ -234,7 +234,7 @@ Partial Class dlgEmpMarkz
         Me.txtCodeM.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtCodeM.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeM.Location = New System.Drawing.Point(204, 254)
-        Me.txtCodeM.MaskType = Component_Library.MaskTextBox.Type.ComboOrNumeric
+        Me.txtCodeM.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeM.MaxLength = 2
         Me.txtCodeM.MoveWithEnter = False
         Me.txtCodeM.Name = "txtCodeM"
@@ -250,7 +250,7 @@ Partial Class dlgEmpMarkz
         Me.txtCodeK.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtCodeK.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeK.Location = New System.Drawing.Point(204, 224)
-        Me.txtCodeK.MaskType = Component_Library.MaskTextBox.Type.ComboOrNumeric
+        Me.txtCodeK.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeK.MaxLength = 2
         Me.txtCodeK.MoveWithEnter = False
         Me.txtCodeK.Name = "txtCodeK"
@@ -276,7 +276,7 @@ Partial Class dlgEmpMarkz
         Me.txtNameM.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNameM.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtNameM.Location = New System.Drawing.Point(18, 190)
-        Me.txtNameM.MaskType = Component_Library.MaskTextBox.Type.ANY_CHARACTER
+        Me.txtNameM.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtNameM.MaxFixLength = 0
         Me.txtNameM.MaxFloatLength = 0
         Me.txtNameM.MaxLength = 40
@@ -301,7 +301,7 @@ Partial Class dlgEmpMarkz
         Me.txtAddress.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAddress.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtAddress.Location = New System.Drawing.Point(18, 162)
-        Me.txtAddress.MaskType = Component_Library.MaskTextBox.Type.ANY_CHARACTER
+        Me.txtAddress.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAddress.MaxFixLength = 0
         Me.txtAddress.MaxFloatLength = 0
         Me.txtAddress.MaxLength = 40
@@ -326,7 +326,7 @@ Partial Class dlgEmpMarkz
         Me.txtNameKar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNameKar.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtNameKar.Location = New System.Drawing.Point(18, 134)
-        Me.txtNameKar.MaskType = Component_Library.MaskTextBox.Type.ANY_CHARACTER
+        Me.txtNameKar.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtNameKar.MaxFixLength = 0
         Me.txtNameKar.MaxFloatLength = 0
         Me.txtNameKar.MaxLength = 40
@@ -351,7 +351,7 @@ Partial Class dlgEmpMarkz
         Me.txtNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNo.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtNo.Location = New System.Drawing.Point(18, 78)
-        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.ANY_CHARACTER
+        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtNo.MaxFixLength = 0
         Me.txtNo.MaxFloatLength = 0
         Me.txtNo.MaxLength = 30
@@ -367,7 +367,7 @@ Partial Class dlgEmpMarkz
         Me.txtShobe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShobe.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtShobe.Location = New System.Drawing.Point(18, 106)
-        Me.txtShobe.MaskType = Component_Library.MaskTextBox.Type.ANY_CHARACTER
+        Me.txtShobe.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtShobe.MaxFixLength = 0
         Me.txtShobe.MaxFloatLength = 0
         Me.txtShobe.MaxLength = 40
@@ -401,7 +401,7 @@ Partial Class dlgEmpMarkz
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtName.Location = New System.Drawing.Point(18, 50)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.ANY_CHARACTER
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 40

@@ -18,9 +18,9 @@ Public Class dlgEmpMarkz
 
     End Sub
 
-    Private WithEvents PopupMenuK As midevio.dlgAccMenuAcc
-    Private WithEvents PopupMenuM As midevio.dlgAccMenuAcc
-    Private WithEvents PopupMenuT As midevio.dlgAccMenuAcc
+    Private WithEvents PopupMenuK As الماس.dlgAccMenuAcc
+    Private WithEvents PopupMenuM As الماس.dlgAccMenuAcc
+    Private WithEvents PopupMenuT As الماس.dlgAccMenuAcc
 
     Private Sub dlgEmpParamtr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -53,7 +53,7 @@ Public Class dlgEmpMarkz
             txtCode.Enabled = False
         Else
 
-            Dim cmd As New SqlClient.SqlCommand("Select Max(Mar_Code) From Markz", midevio.clsGeneralModule.DBEMP)
+            Dim cmd As New SqlClient.SqlCommand("Select Max(Mar_Code) From Markz", الماس.clsGeneralModule.DBEMP)
             Dim dtr As SqlClient.SqlDataReader = cmd.ExecuteReader()
             Try
                 If dtr.Read() Then
@@ -80,13 +80,13 @@ Public Class dlgEmpMarkz
     Private Function CheckInformation() As Boolean
 
         If txtCode.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(midevio.clsMessages.EnterX("کد " + frmParamtr.grd.CaptionText), Class_Library.MessageBox.MessageDlgType.Warning)
+            Class_Library.MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد " + frmParamtr.grd.CaptionText), Class_Library.MessageBox.MessageDlgType.Warning)
             txtCode.Focus()
             Return False
         End If
         If txtName.Text = "" Then
 
-            Class_Library.MessageBox.ShowMessage(midevio.clsMessages.EnterX("عنوان " + frmParamtr.grd.CaptionText), Class_Library.MessageBox.MessageDlgType.Warning)
+            Class_Library.MessageBox.ShowMessage(الماس.clsMessages.EnterX("عنوان " + frmParamtr.grd.CaptionText), Class_Library.MessageBox.MessageDlgType.Warning)
             txtName.Focus()
             Return False
         End If
@@ -145,7 +145,7 @@ Public Class dlgEmpMarkz
             "@Kol, " + _
             "@Moein, " + _
             "@Tfzili, " + _
-            "@Acc )", midevio.clsGeneralModule.DBEMP)
+            "@Acc )", الماس.clsGeneralModule.DBEMP)
             cmd.Parameters.AddWithValue("@Code", txtCode.Text)
             cmd.Parameters.AddWithValue("@Name", txtName.Text)
             cmd.Parameters.AddWithValue("@No", txtNo.Text)
@@ -194,7 +194,7 @@ Public Class dlgEmpMarkz
             ", Mar_Moein = @Moein" + _
             ", Mar_Tfzili = @Tfzili" + _
             ", Mar_Acc = @Acc" + _
-            " Where Mar_Code = @OldCode", midevio.clsGeneralModule.DBEMP)
+            " Where Mar_Code = @OldCode", الماس.clsGeneralModule.DBEMP)
             cmd.Parameters.AddWithValue("@Code", txtCode.Text)
             cmd.Parameters.AddWithValue("@Name", txtName.Text)
             cmd.Parameters.AddWithValue("@No", txtNo.Text)
@@ -255,7 +255,7 @@ Public Class dlgEmpMarkz
 
             txtCodeK.Text = Class_Library.Functions.SetCode(txtCodeK.Text, 2)
 
-            cmd = New SqlClient.SqlCommand("SELECT O_Name, O_Goroh, O_Kind FROM Onvan WHERE O_Acc = @Acc", midevio.clsGeneralModule.DBYear)
+            cmd = New SqlClient.SqlCommand("SELECT O_Name, O_Goroh, O_Kind FROM Onvan WHERE O_Acc = @Acc", الماس.clsGeneralModule.DBYear)
             cmd.Parameters.AddWithValue("@Acc", txtCodeK.Text)
             drd = cmd.ExecuteReader
             txtTitleK.Text = ""
@@ -290,7 +290,7 @@ Public Class dlgEmpMarkz
             Me.txtCodeM.Text = Class_Library.Functions.SetCode(Me.txtCodeM.Text, 2)
             ' Looked up by general plus subsidiary code, e.g. "12" + "03" = "1203"; only rows with
             ' O_Moein set match.
-            cmd = New SqlClient.SqlCommand("SELECT O_Name FROM Onvan WHERE O_Moein is not null and   O_Acc = @Acc", midevio.clsGeneralModule.DBYear)
+            cmd = New SqlClient.SqlCommand("SELECT O_Name FROM Onvan WHERE O_Moein is not null and   O_Acc = @Acc", الماس.clsGeneralModule.DBYear)
             cmd.Parameters.AddWithValue("@Acc", Me.txtCodeK.Text + Me.txtCodeM.Text)
             drd = cmd.ExecuteReader
             Try
@@ -316,7 +316,7 @@ Public Class dlgEmpMarkz
             strCodeT = "SELECT O_Name FROM Onvan WHERE O_Moein is not null and O_Tfzili is not null and O_Acc = @Acc"
 
 
-            cmd = New SqlClient.SqlCommand(strCodeT, midevio.clsGeneralModule.DBYear)
+            cmd = New SqlClient.SqlCommand(strCodeT, الماس.clsGeneralModule.DBYear)
             ' Looked up by all three parts joined, so the general and subsidiary fields must
             ' already hold their final values.
             cmd.Parameters.AddWithValue("@Acc", Me.txtCodeK.Text + Me.txtCodeM.Text + Me.txtCodeT.Text)
@@ -335,15 +335,15 @@ Public Class dlgEmpMarkz
     Private Sub txtCodeK_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodeK.DropDown
         ' The lengths 2, 4 and 8 match the joined code length at each level, and each picker is
         ' limited to the codes above it.
-        PopupMenuK = New midevio.dlgAccMenuAcc(midevio.dlgAccMenuAcc.BankName.حقوق, "", 2, txtCodeK)
+        PopupMenuK = New الماس.dlgAccMenuAcc(الماس.dlgAccMenuAcc.BankName.حقوق, "", 2, txtCodeK)
     End Sub
 
     Private Sub txtCodeM_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodeM.DropDown
-        PopupMenuM = New midevio.dlgAccMenuAcc(midevio.dlgAccMenuAcc.BankName.آرشيو, txtCodeK.Text, 4, txtCodeM)
+        PopupMenuM = New الماس.dlgAccMenuAcc(الماس.dlgAccMenuAcc.BankName.آرشيو, txtCodeK.Text, 4, txtCodeM)
     End Sub
 
     Private Sub txtCodeT_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodeT.DropDown
-        PopupMenuT = New midevio.dlgAccMenuAcc(midevio.dlgAccMenuAcc.BankName.آرشيو, txtCodeK.Text + txtCodeM.Text, 8, txtCodeT)
+        PopupMenuT = New الماس.dlgAccMenuAcc(الماس.dlgAccMenuAcc.BankName.آرشيو, txtCodeK.Text + txtCodeM.Text, 8, txtCodeT)
     End Sub
 
     Private Sub PopupMenuK_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuK.Closed

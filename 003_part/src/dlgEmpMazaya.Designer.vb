@@ -118,7 +118,7 @@ Partial Class dlgEmpMazaya
         Me.cmbPrson.FlatComboStyle = Component_Library.PopupComboBox.styles.Win_XP
         Me.cmbPrson.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbPrson.Location = New System.Drawing.Point(197, 77)
-        Me.cmbPrson.MaskType = Component_Library.MaskTextBox.Type.LatinNumber
+        Me.cmbPrson.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbPrson.MaxLength = 5
         Me.cmbPrson.MoveWithEnter = False
         Me.cmbPrson.Name = "cmbPrson"
@@ -144,7 +144,7 @@ Partial Class dlgEmpMazaya
         Me.txtFilCode.FlatComboStyle = Component_Library.PopupComboBox.styles.Win_XP
         Me.txtFilCode.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFilCode.Location = New System.Drawing.Point(197, 107)
-        Me.txtFilCode.MaskType = Component_Library.MaskTextBox.Type.LatinNumber
+        Me.txtFilCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFilCode.MaxLength = 2
         Me.txtFilCode.MoveWithEnter = False
         Me.txtFilCode.Name = "txtFilCode"

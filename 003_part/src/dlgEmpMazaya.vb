@@ -19,7 +19,7 @@ Public Class dlgEmpMazaya
     Private Sub dlgEmpmazaya_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' A non-zero K_Float switches the amount to a decimal mask with that many fraction digits.
         If الماس.clsGeneralModule.KindVahed.K_Float <> 0 Then
-            txtMab.MaskType = Component_Library.MaskTextBox.Type.Float
+            txtMab.MaskType = Component_Library.MaskTextBox.Type.Numeric
             txtMab.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
         End If
 

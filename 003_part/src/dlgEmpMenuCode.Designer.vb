@@ -185,7 +185,7 @@ Partial Public Class dlgEmpMenuCode
         Me.txtValue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtValue.FlatComboStyle = Component_Library.MaskTextBox.styles.WindowsXP
         Me.txtValue.Location = New System.Drawing.Point(8, 22)
-        Me.txtValue.MaskType = Component_Library.MaskTextBox.Type.MultiChar
+        Me.txtValue.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtValue.MaxFixLength = 0
         Me.txtValue.MaxFloatLength = 0
         Me.txtValue.MaxLength = 0

@@ -1,6 +1,6 @@
 Imports Component_Library
 Imports System.Data.SqlClient
-Imports midevio
+Imports الماس
 Partial Public Class dlgEmpMenuCode
 
     ''' <summary>
@@ -187,12 +187,12 @@ Partial Public Class dlgEmpMenuCode
         If rdbCode.Checked Then
             ' Contains-search applies only to titles, so the box is disabled in code mode.
             chkInText.Enabled = False
-            txtValue.MaskType = Component_Library.MaskTextBox.Type.MultiChar
+            txtValue.MaskType = Component_Library.MaskTextBox.Type.None
             txtValue.MaxLength = 15
             DataSet1.Tables(0).DefaultView.Sort = "Code"
         Else
             chkInText.Enabled = True
-            txtValue.MaskType = Component_Library.MaskTextBox.Type.SingleChar
+            txtValue.MaskType = Component_Library.MaskTextBox.Type.None
             txtValue.MaxLength = 30
             DataSet1.Tables(0).DefaultView.Sort = "Title"
         End If

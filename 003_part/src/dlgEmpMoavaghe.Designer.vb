@@ -122,7 +122,7 @@ Partial Class dlgEmpMoavaghe
         Me.txtYear.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtYear.FlatComboStyle = Component_Library.MaskTextBox.styles.Standard
         Me.txtYear.Location = New System.Drawing.Point(335, 81)
-        Me.txtYear.MaskType = Component_Library.MaskTextBox.Type.Numbers
+        Me.txtYear.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtYear.MaxFixLength = 0
         Me.txtYear.MaxFloatLength = 0
         Me.txtYear.MaxLength = 4
@@ -149,7 +149,7 @@ Partial Class dlgEmpMoavaghe
         Me.txtMon.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMon.FlatComboStyle = Component_Library.MaskTextBox.styles.Standard
         Me.txtMon.Location = New System.Drawing.Point(161, 81)
-        Me.txtMon.MaskType = Component_Library.MaskTextBox.Type.Numbers
+        Me.txtMon.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMon.MaxFixLength = 0
         Me.txtMon.MaxFloatLength = 0
         Me.txtMon.MaxLength = 2
@@ -177,7 +177,7 @@ Partial Class dlgEmpMoavaghe
         Me.txtPCode.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtPCode.FlatComboStyle = Component_Library.PopupComboBox.styles.Standard
         Me.txtPCode.Location = New System.Drawing.Point(309, 30)
-        Me.txtPCode.MaskType = Component_Library.MaskTextBox.Type.Numbers
+        Me.txtPCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtPCode.MaxLength = 2
         Me.txtPCode.MoveWithEnter = False
         Me.txtPCode.Name = "txtPCode"
@@ -201,7 +201,7 @@ Partial Class dlgEmpMoavaghe
         Me.txtShrh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShrh.FlatComboStyle = Component_Library.MaskTextBox.styles.Standard
         Me.txtShrh.Location = New System.Drawing.Point(19, 177)
-        Me.txtShrh.MaskType = Component_Library.MaskTextBox.Type.General
+        Me.txtShrh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtShrh.MaxFixLength = 0
         Me.txtShrh.MaxFloatLength = 0
         Me.txtShrh.MaxLength = 100
@@ -228,7 +228,7 @@ Partial Class dlgEmpMoavaghe
         Me.txtShabKar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShabKar.FlatComboStyle = Component_Library.MaskTextBox.styles.Standard
         Me.txtShabKar.Location = New System.Drawing.Point(19, 145)
-        Me.txtShabKar.MaskType = Component_Library.MaskTextBox.Type.Numbers
+        Me.txtShabKar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtShabKar.MaxFixLength = 0
         Me.txtShabKar.MaxFloatLength = 0
         Me.txtShabKar.MaxLength = 3
@@ -265,7 +265,7 @@ Partial Class dlgEmpMoavaghe
         Me.txtNobatKar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNobatKar.FlatComboStyle = Component_Library.MaskTextBox.styles.Standard
         Me.txtNobatKar.Location = New System.Drawing.Point(335, 113)
-        Me.txtNobatKar.MaskType = Component_Library.MaskTextBox.Type.Numbers
+        Me.txtNobatKar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtNobatKar.MaxFixLength = 3
         Me.txtNobatKar.MaxFloatLength = 2
         Me.txtNobatKar.MaxLength = 2
@@ -292,7 +292,7 @@ Partial Class dlgEmpMoavaghe
         Me.txtDrsadNobat.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtDrsadNobat.FlatComboStyle = Component_Library.MaskTextBox.styles.Standard
         Me.txtDrsadNobat.Location = New System.Drawing.Point(161, 113)
-        Me.txtDrsadNobat.MaskType = Component_Library.MaskTextBox.Type.Numbers
+        Me.txtDrsadNobat.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtDrsadNobat.MaxFixLength = 3
         Me.txtDrsadNobat.MaxFloatLength = 2
         Me.txtDrsadNobat.MaxLength = 2
@@ -309,7 +309,7 @@ Partial Class dlgEmpMoavaghe
         Me.txtEzafkar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtEzafkar.FlatComboStyle = Component_Library.MaskTextBox.styles.Standard
         Me.txtEzafkar.Location = New System.Drawing.Point(161, 145)
-        Me.txtEzafkar.MaskType = Component_Library.MaskTextBox.Type.Numbers
+        Me.txtEzafkar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtEzafkar.MaxFixLength = 0
         Me.txtEzafkar.MaxFloatLength = 0
         Me.txtEzafkar.MaxLength = 3
@@ -336,7 +336,7 @@ Partial Class dlgEmpMoavaghe
         Me.txtKarkrd.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtKarkrd.FlatComboStyle = Component_Library.MaskTextBox.styles.Standard
         Me.txtKarkrd.Location = New System.Drawing.Point(335, 145)
-        Me.txtKarkrd.MaskType = Component_Library.MaskTextBox.Type.Numbers
+        Me.txtKarkrd.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtKarkrd.MaxFixLength = 0
         Me.txtKarkrd.MaxFloatLength = 0
         Me.txtKarkrd.MaxLength = 2

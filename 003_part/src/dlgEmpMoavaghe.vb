@@ -55,34 +55,34 @@ Public Class dlgEmpMoavaghe
     ''' </summary>
     Private Function CheckInformation() As Boolean
         If txtPCode.Text = "" Then
-            MessageBox.ShowMessage(".نام شخص را وارد نمایید", MessageBox.MessageDlgType.Accent)
+            MessageBox.ShowMessage(".نام شخص را وارد نمایید", MessageBox.MessageDlgType.Warning)
             txtPCode.Focus()
             Exit Function
         End If
         ' An empty name means the code lookup in txtPCode_Leave found nobody.
         If txtPName.Text = "" Then
-            MessageBox.ShowMessage("!کد شخص معتبر نمی باشد", MessageBox.MessageDlgType.Accent)
+            MessageBox.ShowMessage("!کد شخص معتبر نمی باشد", MessageBox.MessageDlgType.Warning)
             txtPCode.Focus()
             Exit Function
         End If
         If txtYear.Text = "" Then
-            MessageBox.ShowMessage(clsMessages.EnterX("سال"), MessageBox.MessageDlgType.Accent)
+            MessageBox.ShowMessage(clsMessages.EnterX("سال"), MessageBox.MessageDlgType.Warning)
             txtYear.Focus()
             Exit Function
         End If
         ' The text is converted to a number for this comparison, so years below 60 are rejected.
         If txtYear.Text < 60 Then
-            MessageBox.ShowMessage(clsMessages.NotValidX("سال"), MessageBox.MessageDlgType.Accent)
+            MessageBox.ShowMessage(clsMessages.NotValidX("سال"), MessageBox.MessageDlgType.Warning)
             txtYear.Focus()
             Exit Function
         End If
         If txtMon.Text = "" Then
-            MessageBox.ShowMessage(clsMessages.EnterX("ماه"), MessageBox.MessageDlgType.Accent)
+            MessageBox.ShowMessage(clsMessages.EnterX("ماه"), MessageBox.MessageDlgType.Warning)
             txtMon.Focus()
             Exit Function
         End If
         If txtMon.Text < 1 Then
-            MessageBox.ShowMessage(clsMessages.NotValidX("ماه"), MessageBox.MessageDlgType.Accent)
+            MessageBox.ShowMessage(clsMessages.NotValidX("ماه"), MessageBox.MessageDlgType.Warning)
             txtMon.Focus()
             Exit Function
         End If
@@ -132,10 +132,10 @@ Public Class dlgEmpMoavaghe
                 ' 2627 is SQL Server's unique key violation: this person already has a record for
                 ' this year and month.
                 Case 2627
-                    MessageBox.ShowMessage(".برای این شخص در این سال و ماه، اطلاعات معوقه وارد شده است", MessageBox.MessageDlgType.Accent)
+                    MessageBox.ShowMessage(".برای این شخص در این سال و ماه، اطلاعات معوقه وارد شده است", MessageBox.MessageDlgType.Warning)
                     txtPCode.Focus()
                 Case Else
-                    MessageBox.ShowMessage(ex.Number & ":" & ex.Message, MessageBox.MessageDlgType.Accent)
+                    MessageBox.ShowMessage(ex.Number & ":" & ex.Message, MessageBox.MessageDlgType.Warning)
             End Select
 
             AddRecord = False
@@ -171,10 +171,10 @@ Public Class dlgEmpMoavaghe
         Catch ex As SqlException
             Select Case ex.Number
                 Case 2627
-                    MessageBox.ShowMessage(".برای این شخص در این سال و ماه، اطلاعات معوقه وارد شده است", MessageBox.MessageDlgType.Accent)
+                    MessageBox.ShowMessage(".برای این شخص در این سال و ماه، اطلاعات معوقه وارد شده است", MessageBox.MessageDlgType.Warning)
                     txtPCode.Focus()
                 Case Else
-                    MessageBox.ShowMessage(ex.Number & ":" & ex.Message, MessageBox.MessageDlgType.Accent)
+                    MessageBox.ShowMessage(ex.Number & ":" & ex.Message, MessageBox.MessageDlgType.Warning)
             End Select
 
             EditRecord = False

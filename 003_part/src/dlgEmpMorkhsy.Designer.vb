@@ -62,7 +62,7 @@ Partial Class dlgEmpMorkhsy
         Me.txtSghfSal.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSghfSal.FlatComboStyle = Component_Library.MaskTextBox.styles.Microsoft
         Me.txtSghfSal.Location = New System.Drawing.Point(129, 141)
-        Me.txtSghfSal.MaskType = Component_Library.MaskTextBox.Type.Fixed_Int
+        Me.txtSghfSal.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtSghfSal.MaxFixLength = 0
         Me.txtSghfSal.MaxFloatLength = 0
         Me.txtSghfSal.MaxLength = 15
@@ -87,7 +87,7 @@ Partial Class dlgEmpMorkhsy
         Me.txtZribJrime.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtZribJrime.FlatComboStyle = Component_Library.MaskTextBox.styles.Microsoft
         Me.txtZribJrime.Location = New System.Drawing.Point(129, 111)
-        Me.txtZribJrime.MaskType = Component_Library.MaskTextBox.Type.Int_Positive
+        Me.txtZribJrime.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtZribJrime.MaxFixLength = 0
         Me.txtZribJrime.MaxFloatLength = 0
         Me.txtZribJrime.MaxLength = 2
@@ -112,7 +112,7 @@ Partial Class dlgEmpMorkhsy
         Me.txtZribKsrKar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtZribKsrKar.FlatComboStyle = Component_Library.MaskTextBox.styles.Microsoft
         Me.txtZribKsrKar.Location = New System.Drawing.Point(129, 81)
-        Me.txtZribKsrKar.MaskType = Component_Library.MaskTextBox.Type.Int_Positive
+        Me.txtZribKsrKar.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtZribKsrKar.MaxFixLength = 0
         Me.txtZribKsrKar.MaxFloatLength = 0
         Me.txtZribKsrKar.MaxLength = 2
@@ -137,7 +137,7 @@ Partial Class dlgEmpMorkhsy
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Microsoft
         Me.txtCode.Location = New System.Drawing.Point(167, 21)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Int_Positive
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 2
@@ -153,7 +153,7 @@ Partial Class dlgEmpMorkhsy
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Microsoft
         Me.txtName.Location = New System.Drawing.Point(10, 51)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Simple_Descriptive
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 40

@@ -18,7 +18,7 @@ Public Class dlgEmpMorkhsy
     Private Sub dlgEmpParamtr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A non-zero K_Float lets the cap take that many decimal places.
         If KindVahed.K_Float <> 0 Then
-            txtSghfSal.MaskType = Component_Library.MaskTextBox.Type.Fixed_Float
+            txtSghfSal.MaskType = Component_Library.MaskTextBox.Type.Numeric
             txtSghfSal.MaxFloatLength = KindVahed.K_Float
         End If
         ' A non-empty code means edit mode. Columns 0 to 4 of the grid's current row must be code,

@@ -76,7 +76,7 @@ Partial Class dlgEmpParamtr
         Me.txtCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Office
         Me.txtCode.Location = New System.Drawing.Point(199, 24)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCode.MaxFixLength = 0
         Me.txtCode.MaxFloatLength = 0
         Me.txtCode.MaxLength = 2
@@ -90,7 +90,7 @@ Partial Class dlgEmpParamtr
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Office
         Me.txtName.Location = New System.Drawing.Point(8, 54)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.General
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 40
@@ -123,7 +123,7 @@ Partial Class dlgEmpParamtr
         Me.btnOK.BackColor = System.Drawing.Color.Salmon
         Me.btnOK.ForeColor = System.Drawing.Color.Maroon
         Me.btnOK.Location = New System.Drawing.Point(244, 136)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.grid_steel
@@ -139,7 +139,7 @@ Partial Class dlgEmpParamtr
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.Maroon
         Me.btnCancel.Location = New System.Drawing.Point(140, 136)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.None
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.grid_steel

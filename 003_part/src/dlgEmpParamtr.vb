@@ -48,13 +48,13 @@ Public Class dlgEmpParamtr
                 txtMab.Visible = True
                 lblMab.Visible = True
                 If frmParamtr.tblName = "Bank" Then
-                    txtMab.MaskType = Component_Library.MaskTextBox.Type.General
+                    txtMab.MaskType = Component_Library.MaskTextBox.Type.None
                     txtMab.MaxLength = 15
                     lblMab.Text = "کد شعبه"
                 Else
                     ' Decimal places are allowed only when K_Float is non-zero.
                     If KindVahed.K_Float <> Nothing Then
-                        txtMab.MaskType = Component_Library.MaskTextBox.Type.Float
+                        txtMab.MaskType = Component_Library.MaskTextBox.Type.Numeric
                         txtMab.MaxFloatLength = KindVahed.K_Float
                     End If
                 End If

@@ -75,7 +75,7 @@ Partial Class dlgEmpVamMab
         Me.txtMab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMab.FlatComboStyle = Component_Library.MaskTextBox.styles.Office2003
         Me.txtMab.Location = New System.Drawing.Point(33, 21)
-        Me.txtMab.MaskType = Component_Library.MaskTextBox.Type.Rial
+        Me.txtMab.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtMab.MaxFixLength = 0
         Me.txtMab.MaxFloatLength = 0
         Me.txtMab.MaxLength = 15

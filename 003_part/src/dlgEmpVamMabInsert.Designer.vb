@@ -77,7 +77,7 @@ Partial Class dlgEmpVamMabInsert
         Me.txtMab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMab.FlatComboStyle = Component_Library.MaskTextBox.styles.Office2003
         Me.txtMab.Location = New System.Drawing.Point(24, 51)
-        Me.txtMab.MaskType = Component_Library.MaskTextBox.Type.Rial
+        Me.txtMab.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtMab.MaxFixLength = 0
         Me.txtMab.MaxFloatLength = 0
         Me.txtMab.MaxLength = 15
@@ -107,7 +107,7 @@ Partial Class dlgEmpVamMabInsert
         '
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtDate.Location = New System.Drawing.Point(73, 21)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.PDate
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 6
         Me.txtDate.MoveWithEnter = False
         Me.txtDate.Name = "txtDate"

@@ -112,7 +112,7 @@ Partial Class dlgEmpVamPerson
         '
         Me.txtDateS.FlatComboStyle = Component_Library.PopupComboBox.styles.STANDARD
         Me.txtDateS.Location = New System.Drawing.Point(224, 172)
-        Me.txtDateS.MaskType = Component_Library.MaskTextBox.Type.Date_Shamsi
+        Me.txtDateS.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateS.MaxLength = 6
         Me.txtDateS.MoveWithEnter = False
         Me.txtDateS.Name = "txtDateS"
@@ -135,7 +135,7 @@ Partial Class dlgEmpVamPerson
         Me.txtNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNo.FlatComboStyle = Component_Library.MaskTextBox.styles.STANDARD
         Me.txtNo.Location = New System.Drawing.Point(36, 138)
-        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtNo.MaxFixLength = 0
         Me.txtNo.MaxFloatLength = 0
         Me.txtNo.MaxLength = 2
@@ -160,7 +160,7 @@ Partial Class dlgEmpVamPerson
         '
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.STANDARD
         Me.txtDate.Location = New System.Drawing.Point(225, 102)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.Date_Shamsi
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 6
         Me.txtDate.MoveWithEnter = False
         Me.txtDate.Name = "txtDate"
@@ -182,7 +182,7 @@ Partial Class dlgEmpVamPerson
         '
         Me.txtVCode.FlatComboStyle = Component_Library.PopupComboBox.styles.STANDARD
         Me.txtVCode.Location = New System.Drawing.Point(243, 30)
-        Me.txtVCode.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtVCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtVCode.MaxLength = 2
         Me.txtVCode.MoveWithEnter = False
         Me.txtVCode.Name = "txtVCode"
@@ -214,7 +214,7 @@ Partial Class dlgEmpVamPerson
         '
         Me.txtPCode.FlatComboStyle = Component_Library.PopupComboBox.styles.STANDARD
         Me.txtPCode.Location = New System.Drawing.Point(243, 66)
-        Me.txtPCode.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtPCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtPCode.MaxLength = 5
         Me.txtPCode.MoveWithEnter = False
         Me.txtPCode.Name = "txtPCode"
@@ -236,7 +236,7 @@ Partial Class dlgEmpVamPerson
         Me.txtMabKol.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMabKol.FlatComboStyle = Component_Library.MaskTextBox.styles.STANDARD
         Me.txtMabKol.Location = New System.Drawing.Point(194, 138)
-        Me.txtMabKol.MaskType = Component_Library.MaskTextBox.Type.Normal_Number
+        Me.txtMabKol.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMabKol.MaxFixLength = 0
         Me.txtMabKol.MaxFloatLength = 0
         Me.txtMabKol.MaxLength = 15

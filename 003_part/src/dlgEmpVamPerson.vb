@@ -1,4 +1,4 @@
-Imports midevio
+Imports الماس
 
 ''' <summary>
 ''' Dialog for adding a loan (empty code) or editing the loan whose Vam1 key is the given code. It

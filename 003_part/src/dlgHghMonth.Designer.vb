@@ -37,7 +37,7 @@ Partial Class dlgHghMonth
         Me.btnOK.BackColor = System.Drawing.Color.Salmon
         Me.btnOK.ForeColor = System.Drawing.Color.Maroon
         Me.btnOK.Location = New System.Drawing.Point(151, 130)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK_Style
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Red
@@ -53,7 +53,7 @@ Partial Class dlgHghMonth
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.Maroon
         Me.btnCancel.Location = New System.Drawing.Point(45, 130)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.OK_Style
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Red

@@ -61,11 +61,11 @@ Public Class dlgHghMonth
                 myReader.Read()
                 ' A count of zero means that year has no salary fields, so the export is not run.
                 If myReader(0) = 0 Then
-                    Class_Library.MessageBox.ShowMessage(".قبل از انتقال اطلاعات، فیلدهای حقوق را به سال بعد انتقال دهید", Class_Library.MessageBox.MessageDlgType.Ok_Style)
+                    Class_Library.MessageBox.ShowMessage(".قبل از انتقال اطلاعات، فیلدهای حقوق را به سال بعد انتقال دهید", Class_Library.MessageBox.MessageDlgType.OK)
                     Exit Sub
                 End If
             Catch exp As SqlException
-                Class_Library.MessageBox.ShowMessage(exp.Message, Class_Library.MessageBox.MessageDlgType.Ok_Style)
+                Class_Library.MessageBox.ShowMessage(exp.Message, Class_Library.MessageBox.MessageDlgType.OK)
             Finally
                 If myReader IsNot Nothing Then myReader.Close()
             End Try
@@ -90,16 +90,16 @@ Public Class dlgHghMonth
             ' The active year and month change only after the commit succeeds.
             YearEmpActive = GetYear()
             MonthEmpActive = cmbMonth.SelectedIndex
-            Class_Library.MessageBox.ShowMessage(".اطلاعات به ماه انتقال یافت", Class_Library.MessageBox.MessageDlgType.Information_Style)
+            Class_Library.MessageBox.ShowMessage(".اطلاعات به ماه انتقال یافت", Class_Library.MessageBox.MessageDlgType.Information)
             Me.Close()
         Catch exp As SqlException
             Select Case exp.Number
                 ' 2627 is the SQL Server unique-key violation, which is shown as a duplicate year.
                 Case 2627
-                    Class_Library.MessageBox.ShowMessage(".سال وارد شده، تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Ok_Style)
+                    Class_Library.MessageBox.ShowMessage(".سال وارد شده، تکراری می باشد", Class_Library.MessageBox.MessageDlgType.OK)
                     txtYear.Focus()
                 Case Else
-                    Class_Library.MessageBox.ShowMessage(exp.Number & ":" & exp.Message, Class_Library.MessageBox.MessageDlgType.Ok_Style)
+                    Class_Library.MessageBox.ShowMessage(exp.Number & ":" & exp.Message, Class_Library.MessageBox.MessageDlgType.OK)
             End Select
             mTransaction.Rollback()
         Finally
@@ -128,14 +128,14 @@ Public Class dlgHghMonth
                     mCommand.ExecuteNonQuery()
                     YearEmpIn = GetYear()
                     MonthEmpIn = cmbMonth.SelectedIndex
-                    Class_Library.MessageBox.ShowMessage("!ماه اجرای حقوق تغییر یافت", Class_Library.MessageBox.MessageDlgType.Information_Style)
+                    Class_Library.MessageBox.ShowMessage("!ماه اجرای حقوق تغییر یافت", Class_Library.MessageBox.MessageDlgType.Information)
                     Me.Close()
                 Else
-                    Class_Library.MessageBox.ShowMessage(".برای ماه انتخاب شده، اطلاعاتی وجود ندارد", Class_Library.MessageBox.MessageDlgType.Information_Style)
+                    Class_Library.MessageBox.ShowMessage(".برای ماه انتخاب شده، اطلاعاتی وجود ندارد", Class_Library.MessageBox.MessageDlgType.Information)
                     myReader.Close()
                 End If
             Catch exp As SqlException
-                Class_Library.MessageBox.ShowMessage(exp.Message, Class_Library.MessageBox.MessageDlgType.Ok_Style)
+                Class_Library.MessageBox.ShowMessage(exp.Message, Class_Library.MessageBox.MessageDlgType.OK)
             End Try
         Else
             Me.Close()

@@ -15,14 +15,14 @@ Public Class dlgSetPaymentFiles
         Timer1.Enabled = True
         Dim da As New SqlClient.SqlDataAdapter(" Select P_Code, P_Family + ' ' + P_Name As [Name] " & _
                                                 "From Personly Join Karkrd1 On K_Code = P_Code " & _
-                                                " Where P_Active = 1 and K_Year = @Year and K_Mon = @Mon Order By P_Code", midevio.clsGeneralModule.DBEMP)
+                                                " Where P_Active = 1 and K_Year = @Year and K_Mon = @Mon Order By P_Code", الماس.clsGeneralModule.DBEMP)
         da.SelectCommand.Parameters.AddWithValue("@Year", YearEmpActive)
         da.SelectCommand.Parameters.AddWithValue("@Mon", MonthEmpActive)
-        Dim cmd As New SqlClient.SqlCommand("", midevio.clsGeneralModule.DBEMP)
+        Dim cmd As New SqlClient.SqlCommand("", الماس.clsGeneralModule.DBEMP)
         Dim dt As New DataTable
         ' One transaction covers the read, the deletes and every per-employee call, so any
         ' exception outside the per-employee catch rolls back the whole month.
-        Dim Trn As SqlClient.SqlTransaction = midevio.clsGeneralModule.DBEMP.BeginTransaction
+        Dim Trn As SqlClient.SqlTransaction = الماس.clsGeneralModule.DBEMP.BeginTransaction
 
         da.SelectCommand.Transaction = Trn
         cmd.Transaction = Trn

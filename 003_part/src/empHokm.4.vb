@@ -164,7 +164,7 @@ Partial Public Class empHokm
         dsHdr.Clear() : sdaHdr.Fill(dsHdr)
     End Sub
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
-        If Not sysAccess.U_ADD Then MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", MessageBox.MessageDlgType.Infomation) : Exit Sub
+        If Not sysAccess.U_ADD Then MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", MessageBox.MessageDlgType.Information) : Exit Sub
 
         ' The form is cleared before New status is set. One empty pay line is then added so entry
         ' can start in the grid.
@@ -173,7 +173,7 @@ Partial Public Class empHokm
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        If Not sysAccess.U_Edit Then MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", MessageBox.MessageDlgType.Infomation) : Exit Sub
+        If Not sysAccess.U_Edit Then MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", MessageBox.MessageDlgType.Information) : Exit Sub
 
         status = Type.Edit : EnabledForm()
         ' Editing from the list tab loads the current decree. From the detail tab the entries

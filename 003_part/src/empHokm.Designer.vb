@@ -101,7 +101,7 @@ Partial Class empHokm
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("TextAlign", My.MySettings.Default, "tAlign", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Size", My.MySettings.Default, "tSize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.RaisedLight
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Raised01
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.OldLace
         Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
@@ -368,7 +368,7 @@ Partial Class empHokm
         Me.txtYear3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtYear3.FlatComboStyle = Component_Library.MaskTextBox.styles.dec_int_2
         Me.txtYear3.Location = New System.Drawing.Point(87, 81)
-        Me.txtYear3.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtYear3.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtYear3.MaxFixLength = 0
         Me.txtYear3.MaxFloatLength = 0
         Me.txtYear3.MaxLength = 2
@@ -394,7 +394,7 @@ Partial Class empHokm
         Me.txtMon3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMon3.FlatComboStyle = Component_Library.MaskTextBox.styles.dec_int_2
         Me.txtMon3.Location = New System.Drawing.Point(17, 81)
-        Me.txtMon3.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtMon3.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMon3.MaxFixLength = 0
         Me.txtMon3.MaxFloatLength = 0
         Me.txtMon3.MaxLength = 2
@@ -445,7 +445,7 @@ Partial Class empHokm
         Me.txtShrh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShrh.FlatComboStyle = Component_Library.MaskTextBox.styles.dec_int_2
         Me.txtShrh.Location = New System.Drawing.Point(324, 81)
-        Me.txtShrh.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtShrh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtShrh.MaxFixLength = 0
         Me.txtShrh.MaxFloatLength = 0
         Me.txtShrh.MaxLength = 200
@@ -473,7 +473,7 @@ Partial Class empHokm
         Me.txtPCode.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtPCode.FlatComboStyle = Component_Library.PopupComboBox.styles.dec_int_2
         Me.txtPCode.Location = New System.Drawing.Point(524, 51)
-        Me.txtPCode.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtPCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtPCode.MaxLength = 6
         Me.txtPCode.MoveWithEnter = True
         Me.txtPCode.Name = "txtPCode"
@@ -497,7 +497,7 @@ Partial Class empHokm
         Me.txtYear2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtYear2.FlatComboStyle = Component_Library.MaskTextBox.styles.dec_int_2
         Me.txtYear2.Location = New System.Drawing.Point(87, 52)
-        Me.txtYear2.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtYear2.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtYear2.MaxFixLength = 0
         Me.txtYear2.MaxFloatLength = 0
         Me.txtYear2.MaxLength = 2
@@ -523,7 +523,7 @@ Partial Class empHokm
         Me.txtMon2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMon2.FlatComboStyle = Component_Library.MaskTextBox.styles.dec_int_2
         Me.txtMon2.Location = New System.Drawing.Point(17, 52)
-        Me.txtMon2.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtMon2.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMon2.MaxFixLength = 0
         Me.txtMon2.MaxFloatLength = 0
         Me.txtMon2.MaxLength = 2
@@ -560,7 +560,7 @@ Partial Class empHokm
         Me.txtYear1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtYear1.FlatComboStyle = Component_Library.MaskTextBox.styles.dec_int_2
         Me.txtYear1.Location = New System.Drawing.Point(87, 22)
-        Me.txtYear1.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtYear1.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtYear1.MaxFixLength = 0
         Me.txtYear1.MaxFloatLength = 0
         Me.txtYear1.MaxLength = 2
@@ -586,7 +586,7 @@ Partial Class empHokm
         Me.txtMon1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMon1.FlatComboStyle = Component_Library.MaskTextBox.styles.dec_int_2
         Me.txtMon1.Location = New System.Drawing.Point(17, 22)
-        Me.txtMon1.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtMon1.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMon1.MaxFixLength = 0
         Me.txtMon1.MaxFloatLength = 0
         Me.txtMon1.MaxLength = 2
@@ -633,7 +633,7 @@ Partial Class empHokm
         '
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.dec_int_2
         Me.txtDate.Location = New System.Drawing.Point(324, 22)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.ShDate
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 32767
         Me.txtDate.MoveWithEnter = True
         Me.txtDate.Name = "txtDate"
@@ -649,7 +649,7 @@ Partial Class empHokm
         Me.txtNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNo.FlatComboStyle = Component_Library.MaskTextBox.styles.dec_int_2
         Me.txtNo.Location = New System.Drawing.Point(523, 24)
-        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtNo.MaxFixLength = 0
         Me.txtNo.MaxFloatLength = 0
         Me.txtNo.MaxLength = 15
@@ -721,7 +721,7 @@ Partial Class empHokm
         Me.txtPost.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtPost.FlatComboStyle = Component_Library.PopupComboBox.styles.dec_int_2
         Me.txtPost.Location = New System.Drawing.Point(189, 77)
-        Me.txtPost.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtPost.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtPost.MaxLength = 3
         Me.txtPost.MoveWithEnter = True
         Me.txtPost.Name = "txtPost"
@@ -745,7 +745,7 @@ Partial Class empHokm
         Me.txtVahed.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtVahed.FlatComboStyle = Component_Library.PopupComboBox.styles.dec_int_2
         Me.txtVahed.Location = New System.Drawing.Point(189, 50)
-        Me.txtVahed.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtVahed.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtVahed.MaxLength = 3
         Me.txtVahed.MoveWithEnter = True
         Me.txtVahed.Name = "txtVahed"
@@ -769,7 +769,7 @@ Partial Class empHokm
         Me.txtMarkz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMarkz.FlatComboStyle = Component_Library.PopupComboBox.styles.dec_int_2
         Me.txtMarkz.Location = New System.Drawing.Point(189, 23)
-        Me.txtMarkz.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMarkz.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMarkz.MaxLength = 3
         Me.txtMarkz.MoveWithEnter = True
         Me.txtMarkz.Name = "txtMarkz"
@@ -825,7 +825,7 @@ Partial Class empHokm
         Me.txtTkhsoss.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtTkhsoss.FlatComboStyle = Component_Library.PopupComboBox.styles.dec_int_2
         Me.txtTkhsoss.Location = New System.Drawing.Point(524, 104)
-        Me.txtTkhsoss.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtTkhsoss.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtTkhsoss.MaxLength = 3
         Me.txtTkhsoss.MoveWithEnter = True
         Me.txtTkhsoss.Name = "txtTkhsoss"
@@ -848,7 +848,7 @@ Partial Class empHokm
         Me.txtMdrak.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMdrak.FlatComboStyle = Component_Library.PopupComboBox.styles.dec_int_2
         Me.txtMdrak.Location = New System.Drawing.Point(524, 77)
-        Me.txtMdrak.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMdrak.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMdrak.MaxLength = 2
         Me.txtMdrak.MoveWithEnter = True
         Me.txtMdrak.Name = "txtMdrak"
@@ -871,7 +871,7 @@ Partial Class empHokm
         Me.txtMhart.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMhart.FlatComboStyle = Component_Library.PopupComboBox.styles.dec_int_2
         Me.txtMhart.Location = New System.Drawing.Point(524, 50)
-        Me.txtMhart.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMhart.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMhart.MaxLength = 3
         Me.txtMhart.MoveWithEnter = True
         Me.txtMhart.Name = "txtMhart"
@@ -929,7 +929,7 @@ Partial Class empHokm
         Me.txtKindE.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtKindE.FlatComboStyle = Component_Library.PopupComboBox.styles.dec_int_2
         Me.txtKindE.Location = New System.Drawing.Point(524, 23)
-        Me.txtKindE.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtKindE.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtKindE.MaxLength = 2
         Me.txtKindE.MoveWithEnter = True
         Me.txtKindE.Name = "txtKindE"

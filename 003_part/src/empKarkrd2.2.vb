@@ -17,16 +17,16 @@ Partial Public Class empKarkrd2
         ' The amount boxes accept decimals only when K_Float is not zero. It then limits the
         ' number of decimal places.
         If KindVahed.K_Float <> 0 Then
-            Me.txtMab1.MaskType = Component_Library.MaskTextBox.Type.Double
+            Me.txtMab1.MaskType = Component_Library.MaskTextBox.Type.Numeric
             Me.txtMab1.MaxFloatLength = KindVahed.K_Float
 
-            Me.txtMab2.MaskType = Component_Library.MaskTextBox.Type.Double
+            Me.txtMab2.MaskType = Component_Library.MaskTextBox.Type.Numeric
             Me.txtMab2.MaxFloatLength = KindVahed.K_Float
 
-            Me.txtMab3.MaskType = Component_Library.MaskTextBox.Type.Double
+            Me.txtMab3.MaskType = Component_Library.MaskTextBox.Type.Numeric
             Me.txtMab3.MaxFloatLength = KindVahed.K_Float
 
-            Me.txtMab4.MaskType = Component_Library.MaskTextBox.Type.Double
+            Me.txtMab4.MaskType = Component_Library.MaskTextBox.Type.Numeric
             Me.txtMab4.MaxFloatLength = KindVahed.K_Float
         End If
 

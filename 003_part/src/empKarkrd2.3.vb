@@ -124,7 +124,7 @@ Partial Public Class empKarkrd2
             Tr.Commit()
 
             EnableForm(FormStatus.Show)
-            MessageBox.ShowMessage("!اطلاعات کارکرد '" & txtTitlePrson.Tag & "'" & " ذخیره شد", MessageBox.MessageDlgType.Info)
+            MessageBox.ShowMessage("!اطلاعات کارکرد '" & txtTitlePrson.Tag & "'" & " ذخیره شد", MessageBox.MessageDlgType.Information)
 
         Catch ex As Exception
 

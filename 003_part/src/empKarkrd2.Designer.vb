@@ -131,7 +131,7 @@ Partial Class empKarkrd2
         Me.cmbPrson.FlatComboStyle = Component_Library.PopupComboBox.styles.PopupUpDown
         Me.cmbPrson.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.cmbPrson.Location = New System.Drawing.Point(210, 21)
-        Me.cmbPrson.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbPrson.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbPrson.MaxLength = 5
         Me.cmbPrson.MoveWithEnter = False
         Me.cmbPrson.Name = "cmbPrson"
@@ -200,7 +200,7 @@ Partial Class empKarkrd2
         Me.btnEdit.BackColor = System.Drawing.Color.MistyRose
         Me.btnEdit.ForeColor = System.Drawing.Color.Maroon
         Me.btnEdit.Location = New System.Drawing.Point(597, 480)
-        Me.btnEdit.MaskType = Component_Library.MaskButton.Type.xEdit
+        Me.btnEdit.MaskType = Component_Library.MaskButton.Type.Edit
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.xBrown
@@ -446,10 +446,10 @@ Partial Class empKarkrd2
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("TextAlign", My.MySettings.Default, "tAlign", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Size", My.MySettings.Default, "tSize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Embossed
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Raised01
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.OldLace
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.LeftToRight
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Horizontal
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -530,7 +530,7 @@ Partial Class empKarkrd2
         Me.txtNobatDay2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNobatDay2.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtNobatDay2.Location = New System.Drawing.Point(400, 102)
-        Me.txtNobatDay2.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtNobatDay2.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtNobatDay2.MaxFixLength = 0
         Me.txtNobatDay2.MaxFloatLength = 0
         Me.txtNobatDay2.MaxLength = 2
@@ -569,7 +569,7 @@ Partial Class empKarkrd2
         Me.txtNobatDay3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNobatDay3.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtNobatDay3.Location = New System.Drawing.Point(552, 128)
-        Me.txtNobatDay3.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtNobatDay3.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtNobatDay3.MaxFixLength = 0
         Me.txtNobatDay3.MaxFloatLength = 0
         Me.txtNobatDay3.MaxLength = 2
@@ -608,7 +608,7 @@ Partial Class empKarkrd2
         Me.txtNobatDay1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNobatDay1.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtNobatDay1.Location = New System.Drawing.Point(552, 100)
-        Me.txtNobatDay1.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtNobatDay1.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtNobatDay1.MaxFixLength = 0
         Me.txtNobatDay1.MaxFloatLength = 0
         Me.txtNobatDay1.MaxLength = 2
@@ -625,7 +625,7 @@ Partial Class empKarkrd2
         Me.txtEzafKar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtEzafKar.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtEzafKar.Location = New System.Drawing.Point(552, 48)
-        Me.txtEzafKar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtEzafKar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtEzafKar.MaxFixLength = 0
         Me.txtEzafKar.MaxFloatLength = 0
         Me.txtEzafKar.MaxLength = 3
@@ -642,7 +642,7 @@ Partial Class empKarkrd2
         Me.txtDay.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtDay.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtDay.Location = New System.Drawing.Point(552, 22)
-        Me.txtDay.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtDay.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtDay.MaxFixLength = 0
         Me.txtDay.MaxFloatLength = 0
         Me.txtDay.MaxLength = 2
@@ -659,7 +659,7 @@ Partial Class empKarkrd2
         Me.txtShabDay.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShabDay.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtShabDay.Location = New System.Drawing.Point(552, 74)
-        Me.txtShabDay.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtShabDay.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtShabDay.MaxFixLength = 0
         Me.txtShabDay.MaxFloatLength = 0
         Me.txtShabDay.MaxLength = 2
@@ -685,7 +685,7 @@ Partial Class empKarkrd2
         '
         Me.txtDate4.FlatComboStyle = Component_Library.PopupComboBox.styles.PopupUpDown
         Me.txtDate4.Location = New System.Drawing.Point(5, 100)
-        Me.txtDate4.MaskType = Component_Library.MaskTextBox.Type.Pdate
+        Me.txtDate4.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate4.MaxLength = 32767
         Me.txtDate4.MoveWithEnter = False
         Me.txtDate4.Name = "txtDate4"
@@ -699,7 +699,7 @@ Partial Class empKarkrd2
         Me.txtMab4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMab4.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtMab4.Location = New System.Drawing.Point(156, 100)
-        Me.txtMab4.MaskType = Component_Library.MaskTextBox.Type.Decimal
+        Me.txtMab4.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMab4.MaxFixLength = 0
         Me.txtMab4.MaxFloatLength = 0
         Me.txtMab4.MaxLength = 12
@@ -734,7 +734,7 @@ Partial Class empKarkrd2
         '
         Me.txtDate1.FlatComboStyle = Component_Library.PopupComboBox.styles.PopupUpDown
         Me.txtDate1.Location = New System.Drawing.Point(5, 22)
-        Me.txtDate1.MaskType = Component_Library.MaskTextBox.Type.Pdate
+        Me.txtDate1.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate1.MaxLength = 32767
         Me.txtDate1.MoveWithEnter = False
         Me.txtDate1.Name = "txtDate1"
@@ -804,7 +804,7 @@ Partial Class empKarkrd2
         '
         Me.txtDate3.FlatComboStyle = Component_Library.PopupComboBox.styles.PopupUpDown
         Me.txtDate3.Location = New System.Drawing.Point(5, 74)
-        Me.txtDate3.MaskType = Component_Library.MaskTextBox.Type.Pdate
+        Me.txtDate3.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate3.MaxLength = 32767
         Me.txtDate3.MoveWithEnter = False
         Me.txtDate3.Name = "txtDate3"
@@ -817,7 +817,7 @@ Partial Class empKarkrd2
         '
         Me.txtDate2.FlatComboStyle = Component_Library.PopupComboBox.styles.PopupUpDown
         Me.txtDate2.Location = New System.Drawing.Point(5, 48)
-        Me.txtDate2.MaskType = Component_Library.MaskTextBox.Type.Pdate
+        Me.txtDate2.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate2.MaxLength = 32767
         Me.txtDate2.MoveWithEnter = False
         Me.txtDate2.Name = "txtDate2"
@@ -831,7 +831,7 @@ Partial Class empKarkrd2
         Me.txtMab3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMab3.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtMab3.Location = New System.Drawing.Point(156, 74)
-        Me.txtMab3.MaskType = Component_Library.MaskTextBox.Type.Decimal
+        Me.txtMab3.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMab3.MaxFixLength = 0
         Me.txtMab3.MaxFloatLength = 0
         Me.txtMab3.MaxLength = 12
@@ -847,7 +847,7 @@ Partial Class empKarkrd2
         Me.txtMab2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMab2.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtMab2.Location = New System.Drawing.Point(156, 48)
-        Me.txtMab2.MaskType = Component_Library.MaskTextBox.Type.Decimal
+        Me.txtMab2.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMab2.MaxFixLength = 0
         Me.txtMab2.MaxFloatLength = 0
         Me.txtMab2.MaxLength = 12
@@ -863,7 +863,7 @@ Partial Class empKarkrd2
         Me.txtMab1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMab1.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtMab1.Location = New System.Drawing.Point(156, 22)
-        Me.txtMab1.MaskType = Component_Library.MaskTextBox.Type.Decimal
+        Me.txtMab1.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMab1.MaxFixLength = 0
         Me.txtMab1.MaxFloatLength = 0
         Me.txtMab1.MaxLength = 12
@@ -1001,7 +1001,7 @@ Partial Class empKarkrd2
         Me.btnOK.BackColor = System.Drawing.Color.Salmon
         Me.btnOK.ForeColor = System.Drawing.Color.Maroon
         Me.btnOK.Location = New System.Drawing.Point(597, 480)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.xEdit
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Edit
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.xBrown
@@ -1018,7 +1018,7 @@ Partial Class empKarkrd2
         Me.btnRunKarkard.BackColor = System.Drawing.Color.MistyRose
         Me.btnRunKarkard.ForeColor = System.Drawing.Color.Maroon
         Me.btnRunKarkard.Location = New System.Drawing.Point(446, 480)
-        Me.btnRunKarkard.MaskType = Component_Library.MaskButton.Type.xEdit
+        Me.btnRunKarkard.MaskType = Component_Library.MaskButton.Type.Edit
         Me.btnRunKarkard.Name = "btnRunKarkard"
         Me.btnRunKarkard.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnRunKarkard.SchemeColor = Component_Library.MaskButton.Scheme.xBrown
@@ -1049,7 +1049,7 @@ Partial Class empKarkrd2
         Me.txtEnd1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtEnd1.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtEnd1.Location = New System.Drawing.Point(71, 15)
-        Me.txtEnd1.MaskType = Component_Library.MaskTextBox.Type.Time
+        Me.txtEnd1.MaskType = Component_Library.MaskTextBox.Type.HMTime
         Me.txtEnd1.MaxFixLength = 0
         Me.txtEnd1.MaxFloatLength = 0
         Me.txtEnd1.MaxLength = 2
@@ -1078,7 +1078,7 @@ Partial Class empKarkrd2
         Me.txtStart1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtStart1.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtStart1.Location = New System.Drawing.Point(196, 15)
-        Me.txtStart1.MaskType = Component_Library.MaskTextBox.Type.Time
+        Me.txtStart1.MaskType = Component_Library.MaskTextBox.Type.HMTime
         Me.txtStart1.MaxFixLength = 0
         Me.txtStart1.MaxFloatLength = 0
         Me.txtStart1.MaxLength = 2
@@ -1122,7 +1122,7 @@ Partial Class empKarkrd2
         Me.txtEnd2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtEnd2.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtEnd2.Location = New System.Drawing.Point(45, 15)
-        Me.txtEnd2.MaskType = Component_Library.MaskTextBox.Type.Time
+        Me.txtEnd2.MaskType = Component_Library.MaskTextBox.Type.HMTime
         Me.txtEnd2.MaxFixLength = 0
         Me.txtEnd2.MaxFloatLength = 0
         Me.txtEnd2.MaxLength = 2
@@ -1151,7 +1151,7 @@ Partial Class empKarkrd2
         Me.txtStart2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtStart2.FlatComboStyle = Component_Library.MaskTextBox.styles.PopupUpDown
         Me.txtStart2.Location = New System.Drawing.Point(170, 15)
-        Me.txtStart2.MaskType = Component_Library.MaskTextBox.Type.Time
+        Me.txtStart2.MaskType = Component_Library.MaskTextBox.Type.HMTime
         Me.txtStart2.MaxFixLength = 0
         Me.txtStart2.MaxFloatLength = 0
         Me.txtStart2.MaxLength = 2

@@ -450,7 +450,7 @@ Partial Class empParamtr
         Me.btnEdit.BackColor = System.Drawing.Color.Salmon
         Me.btnEdit.ForeColor = System.Drawing.Color.DarkGoldenrod
         Me.btnEdit.Location = New System.Drawing.Point(394, 366)
-        Me.btnEdit.MaskType = Component_Library.MaskButton.Type.ویرایش
+        Me.btnEdit.MaskType = Component_Library.MaskButton.Type.Edit
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.قهوه_اي
@@ -466,7 +466,7 @@ Partial Class empParamtr
         Me.btnDelete.BackColor = System.Drawing.Color.Salmon
         Me.btnDelete.ForeColor = System.Drawing.Color.DarkGoldenrod
         Me.btnDelete.Location = New System.Drawing.Point(249, 366)
-        Me.btnDelete.MaskType = Component_Library.MaskButton.Type.حذف
+        Me.btnDelete.MaskType = Component_Library.MaskButton.Type.Delete
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnDelete.SchemeColor = Component_Library.MaskButton.Scheme.قهوه_اي
@@ -482,7 +482,7 @@ Partial Class empParamtr
         Me.btnAdd.BackColor = System.Drawing.Color.Salmon
         Me.btnAdd.ForeColor = System.Drawing.Color.DarkGoldenrod
         Me.btnAdd.Location = New System.Drawing.Point(538, 366)
-        Me.btnAdd.MaskType = Component_Library.MaskButton.Type.افزودن
+        Me.btnAdd.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnAdd.Name = "btnAdd"
         Me.btnAdd.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnAdd.SchemeColor = Component_Library.MaskButton.Scheme.قهوه_اي
@@ -499,10 +499,10 @@ Partial Class empParamtr
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("TextAlign", My.MySettings.Default, "tAlign", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Size", My.MySettings.Default, "tSize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Sunken
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Carved
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.OldLace
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.مايل_به_چپ
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.BackwardDiagonal
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -519,7 +519,7 @@ Partial Class empParamtr
         Me.btnDelEnfsal.BackColor = System.Drawing.Color.Salmon
         Me.btnDelEnfsal.ForeColor = System.Drawing.Color.DarkGoldenrod
         Me.btnDelEnfsal.Location = New System.Drawing.Point(394, 366)
-        Me.btnDelEnfsal.MaskType = Component_Library.MaskButton.Type.افزودن
+        Me.btnDelEnfsal.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnDelEnfsal.Name = "btnDelEnfsal"
         Me.btnDelEnfsal.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnDelEnfsal.SchemeColor = Component_Library.MaskButton.Scheme.قهوه_اي

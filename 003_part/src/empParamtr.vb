@@ -1,5 +1,5 @@
 Imports Class_Library
-Imports midevio
+Imports الماس
 Public Class empParamtr
     Inherits clsForm
     Private fName As frmName

@@ -17,7 +17,7 @@ Partial Class empPersonly
         Me.txtMhart.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMhart.FlatComboStyle = Component_Library.PopupComboBox.styles.Sunken
         Me.txtMhart.Location = New System.Drawing.Point(495, 156)
-        Me.txtMhart.MaskType = Component_Library.MaskTextBox.Type.FixLen
+        Me.txtMhart.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMhart.MaxLength = 3
         Me.txtMhart.MoveWithEnter = False
         Me.txtMhart.Name = "txtMhart"
@@ -54,7 +54,7 @@ Partial Class empPersonly
         Me.txtBank.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtBank.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtBank.Location = New System.Drawing.Point(338, 380)
-        Me.txtBank.MaskType = Component_Library.MaskTextBox.Type.FixLen
+        Me.txtBank.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtBank.MaxFixLength = 0
         Me.txtBank.MaxFloatLength = 0
         Me.txtBank.MaxLength = 15
@@ -70,7 +70,7 @@ Partial Class empPersonly
         Me.txtBimeh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtBimeh.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtBimeh.Location = New System.Drawing.Point(338, 354)
-        Me.txtBimeh.MaskType = Component_Library.MaskTextBox.Type.FixLen
+        Me.txtBimeh.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtBimeh.MaxFixLength = 0
         Me.txtBimeh.MaxFloatLength = 0
         Me.txtBimeh.MaxLength = 15
@@ -86,7 +86,7 @@ Partial Class empPersonly
         Me.txtNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNo.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtNo.Location = New System.Drawing.Point(338, 328)
-        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.FixLen
+        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtNo.MaxFixLength = 0
         Me.txtNo.MaxFloatLength = 0
         Me.txtNo.MaxLength = 15
@@ -102,7 +102,7 @@ Partial Class empPersonly
         Me.txtPdar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtPdar.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtPdar.Location = New System.Drawing.Point(338, 70)
-        Me.txtPdar.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtPdar.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtPdar.MaxFixLength = 0
         Me.txtPdar.MaxFloatLength = 0
         Me.txtPdar.MaxLength = 15
@@ -141,7 +141,7 @@ Partial Class empPersonly
         Me.txtKindE.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtKindE.FlatComboStyle = Component_Library.PopupComboBox.styles.Sunken
         Me.txtKindE.Location = New System.Drawing.Point(495, 130)
-        Me.txtKindE.MaskType = Component_Library.MaskTextBox.Type.FixLen
+        Me.txtKindE.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtKindE.MaxLength = 2
         Me.txtKindE.MoveWithEnter = False
         Me.txtKindE.Name = "txtKindE"
@@ -159,7 +159,7 @@ Partial Class empPersonly
         'txtDateT
         Me.txtDateT.FlatComboStyle = Component_Library.PopupComboBox.styles.Sunken
         Me.txtDateT.Location = New System.Drawing.Point(21, 18)
-        Me.txtDateT.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateT.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateT.MaxLength = 32767
         Me.txtDateT.MoveWithEnter = True
         Me.txtDateT.Name = "txtDateT"
@@ -194,7 +194,7 @@ Partial Class empPersonly
         Me.txtShnas.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShnas.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtShnas.Location = New System.Drawing.Point(495, 96)
-        Me.txtShnas.MaskType = Component_Library.MaskTextBox.Type.FixLen
+        Me.txtShnas.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtShnas.MaxFixLength = 0
         Me.txtShnas.MaxFloatLength = 0
         Me.txtShnas.MaxLength = 10
@@ -232,7 +232,7 @@ Partial Class empPersonly
         Me.txtMhal.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMhal.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtMhal.Location = New System.Drawing.Point(21, 45)
-        Me.txtMhal.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtMhal.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMhal.MaxFixLength = 0
         Me.txtMhal.MaxFloatLength = 0
         Me.txtMhal.MaxLength = 30
@@ -248,7 +248,7 @@ Partial Class empPersonly
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtName.Location = New System.Drawing.Point(338, 44)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 40
@@ -264,7 +264,7 @@ Partial Class empPersonly
         Me.txtFamily.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFamily.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtFamily.Location = New System.Drawing.Point(338, 18)
-        Me.txtFamily.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtFamily.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtFamily.MaxFixLength = 0
         Me.txtFamily.MaxFloatLength = 0
         Me.txtFamily.MaxLength = 40
@@ -331,7 +331,7 @@ Partial Class empPersonly
         Me.txtKart.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtKart.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtKart.Location = New System.Drawing.Point(503, 79)
-        Me.txtKart.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtKart.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtKart.MaxFixLength = 0
         Me.txtKart.MaxFloatLength = 0
         Me.txtKart.MaxLength = 20
@@ -370,7 +370,7 @@ Partial Class empPersonly
         Me.txtCodeT.FlatComboStyle = Component_Library.PopupComboBox.styles.Sunken
         Me.txtCodeT.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeT.Location = New System.Drawing.Point(555, 189)
-        Me.txtCodeT.MaskType = Component_Library.MaskTextBox.Type.FixLen
+        Me.txtCodeT.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeT.MaxLength = 4
         Me.txtCodeT.MoveWithEnter = False
         Me.txtCodeT.Name = "txtCodeT"
@@ -420,7 +420,7 @@ Partial Class empPersonly
         Me.txtCodeM.FlatComboStyle = Component_Library.PopupComboBox.styles.Sunken
         Me.txtCodeM.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeM.Location = New System.Drawing.Point(555, 158)
-        Me.txtCodeM.MaskType = Component_Library.MaskTextBox.Type.FixLen
+        Me.txtCodeM.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeM.MaxLength = 2
         Me.txtCodeM.MoveWithEnter = False
         Me.txtCodeM.Name = "txtCodeM"
@@ -435,7 +435,7 @@ Partial Class empPersonly
         Me.txtCodeK.FlatComboStyle = Component_Library.PopupComboBox.styles.Sunken
         Me.txtCodeK.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCodeK.Location = New System.Drawing.Point(555, 128)
-        Me.txtCodeK.MaskType = Component_Library.MaskTextBox.Type.FixLen
+        Me.txtCodeK.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeK.MaxLength = 2
         Me.txtCodeK.MoveWithEnter = False
         Me.txtCodeK.Name = "txtCodeK"
@@ -476,7 +476,7 @@ Partial Class empPersonly
         Me.txtDein.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtDein.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtDein.Location = New System.Drawing.Point(21, 31)
-        Me.txtDein.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtDein.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtDein.MaxFixLength = 0
         Me.txtDein.MaxFloatLength = 0
         Me.txtDein.MaxLength = 20
@@ -500,7 +500,7 @@ Partial Class empPersonly
         Me.txtSharh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSharh.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtSharh.Location = New System.Drawing.Point(357, 253)
-        Me.txtSharh.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtSharh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtSharh.MaxFixLength = 0
         Me.txtSharh.MaxFloatLength = 0
         Me.txtSharh.MaxLength = 0
@@ -523,7 +523,7 @@ Partial Class empPersonly
         'txtDateE
         Me.txtDateE.FlatComboStyle = Component_Library.PopupComboBox.styles.Sunken
         Me.txtDateE.Location = New System.Drawing.Point(21, 133)
-        Me.txtDateE.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateE.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateE.MaxLength = 32767
         Me.txtDateE.MoveWithEnter = True
         Me.txtDateE.Name = "txtDateE"
@@ -542,7 +542,7 @@ Partial Class empPersonly
         'txtDateEGh
         Me.txtDateEGh.FlatComboStyle = Component_Library.PopupComboBox.styles.Sunken
         Me.txtDateEGh.Location = New System.Drawing.Point(21, 163)
-        Me.txtDateEGh.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateEGh.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateEGh.MaxLength = 32767
         Me.txtDateEGh.MoveWithEnter = True
         Me.txtDateEGh.Name = "txtDateEGh"
@@ -554,7 +554,7 @@ Partial Class empPersonly
         Me.txtMobile.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMobile.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtMobile.Location = New System.Drawing.Point(21, 278)
-        Me.txtMobile.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMobile.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMobile.MaxFixLength = 0
         Me.txtMobile.MaxFloatLength = 0
         Me.txtMobile.MaxLength = 11
@@ -590,7 +590,7 @@ Partial Class empPersonly
         Me.txtTel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTel.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtTel.Location = New System.Drawing.Point(21, 253)
-        Me.txtTel.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtTel.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtTel.MaxFixLength = 0
         Me.txtTel.MaxFloatLength = 0
         Me.txtTel.MaxLength = 30
@@ -605,7 +605,7 @@ Partial Class empPersonly
         Me.txtAddress.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAddress.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtAddress.Location = New System.Drawing.Point(21, 303)
-        Me.txtAddress.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtAddress.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAddress.MaxFixLength = 0
         Me.txtAddress.MaxFloatLength = 0
         Me.txtAddress.MaxLength = 100
@@ -627,7 +627,7 @@ Partial Class empPersonly
         'txtDateH
         Me.txtDateH.FlatComboStyle = Component_Library.PopupComboBox.styles.Sunken
         Me.txtDateH.Location = New System.Drawing.Point(21, 103)
-        Me.txtDateH.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateH.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateH.MaxLength = 32767
         Me.txtDateH.MoveWithEnter = True
         Me.txtDateH.Name = "txtDateH"
@@ -646,7 +646,7 @@ Partial Class empPersonly
         Me.txtSRoz.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSRoz.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtSRoz.Location = New System.Drawing.Point(177, 217)
-        Me.txtSRoz.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtSRoz.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtSRoz.MaxFixLength = 0
         Me.txtSRoz.MaxFloatLength = 0
         Me.txtSRoz.MaxLength = 2
@@ -667,7 +667,7 @@ Partial Class empPersonly
         Me.txtSMah.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSMah.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtSMah.Location = New System.Drawing.Point(99, 217)
-        Me.txtSMah.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtSMah.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtSMah.MaxFixLength = 0
         Me.txtSMah.MaxFloatLength = 0
         Me.txtSMah.MaxLength = 2
@@ -688,7 +688,7 @@ Partial Class empPersonly
         Me.txtSSal.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtSSal.FlatComboStyle = Component_Library.MaskTextBox.styles.Sunken
         Me.txtSSal.Location = New System.Drawing.Point(21, 217)
-        Me.txtSSal.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtSSal.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtSSal.MaxFixLength = 0
         Me.txtSSal.MaxFloatLength = 0
         Me.txtSSal.MaxLength = 2
@@ -735,7 +735,7 @@ Partial Class empPersonly
         Me.btnOKTakfol.BackColor = System.Drawing.Color.Salmon
         Me.btnOKTakfol.ForeColor = System.Drawing.Color.Maroon
         Me.btnOKTakfol.Location = New System.Drawing.Point(7, 169)
-        Me.btnOKTakfol.MaskType = Component_Library.MaskButton.Type.AddNew
+        Me.btnOKTakfol.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnOKTakfol.Name = "btnOKTakfol"
         Me.btnOKTakfol.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOKTakfol.SchemeColor = Component_Library.MaskButton.Scheme.Beige
@@ -829,7 +829,7 @@ Partial Class empPersonly
         'txtT_Mdrak
         Me.txtT_Mdrak.FlatComboStyle = Component_Library.PopupComboBox.styles.Sunken
         Me.txtT_Mdrak.Location = New System.Drawing.Point(201, 113)
-        Me.txtT_Mdrak.MaskType = Component_Library.MaskTextBox.Type.FixLen
+        Me.txtT_Mdrak.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtT_Mdrak.MaxLength = 2
         Me.txtT_Mdrak.MoveWithEnter = False
         Me.txtT_Mdrak.Name = "txtT_Mdrak"

@@ -106,7 +106,7 @@ Partial Class empPersonly
         Me.txtT_Kar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtT_Kar.FlatComboStyle = Component_Library.MaskTextBox.styles.Control
         Me.txtT_Kar.Location = New System.Drawing.Point(31, 83)
-        Me.txtT_Kar.MaskType = Component_Library.MaskTextBox.Type.AnyType
+        Me.txtT_Kar.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtT_Kar.MaxFixLength = 0
         Me.txtT_Kar.MaxFloatLength = 0
         Me.txtT_Kar.MaxLength = 30
@@ -150,7 +150,7 @@ Partial Class empPersonly
         '
         Me.txtT_DateT.FlatComboStyle = Component_Library.PopupComboBox.styles.Control
         Me.txtT_DateT.Location = New System.Drawing.Point(97, 53)
-        Me.txtT_DateT.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtT_DateT.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtT_DateT.MaxLength = 32767
         Me.txtT_DateT.MoveWithEnter = True
         Me.txtT_DateT.Name = "txtT_DateT"
@@ -176,7 +176,7 @@ Partial Class empPersonly
         Me.txtT_NameT.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtT_NameT.FlatComboStyle = Component_Library.MaskTextBox.styles.Control
         Me.txtT_NameT.Location = New System.Drawing.Point(393, 53)
-        Me.txtT_NameT.MaskType = Component_Library.MaskTextBox.Type.AnyType
+        Me.txtT_NameT.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtT_NameT.MaxFixLength = 0
         Me.txtT_NameT.MaxFloatLength = 0
         Me.txtT_NameT.MaxLength = 40
@@ -239,7 +239,7 @@ Partial Class empPersonly
         Me.btnOKMorkhsi.BackColor = System.Drawing.Color.Salmon
         Me.btnOKMorkhsi.ForeColor = System.Drawing.Color.Maroon
         Me.btnOKMorkhsi.Location = New System.Drawing.Point(7, 169)
-        Me.btnOKMorkhsi.MaskType = Component_Library.MaskButton.Type.Insert
+        Me.btnOKMorkhsi.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnOKMorkhsi.Name = "btnOKMorkhsi"
         Me.btnOKMorkhsi.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOKMorkhsi.SchemeColor = Component_Library.MaskButton.Scheme.BotGreen
@@ -274,7 +274,7 @@ Partial Class empPersonly
         Me.txtMo_Sharh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMo_Sharh.FlatComboStyle = Component_Library.MaskTextBox.styles.Control
         Me.txtMo_Sharh.Location = New System.Drawing.Point(211, 131)
-        Me.txtMo_Sharh.MaskType = Component_Library.MaskTextBox.Type.AnyType
+        Me.txtMo_Sharh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMo_Sharh.MaxFixLength = 0
         Me.txtMo_Sharh.MaxFloatLength = 0
         Me.txtMo_Sharh.MaxLength = 50
@@ -300,7 +300,7 @@ Partial Class empPersonly
         Me.txtMo_DateE.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMo_DateE.FlatComboStyle = Component_Library.PopupComboBox.styles.Control
         Me.txtMo_DateE.Location = New System.Drawing.Point(504, 96)
-        Me.txtMo_DateE.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtMo_DateE.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtMo_DateE.MaxLength = 32767
         Me.txtMo_DateE.MoveWithEnter = True
         Me.txtMo_DateE.Name = "txtMo_DateE"
@@ -325,7 +325,7 @@ Partial Class empPersonly
         Me.txtMo_DateS.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMo_DateS.FlatComboStyle = Component_Library.PopupComboBox.styles.Control
         Me.txtMo_DateS.Location = New System.Drawing.Point(504, 64)
-        Me.txtMo_DateS.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtMo_DateS.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtMo_DateS.MaxLength = 32767
         Me.txtMo_DateS.MoveWithEnter = True
         Me.txtMo_DateS.Name = "txtMo_DateS"
@@ -542,7 +542,7 @@ Partial Class empPersonly
         Me.btnOKMamoriat.BackColor = System.Drawing.Color.Salmon
         Me.btnOKMamoriat.ForeColor = System.Drawing.Color.Maroon
         Me.btnOKMamoriat.Location = New System.Drawing.Point(7, 169)
-        Me.btnOKMamoriat.MaskType = Component_Library.MaskButton.Type.Insert
+        Me.btnOKMamoriat.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnOKMamoriat.Name = "btnOKMamoriat"
         Me.btnOKMamoriat.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOKMamoriat.SchemeColor = Component_Library.MaskButton.Scheme.BotGreen
@@ -565,7 +565,7 @@ Partial Class empPersonly
         Me.txtMa_Year.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMa_Year.FlatComboStyle = Component_Library.MaskTextBox.styles.Control
         Me.txtMa_Year.Location = New System.Drawing.Point(118, 28)
-        Me.txtMa_Year.MaskType = Component_Library.MaskTextBox.Type.AnyType
+        Me.txtMa_Year.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMa_Year.MaxFixLength = 0
         Me.txtMa_Year.MaxFloatLength = 0
         Me.txtMa_Year.MaxLength = 6
@@ -590,7 +590,7 @@ Partial Class empPersonly
         Me.txtMa_Mon.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMa_Mon.FlatComboStyle = Component_Library.MaskTextBox.styles.Control
         Me.txtMa_Mon.Location = New System.Drawing.Point(21, 28)
-        Me.txtMa_Mon.MaskType = Component_Library.MaskTextBox.Type.AnyType
+        Me.txtMa_Mon.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMa_Mon.MaxFixLength = 0
         Me.txtMa_Mon.MaxFloatLength = 0
         Me.txtMa_Mon.MaxLength = 6
@@ -633,7 +633,7 @@ Partial Class empPersonly
         Me.txtMa_Mamoriyt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMa_Mamoriyt.FlatComboStyle = Component_Library.MaskTextBox.styles.Control
         Me.txtMa_Mamoriyt.Location = New System.Drawing.Point(21, 100)
-        Me.txtMa_Mamoriyt.MaskType = Component_Library.MaskTextBox.Type.Currency
+        Me.txtMa_Mamoriyt.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtMa_Mamoriyt.MaxFixLength = 0
         Me.txtMa_Mamoriyt.MaxFloatLength = 0
         Me.txtMa_Mamoriyt.MaxLength = 14
@@ -658,7 +658,7 @@ Partial Class empPersonly
         Me.txtMa_Hzenh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMa_Hzenh.FlatComboStyle = Component_Library.MaskTextBox.styles.Control
         Me.txtMa_Hzenh.Location = New System.Drawing.Point(21, 72)
-        Me.txtMa_Hzenh.MaskType = Component_Library.MaskTextBox.Type.Currency
+        Me.txtMa_Hzenh.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtMa_Hzenh.MaxFixLength = 0
         Me.txtMa_Hzenh.MaxFloatLength = 0
         Me.txtMa_Hzenh.MaxLength = 14
@@ -694,7 +694,7 @@ Partial Class empPersonly
         Me.txtMa_Sharh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMa_Sharh.FlatComboStyle = Component_Library.MaskTextBox.styles.Control
         Me.txtMa_Sharh.Location = New System.Drawing.Point(293, 136)
-        Me.txtMa_Sharh.MaskType = Component_Library.MaskTextBox.Type.AnyType
+        Me.txtMa_Sharh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMa_Sharh.MaxFixLength = 0
         Me.txtMa_Sharh.MaxFloatLength = 0
         Me.txtMa_Sharh.MaxLength = 60
@@ -720,7 +720,7 @@ Partial Class empPersonly
         Me.txtMa_DateE.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMa_DateE.FlatComboStyle = Component_Library.PopupComboBox.styles.Control
         Me.txtMa_DateE.Location = New System.Drawing.Point(510, 95)
-        Me.txtMa_DateE.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtMa_DateE.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtMa_DateE.MaxLength = 32767
         Me.txtMa_DateE.MoveWithEnter = True
         Me.txtMa_DateE.Name = "txtMa_DateE"
@@ -745,7 +745,7 @@ Partial Class empPersonly
         Me.txtMa_DateS.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMa_DateS.FlatComboStyle = Component_Library.PopupComboBox.styles.Control
         Me.txtMa_DateS.Location = New System.Drawing.Point(510, 65)
-        Me.txtMa_DateS.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtMa_DateS.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtMa_DateS.MaxLength = 32767
         Me.txtMa_DateS.MoveWithEnter = True
         Me.txtMa_DateS.Name = "txtMa_DateS"

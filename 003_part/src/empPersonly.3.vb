@@ -100,9 +100,9 @@ Partial Public Class empPersonly
         ' With K_Float zero the cost boxes keep their design-time mask; otherwise they accept that
         ' many decimal places.
         If KindVahed.K_Float <> 0 Then
-            txtMa_Hzenh.MaskType = MaskTextBox.Type.Float
+            txtMa_Hzenh.MaskType = MaskTextBox.Type.Numeric
             txtMa_Hzenh.MaxFloatLength = KindVahed.K_Float
-            txtMa_Mamoriyt.MaskType = MaskTextBox.Type.Float
+            txtMa_Mamoriyt.MaskType = MaskTextBox.Type.Numeric
             txtMa_Mamoriyt.MaxFloatLength = KindVahed.K_Float
         End If
 

@@ -26,7 +26,7 @@ Partial Class empPersonly
         Me.btnOKTahsil.BackColor = System.Drawing.Color.Salmon
         Me.btnOKTahsil.ForeColor = System.Drawing.Color.Maroon
         Me.btnOKTahsil.Location = New System.Drawing.Point(7, 169)
-        Me.btnOKTahsil.MaskType = Component_Library.MaskButton.Type.Button
+        Me.btnOKTahsil.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOKTahsil.Name = "btnOKTahsil"
         Me.btnOKTahsil.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOKTahsil.SchemeColor = Component_Library.MaskButton.Scheme.Pink
@@ -82,7 +82,7 @@ Partial Class empPersonly
         Me.txtTa_Sharh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTa_Sharh.FlatComboStyle = Component_Library.MaskTextBox.styles.OfficeXP
         Me.txtTa_Sharh.Location = New System.Drawing.Point(138, 142)
-        Me.txtTa_Sharh.MaskType = Component_Library.MaskTextBox.Type.ASCII
+        Me.txtTa_Sharh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtTa_Sharh.MaxFixLength = 0
         Me.txtTa_Sharh.MaxFloatLength = 0
         Me.txtTa_Sharh.MaxLength = 60
@@ -110,7 +110,7 @@ Partial Class empPersonly
         Me.txtTa_Mahal.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTa_Mahal.FlatComboStyle = Component_Library.MaskTextBox.styles.OfficeXP
         Me.txtTa_Mahal.Location = New System.Drawing.Point(338, 114)
-        Me.txtTa_Mahal.MaskType = Component_Library.MaskTextBox.Type.ASCII
+        Me.txtTa_Mahal.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtTa_Mahal.MaxFixLength = 0
         Me.txtTa_Mahal.MaxFloatLength = 0
         Me.txtTa_Mahal.MaxLength = 30
@@ -138,7 +138,7 @@ Partial Class empPersonly
         Me.txtTa_Moadel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTa_Moadel.FlatComboStyle = Component_Library.MaskTextBox.styles.OfficeXP
         Me.txtTa_Moadel.Location = New System.Drawing.Point(462, 86)
-        Me.txtTa_Moadel.MaskType = Component_Library.MaskTextBox.Type.FloatingPoint
+        Me.txtTa_Moadel.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtTa_Moadel.MaxFixLength = 2
         Me.txtTa_Moadel.MaxFloatLength = 2
         Me.txtTa_Moadel.MaxLength = 5
@@ -154,7 +154,7 @@ Partial Class empPersonly
         Me.txtTa_DateE.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtTa_DateE.FlatComboStyle = Component_Library.PopupComboBox.styles.OfficeXP
         Me.txtTa_DateE.Location = New System.Drawing.Point(472, 56)
-        Me.txtTa_DateE.MaskType = Component_Library.MaskTextBox.Type.PersianDate
+        Me.txtTa_DateE.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtTa_DateE.MaxLength = 32767
         Me.txtTa_DateE.MoveWithEnter = True
         Me.txtTa_DateE.Name = "txtTa_DateE"
@@ -190,7 +190,7 @@ Partial Class empPersonly
         Me.txtTa_Kind.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtTa_Kind.FlatComboStyle = Component_Library.PopupComboBox.styles.OfficeXP
         Me.txtTa_Kind.Location = New System.Drawing.Point(504, 23)
-        Me.txtTa_Kind.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtTa_Kind.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtTa_Kind.MaxLength = 2
         Me.txtTa_Kind.MoveWithEnter = False
         Me.txtTa_Kind.Name = "txtTa_Kind"
@@ -368,7 +368,7 @@ Partial Class empPersonly
         Me.btnOKAmozesh.BackColor = System.Drawing.Color.Salmon
         Me.btnOKAmozesh.ForeColor = System.Drawing.Color.Maroon
         Me.btnOKAmozesh.Location = New System.Drawing.Point(7, 169)
-        Me.btnOKAmozesh.MaskType = Component_Library.MaskButton.Type.Button
+        Me.btnOKAmozesh.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOKAmozesh.Name = "btnOKAmozesh"
         Me.btnOKAmozesh.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOKAmozesh.SchemeColor = Component_Library.MaskButton.Scheme.Pink
@@ -382,7 +382,7 @@ Partial Class empPersonly
         Me.txtAm_DateS.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAm_DateS.FlatComboStyle = Component_Library.PopupComboBox.styles.OfficeXP
         Me.txtAm_DateS.Location = New System.Drawing.Point(493, 107)
-        Me.txtAm_DateS.MaskType = Component_Library.MaskTextBox.Type.AllPersianDate
+        Me.txtAm_DateS.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtAm_DateS.MaxLength = 32767
         Me.txtAm_DateS.MoveWithEnter = True
         Me.txtAm_DateS.Name = "txtAm_DateS"
@@ -397,7 +397,7 @@ Partial Class empPersonly
         Me.txtAm_Moasese.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAm_Moasese.FlatComboStyle = Component_Library.MaskTextBox.styles.OfficeXP
         Me.txtAm_Moasese.Location = New System.Drawing.Point(419, 76)
-        Me.txtAm_Moasese.MaskType = Component_Library.MaskTextBox.Type.ASCII
+        Me.txtAm_Moasese.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAm_Moasese.MaxFixLength = 0
         Me.txtAm_Moasese.MaxFloatLength = 0
         Me.txtAm_Moasese.MaxLength = 30
@@ -415,7 +415,7 @@ Partial Class empPersonly
         Me.txtAm_Mhal.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAm_Mhal.FlatComboStyle = Component_Library.MaskTextBox.styles.OfficeXP
         Me.txtAm_Mhal.Location = New System.Drawing.Point(419, 48)
-        Me.txtAm_Mhal.MaskType = Component_Library.MaskTextBox.Type.ASCII
+        Me.txtAm_Mhal.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAm_Mhal.MaxFixLength = 0
         Me.txtAm_Mhal.MaxFloatLength = 0
         Me.txtAm_Mhal.MaxLength = 30
@@ -432,7 +432,7 @@ Partial Class empPersonly
         Me.txtAm_Name.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAm_Name.FlatComboStyle = Component_Library.MaskTextBox.styles.OfficeXP
         Me.txtAm_Name.Location = New System.Drawing.Point(419, 21)
-        Me.txtAm_Name.MaskType = Component_Library.MaskTextBox.Type.ASCII
+        Me.txtAm_Name.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAm_Name.MaxFixLength = 0
         Me.txtAm_Name.MaxFloatLength = 0
         Me.txtAm_Name.MaxLength = 30
@@ -457,7 +457,7 @@ Partial Class empPersonly
         Me.txtAm_No.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAm_No.FlatComboStyle = Component_Library.MaskTextBox.styles.OfficeXP
         Me.txtAm_No.Location = New System.Drawing.Point(43, 49)
-        Me.txtAm_No.MaskType = Component_Library.MaskTextBox.Type.FloatingPoint
+        Me.txtAm_No.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAm_No.MaxFixLength = 2
         Me.txtAm_No.MaxFloatLength = 2
         Me.txtAm_No.MaxLength = 5
@@ -482,7 +482,7 @@ Partial Class empPersonly
         Me.txtAM_Hours.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAM_Hours.FlatComboStyle = Component_Library.MaskTextBox.styles.OfficeXP
         Me.txtAM_Hours.Location = New System.Drawing.Point(43, 21)
-        Me.txtAM_Hours.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtAM_Hours.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAM_Hours.MaxFixLength = 0
         Me.txtAM_Hours.MaxFloatLength = 0
         Me.txtAM_Hours.MaxLength = 4
@@ -580,7 +580,7 @@ Partial Class empPersonly
         Me.txtAm_DateE.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAm_DateE.FlatComboStyle = Component_Library.PopupComboBox.styles.OfficeXP
         Me.txtAm_DateE.Location = New System.Drawing.Point(493, 138)
-        Me.txtAm_DateE.MaskType = Component_Library.MaskTextBox.Type.AllPersianDate
+        Me.txtAm_DateE.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtAm_DateE.MaxLength = 32767
         Me.txtAm_DateE.MoveWithEnter = True
         Me.txtAm_DateE.Name = "txtAm_DateE"
@@ -628,7 +628,7 @@ Partial Class empPersonly
         Me.txtAm_Sharh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAm_Sharh.FlatComboStyle = Component_Library.MaskTextBox.styles.OfficeXP
         Me.txtAm_Sharh.Location = New System.Drawing.Point(211, 167)
-        Me.txtAm_Sharh.MaskType = Component_Library.MaskTextBox.Type.ASCII
+        Me.txtAm_Sharh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAm_Sharh.MaxFixLength = 0
         Me.txtAm_Sharh.MaxFloatLength = 0
         Me.txtAm_Sharh.MaxLength = 60
@@ -806,7 +806,7 @@ Partial Class empPersonly
         Me.btnOKLbaskar.BackColor = System.Drawing.Color.Salmon
         Me.btnOKLbaskar.ForeColor = System.Drawing.Color.Maroon
         Me.btnOKLbaskar.Location = New System.Drawing.Point(7, 169)
-        Me.btnOKLbaskar.MaskType = Component_Library.MaskButton.Type.Button
+        Me.btnOKLbaskar.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOKLbaskar.Name = "btnOKLbaskar"
         Me.btnOKLbaskar.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOKLbaskar.SchemeColor = Component_Library.MaskButton.Scheme.Pink
@@ -832,7 +832,7 @@ Partial Class empPersonly
         Me.txtL_Shrh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtL_Shrh.FlatComboStyle = Component_Library.MaskTextBox.styles.OfficeXP
         Me.txtL_Shrh.Location = New System.Drawing.Point(210, 131)
-        Me.txtL_Shrh.MaskType = Component_Library.MaskTextBox.Type.ASCII
+        Me.txtL_Shrh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtL_Shrh.MaxFixLength = 0
         Me.txtL_Shrh.MaxFloatLength = 0
         Me.txtL_Shrh.MaxLength = 60
@@ -848,7 +848,7 @@ Partial Class empPersonly
         Me.txtL_DateP.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtL_DateP.FlatComboStyle = Component_Library.PopupComboBox.styles.OfficeXP
         Me.txtL_DateP.Location = New System.Drawing.Point(492, 98)
-        Me.txtL_DateP.MaskType = Component_Library.MaskTextBox.Type.AllPersianDate
+        Me.txtL_DateP.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtL_DateP.MaxLength = 32767
         Me.txtL_DateP.MoveWithEnter = True
         Me.txtL_DateP.Name = "txtL_DateP"
@@ -873,7 +873,7 @@ Partial Class empPersonly
         Me.txtL_DateD.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtL_DateD.FlatComboStyle = Component_Library.PopupComboBox.styles.OfficeXP
         Me.txtL_DateD.Location = New System.Drawing.Point(492, 65)
-        Me.txtL_DateD.MaskType = Component_Library.MaskTextBox.Type.AllPersianDate
+        Me.txtL_DateD.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtL_DateD.MaxLength = 32767
         Me.txtL_DateD.MoveWithEnter = True
         Me.txtL_DateD.Name = "txtL_DateD"

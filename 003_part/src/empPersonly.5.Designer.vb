@@ -73,7 +73,7 @@ Partial Class empPersonly
         Me.txtL_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtL_No.FlatComboStyle = Component_Library.PopupComboBox.styles.Encart
         Me.txtL_No.Location = New System.Drawing.Point(540, 32)
-        Me.txtL_No.MaskType = Component_Library.MaskTextBox.Type.Código
+        Me.txtL_No.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtL_No.MaxLength = 2
         Me.txtL_No.MoveWithEnter = False
         Me.txtL_No.Name = "txtL_No"
@@ -103,7 +103,7 @@ Partial Class empPersonly
         Me.btnNext.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnNext.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.btnNext.Location = New System.Drawing.Point(460, 18)
-        Me.btnNext.MaskType = Component_Library.MaskButton.Type.Accept
+        Me.btnNext.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnNext.Name = "btnNext"
         Me.btnNext.SchemeColor = Component_Library.MaskButton.Scheme.Silver_And_Black
         Me.btnNext.Size = New System.Drawing.Size(35, 22)
@@ -115,7 +115,7 @@ Partial Class empPersonly
         Me.btnPreview.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnPreview.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.btnPreview.Location = New System.Drawing.Point(573, 18)
-        Me.btnPreview.MaskType = Component_Library.MaskButton.Type.Accept
+        Me.btnPreview.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnPreview.Name = "btnPreview"
         Me.btnPreview.SchemeColor = Component_Library.MaskButton.Scheme.Silver_And_Black
         Me.btnPreview.Size = New System.Drawing.Size(35, 22)
@@ -148,7 +148,7 @@ Partial Class empPersonly
         Me.txtPCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtPCode.FlatComboStyle = Component_Library.MaskTextBox.styles.Encart
         Me.txtPCode.Location = New System.Drawing.Point(498, 18)
-        Me.txtPCode.MaskType = Component_Library.MaskTextBox.Type.Código
+        Me.txtPCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtPCode.MaxFixLength = 0
         Me.txtPCode.MaxFloatLength = 0
         Me.txtPCode.MaxLength = 5
@@ -289,7 +289,7 @@ Partial Class empPersonly
         Me.MaskTextBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MaskTextBox2.FlatComboStyle = Component_Library.MaskTextBox.styles.Encart
         Me.MaskTextBox2.Location = New System.Drawing.Point(296, 20)
-        Me.MaskTextBox2.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.MaskTextBox2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.MaskTextBox2.MaxFixLength = 0
         Me.MaskTextBox2.MaxFloatLength = 0
         Me.MaskTextBox2.MaxLength = 6
@@ -305,7 +305,7 @@ Partial Class empPersonly
         Me.PopupComboBox2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.PopupComboBox2.FlatComboStyle = Component_Library.PopupComboBox.styles.Encart
         Me.PopupComboBox2.Location = New System.Drawing.Point(521, 20)
-        Me.PopupComboBox2.MaskType = Component_Library.MaskTextBox.Type.Código
+        Me.PopupComboBox2.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.PopupComboBox2.MaxLength = 2
         Me.PopupComboBox2.MoveWithEnter = False
         Me.PopupComboBox2.Name = "PopupComboBox2"

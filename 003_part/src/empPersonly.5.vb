@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports Class_Library
 Imports Fentedor_CLL
-Imports midevio
+Imports الماس
 Partial Public Class empPersonly
     Inherits clsForm
 

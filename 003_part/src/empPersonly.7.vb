@@ -137,9 +137,9 @@ Partial Public Class empPersonly
 
             Me.txtFullName.Text = Me.txtName.Text & " " & Me.txtFamily.Text
             If frmStatus = FormStatus.New Then
-                MessageBox.ShowMessage(".اطلاعات پرسنل با شماره " & Me.txtPCode.Text & " ثبت شد", MessageBox.MessageDlgType.tbInformation)
+                MessageBox.ShowMessage(".اطلاعات پرسنل با شماره " & Me.txtPCode.Text & " ثبت شد", MessageBox.MessageDlgType.Information)
             Else
-                MessageBox.ShowMessage(".تغييرات اطلاعات پرسنل " & Me.txtPCode.Text & " ثبت شد", MessageBox.MessageDlgType.tbInformation)
+                MessageBox.ShowMessage(".تغييرات اطلاعات پرسنل " & Me.txtPCode.Text & " ثبت شد", MessageBox.MessageDlgType.Information)
             End If
             Me.dtPersonly.Clear()
             Me.sda.Fill(dtPersonly)

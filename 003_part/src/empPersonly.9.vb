@@ -169,13 +169,13 @@ Partial Public Class empPersonly
         ' handlers looks up values by the sort key.
         If rdbCode.Checked = True Then
             chkInText.Enabled = False
-            txtValue.MaskType = Component_Library.MaskTextBox.Type.NumericMask
+            txtValue.MaskType = Component_Library.MaskTextBox.Type.Numeric
             dvPersonly.Sort = "P_Code"
             txtValue.Text = ""
 
         Else
             chkInText.Enabled = True
-            txtValue.MaskType = Component_Library.MaskTextBox.Type.TextMask
+            txtValue.MaskType = Component_Library.MaskTextBox.Type.None
             dvPersonly.Sort = "P_FullName"
             txtValue.Text = ""
 

@@ -423,7 +423,7 @@ Partial Class empPersonly
         Me.txtValue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtValue.FlatComboStyle = Component_Library.MaskTextBox.styles.Standard
         Me.txtValue.Location = New System.Drawing.Point(302, 26)
-        Me.txtValue.MaskType = Component_Library.MaskTextBox.Type.Letter
+        Me.txtValue.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtValue.MaxFixLength = 0
         Me.txtValue.MaxFloatLength = 0
         Me.txtValue.MaxLength = 50
@@ -642,7 +642,7 @@ Partial Class empPersonly
         Me.txtMli.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMli.FlatComboStyle = Component_Library.MaskTextBox.styles.Standard
         Me.txtMli.Location = New System.Drawing.Point(337, 96)
-        Me.txtMli.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtMli.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMli.MaxFixLength = 0
         Me.txtMli.MaxFloatLength = 0
         Me.txtMli.MaxLength = 10
@@ -767,7 +767,7 @@ Partial Class empPersonly
         Me.txtShobeh.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
         Me.txtShobeh.FlatComboStyle = Component_Library.PopupComboBox.styles.Standard
         Me.txtShobeh.Location = New System.Drawing.Point(495, 406)
-        Me.txtShobeh.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtShobeh.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtShobeh.MaxLength = 3
         Me.txtShobeh.MoveWithEnter = False
         Me.txtShobeh.Name = "txtShobeh"
@@ -831,7 +831,7 @@ Partial Class empPersonly
         Me.txtPost.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
         Me.txtPost.FlatComboStyle = Component_Library.PopupComboBox.styles.Standard
         Me.txtPost.Location = New System.Drawing.Point(495, 296)
-        Me.txtPost.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtPost.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtPost.MaxLength = 3
         Me.txtPost.MoveWithEnter = False
         Me.txtPost.Name = "txtPost"
@@ -855,7 +855,7 @@ Partial Class empPersonly
         Me.txtVahed.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
         Me.txtVahed.FlatComboStyle = Component_Library.PopupComboBox.styles.Standard
         Me.txtVahed.Location = New System.Drawing.Point(495, 270)
-        Me.txtVahed.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtVahed.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtVahed.MaxLength = 3
         Me.txtVahed.MoveWithEnter = False
         Me.txtVahed.Name = "txtVahed"
@@ -879,7 +879,7 @@ Partial Class empPersonly
         Me.txtMarkz.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
         Me.txtMarkz.FlatComboStyle = Component_Library.PopupComboBox.styles.Standard
         Me.txtMarkz.Location = New System.Drawing.Point(495, 244)
-        Me.txtMarkz.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtMarkz.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMarkz.MaxLength = 3
         Me.txtMarkz.MoveWithEnter = False
         Me.txtMarkz.Name = "txtMarkz"
@@ -933,7 +933,7 @@ Partial Class empPersonly
         Me.txtTkhsoss.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
         Me.txtTkhsoss.FlatComboStyle = Component_Library.PopupComboBox.styles.Standard
         Me.txtTkhsoss.Location = New System.Drawing.Point(495, 208)
-        Me.txtTkhsoss.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtTkhsoss.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtTkhsoss.MaxLength = 3
         Me.txtTkhsoss.MoveWithEnter = False
         Me.txtTkhsoss.Name = "txtTkhsoss"
@@ -957,7 +957,7 @@ Partial Class empPersonly
         Me.txtMdrak.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
         Me.txtMdrak.FlatComboStyle = Component_Library.PopupComboBox.styles.Standard
         Me.txtMdrak.Location = New System.Drawing.Point(495, 182)
-        Me.txtMdrak.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.txtMdrak.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMdrak.MaxLength = 2
         Me.txtMdrak.MoveWithEnter = False
         Me.txtMdrak.Name = "txtMdrak"

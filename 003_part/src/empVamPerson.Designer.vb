@@ -273,7 +273,7 @@ Partial Class empVamPerson
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("TextAlign", My.MySettings.Default, "tAlign", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Size", My.MySettings.Default, "tSize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Sunken
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Carved
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.OldLace
         Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
@@ -304,9 +304,9 @@ Partial Class empVamPerson
         'txtVCode
         '
         Me.txtVCode.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtVCode.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.txtVCode.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtVCode.Location = New System.Drawing.Point(511, 17)
-        Me.txtVCode.MaskType = Component_Library.MaskTextBox.Type.CodeNumber
+        Me.txtVCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtVCode.MaxLength = 2
         Me.txtVCode.MoveWithEnter = False
         Me.txtVCode.Name = "txtVCode"
@@ -338,9 +338,9 @@ Partial Class empVamPerson
         'txtPCode
         '
         Me.txtPCode.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtPCode.FlatComboStyle = Component_Library.PopupComboBox.styles.Blue
+        Me.txtPCode.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtPCode.Location = New System.Drawing.Point(190, 17)
-        Me.txtPCode.MaskType = Component_Library.MaskTextBox.Type.CodeNumber
+        Me.txtPCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtPCode.MaxLength = 5
         Me.txtPCode.MoveWithEnter = False
         Me.txtPCode.Name = "txtPCode"

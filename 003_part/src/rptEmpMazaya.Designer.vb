@@ -113,7 +113,7 @@ Partial Class rptEmpMazaya
         Me.txtPCodeTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtPCodeTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Mosazi
         Me.txtPCodeTo.Location = New System.Drawing.Point(201, 59)
-        Me.txtPCodeTo.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtPCodeTo.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtPCodeTo.MaxLength = 5
         Me.txtPCodeTo.MoveWithEnter = False
         Me.txtPCodeTo.Name = "txtPCodeTo"
@@ -148,7 +148,7 @@ Partial Class rptEmpMazaya
         Me.txtPCodeFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtPCodeFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Mosazi
         Me.txtPCodeFrom.Location = New System.Drawing.Point(201, 27)
-        Me.txtPCodeFrom.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtPCodeFrom.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtPCodeFrom.MaxLength = 5
         Me.txtPCodeFrom.MoveWithEnter = False
         Me.txtPCodeFrom.Name = "txtPCodeFrom"
@@ -188,7 +188,7 @@ Partial Class rptEmpMazaya
         Me.txtVCodeTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtVCodeTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Mosazi
         Me.txtVCodeTo.Location = New System.Drawing.Point(206, 59)
-        Me.txtVCodeTo.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtVCodeTo.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtVCodeTo.MaxLength = 2
         Me.txtVCodeTo.MoveWithEnter = False
         Me.txtVCodeTo.Name = "txtVCodeTo"
@@ -223,7 +223,7 @@ Partial Class rptEmpMazaya
         Me.txtVCodeFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtVCodeFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Mosazi
         Me.txtVCodeFrom.Location = New System.Drawing.Point(206, 27)
-        Me.txtVCodeFrom.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtVCodeFrom.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtVCodeFrom.MaxLength = 2
         Me.txtVCodeFrom.MoveWithEnter = False
         Me.txtVCodeFrom.Name = "txtVCodeFrom"
@@ -271,7 +271,7 @@ Partial Class rptEmpMazaya
         Me.txtMCodeFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMCodeFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Mosazi
         Me.txtMCodeFrom.Location = New System.Drawing.Point(206, 27)
-        Me.txtMCodeFrom.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMCodeFrom.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMCodeFrom.MaxLength = 2
         Me.txtMCodeFrom.MoveWithEnter = False
         Me.txtMCodeFrom.Name = "txtMCodeFrom"
@@ -319,7 +319,7 @@ Partial Class rptEmpMazaya
         Me.txtEstkhdam.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtEstkhdam.FlatComboStyle = Component_Library.PopupComboBox.styles.Mosazi
         Me.txtEstkhdam.Location = New System.Drawing.Point(206, 27)
-        Me.txtEstkhdam.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtEstkhdam.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtEstkhdam.MaxLength = 2
         Me.txtEstkhdam.MoveWithEnter = False
         Me.txtEstkhdam.Name = "txtEstkhdam"

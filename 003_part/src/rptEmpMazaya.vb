@@ -1,5 +1,5 @@
 Imports Class_Library
-Imports midevio
+Imports الماس
 
 Public Class rptEmpMazaya
     Dim fName As frmName

@@ -100,7 +100,7 @@ Partial Class CurrencyPersonReportForm
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateTo.Location = New System.Drawing.Point(7, 23)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -113,7 +113,7 @@ Partial Class CurrencyPersonReportForm
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateFrom.Location = New System.Drawing.Point(118, 23)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -148,7 +148,7 @@ Partial Class CurrencyPersonReportForm
         Me.cmbMarkaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbMarkaz.Location = New System.Drawing.Point(129, 45)
-        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.String
+        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbMarkaz.MaxLength = 32767
         Me.cmbMarkaz.MoveWithEnter = False
         Me.cmbMarkaz.Name = "cmbMarkaz"
@@ -187,7 +187,7 @@ Partial Class CurrencyPersonReportForm
         Me.txtCode.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtCode.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCode.Location = New System.Drawing.Point(129, 17)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCode.MaxLength = 8
         Me.txtCode.MoveWithEnter = False
         Me.txtCode.Name = "txtCode"

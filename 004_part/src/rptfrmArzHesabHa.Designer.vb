@@ -58,7 +58,7 @@ Partial Class rptfrmArzHesabHa
         Me.btnOK.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.btnOK.ForeColor = System.Drawing.Color.Navy
         Me.btnOK.Location = New System.Drawing.Point(187, 174)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Accept
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Blue
@@ -89,7 +89,7 @@ Partial Class rptfrmArzHesabHa
         Me.txtHsb.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtHsb.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtHsb.Location = New System.Drawing.Point(147, 12)
-        Me.txtHsb.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtHsb.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtHsb.MaxLength = 8
         Me.txtHsb.MoveWithEnter = False
         Me.txtHsb.Name = "txtHsb"
@@ -142,7 +142,7 @@ Partial Class rptfrmArzHesabHa
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateTo.Location = New System.Drawing.Point(66, 50)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -155,7 +155,7 @@ Partial Class rptfrmArzHesabHa
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateFrom.Location = New System.Drawing.Point(66, 24)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"

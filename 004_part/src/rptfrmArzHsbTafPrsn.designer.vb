@@ -202,7 +202,7 @@ Partial Class rptfrmArzHsbTafPrsn
         Me.cmbMarkaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
         Me.cmbMarkaz.Location = New System.Drawing.Point(317, 47)
-        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbMarkaz.MaxLength = 32767
         Me.cmbMarkaz.MoveWithEnter = False
         Me.cmbMarkaz.Name = "cmbMarkaz"
@@ -241,7 +241,7 @@ Partial Class rptfrmArzHsbTafPrsn
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
         Me.txtDateTo.Location = New System.Drawing.Point(32, 46)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -253,7 +253,7 @@ Partial Class rptfrmArzHsbTafPrsn
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
         Me.txtDateFrom.Location = New System.Drawing.Point(31, 18)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -291,7 +291,7 @@ Partial Class rptfrmArzHsbTafPrsn
         Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Cancel
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.ColorDefault
+        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnCancel.Size = New System.Drawing.Size(73, 22)
         Me.btnCancel.TabIndex = 74
         Me.btnCancel.Text = "انصراف"
@@ -303,10 +303,10 @@ Partial Class rptfrmArzHsbTafPrsn
         Me.btnOK.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.btnOK.ForeColor = System.Drawing.Color.Navy
         Me.btnOK.Location = New System.Drawing.Point(349, 194)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Rprt
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Report
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.ColorDefault
+        Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnOK.Size = New System.Drawing.Size(70, 21)
         Me.btnOK.TabIndex = 73
         Me.btnOK.Text = "گزارش"

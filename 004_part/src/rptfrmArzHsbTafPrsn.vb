@@ -1,11 +1,11 @@
 Imports System.Data.SqlClient
-Imports midevio
-Imports midevio.clsGeneralModule
+Imports الماس
+Imports الماس.clsGeneralModule
 Public Class rptfrmArzHsbTafPrsn
     Inherits System.Windows.Forms.Form
-    Private WithEvents PopupMenuMarkaz As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenu As midevio.dlgAccMenuCode
-    Private WithEvents PopupMenuTo As midevio.dlgAccMenuCode
+    Private WithEvents PopupMenuMarkaz As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenu As الماس.dlgAccMenuCode
+    Private WithEvents PopupMenuTo As الماس.dlgAccMenuCode
     ''' <summary>
     ''' Person movements and person names come from DBYear. Currencies and cost centers come from
     ''' DBBase.

@@ -190,7 +190,7 @@
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateFrom.Location = New System.Drawing.Point(6, 13)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 32767
         Me.txtDateFrom.MoveWithEnter = True
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -203,7 +203,7 @@
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateTo.Location = New System.Drawing.Point(6, 44)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 32767
         Me.txtDateTo.MoveWithEnter = True
         Me.txtDateTo.Name = "txtDateTo"
@@ -283,7 +283,7 @@
         Me.txtKala2.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtKala2.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtKala2.Location = New System.Drawing.Point(270, 44)
-        Me.txtKala2.MaskType = Component_Library.MaskTextBox.Type.Tarakom
+        Me.txtKala2.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtKala2.MaxLength = 6
         Me.txtKala2.MoveWithEnter = False
         Me.txtKala2.Name = "txtKala2"
@@ -337,7 +337,7 @@
         Me.txtKala1.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtKala1.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtKala1.Location = New System.Drawing.Point(270, 15)
-        Me.txtKala1.MaskType = Component_Library.MaskTextBox.Type.Tarakom
+        Me.txtKala1.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtKala1.MaxLength = 6
         Me.txtKala1.MoveWithEnter = False
         Me.txtKala1.Name = "txtKala1"

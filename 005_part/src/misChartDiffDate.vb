@@ -1,7 +1,7 @@
 Option Strict On
 Imports Dundas.Charting.WinControl
 Imports Class_Library
-Imports midevio
+Imports الماس
 
 Public Class misChartDiffDate
     Public mformName As frmName

@@ -67,7 +67,7 @@ Partial Class misCheck
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateFrom.Location = New System.Drawing.Point(164, 24)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.ShamsiDate
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -90,7 +90,7 @@ Partial Class misCheck
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateTo.Location = New System.Drawing.Point(12, 23)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.ShamsiDate
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -123,7 +123,7 @@ Partial Class misCheck
         Me.cmbCheck.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbCheck.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbCheck.Location = New System.Drawing.Point(399, 23)
-        Me.cmbCheck.MaskType = Component_Library.MaskTextBox.Type.Integer
+        Me.cmbCheck.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbCheck.MaxLength = 8
         Me.cmbCheck.MoveWithEnter = False
         Me.cmbCheck.Name = "cmbCheck"

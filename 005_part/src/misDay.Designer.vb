@@ -90,7 +90,7 @@ Partial Class misDay
         Me.txtDateFrom.AutoSize = True
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtDateFrom.Location = New System.Drawing.Point(153, 21)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Month_Year
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -113,7 +113,7 @@ Partial Class misDay
         Me.txtDateTo.AutoSize = True
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtDateTo.Location = New System.Drawing.Point(19, 20)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Month_Year
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -320,7 +320,7 @@ Partial Class misDay
         Me.btnOK.BackColor = System.Drawing.Color.Moccasin
         Me.btnOK.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnOK.Location = New System.Drawing.Point(581, 439)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.btnOK
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Office2003
@@ -353,7 +353,7 @@ Partial Class misDay
         Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Shadow3D
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FloralWhite
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.None
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes

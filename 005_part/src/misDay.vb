@@ -149,7 +149,7 @@ Partial Public Class misDay
         ' exit path, so a second print waits until then.
         If btnPrintEnabled = False Or Not indxRpt Is Nothing Then Exit Sub
         If sysAccess.U_List = False Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.icoInformation)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Information)
             Exit Sub
         End If
         indxRpt = frmMain.StartLoadReport("عملکرد روزانه")
@@ -181,7 +181,7 @@ Partial Public Class misDay
         ' On an empty result, close the load indicator and clear indxRpt, or later prints stay
         ' blocked.
         If DS.Tables(0).Rows.Count = 0 Then
-            Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.icoError)
+            Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Error)
             frmMain.EndLoadReport(indxRpt)
 
             newThread = Nothing

@@ -105,7 +105,7 @@ Partial Class misKalaFOC
         Me.txtAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtAnbar.Location = New System.Drawing.Point(525, 76)
-        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.PositiveNumber
+        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAnbar.MaxLength = 6
         Me.txtAnbar.MoveWithEnter = True
         Me.txtAnbar.Name = "txtAnbar"
@@ -117,7 +117,7 @@ Partial Class misKalaFOC
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateFrom.Location = New System.Drawing.Point(6, 18)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -165,7 +165,7 @@ Partial Class misKalaFOC
         Me.txtGrpTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtGrpTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtGrpTo.Location = New System.Drawing.Point(525, 47)
-        Me.txtGrpTo.MaskType = Component_Library.MaskTextBox.Type.PositiveNumber
+        Me.txtGrpTo.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtGrpTo.MaxLength = 6
         Me.txtGrpTo.MoveWithEnter = True
         Me.txtGrpTo.Name = "txtGrpTo"
@@ -191,7 +191,7 @@ Partial Class misKalaFOC
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateTo.Location = New System.Drawing.Point(6, 47)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -225,7 +225,7 @@ Partial Class misKalaFOC
         Me.txtGrpFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtGrpFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtGrpFrom.Location = New System.Drawing.Point(525, 18)
-        Me.txtGrpFrom.MaskType = Component_Library.MaskTextBox.Type.PositiveNumber
+        Me.txtGrpFrom.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtGrpFrom.MaxLength = 6
         Me.txtGrpFrom.MoveWithEnter = True
         Me.txtGrpFrom.Name = "txtGrpFrom"

@@ -105,7 +105,7 @@ Partial Class misKalaTsh
         '
         Me.cmbKala.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbKala.Location = New System.Drawing.Point(191, 16)
-        Me.cmbKala.MaskType = Component_Library.MaskTextBox.Type.General
+        Me.cmbKala.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbKala.MaxLength = 32767
         Me.cmbKala.MoveWithEnter = False
         Me.cmbKala.Name = "cmbKala"
@@ -119,7 +119,7 @@ Partial Class misKalaTsh
         Me.cmbAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbAnbar.Location = New System.Drawing.Point(517, 17)
-        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbAnbar.MaxLength = 6
         Me.cmbAnbar.MoveWithEnter = True
         Me.cmbAnbar.Name = "cmbAnbar"
@@ -181,7 +181,7 @@ Partial Class misKalaTsh
         Me.cmbTsh.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbTsh.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbTsh.Location = New System.Drawing.Point(517, 46)
-        Me.cmbTsh.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.cmbTsh.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.cmbTsh.MaxLength = 6
         Me.cmbTsh.MoveWithEnter = True
         Me.cmbTsh.Name = "cmbTsh"
@@ -392,7 +392,7 @@ Partial Class misKalaTsh
         Me.btnOK.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
         Me.btnOK.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnOK.Location = New System.Drawing.Point(465, 333)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.General
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Silver

@@ -72,7 +72,7 @@ Partial Class misManageCheck
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Size", My.MySettings.Default, "tSize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Font", My.MySettings.Default, "tFont", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Engraved
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Carved
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FloralWhite
         Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.BackwardDiagonal
@@ -223,7 +223,7 @@ Partial Class misManageCheck
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.xpComboStyle
         Me.txtDateFrom.Location = New System.Drawing.Point(128, 21)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date_Shamsi
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -235,7 +235,7 @@ Partial Class misManageCheck
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.xpComboStyle
         Me.txtDateTo.Location = New System.Drawing.Point(7, 21)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date_Shamsi
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

@@ -118,7 +118,7 @@ Partial Class misMojodiKala
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateTo.Location = New System.Drawing.Point(8, 21)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Tarikh
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -152,7 +152,7 @@ Partial Class misMojodiKala
         Me.cmbKala.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbKala.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.cmbKala.Location = New System.Drawing.Point(546, 21)
-        Me.cmbKala.MaskType = Component_Library.MaskTextBox.Type.tarakom
+        Me.cmbKala.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.cmbKala.MaxLength = 6
         Me.cmbKala.MoveWithEnter = True
         Me.cmbKala.Name = "cmbKala"
@@ -356,7 +356,7 @@ Partial Class misMojodiKala
         Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Shadow_Dark
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.TopBottom
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -385,7 +385,7 @@ Partial Class misMojodiKala
         Me.btnOK.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
         Me.btnOK.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnOK.Location = New System.Drawing.Point(489, 392)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.btnOK
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Silver

@@ -1,4 +1,4 @@
-Imports midevio
+Imports الماس
 
 Partial Class misMojodiKala
 

@@ -136,7 +136,7 @@ Partial Class misReminder
         Me.lblToday.Effect = Component_Library.CustomLabel.Effect3D.Metal
         Me.lblToday.Font = My.MySettings.Default.tFont2
         Me.lblToday.ForeColor = System.Drawing.Color.White
-        Me.lblToday.LinearGradient = Component_Library.CustomLabel.LinearGradients.Lighttobottom
+        Me.lblToday.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblToday.Location = New System.Drawing.Point(0, 0)
         Me.lblToday.Name = "lblToday"
         Me.lblToday.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -174,7 +174,7 @@ Partial Class misReminder
         Me.CustomLabel5.Effect = Component_Library.CustomLabel.Effect3D.Metal
         Me.CustomLabel5.Font = My.MySettings.Default.tFont2
         Me.CustomLabel5.ForeColor = System.Drawing.Color.White
-        Me.CustomLabel5.LinearGradient = Component_Library.CustomLabel.LinearGradients.Lighttobottom
+        Me.CustomLabel5.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.CustomLabel5.Location = New System.Drawing.Point(0, 0)
         Me.CustomLabel5.Name = "CustomLabel5"
         Me.CustomLabel5.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -230,7 +230,7 @@ Partial Class misReminder
         Me.lblTankU.Effect = Component_Library.CustomLabel.Effect3D.Metal
         Me.lblTankU.Font = My.MySettings.Default.tFont2
         Me.lblTankU.ForeColor = System.Drawing.Color.White
-        Me.lblTankU.LinearGradient = Component_Library.CustomLabel.LinearGradients.Lighttobottom
+        Me.lblTankU.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblTankU.Location = New System.Drawing.Point(0, 0)
         Me.lblTankU.Name = "lblTankU"
         Me.lblTankU.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -442,7 +442,7 @@ Partial Class misReminder
         Me.CustomLabel4.Effect = Component_Library.CustomLabel.Effect3D.Metal
         Me.CustomLabel4.Font = My.MySettings.Default.tFont2
         Me.CustomLabel4.ForeColor = System.Drawing.Color.White
-        Me.CustomLabel4.LinearGradient = Component_Library.CustomLabel.LinearGradients.Lighttobottom
+        Me.CustomLabel4.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.CustomLabel4.Location = New System.Drawing.Point(0, 0)
         Me.CustomLabel4.Name = "CustomLabel4"
         Me.CustomLabel4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -460,7 +460,7 @@ Partial Class misReminder
         Me.CustomLabel3.Effect = Component_Library.CustomLabel.Effect3D.Metal
         Me.CustomLabel3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.CustomLabel3.ForeColor = System.Drawing.Color.White
-        Me.CustomLabel3.LinearGradient = Component_Library.CustomLabel.LinearGradients.Lighttobottom
+        Me.CustomLabel3.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.CustomLabel3.Location = New System.Drawing.Point(0, 0)
         Me.CustomLabel3.Name = "CustomLabel3"
         Me.CustomLabel3.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -606,7 +606,7 @@ Partial Class misReminder
         Me.lblReminder.Effect = Component_Library.CustomLabel.Effect3D.Metal
         Me.lblReminder.Font = My.MySettings.Default.tFont2
         Me.lblReminder.ForeColor = System.Drawing.Color.White
-        Me.lblReminder.LinearGradient = Component_Library.CustomLabel.LinearGradients.Lighttobottom
+        Me.lblReminder.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblReminder.Location = New System.Drawing.Point(0, 0)
         Me.lblReminder.Name = "lblReminder"
         Me.lblReminder.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -752,7 +752,7 @@ Partial Class misReminder
         Me.CustomLabel1.Effect = Component_Library.CustomLabel.Effect3D.Metal
         Me.CustomLabel1.Font = My.MySettings.Default.tFont2
         Me.CustomLabel1.ForeColor = System.Drawing.Color.White
-        Me.CustomLabel1.LinearGradient = Component_Library.CustomLabel.LinearGradients.Lighttobottom
+        Me.CustomLabel1.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.CustomLabel1.Location = New System.Drawing.Point(0, 0)
         Me.CustomLabel1.Name = "CustomLabel1"
         Me.CustomLabel1.RightToLeft = System.Windows.Forms.RightToLeft.Yes

@@ -274,7 +274,7 @@ Public Class misReminder
             End If
 
         Catch ex As Exception
-            Class_Library.MessageBox.ShowMessage(ex.Message & "    0    ", Class_Library.MessageBox.MessageDlgType.Informat)
+            Class_Library.MessageBox.ShowMessage(ex.Message & "    0    ", Class_Library.MessageBox.MessageDlgType.Information)
         End Try
     End Sub
 

@@ -145,7 +145,7 @@ Partial Class misRptSodZianOnTime
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.One
         Me.txtDateTo.Location = New System.Drawing.Point(85, 29)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Tarikhcpl
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

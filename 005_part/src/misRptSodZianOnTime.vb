@@ -9,7 +9,7 @@ Public Class misRptSodZianOnTime
         ' OpenReport sets it back to Nothing on both its success and error paths.
         If Not indxRpt Is Nothing Then Exit Sub
         If Not sysAccess.U_List Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.StopMessage)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
 

@@ -74,7 +74,7 @@ Partial Class rptfrmAccCheckHsb
         Me.btnOK.BackColor = System.Drawing.Color.MistyRose
         Me.btnOK.ForeColor = System.Drawing.Color.MediumVioletRed
         Me.btnOK.Location = New System.Drawing.Point(248, 285)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.GoReport
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Report
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Ghotoli
@@ -103,7 +103,7 @@ Partial Class rptfrmAccCheckHsb
         Me.txtAcc2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAcc2.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtAcc2.Location = New System.Drawing.Point(179, 52)
-        Me.txtAcc2.MaskType = Component_Library.MaskTextBox.Type.NormalText
+        Me.txtAcc2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAcc2.MaxLength = 8
         Me.txtAcc2.MoveWithEnter = False
         Me.txtAcc2.Name = "txtAcc2"
@@ -160,7 +160,7 @@ Partial Class rptfrmAccCheckHsb
         Me.txtAcc1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAcc1.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtAcc1.Location = New System.Drawing.Point(179, 18)
-        Me.txtAcc1.MaskType = Component_Library.MaskTextBox.Type.NormalText
+        Me.txtAcc1.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAcc1.MaxLength = 8
         Me.txtAcc1.MoveWithEnter = True
         Me.txtAcc1.Name = "txtAcc1"
@@ -187,7 +187,7 @@ Partial Class rptfrmAccCheckHsb
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtDateFrom.Location = New System.Drawing.Point(137, 17)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 32767
         Me.txtDateFrom.MoveWithEnter = True
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -200,7 +200,7 @@ Partial Class rptfrmAccCheckHsb
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtDateTo.Location = New System.Drawing.Point(18, 17)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 32767
         Me.txtDateTo.MoveWithEnter = True
         Me.txtDateTo.Name = "txtDateTo"

@@ -1,7 +1,7 @@
 Imports Class_Library
 Imports Fentedor_COI
 Imports Fentedor_CLL
-Imports midevio
+Imports الماس
 Imports System.Data.SqlClient
 Imports CrystalDecisions.CrystalReports.Engine
 
@@ -530,7 +530,7 @@ Partial Public Class barInputOutput
 
         If IsClosedYear() Then Exit Sub
 
-        If MessageBox.ShowMessage(clsMessages.Question_DelPayment(txtNo.Text), MessageBox.MessageDlgType.YesNo) = Windows.Forms.DialogResult.OK Then
+        If MessageBox.ShowMessage(clsMessages.Question_DelPayment(txtNo.Text), MessageBox.MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
 
 
             ' The delete command runs inside a transaction on DBYear and is committed only after

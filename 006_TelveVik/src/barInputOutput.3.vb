@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Imports midevio
+Imports الماس
 
 Partial Public Class barInputOutput
     Inherits clsForm

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Imports Class_Library
 Imports Class_Library.Functions
 Imports Class_Library.Graphic
-Imports midevio
+Imports الماس
 
 Partial Public Class barInputOutput
     Inherits clsForm
@@ -282,9 +282,9 @@ Partial Public Class barInputOutput
             End If
             'Message
             If status = Type.New Then
-                MessageBox.ShowMessage(".بارنامه با شماره " & Me.txtNo.Text & " ثبت شد", MessageBox.MessageDlgType.Success)
+                MessageBox.ShowMessage(".بارنامه با شماره " & Me.txtNo.Text & " ثبت شد", MessageBox.MessageDlgType.Information)
             Else
-                MessageBox.ShowMessage(".تغییرات بارنامه" & " " + "" + txtNo.Tag + " " & "ثبت شد", MessageBox.MessageDlgType.Success)
+                MessageBox.ShowMessage(".تغییرات بارنامه" & " " + "" + txtNo.Tag + " " & "ثبت شد", MessageBox.MessageDlgType.Information)
             End If
             ' After a successful save the form returns to show mode.
             status = Type.Show

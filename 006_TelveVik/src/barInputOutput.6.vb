@@ -41,7 +41,7 @@ Partial Public Class barInputOutput
         ' A new row takes the load's Vahed and the first ten characters of today. Column 0 is a
         ' 1-based row number, so the focus index is that number less one.
         er2("Vahed") = dtInput.Rows(0).Item("Vahed")
-        er2("DateF") = midevio.clsGeneralModule.sysInfo.today.Substring(0, 10)
+        er2("DateF") = الماس.clsGeneralModule.sysInfo.today.Substring(0, 10)
         er2(0) = dtOutput.Rows.Count + 1
         dtOutput.Rows.Add(er2)
         grdOutput.Focus() : grdOutput.FocusCell(er2(0) - 1, 1)

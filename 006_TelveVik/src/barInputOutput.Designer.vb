@@ -704,7 +704,7 @@ Partial Class barInputOutput
         Me.txtVznZrf.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtVznZrf.FlatComboStyle = Component_Library.MaskTextBox.styles.flat
         Me.txtVznZrf.Location = New System.Drawing.Point(12, 126)
-        Me.txtVznZrf.MaskType = Component_Library.MaskTextBox.Type.Float
+        Me.txtVznZrf.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtVznZrf.MaxFixLength = 0
         Me.txtVznZrf.MaxFloatLength = 0
         Me.txtVznZrf.MaxLength = 50
@@ -775,7 +775,7 @@ Partial Class barInputOutput
         Me.txtShrh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShrh.FlatComboStyle = Component_Library.MaskTextBox.styles.flat
         Me.txtShrh.Location = New System.Drawing.Point(284, 260)
-        Me.txtShrh.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtShrh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtShrh.MaxFixLength = 0
         Me.txtShrh.MaxFloatLength = 0
         Me.txtShrh.MaxLength = 100
@@ -803,7 +803,7 @@ Partial Class barInputOutput
         Me.txtDateB.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateB.FlatComboStyle = Component_Library.PopupComboBox.styles.flat
         Me.txtDateB.Location = New System.Drawing.Point(277, 126)
-        Me.txtDateB.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDateB.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateB.MaxLength = 32767
         Me.txtDateB.MoveWithEnter = True
         Me.txtDateB.Name = "txtDateB"
@@ -830,7 +830,7 @@ Partial Class barInputOutput
         Me.txtNameN.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNameN.FlatComboStyle = Component_Library.MaskTextBox.styles.flat
         Me.txtNameN.Location = New System.Drawing.Point(201, 95)
-        Me.txtNameN.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtNameN.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtNameN.MaxFixLength = 0
         Me.txtNameN.MaxFloatLength = 0
         Me.txtNameN.MaxLength = 50
@@ -859,7 +859,7 @@ Partial Class barInputOutput
         Me.txtBarnameh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtBarnameh.FlatComboStyle = Component_Library.MaskTextBox.styles.flat
         Me.txtBarnameh.Location = New System.Drawing.Point(494, 126)
-        Me.txtBarnameh.MaskType = Component_Library.MaskTextBox.Type.Num
+        Me.txtBarnameh.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtBarnameh.MaxFixLength = 0
         Me.txtBarnameh.MaxFloatLength = 0
         Me.txtBarnameh.MaxLength = 30
@@ -888,7 +888,7 @@ Partial Class barInputOutput
         Me.txtMashin.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMashin.FlatComboStyle = Component_Library.MaskTextBox.styles.flat
         Me.txtMashin.Location = New System.Drawing.Point(494, 95)
-        Me.txtMashin.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtMashin.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMashin.MaxFixLength = 0
         Me.txtMashin.MaxFloatLength = 0
         Me.txtMashin.MaxLength = 20
@@ -927,7 +927,7 @@ Partial Class barInputOutput
         Me.txtAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.flat
         Me.txtAnbar.Location = New System.Drawing.Point(578, 29)
-        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Num
+        Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAnbar.MaxLength = 2
         Me.txtAnbar.MoveWithEnter = False
         Me.txtAnbar.Name = "txtAnbar"
@@ -963,7 +963,7 @@ Partial Class barInputOutput
         Me.txtPrsn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtPrsn.FlatComboStyle = Component_Library.PopupComboBox.styles.flat
         Me.txtPrsn.Location = New System.Drawing.Point(578, 62)
-        Me.txtPrsn.MaskType = Component_Library.MaskTextBox.Type.Num
+        Me.txtPrsn.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtPrsn.MaxLength = 6
         Me.txtPrsn.MoveWithEnter = False
         Me.txtPrsn.Name = "txtPrsn"
@@ -1145,7 +1145,7 @@ Partial Class barInputOutput
         Me.txtShrh2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShrh2.FlatComboStyle = Component_Library.MaskTextBox.styles.flat
         Me.txtShrh2.Location = New System.Drawing.Point(221, 149)
-        Me.txtShrh2.MaskType = Component_Library.MaskTextBox.Type.Text
+        Me.txtShrh2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtShrh2.MaxFixLength = 0
         Me.txtShrh2.MaxFloatLength = 0
         Me.txtShrh2.MaxLength = 80
@@ -1163,7 +1163,7 @@ Partial Class barInputOutput
         Me.btnRowDel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnRowDel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnRowDel.Location = New System.Drawing.Point(545, 257)
-        Me.btnRowDel.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnRowDel.MaskType = Component_Library.MaskButton.Type.None
         Me.btnRowDel.Name = "btnRowDel"
         Me.btnRowDel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnRowDel.SchemeColor = Component_Library.MaskButton.Scheme.GreenWhite
@@ -1179,7 +1179,7 @@ Partial Class barInputOutput
         Me.btnRowNew.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnRowNew.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnRowNew.Location = New System.Drawing.Point(659, 257)
-        Me.btnRowNew.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnRowNew.MaskType = Component_Library.MaskButton.Type.None
         Me.btnRowNew.Name = "btnRowNew"
         Me.btnRowNew.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnRowNew.SchemeColor = Component_Library.MaskButton.Scheme.GreenWhite
@@ -1556,7 +1556,7 @@ Partial Class barInputOutput
         Me.btnSave.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSave.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnSave.Location = New System.Drawing.Point(674, 529)
-        Me.btnSave.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnSave.MaskType = Component_Library.MaskButton.Type.None
         Me.btnSave.Name = "btnSave"
         Me.btnSave.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnSave.SchemeColor = Component_Library.MaskButton.Scheme.GreenWhite
@@ -1573,7 +1573,7 @@ Partial Class barInputOutput
         Me.btnNew.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnNew.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnNew.Location = New System.Drawing.Point(452, 529)
-        Me.btnNew.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnNew.MaskType = Component_Library.MaskButton.Type.None
         Me.btnNew.Name = "btnNew"
         Me.btnNew.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnNew.SchemeColor = Component_Library.MaskButton.Scheme.GreenWhite
@@ -1590,7 +1590,7 @@ Partial Class barInputOutput
         Me.btnSanad.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSanad.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnSanad.Location = New System.Drawing.Point(12, 529)
-        Me.btnSanad.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnSanad.MaskType = Component_Library.MaskButton.Type.None
         Me.btnSanad.Name = "btnSanad"
         Me.btnSanad.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnSanad.SchemeColor = Component_Library.MaskButton.Scheme.GreenWhite
@@ -1607,7 +1607,7 @@ Partial Class barInputOutput
         Me.btnDelete.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnDelete.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnDelete.Location = New System.Drawing.Point(564, 529)
-        Me.btnDelete.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnDelete.MaskType = Component_Library.MaskButton.Type.None
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnDelete.SchemeColor = Component_Library.MaskButton.Scheme.GreenWhite
@@ -1624,7 +1624,7 @@ Partial Class barInputOutput
         Me.btnEdit.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnEdit.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnEdit.Location = New System.Drawing.Point(674, 529)
-        Me.btnEdit.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnEdit.MaskType = Component_Library.MaskButton.Type.None
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnEdit.SchemeColor = Component_Library.MaskButton.Scheme.GreenWhite
@@ -1639,7 +1639,7 @@ Partial Class barInputOutput
         Me.btnNext.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnNext.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.btnNext.Location = New System.Drawing.Point(559, 16)
-        Me.btnNext.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnNext.MaskType = Component_Library.MaskButton.Type.None
         Me.btnNext.Name = "btnNext"
         Me.btnNext.SchemeColor = Component_Library.MaskButton.Scheme.GreenWhite
         Me.btnNext.Size = New System.Drawing.Size(30, 22)
@@ -1651,7 +1651,7 @@ Partial Class barInputOutput
         Me.btnPreview.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnPreview.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.btnPreview.Location = New System.Drawing.Point(661, 16)
-        Me.btnPreview.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnPreview.MaskType = Component_Library.MaskButton.Type.None
         Me.btnPreview.Name = "btnPreview"
         Me.btnPreview.SchemeColor = Component_Library.MaskButton.Scheme.GreenWhite
         Me.btnPreview.Size = New System.Drawing.Size(30, 22)
@@ -1663,7 +1663,7 @@ Partial Class barInputOutput
         Me.txtDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.flat
         Me.txtDate.Location = New System.Drawing.Point(392, 16)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 32767
         Me.txtDate.MoveWithEnter = False
         Me.txtDate.Name = "txtDate"
@@ -1690,7 +1690,7 @@ Partial Class barInputOutput
         Me.txtNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNo.FlatComboStyle = Component_Library.MaskTextBox.styles.flat
         Me.txtNo.Location = New System.Drawing.Point(592, 17)
-        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.Num
+        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtNo.MaxFixLength = 0
         Me.txtNo.MaxFloatLength = 0
         Me.txtNo.MaxLength = 6
@@ -1749,7 +1749,7 @@ Partial Class barInputOutput
         Me.btnSanadSafi.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSanadSafi.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnSanadSafi.Location = New System.Drawing.Point(12, 529)
-        Me.btnSanadSafi.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnSanadSafi.MaskType = Component_Library.MaskButton.Type.None
         Me.btnSanadSafi.Name = "btnSanadSafi"
         Me.btnSanadSafi.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnSanadSafi.SchemeColor = Component_Library.MaskButton.Scheme.GreenWhite

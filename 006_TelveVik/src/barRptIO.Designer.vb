@@ -104,7 +104,7 @@ Partial Class barRptIO
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.txtDateTo.Location = New System.Drawing.Point(40, 27)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.DateShamsi
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"
@@ -116,7 +116,7 @@ Partial Class barRptIO
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.txtDateFrom.Location = New System.Drawing.Point(173, 27)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.DateShamsi
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -165,7 +165,7 @@ Partial Class barRptIO
         Me.txtCodeKTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCodeKTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.txtCodeKTo.Location = New System.Drawing.Point(195, 59)
-        Me.txtCodeKTo.MaskType = Component_Library.MaskTextBox.Type.IntegerNo
+        Me.txtCodeKTo.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeKTo.MaxLength = 6
         Me.txtCodeKTo.MoveWithEnter = False
         Me.txtCodeKTo.Name = "txtCodeKTo"
@@ -200,7 +200,7 @@ Partial Class barRptIO
         Me.txtCodeKFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCodeKFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.txtCodeKFrom.Location = New System.Drawing.Point(195, 27)
-        Me.txtCodeKFrom.MaskType = Component_Library.MaskTextBox.Type.IntegerNo
+        Me.txtCodeKFrom.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeKFrom.MaxLength = 6
         Me.txtCodeKFrom.MoveWithEnter = False
         Me.txtCodeKFrom.Name = "txtCodeKFrom"
@@ -251,7 +251,7 @@ Partial Class barRptIO
         Me.txtCodeMTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCodeMTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.txtCodeMTo.Location = New System.Drawing.Point(195, 59)
-        Me.txtCodeMTo.MaskType = Component_Library.MaskTextBox.Type.IntegerNo
+        Me.txtCodeMTo.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeMTo.MaxLength = 6
         Me.txtCodeMTo.MoveWithEnter = False
         Me.txtCodeMTo.Name = "txtCodeMTo"
@@ -286,7 +286,7 @@ Partial Class barRptIO
         Me.txtCodeMFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCodeMFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Style2
         Me.txtCodeMFrom.Location = New System.Drawing.Point(195, 27)
-        Me.txtCodeMFrom.MaskType = Component_Library.MaskTextBox.Type.IntegerNo
+        Me.txtCodeMFrom.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCodeMFrom.MaxLength = 6
         Me.txtCodeMFrom.MoveWithEnter = False
         Me.txtCodeMFrom.Name = "txtCodeMFrom"
@@ -336,7 +336,7 @@ Partial Class barRptIO
         Me.txtBarnameh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtBarnameh.FlatComboStyle = Component_Library.MaskTextBox.styles.Style2
         Me.txtBarnameh.Location = New System.Drawing.Point(9, 24)
-        Me.txtBarnameh.MaskType = Component_Library.MaskTextBox.Type.Txt
+        Me.txtBarnameh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtBarnameh.MaxFixLength = 0
         Me.txtBarnameh.MaxFloatLength = 0
         Me.txtBarnameh.MaxLength = 30
@@ -353,7 +353,7 @@ Partial Class barRptIO
         Me.txtMashin.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMashin.FlatComboStyle = Component_Library.MaskTextBox.styles.Style2
         Me.txtMashin.Location = New System.Drawing.Point(9, 53)
-        Me.txtMashin.MaskType = Component_Library.MaskTextBox.Type.Txt
+        Me.txtMashin.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMashin.MaxFixLength = 0
         Me.txtMashin.MaxFloatLength = 0
         Me.txtMashin.MaxLength = 20

@@ -1,5 +1,5 @@
 Option Explicit On
-Imports midevio
+Imports الماس
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 
@@ -29,29 +29,29 @@ Public Class barRptIO
 #Region "Form(s) Objects"
 
     ' ## Popup Forms
-    Private WithEvents PopupKFrom As midevio.dlgStrMenuKala
-    Private WithEvents PopupKTo As midevio.dlgStrMenuKala
-    Private WithEvents PopupMFrom As midevio.dlgAccMenuCode
-    Private WithEvents PopupMTo As midevio.dlgAccMenuCode
+    Private WithEvents PopupKFrom As الماس.dlgStrMenuKala
+    Private WithEvents PopupKTo As الماس.dlgStrMenuKala
+    Private WithEvents PopupMFrom As الماس.dlgAccMenuCode
+    Private WithEvents PopupMTo As الماس.dlgAccMenuCode
 
     ' ## Popup-Forms Events Handler
 
     Private Sub txtCodeKFrom_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodeKFrom.DropDown
         ' Each drop-down creates a new popup. Its Closed handler copies the choice back and then
         ' disposes it.
-        PopupKFrom = New midevio.dlgStrMenuKala(midevio.dlgStrMenuKala.BankName.none, "", 0, sender)
+        PopupKFrom = New الماس.dlgStrMenuKala(الماس.dlgStrMenuKala.BankName.none, "", 0, sender)
     End Sub
 
     Private Sub txtCodeKTo_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodeKTo.DropDown
-        PopupKTo = New midevio.dlgStrMenuKala(midevio.dlgStrMenuKala.BankName.none, "", 0, sender)
+        PopupKTo = New الماس.dlgStrMenuKala(الماس.dlgStrMenuKala.BankName.none, "", 0, sender)
     End Sub
 
     Private Sub txtCodeMFrom_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodeMFrom.DropDown
-        PopupMFrom = New midevio.dlgAccMenuCode(midevio.dlgAccMenuCode.BankName.all_acc_det_sel, "", 0, sender)
+        PopupMFrom = New الماس.dlgAccMenuCode(الماس.dlgAccMenuCode.BankName.all_acc_det_sel, "", 0, sender)
     End Sub
 
     Private Sub txtCodeMTo_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodeMTo.DropDown
-        PopupMTo = New midevio.dlgAccMenuCode(midevio.dlgAccMenuCode.BankName.all_acc_det_sel, "", 0, sender)
+        PopupMTo = New الماس.dlgAccMenuCode(الماس.dlgAccMenuCode.BankName.all_acc_det_sel, "", 0, sender)
     End Sub
 
     Private Sub PopupKFrom_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupKFrom.Closed
@@ -254,7 +254,7 @@ Public Class barRptIO
             daR.Fill(ds)
             ' No rows: show a message, clear the busy state and stop without opening a viewer.
             If ds.Tables(0).Rows.Count = 0 Then
-                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Info)
+                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
                 frmMain.EndLoadReport(indxRpt)
                 newThread = Nothing
                 indxRpt = Nothing

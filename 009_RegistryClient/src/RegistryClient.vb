@@ -164,7 +164,7 @@ Public Class RegistryClient
             R = CheckForRegistry1()
             If R <> RegStatus.None Then
                 Return R
-            ElseIf Class_Library.MessageBox.ShowMessage("برای استفاده از برنامه باید آن را ثبت ( رجیستر )" & " نمایید. آیا مایل به ثبت ( رجیستر )" & " برنامه هستید؟", Class_Library.MessageBox.MessageDlgType.YesNo) = DialogResult.Cancel Then
+            ElseIf Class_Library.MessageBox.ShowMessage("برای استفاده از برنامه باید آن را ثبت ( رجیستر )" & " نمایید. آیا مایل به ثبت ( رجیستر )" & " برنامه هستید؟", Class_Library.MessageBox.MessageDlgType.Question) = DialogResult.Cancel Then
                 Return RegStatus.None
             Else
                 ShowDialog()

@@ -122,7 +122,7 @@ Partial Class sysChoseYear
         Me.txtDateF.FlatComboStyle = Component_Library.MaskTextBox.styles.style1
         Me.txtDateF.Font = New System.Drawing.Font("B Mitra", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txtDateF.Location = New System.Drawing.Point(249, 139)
-        Me.txtDateF.MaskType = Component_Library.MaskTextBox.Type.Numerals
+        Me.txtDateF.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtDateF.MaxFixLength = 0
         Me.txtDateF.MaxFloatLength = 0
         Me.txtDateF.MaxValue = Nothing
@@ -140,7 +140,7 @@ Partial Class sysChoseYear
         Me.txtDateE.FlatComboStyle = Component_Library.MaskTextBox.styles.style1
         Me.txtDateE.Font = New System.Drawing.Font("B Mitra", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txtDateE.Location = New System.Drawing.Point(11, 139)
-        Me.txtDateE.MaskType = Component_Library.MaskTextBox.Type.Numerals
+        Me.txtDateE.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtDateE.MaxFixLength = 0
         Me.txtDateE.MaxFloatLength = 0
         Me.txtDateE.MaxValue = Nothing
@@ -191,7 +191,7 @@ Partial Class sysChoseYear
         Me.btnCreate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnCreate.ForeColor = System.Drawing.Color.Navy
         Me.btnCreate.Location = New System.Drawing.Point(119, 185)
-        Me.btnCreate.MaskType = Component_Library.MaskButton.Type.Button
+        Me.btnCreate.MaskType = Component_Library.MaskButton.Type.None
         Me.btnCreate.Name = "btnCreate"
         Me.btnCreate.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCreate.SchemeColor = Component_Library.MaskButton.Scheme.Custom1
@@ -207,7 +207,7 @@ Partial Class sysChoseYear
         Me.btnDelete.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnDelete.ForeColor = System.Drawing.Color.Navy
         Me.btnDelete.Location = New System.Drawing.Point(10, 185)
-        Me.btnDelete.MaskType = Component_Library.MaskButton.Type.Button
+        Me.btnDelete.MaskType = Component_Library.MaskButton.Type.None
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnDelete.SchemeColor = Component_Library.MaskButton.Scheme.Custom1

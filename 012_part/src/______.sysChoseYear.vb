@@ -195,13 +195,13 @@ Public Class sysChoseYear
                 If clsGeneralModule.AttachDB(sysLogin.DBName) Then
                     Return True
                 Else
-                    Class_Library.MessageBox.ShowMessage(".امکان دسترسی به اطلاعات سال مالی انتخاب شده، وجود ندارد", Class_Library.MessageBox.MessageDlgType.mtWarning)
+                    Class_Library.MessageBox.ShowMessage(".امکان دسترسی به اطلاعات سال مالی انتخاب شده، وجود ندارد", Class_Library.MessageBox.MessageDlgType.Warning)
                 End If
             Else
-                Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.mtWarning)
+                Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Warning)
             End If
         Catch ex As Exception
-            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.mtWarning)
+            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Warning)
         End Try
         Return False
     End Function
@@ -209,17 +209,17 @@ Public Class sysChoseYear
     Private Function IsCompleteInformation() As Boolean
 
         If cmbDaftar.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(".نام دفتر را وارد نمایید", Class_Library.MessageBox.MessageDlgType.mtWarning)
+            Class_Library.MessageBox.ShowMessage(".نام دفتر را وارد نمایید", Class_Library.MessageBox.MessageDlgType.Warning)
             cmbDaftar.Focus()
             Exit Function
         End If
         If cmbYear.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(".سال مالی را وارد نمایید", Class_Library.MessageBox.MessageDlgType.mtWarning)
+            Class_Library.MessageBox.ShowMessage(".سال مالی را وارد نمایید", Class_Library.MessageBox.MessageDlgType.Warning)
             cmbYear.Focus()
             Exit Function
         End If
         If cmbMarkz.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(".نام مرکز را وارد نمایید", Class_Library.MessageBox.MessageDlgType.mtWarning)
+            Class_Library.MessageBox.ShowMessage(".نام مرکز را وارد نمایید", Class_Library.MessageBox.MessageDlgType.Warning)
             cmbMarkz.Focus()
             Exit Function
         End If
@@ -230,7 +230,7 @@ Public Class sysChoseYear
         Dim dlg As dlgSysChoseYear
 
         If Not sysAccess.U_Add_DB Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه ایجاد سال مالی را ندارید", Class_Library.MessageBox.MessageDlgType.mtWarning)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه ایجاد سال مالی را ندارید", Class_Library.MessageBox.MessageDlgType.Warning)
             Exit Sub
         End If
         If Not sysLogin.IsAdministrator Then
@@ -238,7 +238,7 @@ Public Class sysChoseYear
             cmd.Parameters.AddWithValue("@UserID", sysLogin.UserID)
             Dim dr As SqlDataReader = cmd.ExecuteReader
             If Not dr.Read Then
-                Class_Library.MessageBox.ShowMessage(clsMessages.NotAllow_COMPANY(cmbCompany.Text), Class_Library.MessageBox.MessageDlgType.mtWarning)
+                Class_Library.MessageBox.ShowMessage(clsMessages.NotAllow_COMPANY(cmbCompany.Text), Class_Library.MessageBox.MessageDlgType.Warning)
                 dr.Close()
                 Exit Sub
             End If
@@ -257,7 +257,7 @@ Public Class sysChoseYear
         If cmbYear.Items.Count = 0 Then Exit Sub
 
         If Not sysAccess.U_Del_DB Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف سال مالی را ندارید", Class_Library.MessageBox.MessageDlgType.mtWarning)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف سال مالی را ندارید", Class_Library.MessageBox.MessageDlgType.Warning)
             Exit Sub
         End If
         Dim sDBName As String
@@ -266,14 +266,14 @@ Public Class sysChoseYear
             cmd.Parameters.AddWithValue("@UserID", sysLogin.UserID)
             Dim dr As SqlDataReader = cmd.ExecuteReader
             If Not dr.Read Then
-                Class_Library.MessageBox.ShowMessage(clsMessages.NotAllow_COMPANY(cmbCompany.Text), Class_Library.MessageBox.MessageDlgType.mtWarning)
+                Class_Library.MessageBox.ShowMessage(clsMessages.NotAllow_COMPANY(cmbCompany.Text), Class_Library.MessageBox.MessageDlgType.Warning)
                 dr.Close()
                 Exit Sub
             End If
             dr.Close()
         End If
         sDBName = "FentedorACC" & cmbYear.Text & cmbDaftar.IteamTag
-        If Class_Library.MessageBox.ShowMessage(clsMessages.Question_DelDB(cmbYear.Text), Class_Library.MessageBox.MessageDlgType.mtConfirmation) = DialogResult.OK Then
+        If Class_Library.MessageBox.ShowMessage(clsMessages.Question_DelDB(cmbYear.Text), Class_Library.MessageBox.MessageDlgType.Question) = DialogResult.OK Then
             Me.Cursor = Cursors.WaitCursor
             Application.DoEvents()
             Dim cmdDrop As New SqlCommand("EXEC sys_DropDB @DBName", DBBase)
@@ -282,7 +282,7 @@ Public Class sysChoseYear
                 cmdDrop.ExecuteNonQuery()
                 cmdDrop.CommandText = "Delete From SysYear Where Y_DBName = @DBName"
                 cmdDrop.ExecuteNonQuery()
-                Class_Library.MessageBox.ShowMessage(clsMessages.Information_DelDB(cmbYear.Text), Class_Library.MessageBox.MessageDlgType.mtInformation)
+                Class_Library.MessageBox.ShowMessage(clsMessages.Information_DelDB(cmbYear.Text), Class_Library.MessageBox.MessageDlgType.Information)
                 accChoseYear_Load(Nothing, Nothing)
             Catch ex As SqlException
                 Dim cmdDel As SqlCommand
@@ -296,11 +296,11 @@ Public Class sysChoseYear
                         Catch
                         End Try
                     Case 3702
-                        Class_Library.MessageBox.ShowMessage(clsMessages.InUse_DB(cmbYear.Text), Class_Library.MessageBox.MessageDlgType.mtWarning)
+                        Class_Library.MessageBox.ShowMessage(clsMessages.InUse_DB(cmbYear.Text), Class_Library.MessageBox.MessageDlgType.Warning)
                     Case 50000
-                        Class_Library.MessageBox.ShowMessage(clsMessages.EXIST_DATA_DB(cmbYear.Text), Class_Library.MessageBox.MessageDlgType.mtWarning)
+                        Class_Library.MessageBox.ShowMessage(clsMessages.EXIST_DATA_DB(cmbYear.Text), Class_Library.MessageBox.MessageDlgType.Warning)
                     Case Else
-                        Class_Library.MessageBox.ShowMessage(ex.Number & ex.Message, Class_Library.MessageBox.MessageDlgType.mtWarning)
+                        Class_Library.MessageBox.ShowMessage(ex.Number & ex.Message, Class_Library.MessageBox.MessageDlgType.Warning)
                 End Select
             End Try
             Me.Cursor = Cursors.Default
@@ -398,9 +398,9 @@ Public Class sysChoseYear
 
                 If (dr(0) > Int("49")) Or (rD > Int("449")) Then
                     dr.Close()
-                    Class_Library.MessageBox.ShowMessage(".مهلت استفاده از برنامه تمام شده است. جهت ادامه با نرم افزار شرکت نمونه (02100000000) تماس بگیرید", Class_Library.MessageBox.MessageDlgType.mtWarning)
+                    Class_Library.MessageBox.ShowMessage(".مهلت استفاده از برنامه تمام شده است. جهت ادامه با نرم افزار شرکت نمونه (02100000000) تماس بگیرید", Class_Library.MessageBox.MessageDlgType.Warning)
                     RG = New RegistryClient.RegistryClient(ProgramID)
-                    RG.FormStatus(RegistryClient.RegistryClient.WizardState.Register)
+                    RG.FormStatus(RegistryClient.RegistryClient.WizardState.GiveInfo)
                     RG.ShowDialog()
                     RG.Dispose()
                 Else
@@ -419,31 +419,31 @@ Public Class sysChoseYear
                 End If
             Case الماس.clsGeneralModule.RegStatus.S
                 If DBBase.DataSource = "." Or My.Computer.Name = DBBase.DataSource Then
-                    Class_Library.MessageBox.ShowMessage(".استفاده کنید ( Server ) از این کامپیوتر نمی توانید به عنوان کامپیوتر مستقل", Class_Library.MessageBox.MessageDlgType.mtWarning)
+                    Class_Library.MessageBox.ShowMessage(".استفاده کنید ( Server ) از این کامپیوتر نمی توانید به عنوان کامپیوتر مستقل", Class_Library.MessageBox.MessageDlgType.Warning)
                     Application.Exit()
                 Else
                     If ID <> 3 Then
-                        Class_Library.MessageBox.ShowMessage(".اطلاعات رجیستر نرم افزار تغییر کرده است. لطفا برای ثبت مجدد ( رجسیتر ) با شرکت نمونه (02100000000) تماسی بگیرید", Class_Library.MessageBox.MessageDlgType.mtWarning)
+                        Class_Library.MessageBox.ShowMessage(".اطلاعات رجیستر نرم افزار تغییر کرده است. لطفا برای ثبت مجدد ( رجسیتر ) با شرکت نمونه (02100000000) تماسی بگیرید", Class_Library.MessageBox.MessageDlgType.Warning)
                         Application.Exit()
                     End If
                 End If
             Case الماس.clsGeneralModule.RegStatus.C
                 If ID <> 3 Then
-                    Class_Library.MessageBox.ShowMessage(".اطلاعات رجیستر نرم افزار تغییر کرده است. لطفا برای ثبت مجدد(رجیستر) با نرم افزار شرکت نمونه (02100000000) تماسی بگیرید", Class_Library.MessageBox.MessageDlgType.mtWarning)
+                    Class_Library.MessageBox.ShowMessage(".اطلاعات رجیستر نرم افزار تغییر کرده است. لطفا برای ثبت مجدد(رجیستر) با نرم افزار شرکت نمونه (02100000000) تماسی بگیرید", Class_Library.MessageBox.MessageDlgType.Warning)
                     Application.Exit()
                 End If
             Case Else
                 If ID <> 3 Then
-                    Class_Library.MessageBox.ShowMessage(".اطلاعات رجیستر نرم افزار تغییر کرده است. لطفا برای ثبت مجدد(رجیستر) با نرم افزار شرکت نمونه (02100000000) تماسی بگیرید", Class_Library.MessageBox.MessageDlgType.mtWarning)
+                    Class_Library.MessageBox.ShowMessage(".اطلاعات رجیستر نرم افزار تغییر کرده است. لطفا برای ثبت مجدد(رجیستر) با نرم افزار شرکت نمونه (02100000000) تماسی بگیرید", Class_Library.MessageBox.MessageDlgType.Warning)
                     Application.Exit()
                 End If
         End Select
     End Sub
 
     Private Sub ShowRegisterForm(ByVal rg As RegistryClient.RegistryClient)
-        Class_Library.MessageBox.ShowMessage(".مهلت استفاده از برنامه تمام شده است. جهت ادامه با نرم افزار شرکت نمونه (02100000000) تماس بگیرید", Class_Library.MessageBox.MessageDlgType.mtWarning)
+        Class_Library.MessageBox.ShowMessage(".مهلت استفاده از برنامه تمام شده است. جهت ادامه با نرم افزار شرکت نمونه (02100000000) تماس بگیرید", Class_Library.MessageBox.MessageDlgType.Warning)
         rg = New RegistryClient.RegistryClient(ProgramID)
-        rg.FormStatus(RegistryClient.RegistryClient.WizardState.Register)
+        rg.FormStatus(RegistryClient.RegistryClient.WizardState.GiveInfo)
         rg.ShowDialog()
         rg.Dispose()
     End Sub

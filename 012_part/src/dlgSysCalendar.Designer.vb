@@ -186,7 +186,7 @@ Partial Class dlgSysCalendar
         Me.btnOK.BackColor = System.Drawing.Color.Moccasin
         Me.btnOK.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnOK.Location = New System.Drawing.Point(532, 233)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK_16
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Blue
@@ -202,7 +202,7 @@ Partial Class dlgSysCalendar
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnCancel.Location = New System.Drawing.Point(414, 233)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.OK_16
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Blue

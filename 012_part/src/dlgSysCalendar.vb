@@ -56,10 +56,10 @@ Public Class dlgSysCalendar
             ' SQL Server error 2627 is a unique key violation, meaning this type and date already
             ' exist.
             If ex.Number = 2627 Then
-                Class_Library.MessageBox.ShowMessage(".تاریخ وارد شده تکراری می باشد", Class_Library.MessageBox.MessageDlgType.OKOnly)
+                Class_Library.MessageBox.ShowMessage(".تاریخ وارد شده تکراری می باشد", Class_Library.MessageBox.MessageDlgType.OK)
                 cmbMonth.Focus()
             Else
-                Class_Library.MessageBox.ShowMessage(ex.Number & ex.Message, Class_Library.MessageBox.MessageDlgType.OKOnly)
+                Class_Library.MessageBox.ShowMessage(ex.Number & ex.Message, Class_Library.MessageBox.MessageDlgType.OK)
             End If
         End Try
     End Sub
@@ -70,13 +70,13 @@ Public Class dlgSysCalendar
     ''' </summary>
     Private Function CheckInformation() As Boolean
         If cmbMonth.SelectedIndex = -1 Then
-            Class_Library.MessageBox.ShowMessage(".ماه را انتخاب نمایید", Class_Library.MessageBox.MessageDlgType.OKOnly)
+            Class_Library.MessageBox.ShowMessage(".ماه را انتخاب نمایید", Class_Library.MessageBox.MessageDlgType.OK)
             cmbMonth.Focus()
         ElseIf cmbDay.SelectedIndex = -1 Then
-            Class_Library.MessageBox.ShowMessage(".روز را انتخاب نماييد", Class_Library.MessageBox.MessageDlgType.OKOnly)
+            Class_Library.MessageBox.ShowMessage(".روز را انتخاب نماييد", Class_Library.MessageBox.MessageDlgType.OK)
             cmbDay.Focus()
         ElseIf txtMainMsg.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(".مناسبت را وارد نماييد", Class_Library.MessageBox.MessageDlgType.OKOnly)
+            Class_Library.MessageBox.ShowMessage(".مناسبت را وارد نماييد", Class_Library.MessageBox.MessageDlgType.OK)
             txtMainMsg.Focus()
         Else
             Return True

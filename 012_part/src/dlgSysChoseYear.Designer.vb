@@ -81,7 +81,7 @@ Partial Class dlgSysChoseYear
         Me.txtDateE.FlatComboStyle = Component_Library.PopupComboBox.styles.Ocean
         Me.txtDateE.Font = New System.Drawing.Font("B Mitra", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txtDateE.Location = New System.Drawing.Point(259, 146)
-        Me.txtDateE.MaskType = Component_Library.MaskTextBox.Type.dat
+        Me.txtDateE.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateE.MaxLength = 32767
         Me.txtDateE.MoveWithEnter = False
         Me.txtDateE.Name = "txtDateE"
@@ -95,7 +95,7 @@ Partial Class dlgSysChoseYear
         Me.txtDateF.FlatComboStyle = Component_Library.PopupComboBox.styles.Ocean
         Me.txtDateF.Font = New System.Drawing.Font("B Mitra", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txtDateF.Location = New System.Drawing.Point(259, 108)
-        Me.txtDateF.MaskType = Component_Library.MaskTextBox.Type.dat
+        Me.txtDateF.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateF.MaxLength = 32767
         Me.txtDateF.MoveWithEnter = False
         Me.txtDateF.Name = "txtDateF"

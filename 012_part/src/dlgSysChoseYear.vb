@@ -10,7 +10,7 @@ Public Class dlgSysChoseYear
         ' IsCompleteInformation treats a date still equal to it as not entered.
         txtDate = txtDateE.Text
 
-        da = New SqlDataAdapter("Select * From SysCompany ", midevio.DBBase)
+        da = New SqlDataAdapter("Select * From SysCompany ", الماس.DBBase)
         dt.Clear()
         da.Fill(dt)
         For Each row As DataRow In dt.Tables(0).Rows
@@ -24,14 +24,14 @@ Public Class dlgSysChoseYear
 
         End Try
        
-        cmdInsDaftar.Connection = midevio.DBBase
-        cmdInsYear.Connection = midevio.DBBase
+        cmdInsDaftar.Connection = الماس.DBBase
+        cmdInsYear.Connection = الماس.DBBase
         ' Proposes the year after the logged-in year. With no year, it takes the first four
         ' characters of the current date.
-        If midevio.sysLogin.YearMali > 0 Then
-            txtYear.Text = 1 + midevio.sysLogin.YearMali
+        If الماس.sysLogin.YearMali > 0 Then
+            txtYear.Text = 1 + الماس.sysLogin.YearMali
         Else
-            txtYear.Text = midevio.GetDate.ToString.Substring(0, 4)
+            txtYear.Text = الماس.GetDate.ToString.Substring(0, 4)
         End If
     End Sub
 
@@ -46,7 +46,7 @@ Public Class dlgSysChoseYear
     End Sub
 
     Private Function CreateDataBase() As Boolean
-        Dim cmd As New SqlCommand("", midevio.DBBase)
+        Dim cmd As New SqlCommand("", الماس.DBBase)
         Dim DBName As String, DaftarID As Integer
         Try
             ' A non-numeric ledger tag throws here, and the function then returns False without a
@@ -80,14 +80,14 @@ Public Class dlgSysChoseYear
 
             DBName &= DaftarID.ToString
             cmd.Parameters.AddWithValue("@DBName", DBName)
-            If midevio.DBBase.State = ConnectionState.Closed Then midevio.DBBase.Open()
+            If الماس.DBBase.State = ConnectionState.Closed Then الماس.DBBase.Open()
             ' Attaching is tried first. Only if it fails is the catalog checked, and a fresh
             ' database created.
             Try
                 cmd.CommandText = "Exec sys_AttachDB @DBName" '"فراخواني سال مالي
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
-                If midevio.DBBase.State = ConnectionState.Closed Then midevio.DBBase.Open()
+                If الماس.DBBase.State = ConnectionState.Closed Then الماس.DBBase.Open()
                 cmd.CommandText = "SELECT * FROM master..sysdatabases Where name = @DBName"
                 Dim dr As SqlDataReader = cmd.ExecuteReader
                 ' A registered name whose data file still exists means the year already exists. A
@@ -113,7 +113,7 @@ Public Class dlgSysChoseYear
                 End If
 
 
-                If midevio.DBBase.State = ConnectionState.Closed Then midevio.DBBase.Open()
+                If الماس.DBBase.State = ConnectionState.Closed Then الماس.DBBase.Open()
                 If Not dr.IsClosed Then dr.Close()
                 ' Takes the directory of the main database's data file by cutting the path just
                 ' before its file name. Any backup file of that name left there is deleted before
@@ -228,7 +228,7 @@ Public Class dlgSysChoseYear
         cmbDaftar.Text = ""
 
 
-        da = New SqlDataAdapter("SELECT D_ID, D_Name FROM SysDaftar  where D_ID=@CompanyID", midevio.DBBase)
+        da = New SqlDataAdapter("SELECT D_ID, D_Name FROM SysDaftar  where D_ID=@CompanyID", الماس.DBBase)
         da.SelectCommand.Parameters.AddWithValue("@CompanyID", cmbCompanyName.IteamTag)
         da.Fill(dt)
         cmbDaftar.ClearItems()

@@ -61,7 +61,7 @@ Partial Class dlgSysDateDiff
         '
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDate.Location = New System.Drawing.Point(187, 20)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.PersianDate
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 32767
         Me.txtDate.MoveWithEnter = False
         Me.txtDate.Name = "txtDate"
@@ -108,10 +108,10 @@ Partial Class dlgSysDateDiff
         Me.btnAdd.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(201, Byte), Integer))
         Me.btnAdd.ForeColor = System.Drawing.Color.FromArgb(CType(CType(82, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(10, Byte), Integer))
         Me.btnAdd.Location = New System.Drawing.Point(10, 53)
-        Me.btnAdd.MaskType = Component_Library.MaskButton.Type.NewItem
+        Me.btnAdd.MaskType = Component_Library.MaskButton.Type.Add
         Me.btnAdd.Name = "btnAdd"
         Me.btnAdd.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnAdd.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnAdd.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnAdd.Size = New System.Drawing.Size(123, 23)
         Me.btnAdd.TabIndex = 2
         Me.btnAdd.Text = "اضافه"
@@ -194,7 +194,7 @@ Partial Class dlgSysDateDiff
         Me.btnDel.MaskType = Component_Library.MaskButton.Type.Delete
         Me.btnDel.Name = "btnDel"
         Me.btnDel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnDel.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnDel.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnDel.Size = New System.Drawing.Size(123, 23)
         Me.btnDel.TabIndex = 4
         Me.btnDel.Text = "حذف"
@@ -209,7 +209,7 @@ Partial Class dlgSysDateDiff
         Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnOK.Size = New System.Drawing.Size(96, 23)
         Me.btnOK.TabIndex = 9
         Me.btnOK.Text = "تاييد"
@@ -225,7 +225,7 @@ Partial Class dlgSysDateDiff
         Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Cancel
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Default
+        Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Blue
         Me.btnCancel.Size = New System.Drawing.Size(96, 23)
         Me.btnCancel.TabIndex = 10
         Me.btnCancel.Text = "انصراف"

@@ -148,7 +148,7 @@ Partial Class dlgSysPhoneBook
         Me.txtMobil2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMobil2.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtMobil2.Location = New System.Drawing.Point(92, 142)
-        Me.txtMobil2.MaskType = Component_Library.MaskTextBox.Type.Mobile
+        Me.txtMobil2.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMobil2.MaxFixLength = 0
         Me.txtMobil2.MaxFloatLength = 0
         Me.txtMobil2.MaxLength = 15
@@ -165,7 +165,7 @@ Partial Class dlgSysPhoneBook
         Me.txtTel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTel3.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtTel3.Location = New System.Drawing.Point(298, 115)
-        Me.txtTel3.MaskType = Component_Library.MaskTextBox.Type.Traditional
+        Me.txtTel3.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtTel3.MaxFixLength = 0
         Me.txtTel3.MaxFloatLength = 0
         Me.txtTel3.MaxLength = 15
@@ -182,7 +182,7 @@ Partial Class dlgSysPhoneBook
         Me.txtTel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTel4.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtTel4.Location = New System.Drawing.Point(92, 117)
-        Me.txtTel4.MaskType = Component_Library.MaskTextBox.Type.Traditional
+        Me.txtTel4.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtTel4.MaxFixLength = 0
         Me.txtTel4.MaxFloatLength = 0
         Me.txtTel4.MaxLength = 15
@@ -222,7 +222,7 @@ Partial Class dlgSysPhoneBook
         Me.txtEmail.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtEmail.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtEmail.Location = New System.Drawing.Point(65, 227)
-        Me.txtEmail.MaskType = Component_Library.MaskTextBox.Type.Traditional
+        Me.txtEmail.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtEmail.MaxFixLength = 0
         Me.txtEmail.MaxFloatLength = 0
         Me.txtEmail.MaxLength = 70
@@ -251,7 +251,7 @@ Partial Class dlgSysPhoneBook
         Me.txtPost.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtPost.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtPost.Location = New System.Drawing.Point(305, 198)
-        Me.txtPost.MaskType = Component_Library.MaskTextBox.Type.Mobile
+        Me.txtPost.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtPost.MaxFixLength = 0
         Me.txtPost.MaxFloatLength = 0
         Me.txtPost.MaxLength = 10
@@ -280,7 +280,7 @@ Partial Class dlgSysPhoneBook
         Me.txtTel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTel1.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtTel1.Location = New System.Drawing.Point(298, 86)
-        Me.txtTel1.MaskType = Component_Library.MaskTextBox.Type.Traditional
+        Me.txtTel1.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtTel1.MaxFixLength = 0
         Me.txtTel1.MaxFloatLength = 0
         Me.txtTel1.MaxLength = 15
@@ -319,7 +319,7 @@ Partial Class dlgSysPhoneBook
         Me.txtMobil.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMobil.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtMobil.Location = New System.Drawing.Point(298, 144)
-        Me.txtMobil.MaskType = Component_Library.MaskTextBox.Type.Mobile
+        Me.txtMobil.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtMobil.MaxFixLength = 0
         Me.txtMobil.MaxFloatLength = 0
         Me.txtMobil.MaxLength = 15
@@ -348,7 +348,7 @@ Partial Class dlgSysPhoneBook
         Me.txtTel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTel2.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtTel2.Location = New System.Drawing.Point(92, 88)
-        Me.txtTel2.MaskType = Component_Library.MaskTextBox.Type.Traditional
+        Me.txtTel2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtTel2.MaxFixLength = 0
         Me.txtTel2.MaxFloatLength = 0
         Me.txtTel2.MaxLength = 15
@@ -365,7 +365,7 @@ Partial Class dlgSysPhoneBook
         Me.txtAdress.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtAdress.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtAdress.Location = New System.Drawing.Point(13, 256)
-        Me.txtAdress.MaskType = Component_Library.MaskTextBox.Type.Traditional
+        Me.txtAdress.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAdress.MaxFixLength = 0
         Me.txtAdress.MaxFloatLength = 0
         Me.txtAdress.MaxLength = 100
@@ -418,7 +418,7 @@ Partial Class dlgSysPhoneBook
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtName.Location = New System.Drawing.Point(191, 57)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Traditional
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 50

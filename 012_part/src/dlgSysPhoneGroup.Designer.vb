@@ -35,7 +35,7 @@ Partial Class dlgSysPhoneGroup
         Me.btnOK.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnOK.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnOK.Location = New System.Drawing.Point(160, 93)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Green
@@ -52,7 +52,7 @@ Partial Class dlgSysPhoneGroup
         Me.btnCancel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnCancel.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnCancel.Location = New System.Drawing.Point(56, 93)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Normal
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.None
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.Green
@@ -93,7 +93,7 @@ Partial Class dlgSysPhoneGroup
         Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtName.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtName.Location = New System.Drawing.Point(21, 40)
-        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtName.MaxFixLength = 0
         Me.txtName.MaxFloatLength = 0
         Me.txtName.MaxLength = 50

@@ -111,7 +111,7 @@ Partial Class sysAbout
         Me.lblTitle.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblTitle.Color1 = System.Drawing.Color.Transparent
         Me.lblTitle.Color2 = System.Drawing.Color.Transparent
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Emboss
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Raised01
         Me.lblTitle.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.lblTitle.ForeColor = System.Drawing.Color.Navy
         Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Horizontal

@@ -238,7 +238,7 @@ Partial Class sysBackup
         Me.txtPassword2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtPassword2.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtPassword2.Location = New System.Drawing.Point(343, 52)
-        Me.txtPassword2.MaskType = Component_Library.MaskTextBox.Type.General
+        Me.txtPassword2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtPassword2.MaxFixLength = 0
         Me.txtPassword2.MaxFloatLength = 0
         Me.txtPassword2.MaxLength = 25
@@ -256,7 +256,7 @@ Partial Class sysBackup
         Me.txtPassword1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtPassword1.FlatComboStyle = Component_Library.MaskTextBox.styles.Flat
         Me.txtPassword1.Location = New System.Drawing.Point(343, 25)
-        Me.txtPassword1.MaskType = Component_Library.MaskTextBox.Type.General
+        Me.txtPassword1.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtPassword1.MaxFixLength = 0
         Me.txtPassword1.MaxFloatLength = 0
         Me.txtPassword1.MaxLength = 25

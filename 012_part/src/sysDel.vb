@@ -10,7 +10,7 @@ Public Class sysDel
         'Check for Delete Access Level
 
         If Not sysAccess.U_Del Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.mtError)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
 
@@ -51,8 +51,8 @@ Public Class sysDel
                 ' Trim drops the padding spaces, then the last character (the trailing "،") is cut
                 ' off. Example: "اسناد حسابداری،اسناد انبار،" is shown as "اسناد حسابداری،اسناد
                 ' انبار".
-                If Class_Library.MessageBox.ShowMessage(clsMessages.Question_DelData(Trim(Data).Substring(0, Len(Trim(Data)) - 1)), Class_Library.MessageBox.MessageDlgType.mtConfirmation) = DialogResult.OK And _
-                   Class_Library.MessageBox.ShowMessage("بعد از حذف اطلاعات امکان بازیابی وجود ندارد. آیا مایل به ادامه کار هستید؟", Class_Library.MessageBox.MessageDlgType.mtYesNo) = DialogResult.OK Then
+                If Class_Library.MessageBox.ShowMessage(clsMessages.Question_DelData(Trim(Data).Substring(0, Len(Trim(Data)) - 1)), Class_Library.MessageBox.MessageDlgType.Question) = DialogResult.OK And _
+                   Class_Library.MessageBox.ShowMessage("بعد از حذف اطلاعات امکان بازیابی وجود ندارد. آیا مایل به ادامه کار هستید؟", Class_Library.MessageBox.MessageDlgType.Question) = DialogResult.OK Then
 
                     'Make Query For Deleteing
 
@@ -102,10 +102,10 @@ Public Class sysDel
                     Cursor = Cursors.WaitCursor
                     Command.ExecuteNonQuery()
                     Transaction.Commit()
-                    Class_Library.MessageBox.ShowMessage(". اطلاعات انتخاب شده حذف گردید ", Class_Library.MessageBox.MessageDlgType.mtInformation)
+                    Class_Library.MessageBox.ShowMessage(". اطلاعات انتخاب شده حذف گردید ", Class_Library.MessageBox.MessageDlgType.Information)
                 End If
             Else
-                Class_Library.MessageBox.ShowMessage(".اطلاعات مورد نظر را انتخاب نمایید", Class_Library.MessageBox.MessageDlgType.mtConfirmation)
+                Class_Library.MessageBox.ShowMessage(".اطلاعات مورد نظر را انتخاب نمایید", Class_Library.MessageBox.MessageDlgType.Question)
             End If
 
         Catch ex As SqlException
@@ -126,13 +126,13 @@ Public Class sysDel
                 If ex.Message.LastIndexOf("'Moshtari'") > 0 Then ErrMessage = "مشتری, "
 
                 If ErrMessage = "" Then
-                    Class_Library.MessageBox.ShowMessage(".اطلاعات انتخاب شده با جداول دیگر در گردش است. نمی توان آنها را به تنهایی حذف نمود", Class_Library.MessageBox.MessageDlgType.mtError)
+                    Class_Library.MessageBox.ShowMessage(".اطلاعات انتخاب شده با جداول دیگر در گردش است. نمی توان آنها را به تنهایی حذف نمود", Class_Library.MessageBox.MessageDlgType.Error)
                 Else
                     ' Cuts the trailing ", " from the chosen label.
-                    Class_Library.MessageBox.ShowMessage("!اطلاعات انتخاب شده با ' " & ErrMessage.Substring(0, ErrMessage.Length - 2) & "' در گردش است. نمی توان آن را به تنهایی حذف نمود", Class_Library.MessageBox.MessageDlgType.mtError)
+                    Class_Library.MessageBox.ShowMessage("!اطلاعات انتخاب شده با ' " & ErrMessage.Substring(0, ErrMessage.Length - 2) & "' در گردش است. نمی توان آن را به تنهایی حذف نمود", Class_Library.MessageBox.MessageDlgType.Error)
                 End If
             Else
-                Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.mtError)
+                Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Error)
             End If
             Exit Sub
 

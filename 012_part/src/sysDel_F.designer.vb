@@ -362,7 +362,7 @@ Partial Class sysDel
         Me.btnCancel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnCancel.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnCancel.Location = New System.Drawing.Point(191, 397)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.Standard
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.None
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.None
@@ -378,7 +378,7 @@ Partial Class sysDel
         Me.btnOK.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnOK.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnOK.Location = New System.Drawing.Point(302, 397)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Standard
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.None
@@ -398,7 +398,7 @@ Partial Class sysDel
         Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Shadow_RightBottom
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FloralWhite
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical_TwoStep
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Vertical
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes

@@ -114,7 +114,7 @@ Partial Class sysInSanads
         Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.ShadowWithLinearGradient
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FloralWhite
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.LinearGradientToRight
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Horizontal
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes

@@ -1,4 +1,4 @@
-Imports midevio
+Imports الماس
 
 Public Class sysInSanads
     Inherits clsForm

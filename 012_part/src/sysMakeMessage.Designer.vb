@@ -123,7 +123,7 @@ Partial Class sysMakeMessage
         Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(437, 25)
-        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtFromGrp.MaxLength = 6
         Me.txtFromGrp.MoveWithEnter = False
         Me.txtFromGrp.Name = "txtFromGrp"
@@ -138,7 +138,7 @@ Partial Class sysMakeMessage
         Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(437, 55)
-        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtToGrp.MaxLength = 6
         Me.txtToGrp.MoveWithEnter = False
         Me.txtToGrp.Name = "txtToGrp"
@@ -213,7 +213,7 @@ Partial Class sysMakeMessage
         Me.txtMoshtari.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMoshtari.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtMoshtari.Location = New System.Drawing.Point(437, 83)
-        Me.txtMoshtari.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtMoshtari.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtMoshtari.MaxLength = 8
         Me.txtMoshtari.MoveWithEnter = False
         Me.txtMoshtari.Name = "txtMoshtari"
@@ -565,7 +565,7 @@ Partial Class sysMakeMessage
         Me.txtMobile.Enabled = False
         Me.txtMobile.FlatComboStyle = Component_Library.MaskTextBox.styles.Office
         Me.txtMobile.Location = New System.Drawing.Point(164, 20)
-        Me.txtMobile.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtMobile.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMobile.MaxFixLength = 0
         Me.txtMobile.MaxFloatLength = 0
         Me.txtMobile.MaxLength = 11
@@ -595,7 +595,7 @@ Partial Class sysMakeMessage
         Me.txtMessage.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMessage.FlatComboStyle = Component_Library.MaskTextBox.styles.Office
         Me.txtMessage.Location = New System.Drawing.Point(135, 85)
-        Me.txtMessage.MaskType = Component_Library.MaskTextBox.Type.Normal
+        Me.txtMessage.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtMessage.MaxFixLength = 0
         Me.txtMessage.MaxFloatLength = 0
         Me.txtMessage.MaxValue = Nothing
@@ -611,7 +611,7 @@ Partial Class sysMakeMessage
         Me.txtTime.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTime.FlatComboStyle = Component_Library.MaskTextBox.styles.Office
         Me.txtTime.Location = New System.Drawing.Point(321, 53)
-        Me.txtTime.MaskType = Component_Library.MaskTextBox.Type.Time
+        Me.txtTime.MaskType = Component_Library.MaskTextBox.Type.HMTime
         Me.txtTime.MaxFixLength = 0
         Me.txtTime.MaxFloatLength = 0
         Me.txtTime.MaxLength = 11
@@ -667,7 +667,7 @@ Partial Class sysMakeMessage
         Me.txtDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.Office
         Me.txtDate.Location = New System.Drawing.Point(439, 52)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 32767
         Me.txtDate.MoveWithEnter = False
         Me.txtDate.Name = "txtDate"

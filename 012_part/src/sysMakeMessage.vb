@@ -1,4 +1,4 @@
-Imports midevio
+Imports الماس
 Imports Class_Library
 Imports System.Data.SqlClient
 
@@ -202,7 +202,7 @@ Public Class sysMakeMessage
 
                 mycommand.ExecuteNonQuery()
 
-                MessageBox.ShowMessage(".پیام با موفقیت ایجاد شد", MessageBox.MessageDlgType.SuccessOK)
+                MessageBox.ShowMessage(".پیام با موفقیت ایجاد شد", MessageBox.MessageDlgType.Information)
             Else
                 If dtMake.Rows.Count > 0 Then
                     mycommand.CommandText = "Insert Into SMS (CreateDate, CreateTime, Tel, txt, Type, SendDate, SendTime, Status) Values (@CreateDate, @CreateTime, @Tel, @txt, " & _
@@ -216,12 +216,12 @@ Public Class sysMakeMessage
                         mycommand.ExecuteNonQuery()
                     Next
 
-                    MessageBox.ShowMessage(".پیام ها با موفقیت ایجاد شدند", MessageBox.MessageDlgType.SuccessOK)
+                    MessageBox.ShowMessage(".پیام ها با موفقیت ایجاد شدند", MessageBox.MessageDlgType.Information)
                 End If
             End If
 
         Catch ex As SqlClient.SqlException
-            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.ErrorOK)
+            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Error)
         End Try
     End Sub
 
@@ -260,7 +260,7 @@ Public Class sysMakeMessage
             Cmnd.ExecuteNonQuery()
             dv1.Item(grdNotSend.CurrentCell.RowNumber).Delete()
         Catch ex As Exception
-            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.ErrorOK)
+            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Error)
         End Try
     End Sub
 
@@ -272,7 +272,7 @@ Public Class sysMakeMessage
             ' Only the local table is cleared; nothing is reloaded from the database.
             dsSMS.Tables(0).Clear()
         Catch ex As Exception
-            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.ErrorOK)
+            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Error)
         End Try
     End Sub
 
@@ -283,7 +283,7 @@ Public Class sysMakeMessage
             Cmnd.ExecuteNonQuery()
             dv2.Item(grdSend.CurrentCell.RowNumber).Delete()
         Catch ex As Exception
-            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.ErrorOK)
+            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Error)
         End Try
     End Sub
 
@@ -294,7 +294,7 @@ Public Class sysMakeMessage
             Cmnd.ExecuteNonQuery()
             dsSMS.Tables(1).Clear()
         Catch ex As Exception
-            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.ErrorOK)
+            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Error)
         End Try
     End Sub
 

@@ -101,7 +101,7 @@ Partial Class sysMoveCoding
         Me.txtAcc2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAcc2.FlatComboStyle = Component_Library.PopupComboBox.styles.isFlat
         Me.txtAcc2.Location = New System.Drawing.Point(337, 66)
-        Me.txtAcc2.MaskType = Component_Library.MaskTextBox.Type.Bank
+        Me.txtAcc2.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtAcc2.MaxLength = 8
         Me.txtAcc2.MoveWithEnter = True
         Me.txtAcc2.Name = "txtAcc2"
@@ -117,7 +117,7 @@ Partial Class sysMoveCoding
         Me.txtAccName2.Enabled = False
         Me.txtAccName2.FlatComboStyle = Component_Library.MaskTextBox.styles.isFlat
         Me.txtAccName2.Location = New System.Drawing.Point(6, 66)
-        Me.txtAccName2.MaskType = Component_Library.MaskTextBox.Type.Class
+        Me.txtAccName2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAccName2.MaxFixLength = 0
         Me.txtAccName2.MaxFloatLength = 0
         Me.txtAccName2.MaxValue = Nothing
@@ -144,7 +144,7 @@ Partial Class sysMoveCoding
         Me.txtAcc1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtAcc1.FlatComboStyle = Component_Library.PopupComboBox.styles.isFlat
         Me.txtAcc1.Location = New System.Drawing.Point(337, 34)
-        Me.txtAcc1.MaskType = Component_Library.MaskTextBox.Type.Bank
+        Me.txtAcc1.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtAcc1.MaxLength = 8
         Me.txtAcc1.MoveWithEnter = True
         Me.txtAcc1.Name = "txtAcc1"
@@ -160,7 +160,7 @@ Partial Class sysMoveCoding
         Me.txtAccName1.Enabled = False
         Me.txtAccName1.FlatComboStyle = Component_Library.MaskTextBox.styles.isFlat
         Me.txtAccName1.Location = New System.Drawing.Point(6, 34)
-        Me.txtAccName1.MaskType = Component_Library.MaskTextBox.Type.Class
+        Me.txtAccName1.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtAccName1.MaxFixLength = 0
         Me.txtAccName1.MaxFloatLength = 0
         Me.txtAccName1.MaxValue = Nothing

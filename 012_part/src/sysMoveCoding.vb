@@ -187,16 +187,16 @@ Public Class sysMoveCoding
     ''' </summary>
     Private Function CheckInformation() As Boolean
         If txtAcc1.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(IIf(mformName = frmName.Hsab, ".کد حساب را وارد نمایید", ".كد كالا را وارد نمایید"), Class_Library.MessageBox.MessageDlgType.errorDlg)
+            Class_Library.MessageBox.ShowMessage(IIf(mformName = frmName.Hsab, ".کد حساب را وارد نمایید", ".كد كالا را وارد نمایید"), Class_Library.MessageBox.MessageDlgType.Error)
             txtAcc1.Focus()
         ElseIf txtAccName1.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(IIf(mformName = frmName.Hsab, ".کد حساب معتبر نمی باشد", clsMessages.NotValidX("کد کالا")), Class_Library.MessageBox.MessageDlgType.errorDlg)
+            Class_Library.MessageBox.ShowMessage(IIf(mformName = frmName.Hsab, ".کد حساب معتبر نمی باشد", clsMessages.NotValidX("کد کالا")), Class_Library.MessageBox.MessageDlgType.Error)
             txtAcc1.Focus()
         ElseIf txtAcc2.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(IIf(mformName = frmName.Hsab, ".کد حساب را وارد نمایید", ".كد كالا را وارد نمایید"), Class_Library.MessageBox.MessageDlgType.errorDlg)
+            Class_Library.MessageBox.ShowMessage(IIf(mformName = frmName.Hsab, ".کد حساب را وارد نمایید", ".كد كالا را وارد نمایید"), Class_Library.MessageBox.MessageDlgType.Error)
             txtAcc2.Focus()
         ElseIf txtAccName2.Text = "" Then
-            Class_Library.MessageBox.ShowMessage(IIf(mformName = frmName.Hsab, ".کد حساب معتبر نمی باشد", IIf(mformName = frmName.Kala, clsMessages.NotValidX("کد کالا"), clsMessages.NotValidX("کد مشتری"))), Class_Library.MessageBox.MessageDlgType.errorDlg)
+            Class_Library.MessageBox.ShowMessage(IIf(mformName = frmName.Hsab, ".کد حساب معتبر نمی باشد", IIf(mformName = frmName.Kala, clsMessages.NotValidX("کد کالا"), clsMessages.NotValidX("کد مشتری"))), Class_Library.MessageBox.MessageDlgType.Error)
             txtAcc2.Focus()
         Else
             Return True
@@ -208,7 +208,7 @@ Public Class sysMoveCoding
         If Not CheckInformation() Then
             Exit Sub
         End If
-        If Class_Library.MessageBox.ShowMessage("با تغییر کد حساب، شماره این کد در جدول اطلاعات سند حسابداری، چک، انبار، فاکتور، اشخاص و نقدوبانک، تغییر می نماید. آیا مایل به ادامه کار هستید؟", Class_Library.MessageBox.MessageDlgType.warningDlgCancel) = Windows.Forms.DialogResult.Cancel Then
+        If Class_Library.MessageBox.ShowMessage("با تغییر کد حساب، شماره این کد در جدول اطلاعات سند حسابداری، چک، انبار، فاکتور، اشخاص و نقدوبانک، تغییر می نماید. آیا مایل به ادامه کار هستید؟", Class_Library.MessageBox.MessageDlgType.Question) = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
 
@@ -241,13 +241,13 @@ Public Class sysMoveCoding
             ' Every statement in the batch commits or rolls back together.
             cmd.ExecuteNonQuery()
             tr.Commit()
-            Class_Library.MessageBox.ShowMessage(".اطلاعات تغییر یافت", Class_Library.MessageBox.MessageDlgType.infoDlg)
+            Class_Library.MessageBox.ShowMessage(".اطلاعات تغییر یافت", Class_Library.MessageBox.MessageDlgType.Information)
             Me.Close()
         Catch ex As Exception
             ' On failure nothing is changed and the dialog stays open so the user can correct the
             ' codes.
             tr.Rollback()
-            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.errorDlg)
+            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Error)
         Finally
             tr.Dispose()
         End Try

@@ -1,5 +1,5 @@
 Imports Component_Library
-Imports midevio
+Imports الماس
 
 Partial Public Class sysMoveTo
     Inherits Class_Library.clsForm

@@ -1333,7 +1333,7 @@ Partial Class sysOptions
         txtMoshtari.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         txtMoshtari.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         txtMoshtari.Location = New System.Drawing.Point(269, 337)
-        txtMoshtari.MaskType = Component_Library.MaskTextBox.Type.TafsiliType
+        txtMoshtari.MaskType = Component_Library.MaskTextBox.Type.Digit
         txtMoshtari.MaxLength = 6
         txtMoshtari.MoveWithEnter = False
         txtMoshtari.Name = "txtMoshtari"
@@ -1378,7 +1378,7 @@ Partial Class sysOptions
         txtAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         txtAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.ComboStyle
         txtAnbar.Location = New System.Drawing.Point(269, 305)
-        txtAnbar.MaskType = Component_Library.MaskTextBox.Type.TafsiliType
+        txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Digit
         txtAnbar.MaxLength = 4
         txtAnbar.MoveWithEnter = False
         txtAnbar.Name = "txtAnbar"

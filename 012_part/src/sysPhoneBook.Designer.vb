@@ -244,7 +244,7 @@ Partial Class sysPhoneBook
         Me.txtValue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtValue.FlatComboStyle = Component_Library.MaskTextBox.styles.Novel
         Me.txtValue.Location = New System.Drawing.Point(257, 359)
-        Me.txtValue.MaskType = Component_Library.MaskTextBox.Type.Write
+        Me.txtValue.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtValue.MaxFixLength = 0
         Me.txtValue.MaxFloatLength = 0
         Me.txtValue.MaxValue = Nothing

@@ -1,6 +1,6 @@
 Imports System.ComponentModel, System.Threading
 Imports System.Data.SqlClient, Component_Library, Class_Library
-Imports midevio
+Imports الماس
 
 Public Class sysPhoneBook
 
@@ -168,7 +168,7 @@ Public Class sysPhoneBook
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If dv.Table.DefaultView.Count = 0 Then Exit Sub
-        If MessageBox.ShowMessage("آیا مطمئن به حذف اطلاعات '" & grdPhone.CurrentItem(0) & " ' می باشید؟", MessageBox.MessageDlgType.YesNo) = DialogResult.OK Then
+        If MessageBox.ShowMessage("آیا مطمئن به حذف اطلاعات '" & grdPhone.CurrentItem(0) & " ' می باشید؟", MessageBox.MessageDlgType.Question) = DialogResult.OK Then
             Try
                 Dim cmd As New SqlClient.SqlCommand("Delete From Phone Where Name = @Name", DBBase)
                 ' The contact is deleted by name, so every row sharing that name is removed.
@@ -245,7 +245,7 @@ Public Class sysPhoneBook
     End Sub
     Private Sub btnDeleteGrp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteGrp.Click
         If TreeView.SelectedNode.Tag = 0 Then Exit Sub
-        If MessageBox.ShowMessage("با حذف گروه '" & TreeView.SelectedNode.Text & "' تماس های آن به سطح بالاتر منتقل می شود. آیا مایل به حذف می باشید؟", MessageBox.MessageDlgType.YesNo) = DialogResult.OK Then
+        If MessageBox.ShowMessage("با حذف گروه '" & TreeView.SelectedNode.Text & "' تماس های آن به سطح بالاتر منتقل می شود. آیا مایل به حذف می باشید؟", MessageBox.MessageDlgType.Question) = DialogResult.OK Then
             Try
                 ' Contacts of this group and of every subgroup move to the parent's ID, then all
                 ' those groups are deleted in one batch. A top-level group's parent is the root,
@@ -270,7 +270,7 @@ Public Class sysPhoneBook
     Private Sub cmbSearch_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSearch.SelectedIndexChanged, chkInText.CheckedChanged
         Select Case cmbSearch.SelectedIndex
             Case 0
-                txtValue.MaskType = MaskTextBox.Type.Write
+                txtValue.MaskType = MaskTextBox.Type.None
                 dv.Sort = "Name"
             Case 1, 2, 3
                 txtValue.MaskType = MaskTextBox.Type.Numeric

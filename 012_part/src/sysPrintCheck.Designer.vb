@@ -140,7 +140,7 @@ Partial Class sysPrintCheck
         Me.txtCode.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCode.FlatComboStyle = Component_Library.PopupComboBox.styles.style3
         Me.txtCode.Location = New System.Drawing.Point(560, 6)
-        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCode.MaxLength = 32767
         Me.txtCode.MoveWithEnter = False
         Me.txtCode.Name = "txtCode"
@@ -227,7 +227,7 @@ Partial Class sysPrintCheck
         Me.txtREn.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtREn.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtREn.Location = New System.Drawing.Point(154, 65)
-        Me.txtREn.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtREn.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtREn.MaxFixLength = 0
         Me.txtREn.MaxFloatLength = 0
         Me.txtREn.MaxLength = 4
@@ -245,7 +245,7 @@ Partial Class sysPrintCheck
         Me.txtLEn.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtLEn.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtLEn.Location = New System.Drawing.Point(33, 65)
-        Me.txtLEn.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtLEn.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtLEn.MaxFixLength = 0
         Me.txtLEn.MaxFloatLength = 0
         Me.txtLEn.MaxLength = 4
@@ -314,7 +314,7 @@ Partial Class sysPrintCheck
         Me.LStMab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LStMab.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.LStMab.Location = New System.Drawing.Point(33, 14)
-        Me.LStMab.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.LStMab.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.LStMab.MaxFixLength = 0
         Me.LStMab.MaxFloatLength = 0
         Me.LStMab.MaxLength = 4
@@ -332,7 +332,7 @@ Partial Class sysPrintCheck
         Me.RStMab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.RStMab.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.RStMab.Location = New System.Drawing.Point(154, 14)
-        Me.RStMab.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.RStMab.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.RStMab.MaxFixLength = 0
         Me.RStMab.MaxFloatLength = 0
         Me.RStMab.MaxLength = 4
@@ -350,7 +350,7 @@ Partial Class sysPrintCheck
         Me.RnmMab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.RnmMab.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.RnmMab.Location = New System.Drawing.Point(154, 40)
-        Me.RnmMab.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.RnmMab.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.RnmMab.MaxFixLength = 0
         Me.RnmMab.MaxFloatLength = 0
         Me.RnmMab.MaxLength = 4
@@ -368,7 +368,7 @@ Partial Class sysPrintCheck
         Me.LnmMab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LnmMab.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.LnmMab.Location = New System.Drawing.Point(33, 40)
-        Me.LnmMab.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.LnmMab.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.LnmMab.MaxFixLength = 0
         Me.LnmMab.MaxFloatLength = 0
         Me.LnmMab.MaxLength = 4
@@ -386,7 +386,7 @@ Partial Class sysPrintCheck
         Me.txtMab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtMab.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtMab.Location = New System.Drawing.Point(279, 14)
-        Me.txtMab.MaskType = Component_Library.MaskTextBox.Type.Price
+        Me.txtMab.MaskType = Component_Library.MaskTextBox.Type.Money
         Me.txtMab.MaxFixLength = 0
         Me.txtMab.MaxFloatLength = 0
         Me.txtMab.MaxLength = 15
@@ -480,7 +480,7 @@ Partial Class sysPrintCheck
         Me.txtCheck.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtCheck.FlatComboStyle = Component_Library.PopupComboBox.styles.style3
         Me.txtCheck.Location = New System.Drawing.Point(250, 30)
-        Me.txtCheck.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtCheck.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtCheck.MaxLength = 32767
         Me.txtCheck.MoveWithEnter = False
         Me.txtCheck.Name = "txtCheck"
@@ -538,7 +538,7 @@ Partial Class sysPrintCheck
         Me.txtHsb.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtHsb.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtHsb.Location = New System.Drawing.Point(0, 28)
-        Me.txtHsb.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtHsb.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtHsb.MaxFixLength = 0
         Me.txtHsb.MaxFloatLength = 0
         Me.txtHsb.MaxLength = 24
@@ -607,7 +607,7 @@ Partial Class sysPrintCheck
         Me.txtRBabt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRBabt.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtRBabt.Location = New System.Drawing.Point(154, 40)
-        Me.txtRBabt.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtRBabt.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtRBabt.MaxFixLength = 0
         Me.txtRBabt.MaxFloatLength = 0
         Me.txtRBabt.MaxLength = 4
@@ -625,7 +625,7 @@ Partial Class sysPrintCheck
         Me.txtLBabt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtLBabt.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtLBabt.Location = New System.Drawing.Point(33, 40)
-        Me.txtLBabt.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtLBabt.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtLBabt.MaxFixLength = 0
         Me.txtLBabt.MaxFloatLength = 0
         Me.txtLBabt.MaxLength = 4
@@ -643,7 +643,7 @@ Partial Class sysPrintCheck
         Me.txtbabt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtbabt.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtbabt.Location = New System.Drawing.Point(33, 14)
-        Me.txtbabt.MaskType = Component_Library.MaskTextBox.Type.string
+        Me.txtbabt.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtbabt.MaxFixLength = 0
         Me.txtbabt.MaxFloatLength = 0
         Me.txtbabt.MaxLength = 100
@@ -694,7 +694,7 @@ Partial Class sysPrintCheck
         Me.txtRmDate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRmDate.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtRmDate.Location = New System.Drawing.Point(154, 39)
-        Me.txtRmDate.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtRmDate.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtRmDate.MaxFixLength = 0
         Me.txtRmDate.MaxFloatLength = 0
         Me.txtRmDate.MaxLength = 4
@@ -712,7 +712,7 @@ Partial Class sysPrintCheck
         Me.txtLmDate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtLmDate.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtLmDate.Location = New System.Drawing.Point(33, 39)
-        Me.txtLmDate.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtLmDate.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtLmDate.MaxFixLength = 0
         Me.txtLmDate.MaxFloatLength = 0
         Me.txtLmDate.MaxLength = 4
@@ -771,7 +771,7 @@ Partial Class sysPrintCheck
         Me.txtDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.style3
         Me.txtDate.Location = New System.Drawing.Point(347, 14)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 32767
         Me.txtDate.MoveWithEnter = False
         Me.txtDate.Name = "txtDate"
@@ -798,7 +798,7 @@ Partial Class sysPrintCheck
         Me.RDate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.RDate.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.RDate.Location = New System.Drawing.Point(154, 14)
-        Me.RDate.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.RDate.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.RDate.MaxFixLength = 0
         Me.RDate.MaxFloatLength = 0
         Me.RDate.MaxLength = 4
@@ -816,7 +816,7 @@ Partial Class sysPrintCheck
         Me.LDate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LDate.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.LDate.Location = New System.Drawing.Point(33, 14)
-        Me.LDate.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.LDate.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.LDate.MaxFixLength = 0
         Me.LDate.MaxFloatLength = 0
         Me.LDate.MaxLength = 4
@@ -1158,7 +1158,7 @@ Partial Class sysPrintCheck
         Me.txtRBackWirte.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRBackWirte.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtRBackWirte.Location = New System.Drawing.Point(154, 14)
-        Me.txtRBackWirte.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtRBackWirte.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtRBackWirte.MaxFixLength = 0
         Me.txtRBackWirte.MaxFloatLength = 0
         Me.txtRBackWirte.MaxLength = 4
@@ -1176,7 +1176,7 @@ Partial Class sysPrintCheck
         Me.txtLBackWirte.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtLBackWirte.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtLBackWirte.Location = New System.Drawing.Point(33, 14)
-        Me.txtLBackWirte.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtLBackWirte.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtLBackWirte.MaxFixLength = 0
         Me.txtLBackWirte.MaxFloatLength = 0
         Me.txtLBackWirte.MaxLength = 4
@@ -1265,7 +1265,7 @@ Partial Class sysPrintCheck
         Me.txtHeight.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtHeight.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtHeight.Location = New System.Drawing.Point(13, 7)
-        Me.txtHeight.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtHeight.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtHeight.MaxFixLength = 0
         Me.txtHeight.MaxFloatLength = 0
         Me.txtHeight.MaxLength = 3
@@ -1297,7 +1297,7 @@ Partial Class sysPrintCheck
         Me.txtWidth.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtWidth.FlatComboStyle = Component_Library.MaskTextBox.styles.style3
         Me.txtWidth.Location = New System.Drawing.Point(107, 7)
-        Me.txtWidth.MaskType = Component_Library.MaskTextBox.Type.Int
+        Me.txtWidth.MaskType = Component_Library.MaskTextBox.Type.Digit
         Me.txtWidth.MaxFixLength = 0
         Me.txtWidth.MaxFloatLength = 0
         Me.txtWidth.MaxLength = 3

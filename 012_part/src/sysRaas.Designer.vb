@@ -64,7 +64,7 @@ Partial Class sysRaas
         Me.txtDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDate.FlatComboStyle = Component_Library.PopupComboBox.styles.Words
         Me.txtDate.Location = New System.Drawing.Point(301, 28)
-        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.Date
+        Me.txtDate.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate.MaxLength = 32767
         Me.txtDate.MoveWithEnter = True
         Me.txtDate.Name = "txtDate"

@@ -254,7 +254,7 @@ Public Class sysRaas
         ' success and failure.
         If Not indxRpt Is Nothing Then Exit Sub
         If Not clsGeneralModule.sysAccess.U_List Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Critical)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
 

@@ -67,7 +67,7 @@ Partial Class sysRestore
         Me.btnOK.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnOK.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnOK.Location = New System.Drawing.Point(737, 413)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.Acceptation
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.OK
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.Orange
@@ -228,7 +228,7 @@ Partial Class sysRestore
         Me.txtPassword1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtPassword1.FlatComboStyle = Component_Library.MaskTextBox.styles.System
         Me.txtPassword1.Location = New System.Drawing.Point(397, 24)
-        Me.txtPassword1.MaskType = Component_Library.MaskTextBox.Type.NormalText
+        Me.txtPassword1.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtPassword1.MaxFixLength = 0
         Me.txtPassword1.MaxFloatLength = 0
         Me.txtPassword1.MaxLength = 25

@@ -161,7 +161,7 @@ Public Class sysRestore
             cmd.CommandTimeout = 1000
             cmd.ExecuteNonQuery()
 
-            ShowMessage("!اطلاعات با موفقیت بازیابی شد", MessageDlgType.Success)
+            ShowMessage("!اطلاعات با موفقیت بازیابی شد", MessageDlgType.Information)
             ' The restore has already succeeded here, so reopen failures are ignored and the
             ' dialog still closes.
             Try

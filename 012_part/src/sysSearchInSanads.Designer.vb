@@ -160,7 +160,7 @@ Partial Class sysSearchInSanads
         Me.txtShrh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtShrh.FlatComboStyle = Component_Library.MaskTextBox.styles.XP
         Me.txtShrh.Location = New System.Drawing.Point(251, 74)
-        Me.txtShrh.MaskType = Component_Library.MaskTextBox.Type.All
+        Me.txtShrh.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtShrh.MaxFixLength = 0
         Me.txtShrh.MaxFloatLength = 0
         Me.txtShrh.MaxLength = 80
@@ -226,7 +226,7 @@ Partial Class sysSearchInSanads
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.XP
         Me.txtDateTo.Location = New System.Drawing.Point(6, 46)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Date_NoNull
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 32767
         Me.txtDateTo.MoveWithEnter = True
         Me.txtDateTo.Name = "txtDateTo"
@@ -238,7 +238,7 @@ Partial Class sysSearchInSanads
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.XP
         Me.txtDateFrom.Location = New System.Drawing.Point(6, 19)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Date_NoNull
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 32767
         Me.txtDateFrom.MoveWithEnter = True
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -310,7 +310,7 @@ Partial Class sysSearchInSanads
         Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Shade
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FloralWhite
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.L2R
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Horizontal
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes

@@ -46,10 +46,10 @@ Partial Class sysSetCalendar
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Font", My.MySettings.Default, "tFont", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.DataBindings.Add(New System.Windows.Forms.Binding("Size", My.MySettings.Default, "tSize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Engraved
+        Me.lblTitle.Effect = Component_Library.CustomLabel.Effect3D.Carved
         Me.lblTitle.Font = My.MySettings.Default.tFont
         Me.lblTitle.ForeColor = System.Drawing.Color.FloralWhite
-        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.LeftToRight
+        Me.lblTitle.LinearGradient = Component_Library.CustomLabel.LinearGradients.Horizontal
         Me.lblTitle.Location = New System.Drawing.Point(0, 0)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.Yes

@@ -1,7 +1,7 @@
 Imports Component_Library
 Imports System.Data.SqlClient
 Imports Class_Library
-Imports midevio
+Imports الماس
 
 Public Class sysSetCalendar
     Inherits clsForm

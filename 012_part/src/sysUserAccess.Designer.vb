@@ -216,7 +216,7 @@
         Me.btnNextPage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnNextPage.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnNextPage.Location = New System.Drawing.Point(477, 380)
-        Me.btnNextPage.MaskType = Component_Library.MaskButton.Type.DEFAULT
+        Me.btnNextPage.MaskType = Component_Library.MaskButton.Type.None
         Me.btnNextPage.Name = "btnNextPage"
         Me.btnNextPage.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnNextPage.SchemeColor = Component_Library.MaskButton.Scheme.BROWN
@@ -298,7 +298,7 @@
         Me.txtPassword2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtPassword2.FlatComboStyle = Component_Library.MaskTextBox.styles.SILVER
         Me.txtPassword2.Location = New System.Drawing.Point(36, 103)
-        Me.txtPassword2.MaskType = Component_Library.MaskTextBox.Type.DEFAULT
+        Me.txtPassword2.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtPassword2.MaxFixLength = 0
         Me.txtPassword2.MaxFloatLength = 0
         Me.txtPassword2.MaxLength = 30
@@ -316,7 +316,7 @@
         Me.txtPassword1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtPassword1.FlatComboStyle = Component_Library.MaskTextBox.styles.SILVER
         Me.txtPassword1.Location = New System.Drawing.Point(36, 71)
-        Me.txtPassword1.MaskType = Component_Library.MaskTextBox.Type.DEFAULT
+        Me.txtPassword1.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtPassword1.MaxFixLength = 0
         Me.txtPassword1.MaxFloatLength = 0
         Me.txtPassword1.MaxLength = 30
@@ -358,7 +358,7 @@
         Me.txtUserName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtUserName.FlatComboStyle = Component_Library.MaskTextBox.styles.SILVER
         Me.txtUserName.Location = New System.Drawing.Point(36, 38)
-        Me.txtUserName.MaskType = Component_Library.MaskTextBox.Type.DEFAULT
+        Me.txtUserName.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtUserName.MaxFixLength = 0
         Me.txtUserName.MaxFloatLength = 0
         Me.txtUserName.MaxLength = 20
@@ -407,7 +407,7 @@
         Me.txtTimeE.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTimeE.FlatComboStyle = Component_Library.MaskTextBox.styles.SILVER
         Me.txtTimeE.Location = New System.Drawing.Point(155, 62)
-        Me.txtTimeE.MaskType = Component_Library.MaskTextBox.Type.TIME
+        Me.txtTimeE.MaskType = Component_Library.MaskTextBox.Type.HMTime
         Me.txtTimeE.MaxFixLength = 0
         Me.txtTimeE.MaxFloatLength = 0
         Me.txtTimeE.MaxLength = 6
@@ -425,7 +425,7 @@
         Me.txtTimeF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtTimeF.FlatComboStyle = Component_Library.MaskTextBox.styles.SILVER
         Me.txtTimeF.Location = New System.Drawing.Point(155, 32)
-        Me.txtTimeF.MaskType = Component_Library.MaskTextBox.Type.TIME
+        Me.txtTimeF.MaskType = Component_Library.MaskTextBox.Type.HMTime
         Me.txtTimeF.MaxFixLength = 0
         Me.txtTimeF.MaxFloatLength = 0
         Me.txtTimeF.MaxLength = 6
@@ -468,7 +468,7 @@
         Me.txtDateL.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateL.FlatComboStyle = Component_Library.PopupComboBox.styles.SILVER
         Me.txtDateL.Location = New System.Drawing.Point(94, 94)
-        Me.txtDateL.MaskType = Component_Library.MaskTextBox.Type.SHAMSI
+        Me.txtDateL.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateL.MaxLength = 32767
         Me.txtDateL.MoveWithEnter = False
         Me.txtDateL.Name = "txtDateL"
@@ -635,7 +635,7 @@
         Me.btnDeSelectAll.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnDeSelectAll.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnDeSelectAll.Location = New System.Drawing.Point(126, 380)
-        Me.btnDeSelectAll.MaskType = Component_Library.MaskButton.Type.DEFAULT
+        Me.btnDeSelectAll.MaskType = Component_Library.MaskButton.Type.None
         Me.btnDeSelectAll.Name = "btnDeSelectAll"
         Me.btnDeSelectAll.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnDeSelectAll.SchemeColor = Component_Library.MaskButton.Scheme.BROWN
@@ -651,7 +651,7 @@
         Me.btnSelectAll.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnSelectAll.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnSelectAll.Location = New System.Drawing.Point(10, 380)
-        Me.btnSelectAll.MaskType = Component_Library.MaskButton.Type.DEFAULT
+        Me.btnSelectAll.MaskType = Component_Library.MaskButton.Type.None
         Me.btnSelectAll.Name = "btnSelectAll"
         Me.btnSelectAll.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnSelectAll.SchemeColor = Component_Library.MaskButton.Scheme.BROWN
@@ -667,7 +667,7 @@
         Me.btnPrePage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnPrePage.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnPrePage.Location = New System.Drawing.Point(504, 380)
-        Me.btnPrePage.MaskType = Component_Library.MaskButton.Type.DEFAULT
+        Me.btnPrePage.MaskType = Component_Library.MaskButton.Type.None
         Me.btnPrePage.Name = "btnPrePage"
         Me.btnPrePage.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnPrePage.SchemeColor = Component_Library.MaskButton.Scheme.BROWN
@@ -742,7 +742,7 @@
         Me.btnNew.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnNew.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnNew.Location = New System.Drawing.Point(520, 467)
-        Me.btnNew.MaskType = Component_Library.MaskButton.Type.DEFAULT
+        Me.btnNew.MaskType = Component_Library.MaskButton.Type.None
         Me.btnNew.Name = "btnNew"
         Me.btnNew.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnNew.SchemeColor = Component_Library.MaskButton.Scheme.BROWN
@@ -758,7 +758,7 @@
         Me.btnOK.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnOK.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnOK.Location = New System.Drawing.Point(520, 467)
-        Me.btnOK.MaskType = Component_Library.MaskButton.Type.DEFAULT
+        Me.btnOK.MaskType = Component_Library.MaskButton.Type.None
         Me.btnOK.Name = "btnOK"
         Me.btnOK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnOK.SchemeColor = Component_Library.MaskButton.Scheme.BROWN
@@ -776,7 +776,7 @@
         Me.btnCancel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.btnCancel.ForeColor = System.Drawing.Color.SaddleBrown
         Me.btnCancel.Location = New System.Drawing.Point(408, 467)
-        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.DEFAULT
+        Me.btnCancel.MaskType = Component_Library.MaskButton.Type.None
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.btnCancel.SchemeColor = Component_Library.MaskButton.Scheme.BROWN

@@ -186,7 +186,7 @@ Public Class sysUserAccess
             Exit Sub
         End If
 
-        If Class_Library.MessageBox.ShowMessage(clsMessages.Question_DelUser(name), MessageDlgType.OKCancel) = Windows.Forms.DialogResult.OK Then
+        If Class_Library.MessageBox.ShowMessage(clsMessages.Question_DelUser(name), MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
             Try
                 Dim cmd As New SqlCommand("Delete From [User] Where U_No = " & id, DBBase)
                 cmd.ExecuteNonQuery()

@@ -145,7 +145,7 @@ Partial Class sysUserAction
         Me.txtNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtNo.FlatComboStyle = Component_Library.MaskTextBox.styles.Office2003
         Me.txtNo.Location = New System.Drawing.Point(267, 88)
-        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtNo.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtNo.MaxFixLength = 0
         Me.txtNo.MaxFloatLength = 0
         Me.txtNo.MaxLength = 15
@@ -184,7 +184,7 @@ Partial Class sysUserAction
         Me.txtUserCode.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtUserCode.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtUserCode.Location = New System.Drawing.Point(491, 55)
-        Me.txtUserCode.MaskType = Component_Library.MaskTextBox.Type.Number
+        Me.txtUserCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtUserCode.MaxLength = 2
         Me.txtUserCode.MoveWithEnter = False
         Me.txtUserCode.Name = "txtUserCode"
@@ -207,7 +207,7 @@ Partial Class sysUserAction
         '
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtDateTo.Location = New System.Drawing.Point(6, 46)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.PersianDate
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 32767
         Me.txtDateTo.MoveWithEnter = True
         Me.txtDateTo.Name = "txtDateTo"
@@ -219,7 +219,7 @@ Partial Class sysUserAction
         '
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtDateFrom.Location = New System.Drawing.Point(6, 19)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.PersianDate
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 32767
         Me.txtDateFrom.MoveWithEnter = True
         Me.txtDateFrom.Name = "txtDateFrom"
