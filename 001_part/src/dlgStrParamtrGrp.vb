@@ -44,11 +44,11 @@ Public Class dlgStrParamtrGrp
             End Try
         End If
         Select Case frmParamtr.fName
-            Case strParamtrVorodi.frmName.service
+            Case strParamtrVorodi.frmName.GrpKala
                 Me.txtCode.MaxLength = 3
                 Me.txtName.MaxLength = 30
                 Me.chk3.Text = "خدمات"
-            Case strParamtrVorodi.frmName.Unit
+            Case strParamtrVorodi.frmName.Vahed
                 Me.txtCode.MaxLength = 2
                 Me.txtName.MaxLength = 20
             Case Else

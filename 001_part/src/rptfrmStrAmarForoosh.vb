@@ -113,7 +113,7 @@ Public Class rptfrmStrAmarForoosh
               " SELECT " & IIf(chkMarkaz.Checked, "F_Mrkaz, Z_Name,", "") & " FK_Kala as Code, K_Name as Name, K_Fani as fani, " & _
               "  K_Vahed as Vahed, " & IIf(rdbKoli.Checked, "Case K_Zarib When 0 Then Sum((Case F_Kind When 10 Then (FK_Num) Else 0 End) - (Case F_Kind When 6 Then (FK_Num) Else 0 End)) Else Sum((Case F_Kind When 10 Then (FK_Num) Else 0 End) - (Case F_Kind When 6 Then (FK_Num) Else 0 End))/K_Zarib End", "Sum((Case F_Kind When 10 Then (FK_Num) Else 0 End) - (Case F_Kind When 6 Then (FK_Num) Else 0 End))") & " AS Num,Sum((Case F_Kind When 10 Then (FK_Num * FK_Mab) Else 0 End) - (Case F_Kind When 6 Then (FK_Num * FK_Mab) Else 0 End)) AS MabKol " & IIf(rdbKoli.Checked, ", K_Zarib", ",0 As K_Zarib") & _
               " FROM  Factor2 JOIN Kala ON FK_Kala = K_Code JOIN Factor1 ON FK_Factor = F_Factor " & _
-              " JOIN Moshtari on M_Code = F_Moshtari " & IIf(chkMarkaz.Checked, "Join AlmasMain..Markaz On Z_Code = F_Mrkaz ", "") & _
+              " JOIN Moshtari on M_Code = F_Moshtari " & IIf(chkMarkaz.Checked, "Join FentedorMain..Markaz On Z_Code = F_Mrkaz ", "") & _
               " WHERE F_Kind in(6, 10) "
             Dim GoroohMoshtari As String = " and " & IIf(txtFromGrp.Text <> "", " K_Goroh >= @FromGrp and ", "") & _
                                                 IIf(txtToGrp.Text <> "", " K_Goroh <= @ToGrp and ", "") & _

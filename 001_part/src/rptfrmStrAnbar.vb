@@ -201,7 +201,7 @@ Public Class rptfrmStrAnbar
     End Sub
 
     Public Sub OpenReport1()
-        Dim GTitle As String = "g".Substring(1, 3)
+        Dim GTitle As String = "g".Substring(0, 1)
         Try
             ' One batch returns five tables, and the code below uses them by position. Table 0 is
             ' the header, 1 is the lines ordered by FK_Radif, 2 is the additions (KA_Kind = 1), 3
@@ -228,15 +228,15 @@ Public Class rptfrmStrAnbar
             " , FK_Tdad,FK_Mab As FK_Mab,FK_Mab*FK_Num as FK_Sum, K_Zarib as FK_T2Baste " & _
             ", Case When FK_Modat = 1 Then 'نقد' Else '' End As FK_Modat, FK_Modat As B_Modat, K_Fani, (Case When K_Vazn is null Then 0 Else K_Vazn End) * FK_Num AS K_Vazn, FK_Mab / FK_Arz As FK_Arz, FK_Arz * FK_Num AS FK_SumArz, " & _
             "A_Symbol, Case When FK_Kdarsad is null Then 0 Else FK_Kdarsad End As FK_Kdarsad, K_VahedKoli, Case When FK_Maliat is null Then 0 Else (FK_Maliat+FK_Avarez) End AS FK_Maliat " & _
-            " From Factor2 Join Kala On FK_Kala = K_Code Left Outer Join FentedorMain..Arz On FK_KindArz = A_Code Where FK_Factor= " & Val(txt_from_F_Faktor.Text) & " Order By FK_Radif" & _
+            " From Factor2 Join Kala On FK_Kala = K_Code Left Outer Join FentedorMain..Arz On FK_KindArz = A_Code Where FK_Factor In (Select F_Factor From Factor1 Where F_No = " & Val(txt_from_F_Faktor.Text) & " and F_Kind = " & GetKind() & ") Order By FK_Radif" & _
             ";Select RTrim(KA_Name) + Case When L_Darsad > 0 Then ' ' + LTRIM(L_Darsad) + '%' Else '' End + ':' As KA_Name, KA_Kind, Case When L_Sabet > 0 Then L_Sabet Else L_Darsad * F_Mab / 100 End AS Mab " & _
             "From KAFactorL Join KAFactor On L_KA = KA_Factor join Factor1 On F_Factor = L_Factor" & _
-            " Where KA_Kind = 1 and L_Factor  = " & Val(txt_from_F_Faktor.Text) & _
+            " Where KA_Kind = 1 and L_Factor In (Select F_Factor From Factor1 Where F_No = " & Val(txt_from_F_Faktor.Text) & " and F_Kind = " & GetKind() & ")" & _
             ";Select RTrim(KA_Name) + Case When L_Darsad > 0 Then ' ' + LTRIM(L_Darsad) + '%' Else '' End + ':' As KA_Name, KA_Kind, -Case When L_Sabet > 0 Then L_Sabet Else L_Darsad * F_Mab / 100 End AS Mab " & _
             "From KAFactorL Join KAFactor On L_KA = KA_Factor join Factor1 On F_Factor = L_Factor" & _
-            " Where KA_Kind = 0 and L_Factor  = " & Val(txt_from_F_Faktor.Text) & "  " & _
+            " Where KA_Kind = 0 and L_Factor In (Select F_Factor From Factor1 Where F_No = " & Val(txt_from_F_Faktor.Text) & " and F_Kind = " & GetKind() & ")  " & _
             "Union " & _
-            " Select Distinct 'تخفیف کالا:', 0, -F_Kosor From Factor1 Join Factor2 On F_Factor = FK_Factor Where FK_Kdarsad > 0 and FK_Factor  = " & Val(txt_from_F_Faktor.Text) & "; " & _
+            " Select Distinct 'تخفیف کالا:', 0, -F_Kosor From Factor1 Join Factor2 On F_Factor = FK_Factor Where FK_Kdarsad > 0 and FK_Factor In (Select F_Factor From Factor1 Where F_No = " & Val(txt_from_F_Faktor.Text) & " and F_Kind = " & GetKind() & "); " & _
             "Select C_Name, C_Economy, C_Sabt, C_Address, C_City, C_Ostan, C_Post, C_Tel From FentedorMain..sysCompany Where C_ID = " & sysLogin.CompanyID, DBYear)
             Dim ds As New DataSet()
             Dim Shrh As String = ""
@@ -366,7 +366,7 @@ Public Class rptfrmStrAnbar
 
             PrintLastMande = False : Standard = False : PrintMoshtari = False
 
-            Dim frmV As New الماس.sysViewReport("Update Factor1 Set F_Print = F_Print + 1 Where F_Factor =0 ")
+            Dim frmV As New الماس.sysViewReport("Update Factor1 Set F_Print = F_Print + 1 Where F_No = " & Val(txt_from_F_Faktor.Text) & " and F_Kind = " & GetKind())
             frmV.CrView.ReportSource = This_RPT
 
             ' This path sends the report straight to the printer: 2 copies when PM_F18 is set,
@@ -375,7 +375,7 @@ Public Class rptfrmStrAnbar
             If Prn_Msg.rowStr("PM_F17") Or Prn_Msg.rowStr("PM_F20") Then
                 This_RPT.PrintToPrinter(IIf(Prn_Msg.rowStr("PM_F18"), 2, 1), True, 1, 1)
                 Try
-                    Dim cmd3 As New SqlClient.SqlCommand("Update Factor1 Set F_Print = F_Print + 1 Where F_Factor =0", DBYear)
+                    Dim cmd3 As New SqlClient.SqlCommand("Update Factor1 Set F_Print = F_Print + 1 Where F_No = " & Val(txt_from_F_Faktor.Text) & " and F_Kind = " & GetKind(), DBYear)
                     cmd3.ExecuteNonQuery()
 
                 Catch ex1 As Exception

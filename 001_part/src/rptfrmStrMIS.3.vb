@@ -46,23 +46,23 @@ Partial Public Class rptfrmStrMIS
         End If
 
         Select Case cName
-            Case RptName.RptMISForosh
+            Case RptName.RptMizanForosh
                 Me.Text = "گزارش میزان فروش"
                 Grp4.Text = "انتخاب شخص"
                 lblMoshtari.Text = "نام شخص:"
-            Case RptName.rptMISPishForosh
+            Case RptName.RptMISForosh
                 Me.Text = "گزارش پیش بینی مدیریت فروش"
                 Grp4.Visible = False
                 grpMonth.Visible = True
-            Case RptName.RptMISMoghayesat
+            Case RptName.RptDiffKhridFrshPishbini
                 Me.Text = "مقایسه خرید/فروش و پیش بینی فروش"
                 Grp4.Visible = False
                 grpMonth.Visible = True
-            Case RptName.RptMISMonthlyHoroof
+            Case RptName.RptKhMonth
                 Me.Text = "گزارش خريد ماهانه"
                 Grp4.Visible = False
                 grpMonth.Visible = True
-            Case RptName.RptMISMonthlyForosh
+            Case RptName.RptFMonth
                 Me.Text = "گزارش فروش ماهانه"
                 Grp4.Visible = False
                 grpMonth.Visible = True
@@ -78,14 +78,14 @@ Partial Public Class rptfrmStrMIS
                 Me.cmbMoshtari.Visible = True
                 Me.txtMoshtari.Visible = True
                 Me.chkMande.Visible = True
-            Case RptName.RptMISVaziatKharidForosh
+            Case RptName.RptKharidForosh
                 Me.Text = "وضعیت خرید و فروش کالا"
                 Grp4.Visible = False
-            Case RptName.RptMISSoudKala
+            Case RptName.RptSodKala
                 Me.Text = "گزارش سود کالا"
                 Grp4.Visible = False
                 Grp5.Visible = True
-            Case RptName.RptMISSefareshat
+            Case RptName.RptSefareshKala
                 Me.Text = "گزارش سفارشات کالا"
                 rdb1.Text = "انجام نشده"
                 rdb2.Text = "در حین انجام"
@@ -96,12 +96,12 @@ Partial Public Class rptfrmStrMIS
                 Grp5.Visible = True
                 Grp5.Text = "وضعيت"
                 Grp6.Text = "فروشنده"
-            Case RptName.RptMISSefareshatMah
+            Case RptName.RptSefareshMonth
                 Me.Text = "گزارش سفارشات ماهیانه"
                 Grp3.Visible = False
                 Grp6.Visible = True
                 Grp4.Visible = False
-            Case RptName.RptMISMoghayesatForosh
+            Case RptName.RptDiffForsoh
                 Me.Text = "گزارش مقایسه فروش"
                 Grp7.Visible = False
                 Grp3.Visible = False
@@ -134,7 +134,7 @@ Partial Public Class rptfrmStrMIS
         Select Case cName
             ' Only these monthly-style reports restore the saved calendar. The others keep the
             ' designer default.
-            Case RptName.rptMISPishForosh, RptName.RptMISSefareshatMah, RptName.RptMISMonthlyForosh, RptName.RptMISMonthlyHoroof, RptName.RptMISMoghayesat
+            Case RptName.RptMISForosh, RptName.RptSefareshMonth, RptName.RptFMonth, RptName.RptKhMonth, RptName.RptDiffKhridFrshPishbini
                 ' With no saved value the default is 1, which selects Shamsi. Any value other than
                 ' 1 or 2 selects Ghamari.
                 Dim indx As String = GetSetting(الماس.clsGeneralModule.ProgramRegEdit, "FMnth", IIf(cName = RptName.RptMISForosh, "0", "1"), 1)

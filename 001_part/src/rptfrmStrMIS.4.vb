@@ -13,7 +13,7 @@ Partial Public Class rptfrmStrMIS
 
 
         Select Case cName
-            Case RptName.RptServysOmde
+            Case RptName.RptMizanForosh
                 Dim s As String, sWhere As String
                 sWhere = " and " & _
                           IIf(cmbAnbar.Text <> "", " F_Anbar = " & cmbAnbar.Text & " and ", "") & _
@@ -32,7 +32,7 @@ Partial Public Class rptfrmStrMIS
                                 " Group By K_Code, K_Name, K_Vahed Order By K_Code "
                 Return s
 
-            Case RptName.RptKharidForosh, RptName.RptDiffKhridMojodi
+            Case RptName.RptMISForosh, RptName.RptDiffKhridFrshPishbini
                 Dim s As String
                 Dim i As Integer
                 s = "Select K_Code, K_Name, "
@@ -64,7 +64,7 @@ Partial Public Class rptfrmStrMIS
                         " Order By K_Code"
                 Return s
 
-            Case RptName.RptDiffKhridFrshKol, RptName.RptDiffKhridFrshPishbini
+            Case RptName.RptKhMonth, RptName.RptFMonth
                 Dim s As String
                 Dim i As Integer
                 s = "Select K_Code, K_Name, "
@@ -94,7 +94,7 @@ Partial Public Class rptfrmStrMIS
                         " Order By K_Code"
                 Return s
 
-            Case RptName.RptForoshCustomers
+            Case RptName.RptMISHsbPrsn
                 Return "Select M_Code, M_Name, M_Atbar, Sum( " & _
                     "(Case F_Kind When 10 Then (FK_Num * FK_Mab) Else 0 End) - " & _
                     "(Case F_Kind When 6 Then (FK_Num * FK_Mab) Else 0 End)) As SumForosh, " & _
@@ -120,7 +120,7 @@ Partial Public Class rptfrmStrMIS
                     "Group By M_Code, M_Name, M_Acc, M_Atbar " & _
                     "Order By M_Code"
 
-            Case RptName.RptMojodiRakam
+            Case RptName.RptKharidForosh
                 Dim sWhere As String
                 sWhere = "Where" & _
                        IIf(cmbAnbar.Text <> "", " KM_Anbar = " & cmbAnbar.Text & " and ", "") & _
@@ -174,7 +174,7 @@ Partial Public Class rptfrmStrMIS
                         ") > 0 " & _
                 " Order By K_Code "
 
-            Case RptName.RptForoshCanal
+            Case RptName.RptSodKala
                 Dim s As String, s2 As String
                 s2 = " and " & _
                       IIf(cmbAnbar.Text <> "", " F_Anbar = " & cmbAnbar.Text & " and ", "") & _
@@ -194,7 +194,7 @@ Partial Public Class rptfrmStrMIS
 
                 Return s
 
-            Case RptName.RptRadeyabiSefaresh
+            Case RptName.RptSefareshKala
                 Dim s As String, sWhere As String
                 sWhere = " and " & _
                       IIf(InStr(txtDateFrom.Text, "_") <> 1, " S1_Date >= '" & txtDateFrom.Text & "' and ", "") & _
@@ -212,7 +212,7 @@ Partial Public Class rptfrmStrMIS
                         " Order By K_Code"
                 Return s
 
-            Case RptName.RptKMakhrajOmre
+            Case RptName.RptSefareshMonth
                 Dim s As String, sWhere As String
                 sWhere = "Where" & _
                       IIf(InStr(txtDateFrom.Text, "_") <> 1, " S1_Date >= '" & txtDateFrom.Text & "' and ", "") & _
@@ -257,7 +257,7 @@ Partial Public Class rptfrmStrMIS
                         " Order By K_Code"
                 Return s
 
-            Case RptName.RptSaleKala
+            Case RptName.RptDiffForsoh
                 Dim s As String, sWhere As String
                 sWhere = "Where" & _
                          IIf(txtFromGrp.Text <> "", " K_Goroh >= " & txtFromGrp.Text & " and ", "") & _
@@ -268,22 +268,22 @@ Partial Public Class rptfrmStrMIS
                 Dim i As Integer
                 s = "Select Distinct K_Code , K_Name, " & year1 & " As YearM, "
                 For i = 1 To 12
-                    s += "(Select Sum(FK_Num) From ACC" & dbName1 & "..Factor2 Join ACC" & dbName1 & _
+                    s += "(Select Sum(FK_Num) From FentedorACC" & dbName1 & "..Factor2 Join FentedorACC" & dbName1 & _
                          "..Factor1 On F_Factor = FK_Factor Where F_Kind = 10 and FK_Kala = K_Code and SubString(F_Date, 6, 2) = '" & _
                          SetCode(i, 2) & "' " & _
                          IIf(txtMoshtari.Text <> "", "and F_Moshtari = " & cmbMoshtari.Text, "") & ") As Num1" & _
                          SetCode(i, 2) & ", "
                 Next i
-                s += "K_Vahed From ACC" & dbName1 & "..KalaM Join ACC" & dbName1 & "..Kala On K_Code = KM_Code " & sWhere.Substring(0, sWhere.Length - 5) & _
+                s += "K_Vahed From FentedorACC" & dbName1 & "..KalaM Join FentedorACC" & dbName1 & "..Kala On K_Code = KM_Code " & sWhere.Substring(0, sWhere.Length - 5) & _
                      "; Select Distinct K_Code , K_Name, " & year2 & " As YearM, "
                 For i = 1 To 12
-                    s += "(Select Sum(FK_Num) From ACC" & dbName2 & "..Factor2 Join ACC" & dbName2 & _
+                    s += "(Select Sum(FK_Num) From FentedorACC" & dbName2 & "..Factor2 Join FentedorACC" & dbName2 & _
                          "..Factor1 On F_Factor = FK_Factor Where F_Kind = 10 and FK_Kala = K_Code and SubString(F_Date, 6, 2) = '" & _
                          SetCode(i, 2) & "' " & _
                          IIf(txtMoshtari.Text <> "", "and F_Moshtari = " & cmbMoshtari.Text, "") & ") As Num2" & _
                          SetCode(i, 2) & ", "
                 Next i
-                s += "K_Vahed From ACC" & dbName2 & "..KalaM Join ACC" & dbName2 & "..Kala On K_Code = KM_Code " & sWhere.Substring(0, sWhere.Length - 5)
+                s += "K_Vahed From FentedorACC" & dbName2 & "..KalaM Join FentedorACC" & dbName2 & "..Kala On K_Code = KM_Code " & sWhere.Substring(0, sWhere.Length - 5)
                 Return s
 
             Case Else

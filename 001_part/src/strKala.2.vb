@@ -215,7 +215,7 @@ Partial Public Class strKala
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Dim Id As Integer
         If Not الماس.clsGeneralModule.sysAccess.U_Del Then
-            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", Class_Library.MessageBox.MessageDlgType.Information)
+            Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.Information)
             Exit Sub
         End If
 
@@ -247,15 +247,15 @@ Partial Public Class strKala
         End If
     End Sub
     ''' <summary>
-    ''' True when the code appears in any of kalam, kalat, forosh2, sefaresh2 or tashaboh. All five
+    ''' True when the code appears in any of kalam, kalat, factor2, sefaresh2 or tashaboh. All five
     ''' queries always run. A failed query counts as not found.
     ''' </summary>
     Public Function ExistsCode(ByVal code As String) As Boolean
         Dim rslt As Boolean = False
         rslt = IIf(ExistsCodeIn("count(km_code)", "kalam", "km_code", code), True, rslt)
         rslt = IIf(ExistsCodeIn("count(t_kala)", "kalat", "t_kala", code), True, rslt)
-        rslt = IIf(ExistsCodeIn("count(fk_kala)", "forosh2", "fk_kala", code), True, rslt)
-        rslt = IIf(ExistsCodeIn("count(s_kala)", "sefaresh2", "s_kala", code), True, rslt)
+        rslt = IIf(ExistsCodeIn("count(fk_kala)", "factor2", "fk_kala", code), True, rslt)
+        rslt = IIf(ExistsCodeIn("count(s2_kala)", "sefaresh2", "s2_kala", code), True, rslt)
         rslt = IIf(ExistsCodeIn("count(k_code)", "tashaboh", "k_code", code), True, rslt)
 
         Return rslt

@@ -108,7 +108,7 @@ Partial Public Class strKala
 
             ' Both statements go in one command. The year row for the current office and fiscal
             ' year gets the new rates, and every Kala row is switched on with the same rates.
-            Dim cmd As New SqlClient.SqlCommand("Update Almasmain..sysYear Set Y_Maliat = @Maliat" & _
+            Dim cmd As New SqlClient.SqlCommand("Update FentedorMain..sysYear Set Y_Maliat = @Maliat" & _
                                          ", Y_Avarez = @Avarez" & " Where Y_Daftar = @Daftar" & _
                                            " and Y_Year = @Year" & _
                             ";Update Kala Set K_MaliatIs = 1, K_Maliat = @Maliat" & _

@@ -212,7 +212,7 @@ Partial Public Class strMojodi
     Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
 
         If Not sysAccess.U_Del Then
-            MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", MessageBox.MessageDlgType.OK)
+            MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", MessageBox.MessageDlgType.OK)
             Exit Sub
         End If
 

@@ -81,7 +81,7 @@ Partial Public Class strMoshtaris
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If sysAccess.U_Del = False Then
-            MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید")
+            MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید")
             Exit Sub
         End If
 

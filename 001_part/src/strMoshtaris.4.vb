@@ -36,8 +36,8 @@ Partial Public Class strMoshtaris
         txtTel1.Text = dr("M_Tel1").ToString
         txtTel2.Text = dr("M_Tel2").ToString
         txtMobil.Text = dr("M_Mobil").ToString
-        txtTel3.Text = dr("M_Tel4").ToString
-        txtTel4.Text = dr("M_Tel3").ToString
+        txtTel3.Text = dr("M_Tel3").ToString
+        txtTel4.Text = dr("M_Tel4").ToString
         txtMobil2.Text = dr("M_Mobile2").ToString
         txtAtbar.Text = dr("M_Atbar").ToString
 

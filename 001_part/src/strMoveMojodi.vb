@@ -202,7 +202,7 @@ Public Class strMoveMojodi
         Me.Cursor = Cursors.WaitCursor
         ' Target database is the prefix plus year plus ledger tag. For example, year 1399 and tag
         ' 1 give ALMASACC13991.
-        Dim YearDB As String = "ALMASACC" & txtYear.Text & cmbDaftar.IteamTag
+        Dim YearDB As String = "FentedorACC" & txtYear.Text & cmbDaftar.IteamTag
         ' Closing quantity becomes the new year's KM_Moj. The price column follows the same radio
         ' choice as the grid, so transferred values match what is shown. Only items with K_Log = 1
         ' are copied, although the grid lists every item of the store.

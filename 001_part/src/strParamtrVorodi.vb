@@ -6,6 +6,10 @@ Public Class strParamtrVorodi
         GrpMoshtari
         Vahed
         Mantagh
+        فروشنده
+        انبار
+        کالا_مشتری
+        تخفیف
     End Enum
     Public fName As frmName
 

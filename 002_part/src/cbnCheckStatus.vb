@@ -192,12 +192,13 @@ Public Class cbnCheckStatus
             Dim da As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter("", الماس.clsGeneralModule.DBYear)
             Dim Count As Integer
             Dim Sum As Double
+            Dim rowFilter As String = dv.RowFilter.Replace("Mab  ", "(Case When P2_Mab > 0 Then P2_Mab Else C_Mab End) ")
             For i As Integer = 0 To cmbKindC.Items.Count - 2
                 Count = 0 : Sum = 0
                 da.SelectCommand.CommandText = "Select Distinct C_Check, C_Mab From [Check] " & _
                                                 "Left Outer Join Payment2 On C_Check = P2_Check    " & _
                                                 "Where C_Mab > 0 and " & _
-                                                 IIf(dv.RowFilter = "", "", dv.RowFilter & " and ") & _
+                                                 IIf(rowFilter = "", "", rowFilter & " and ") & _
                                                 "C_kind = " & i
                 dt.Clear()
                 da.Fill(dt)
@@ -224,7 +225,7 @@ Public Class cbnCheckStatus
             If dv.RowFilter <> "" Then
                 da.SelectCommand.CommandText = "Select Distinct C_Check, C_Mab From [Check] " & _
                                                 "Left Outer Join Payment2 On C_Check = P2_Check    " & _
-                                                "Where C_Mab > 0 and " & dv.RowFilter
+                                                "Where C_Mab > 0 and " & rowFilter
                 dt.Clear()
                 da.Fill(dt)
                 For Each dr As DataRow In dt.Rows

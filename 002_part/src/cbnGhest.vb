@@ -421,7 +421,7 @@ Public Class cbnGhest
 
         If CheckInformation() = False Then Exit Sub
 
-        Dim row As DataRow, sum As Integer
+        Dim row As DataRow, sum As Double
         For Each row In dt.Rows
             sum += Money2Float(row.Item("GH_Mab"))
         Next

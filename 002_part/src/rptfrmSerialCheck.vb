@@ -107,6 +107,7 @@ Public Class rptfrmSerialCheck
         End Try
         ' A second load entry is started here. OpenReport ends it on both its success and error
         ' paths.
+        If indxRpt IsNot Nothing Then frmMain.EndLoadReport(indxRpt)
         indxRpt = frmMain.StartLoadReport(" سریال چک")
         OpenReport()
     End Sub

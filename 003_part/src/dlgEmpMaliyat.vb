@@ -33,9 +33,7 @@ Public Class dlgEmpMaliyat
             txtFromHgh.Tag = txtFromHgh.Text
             txtToHgh.Tag = txtToHgh.Text
             txtDarsad.Text = dr("Mal_Darsad")
-            ' The stored year gets "13" prepended, so 97 becomes 1397. The result must lie within
-            ' txtYear's 1355–1499 range, or assigning Value throws.
-            txtYear.Value = 13 & dr("Mal_Year")
+            txtYear.Value = dr("Mal_Year")
             ' The employment code is part of the UPDATE's WHERE clause, so it stays fixed while
             ' editing.
             txtEsCode.Enabled = False

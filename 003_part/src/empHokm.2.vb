@@ -1,7 +1,7 @@
 Imports Component_Library
 
 Partial Public Class empHokm
-    Inherits الماس.clsForm
+    Inherits clsForm
 
 #Region " Tanzimat DataGrid "
 

@@ -7,7 +7,7 @@ Imports System.Threading
 Imports الماس
 
 Partial Public Class empHokm
-    Inherits Class_Library.clsForm
+    Inherits clsForm
 #Region "INITIALIZE_CLASS"
     Enum Type
         [New]
@@ -101,7 +101,7 @@ Partial Public Class empHokm
             EnabledForm()
         Catch ex As SqlException
             Select Case ex.Number
-                Case 2617
+                Case 2627
                     Class_Library.MessageBox.ShowMessage("!کد وارد شده، تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Warning)
                     txtNo.Focus()
                 Case Else

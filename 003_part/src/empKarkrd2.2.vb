@@ -12,7 +12,6 @@ Imports Fentedor_COI.INVENTORY
 Partial Public Class empKarkrd2
     Inherits clsForm
 
-    Private WithEvents PopupMenuP As dlgEmpMenuCode
     Private Sub empKarkrd2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The amount boxes accept decimals only when K_Float is not zero. It then limits the
         ' number of decimal places.

@@ -434,7 +434,7 @@ Partial Public Class empPersonly
             ClearTahsil()
         Else
             Dim dr() As DataRow = dtTahsil.Select("Radif = " & grdTahsil.CurrentItem(0))
-            txtTa_Kind.Text = dr(0)("Ta_Code").ToString
+            txtTa_Kind.Text = dr(0)("Ta_Kind").ToString
             txtTa_KindName.Text = dr(0)("Mad_Name").ToString
             txtTa_Year.Text = dr(0)("Ta_Year").ToString
             txtTa_DateE.Text = dr(0)("Ta_DateE").ToString

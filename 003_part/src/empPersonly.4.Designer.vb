@@ -1,5 +1,5 @@
 Partial Class empPersonly
-    Inherits Component_Library.clsForm
+    Inherits clsForm
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  

@@ -104,13 +104,13 @@ Partial Public Class empPersonly
             If edtMamoriat = True Then
                 cmd.CommandText &= "Delete From MamoriatP Where Ma_Code = " & Me.txtPCode.Text & " ; "
                 For Each dr In dtMamoriat.Rows
-                    cmd.CommandText &= "Insert Into MamoriatP(Ma_Code, Ma_Kind, Ma_Year, Ma_Mon, Ma_DateS, Ma_DateE, Ma_Modat, Ma_Hzenh, Ma_Mamoriat, Ma_Kol)  Values (" & Me.txtPCode.Text & ", " & dr.Item("Ma_Kind") & ", " & dr.Item("Ma_Year") & ", " & dr.Item("Ma_Mon") & ", '" & dr.Item("Ma_DateS") & "', '" & dr.Item("Ma_DateE") & "', " & dr.Item("Ma_Modat") & ", " & dr.Item("Ma_Hzenh") & ", " & dr.Item("Ma_Mamoriat") & ", " & dr.Item("Ma_Kol") & ") ; "
+                    cmd.CommandText &= "Insert Into MamoriatP(Ma_Code, Ma_Kind, Ma_Year, Ma_Mon, Ma_DateS, Ma_DateE, Ma_Modat, Ma_Hzenh, Ma_Mamoriat, Ma_Kol, Ma_Sharh)  Values (" & Me.txtPCode.Text & ", " & dr.Item("Ma_Kind") & ", " & dr.Item("Ma_Year") & ", " & dr.Item("Ma_Mon") & ", '" & dr.Item("Ma_DateS") & "', '" & dr.Item("Ma_DateE") & "', " & dr.Item("Ma_Modat") & ", " & dr.Item("Ma_Hzenh") & ", " & dr.Item("Ma_Mamoriat") & ", " & dr.Item("Ma_Kol") & ", " & IsNullText(dr.Item("Ma_Sharh").ToString) & ") ; "
                 Next
             End If
             If edtTahsil = True Then
                 cmd.CommandText &= "Delete From Tahsil Where Ta_Code = " & Me.txtPCode.Text & " ; "
                 For Each dr In dtTahsil.Rows
-                    cmd.CommandText &= "Insert Into Tahsil(Ta_Code, Ta_Kind, Ta_Year, Ta_DateE, Ta_Moadel, Ta_Mahal, Ta_Khdmat, Ta_Shrh )  Values (" & Me.txtPCode.Text & ", " & dr.Item("Ta_Code") & ", " & dr.Item("Ta_Year") & ", '" & dr.Item("Ta_DateE") & "', " & dr.Item("Ta_Moadel") & ", " & IsNullText(dr.Item("Ta_Mahal").ToString) & ", " & Bit(dr.Item("Ta_Khdmat")) & ", " & IsNullText(dr.Item("Ta_Shrh").ToString) & ") ; "
+                    cmd.CommandText &= "Insert Into Tahsil(Ta_Code, Ta_Kind, Ta_Year, Ta_DateE, Ta_Moadel, Ta_Mahal, Ta_Khdmat, Ta_Shrh )  Values (" & Me.txtPCode.Text & ", " & dr.Item("Ta_Kind") & ", " & dr.Item("Ta_Year") & ", '" & dr.Item("Ta_DateE") & "', " & dr.Item("Ta_Moadel") & ", " & IsNullText(dr.Item("Ta_Mahal").ToString) & ", " & Bit(dr.Item("Ta_Khdmat")) & ", " & IsNullText(dr.Item("Ta_Shrh").ToString) & ") ; "
                 Next
             End If
             If edtAmozesh = True Then

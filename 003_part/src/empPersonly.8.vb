@@ -123,9 +123,9 @@ Partial Public Class empPersonly
             dr("T_Nsbat") = IIf(rdbT_Nsbat0.Checked, "1", IIf(rdbT_Nsbat1.Checked, "2", IIf(rdbT_Nsbat2.Checked, "3", "4")))
             ' This display text must stay in the same order as the codes on the line above.
             dr("Nsbat") = IIf(rdbT_Nsbat0.Checked, "همسر", IIf(rdbT_Nsbat1.Checked, "فرزند", IIf(rdbT_Nsbat2.Checked, "پدر", "مادر")))
-            ' The flag is True only for the first gender button. The text on the next line is
-            ' derived from the same check.
-            dr("T_Gens") = rdbT_Gens0.Checked
+            ' The flag is True only for the second gender button. The text on the next line is
+            ' derived from the first.
+            dr("T_Gens") = rdbT_Gens1.Checked
             dr("Gens") = IIf(rdbT_Gens0.Checked, "مرد", "زن")
             dtTakfol.Rows.Add(dr)
         Else
@@ -139,7 +139,7 @@ Partial Public Class empPersonly
                 .Item("Mad_Name") = txtT_MdrakName.Text
                 .Item("T_Nsbat") = IIf(rdbT_Nsbat0.Checked, "1", IIf(rdbT_Nsbat1.Checked, "2", IIf(rdbT_Nsbat2.Checked, "3", "4")))
                 .Item("Nsbat") = IIf(rdbT_Nsbat0.Checked, "همسر", IIf(rdbT_Nsbat1.Checked, "فرزند", IIf(rdbT_Nsbat2.Checked, "پدر", "مادر")))
-                .Item("T_Gens") = rdbT_Gens0.Checked
+                .Item("T_Gens") = rdbT_Gens1.Checked
                 .Item("Gens") = IIf(rdbT_Gens0.Checked, "مرد", "زن")
             End With
         End If
@@ -272,7 +272,7 @@ Partial Public Class empPersonly
             If stTahsil = FormStatus.New Then
                 Dim dr As DataRow = dtTahsil.NewRow
                 dr("Radif") = dtTahsil.Rows.Count + 1
-                dr("Ta_Code") = txtTa_Kind.Text
+                dr("Ta_Kind") = txtTa_Kind.Text
                 dr("Mad_Name") = txtTa_KindName.Text
                 dr("Ta_Year") = txtTa_Year.Text
                 dr("Ta_DateE") = txtTa_DateE.Text
@@ -283,7 +283,7 @@ Partial Public Class empPersonly
                 dtTahsil.Rows.Add(dr)
             Else
                 With dtTahsil.Rows(grdTahsil.CurrentRowIndex)
-                    .Item("Ta_Code") = txtTa_Kind.Text
+                    .Item("Ta_Kind") = txtTa_Kind.Text
                     .Item("Mad_Name") = txtTa_KindName.Text
                     .Item("Ta_Year") = txtTa_Year.Text
                     .Item("Ta_DateE") = txtTa_DateE.Text

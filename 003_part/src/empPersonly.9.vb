@@ -1,10 +1,8 @@
 Imports الماس
 
 Partial Public Class empPersonly
-    Inherits Class_Library.clsForm
+    Inherits clsForm
 
-    Private WithEvents PopupMenuM As الماس.dlgAccMenuAcc
-    Private WithEvents PopupMenuT As الماس.dlgAccMenuAcc
 
 
     Private Sub btnOKLbaskar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOKLbaskar.Click

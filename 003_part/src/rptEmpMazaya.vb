@@ -95,8 +95,8 @@ Public Class rptEmpMazaya
                    " Union " & _
                    " Select P2_Payment, V_Name As K_Name, P2_Mab, 0 AS Fil_Kind  From Payment1 Join Payment2 On P1_No = P2_Payment Join Vam On V_Code = P2_Vam  Where P1_Year = " & YearEmpIn & " and P1_Mon = " & MonthEmpIn & AddKind & _
                    " Union " & _
-                   " Select P1_No As P2_Payment, 'کاهش حکم' As K_Name, P1_Mab_Hokm As P2_Mab, 0 As Fil_Kind From Payment1 " & _
-                   "  Where P1_Year = " & YearEmpIn & " and P1_Mon = " & MonthEmpIn & " and P1_Mab_Maliat is not null and P1_Mab_Hokm > 0 " & AddKind & _
+                   " Select P1_No As P2_Payment, 'کاهش حکم' As K_Name, -P1_Mab_Hokm As P2_Mab, 0 As Fil_Kind From Payment1 " & _
+                   "  Where P1_Year = " & YearEmpIn & " and P1_Mon = " & MonthEmpIn & " and P1_Mab_Hokm is not null and P1_Mab_Hokm < 0 " & AddKind & _
                   "; Select P2_Payment, Fil_Code, Fil_Name, P2_Mab, Null As P2_MabM, '' AS K_Name, null AS P2_Mab2, Null As P2_MabM2, Fil_Kind   From Payment1 Join Payment2 On P1_No = P2_Payment Join Filed On Fil_Code = P2_Filed and Fil_Year = P2_Year and Fil_Ezaf = 1  Where P1_Year = " & YearEmpIn & " and P1_Mon = " & MonthEmpIn & AddKind & _
                   " Union " & _
                   " Select P1_No As P2_Payment, 100 As Fil_Code, 'اضافه کار' As Fil_Name, P1_Mab_Ezafkar As P2_Mab, Null As P2_MabM, '' AS K_Name, null AS P2_Mab2, Null As P2_MabM2, 0 As Fil_Kind   From Payment1 Join Personly On P1_Code = P_Code   Where P_Active = 1 and P1_Mab_Ezafkar > 0 and P1_Year = " & YearEmpIn & " and P1_Mon = " & MonthEmpIn & AddKind & _

@@ -55,7 +55,7 @@ Public Class rptfrmArzHesabHa
             ' dated lines under the final Order by. HAVING drops it when the sums before the start
             ' date are both zero. Its columns must stay in step with the detail SELECT for the
             ' Union.
-            cmd = "SELECT null as S_Sanad,'' as S_Date, ' مانده تا تاريخ ' + '05/01/85' as S_Sharh ,sum(ArzBed) as Bed, Sum(ArzBes) as Bes, Case sum(ArzBed) When 0 Then 0 Else 1 End As IsBed, " & _
+            cmd = "SELECT null as S_Sanad,'' as S_Date, ' مانده تا تاريخ ' + @DateFrom as S_Sharh ,sum(ArzBed) as Bed, Sum(ArzBes) as Bes, Case sum(ArzBed) When 0 Then 0 Else 1 End As IsBed, " & _
                   "sum(ArzBed) - sum(ArzBes) as Mande  FROM Sanad INNER JOIN  SanadITM ON Sanad.S_Sanad = SanadITM.S_Sanad  WHERE left(SanadITM.Acc , " & _
                   txtHsb.Text.Length & " )= @Acc and sanad.S_Date < @DateFrom " & _
                   " and A_Code = " & cmbArz.IteamTag & " having  (sum(Arzbed) <> 0 or sum(Arzbes) <> 0)" & _

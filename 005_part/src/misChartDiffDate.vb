@@ -61,15 +61,15 @@ Public Class misChartDiffDate
         Dim DS As New DataSet
         ' The two SELECTs run as one batch and fill DS.Tables(0) and DS.Tables(1) in that order.
         ' The first table feeds Sum1 and series 0, the second feeds Sum2 and series 1.
-        Dim da As New SqlClient.SqlDataAdapter("Select SubString(P1_Date, 0, 11), Sum(P1_Sum) " & _
-                                               " From Payment1 Where P1_Kind = 1 Group By SubString(P1_Date, 0, 11) " & _
-                                               " Select SubString(P1_Date, 0, 11), Sum(P1_Sum) " & _
-                                               " From Payment1 Where P1_Kind = 2 Group By SubString(P1_Date, 0, 11)", DBYear)
+        Dim da As New SqlClient.SqlDataAdapter("Select SubString(P1_Date, 1, 7), Sum(P1_Sum) " & _
+                                               " From Payment1 Where P1_Kind = 1 Group By SubString(P1_Date, 1, 7) " & _
+                                               " Select SubString(P1_Date, 1, 7), Sum(P1_Sum) " & _
+                                               " From Payment1 Where P1_Kind = 2 Group By SubString(P1_Date, 1, 7)", DBYear)
         da.Fill(DS)
         Dim R As DataRow
         For Each R In DS.Tables(0).Rows
-            ' SQL SubString from position 0 with length 11 returns the first 10 characters of the
-            ' date. The two characters at index 5-6 must be a month from 01 to 12; "07" lands in
+            ' SQL SubString from position 1 with length 7 returns the year and month of the
+            ' date, one row per month. The two characters at index 5-6 must be a month from 01 to 12; "07" lands in
             ' row 6. Any other layout throws.
             dt.Rows(CInt(R.Item(0).ToString.Substring(5, 2)) - 1).Item(1) = R.Item(1)
         Next
@@ -87,12 +87,12 @@ Public Class misChartDiffDate
     Private Sub SetDataKharidForosh()
         Me.UseWaitCursor = True
         Dim DS As New DataSet
-        Dim da As New SqlClient.SqlDataAdapter("Select SubString(F_Date, 0, 11), Sum(F_Mab)" & _
+        Dim da As New SqlClient.SqlDataAdapter("Select SubString(F_Date, 1, 7), Sum(F_Mab)" & _
                                                " From Factor1  " & _
-                                               " Where F_Kind = 1 Group By SubString(F_Date, 0, 11) " & _
-                                               " Select SubString(F_Date, 0, 11), Sum(F_Mab)" & _
+                                               " Where F_Kind = 1 Group By SubString(F_Date, 1, 7) " & _
+                                               " Select SubString(F_Date, 1, 7), Sum(F_Mab)" & _
                                                " From Factor1 " & _
-                                               " Where F_Kind = 10 Group By SubString(F_Date, 0, 11) ", DBYear)
+                                               " Where F_Kind = 10 Group By SubString(F_Date, 1, 7) ", DBYear)
         da.Fill(DS)
         Dim R As DataRow
         For Each R In DS.Tables(0).Rows

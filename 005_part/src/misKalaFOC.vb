@@ -87,6 +87,8 @@ Public Class misKalaFOC
                                             0, currRow("SumVarede") / currRow("NumVarede"))
                 currRow("MidForosh") = IIf(currRow("NumForoosh").ToString = "" Or currRow("NumForoosh").ToString = "0", _
                                             0, currRow("SumForosh") / currRow("NumForoosh"))
+                Me.sumKharid += currRow("SumVarede")
+                Me.sumForosh += currRow("SumForosh")
 
             Next
             Cursor = Cursors.Default

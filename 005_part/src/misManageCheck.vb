@@ -49,8 +49,7 @@ Public Class misManageCheck
         Try
 
             ' A mask underscore means the date was not fully entered, so the range falls back to
-            ' sysLogin.DateF or DateE. FromDate and ToDate stay in fields, and printing reuses
-            ' whatever the last refresh stored.
+            ' sysLogin.DateF or DateE.
             FromDate = IIf(InStr(txtDateFrom.Text, "_") >= 1, sysLogin.DateF, CType(txtDateFrom.Text, String))
             ToDate = IIf(InStr(txtDateTo.Text, "_") >= 1, sysLogin.DateE, CType(txtDateTo.Text, String))
 
@@ -118,6 +117,8 @@ Public Class misManageCheck
 
     Private Sub ShowCheck()
 
+        FromDate = IIf(InStr(txtDateFrom.Text, "_") >= 1, sysLogin.DateF, CType(txtDateFrom.Text, String))
+        ToDate = IIf(InStr(txtDateTo.Text, "_") >= 1, sysLogin.DateE, CType(txtDateTo.Text, String))
         Dim DAdapter As New SqlClient.SqlDataAdapter(" acc_ManageCheck @DateFrom, @DateTo, @DaySt", DBYear)
         DAdapter.SelectCommand.Parameters.AddWithValue("@DateFrom", CStr(Class_Library.clsDate.ShToMi(FromDate)))
         DAdapter.SelectCommand.Parameters.AddWithValue("@DateTo", CStr(Class_Library.clsDate.ShToMi(ToDate)))

@@ -339,7 +339,7 @@ Public Class misReminder
             whr = " and SubString(F_Date, 1, 7) = @Mon"
         ElseIf indxCmbPro = 1 Then
             ' For month > 1, "YYYY/" is kept and SetCode builds the month part from month - 1.
-            mon = IIf(sysInfo.today.Substring(5, 2) > 1, sysInfo.today.Substring(0, 5) & SetCode(sysInfo.today.Substring(5, 2) - 1, 2), sysInfo.today.Substring(4, 5))
+            mon = IIf(sysInfo.today.Substring(5, 2) > 1, sysInfo.today.Substring(0, 5) & SetCode(sysInfo.today.Substring(5, 2) - 1, 2), CInt(sysInfo.today.Substring(0, 4)) - 1 & "/12")
             whr = " and SubString(F_Date, 1, 7) = @Mon"
         End If
         Dim tde As New DataSet
@@ -408,7 +408,7 @@ Public Class misReminder
             mon = sysInfo.today.Substring(0, 7)
             whr = " and SubString(P1_Date, 1, 7) = @Mon"
         ElseIf cmbDP.SelectedIndex = 1 Then
-            mon = IIf(sysInfo.today.Substring(5, 2) > 1, sysInfo.today.Substring(0, 5) & SetCode(sysInfo.today.Substring(5, 2) - 1, 2), sysInfo.today.Substring(4, 5))
+            mon = IIf(sysInfo.today.Substring(5, 2) > 1, sysInfo.today.Substring(0, 5) & SetCode(sysInfo.today.Substring(5, 2) - 1, 2), CInt(sysInfo.today.Substring(0, 4)) - 1 & "/12")
             whr = " and SubString(P1_Date, 1, 7) = @Mon"
         End If
         Dim tde As New DataSet

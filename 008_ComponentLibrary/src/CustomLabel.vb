@@ -42,6 +42,21 @@ Partial Public Class CustomLabel
 		Carved01
 		Carved02
 		Carved03
+		' Effects the parts' forms set: the Shadow ones draw a shadow offset by 2, the others like None.
+		[Draw3D]
+		[Drop]
+		[FullShadow]
+		[Glow]
+		[HorizentalAndVerticalEmbossed]
+		[Metal]
+		[Shade]
+		[Shadow3D]
+		[Shadow_Dark]
+		[Shadow_RightBottom]
+		[Shadowed]
+		[ShadowWithLinearGradient]
+		[Smudge]
+		[Style6]
 	End Enum
 
 #End Region
@@ -216,6 +231,9 @@ Partial Public Class CustomLabel
 			Case Effect3D.Carved03
 				Deplacement = -3
 				ampl = -3
+			Case Effect3D.Shadow_RightBottom, Effect3D.Shadowed, Effect3D.Shadow3D, Effect3D.Shadow_Dark, Effect3D.ShadowWithLinearGradient, Effect3D.FullShadow, Effect3D.Drop
+				Deplacement = 2
+				ampl = 2
 		End Select
 		MyBrush.Color = mShadow
 		' The gradient then covers the whole client area, so BackColor shows only where the

@@ -32,7 +32,7 @@ Partial Public Class CustomListBox
     ''' <summary>
     ''' An index outside the stored codes throws.
     ''' </summary>
-    Public Property TagItems(ByVal index As Integer) As String
+    Default Public Property TagItems(ByVal index As Integer) As String
         Get
             Return aryTag(index)
         End Get

@@ -1,0 +1,87 @@
+Imports Component_Library
+
+''' <summary>The shared controls as the parts' forms use them: masked boxes and the grid.</summary>
+Public Class ComponentLibraryTests
+
+    ''' <summary>Types into a MaskTextBox as the keyboard does: KeyPress first, then the box.</summary>
+    Private Class TypedMaskTextBox
+        Inherits MaskTextBox
+        Public Sub Type(ByVal keys As String)
+            For Each c As Char In keys
+                Dim e As New KeyPressEventArgs(c)
+                OnKeyPress(e)
+                If Not e.Handled Then SelectedText = c
+            Next
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub NumericBoxTakesOneDotAndNoMoreDecimalsThanAllowed()
+        UI.Run(Sub()
+                   Dim box As New TypedMaskTextBox With {.MaskType = MaskTextBox.Type.Numeric, .MaxFloatLength = 2}
+                   box.Type("12.345")
+                   Assert.Equal("12.34", box.Text)
+                   box.Type(".a")
+                   Assert.Equal("12.34", box.Text)
+                   box.SelectionStart = 2
+                   box.Type("-")
+                   Assert.Equal("12.34", box.Text)
+                   box.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MoneyBoxGroupsDigitsAndRefusesOtherKeys()
+        UI.Run(Sub()
+                   Dim box As New TypedMaskTextBox With {.MaskType = MaskTextBox.Type.Money}
+                   box.Type("1234567")
+                   Assert.Equal("1,234,567", box.Text)
+                   box.Type(".x-")
+                   Assert.Equal("1,234,567", box.Text)
+                   Assert.Equal("1234567", box.ValueOfMoney())
+                   box.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GridBoundToTableMovesRowsAndRaisesItsEvents()
+        UI.Run(Sub()
+                   Dim table As New DataTable("Kala")
+                   table.Columns.Add("K_Code")
+                   table.Columns.Add("K_Name")
+                   table.Rows.Add("101", "پیچ")
+                   table.Rows.Add("102", "مهره")
+                   table.Rows.Add("103", "واشر")
+                   Dim form As New Form With {.ShowInTaskbar = False}
+                   Dim grid As New DataGridControl With {.Bounds = New Rectangle(0, 0, 300, 150)}
+                   Dim style As New DataGridTableStyleControl With {.MappingName = "Kala"}
+                   Dim colCode As New DataGridRowSelectedColumnControl With {.MappingName = "K_Code", .Width = 60}
+                   Dim colName As New DataGridTextBoxColumnControl With {.MappingName = "K_Name", .Width = 120}
+                   style.GridColumnStyles.AddRange(New DataGridColumnStyle() {colCode, colName})
+                   grid.TableStyles.Add(style)
+                   form.Controls.Add(grid)
+                   grid.DataSource = table
+                   form.Show()
+                   UI.Pump()
+
+                   Dim rows As New List(Of Integer)
+                   Dim enters As Integer = 0
+                   AddHandler grid.CurrentRowChange, Sub(e) rows.Add(grid.CurrentRowIndex)
+                   AddHandler grid.EnterKeyPressed, Sub(ByRef m As Message, k As Keys) enters += 1
+
+                   grid.FocusCell(2, 1)
+                   UI.Pump()
+                   Assert.Equal(New List(Of Integer) From {2}, rows)
+                   Assert.Equal("واشر", grid.CurrentItem(1).ToString)
+                   Assert.Equal("103", grid.CurrentItem(0).ToString)
+
+                   Dim enter As Message = Message.Create(grid.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+                   Assert.True(grid.PreProcessMessage(enter))
+                   Assert.Equal(1, enters)
+
+                   form.Close()
+                   form.Dispose()
+               End Sub)
+    End Sub
+
+End Class
