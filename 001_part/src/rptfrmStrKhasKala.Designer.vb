@@ -145,7 +145,7 @@ Partial Class rptfrmStrKhasKala
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Default
         Me.txtDateFrom.Location = New System.Drawing.Point(80, 22)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.[Date]
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -169,7 +169,7 @@ Partial Class rptfrmStrKhasKala
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Default
         Me.txtDateTo.Location = New System.Drawing.Point(80, 48)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.[Date]
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

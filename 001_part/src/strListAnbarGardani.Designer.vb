@@ -144,7 +144,7 @@ Partial Class strListAnbarGardani
         'txtFromGrp
         '
         Me.txtFromGrp.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
+        Me.txtFromGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtFromGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtFromGrp.Location = New System.Drawing.Point(184, 3)
         Me.txtFromGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
@@ -159,7 +159,7 @@ Partial Class strListAnbarGardani
         'txtToGrp
         '
         Me.txtToGrp.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
+        Me.txtToGrp.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtToGrp.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtToGrp.Location = New System.Drawing.Point(184, 30)
         Me.txtToGrp.MaskType = Component_Library.MaskTextBox.Type.Numeric
@@ -243,7 +243,7 @@ Partial Class strListAnbarGardani
         'txtAnbar
         '
         Me.txtAnbar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
+        Me.txtAnbar.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtAnbar.Location = New System.Drawing.Point(714, 7)
         Me.txtAnbar.MaskType = Component_Library.MaskTextBox.Type.Numeric
         Me.txtAnbar.MaxLength = 3
@@ -722,7 +722,7 @@ Partial Class strListAnbarGardani
         '
         Me.txtMAvg.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(254, Byte), Integer), CType(CType(233, Byte), Integer))
         Me.txtMAvg.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtMAvg.FlatComboStyle = Component_Library.MaskTextBox.styles.[New]
+        Me.txtMAvg.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtMAvg.ForeColor = System.Drawing.Color.SaddleBrown
         Me.txtMAvg.Location = New System.Drawing.Point(3, 6)
         Me.txtMAvg.MaskType = Component_Library.MaskTextBox.Type.None
@@ -741,7 +741,7 @@ Partial Class strListAnbarGardani
         '
         Me.txtNAvg.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(254, Byte), Integer), CType(CType(233, Byte), Integer))
         Me.txtNAvg.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtNAvg.FlatComboStyle = Component_Library.MaskTextBox.styles.[New]
+        Me.txtNAvg.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtNAvg.ForeColor = System.Drawing.Color.SaddleBrown
         Me.txtNAvg.Location = New System.Drawing.Point(244, 6)
         Me.txtNAvg.MaskType = Component_Library.MaskTextBox.Type.None
@@ -822,7 +822,7 @@ Partial Class strListAnbarGardani
         '
         Me.cmbSearch.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbSearch.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbSearch.FlatComboStyle = Component_Library.CustomComboBox.styles.[New]
+        Me.cmbSearch.FlatComboStyle = Component_Library.CustomComboBox.styles.FlatBlue
         Me.cmbSearch.FormattingEnabled = True
         Me.cmbSearch.Items.AddRange(New Object() {"نام کالا", "شماره فنی"})
         Me.cmbSearch.Location = New System.Drawing.Point(666, 33)
@@ -834,7 +834,7 @@ Partial Class strListAnbarGardani
         '
         Me.txtSearch.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtSearch.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtSearch.FlatComboStyle = Component_Library.MaskTextBox.styles.[New]
+        Me.txtSearch.FlatComboStyle = Component_Library.MaskTextBox.styles.FlatBlue
         Me.txtSearch.Location = New System.Drawing.Point(514, 33)
         Me.txtSearch.MaskType = Component_Library.MaskTextBox.Type.None
         Me.txtSearch.MaxFixLength = 0
