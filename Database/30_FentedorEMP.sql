@@ -400,7 +400,7 @@ CREATE TABLE Hokm2 (
 GO
 
 -- ==================== وام ====================
--- Vam1_Year دو رقمی و Vam1_Mon از یک؛ تاریخ قسط ها yy/mm/dd و Vam2_DateP تاریخ پرداخت (خالی: پرداخت نشده).
+-- Vam1_Year دو رقمی و Vam1_Mon از یک؛ تاریخ قسط ها yyyy/mm/dd و Vam2_DateP تاریخ پرداخت (خالی: پرداخت نشده).
 CREATE TABLE VamPerson1 (
     Vam1 int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     Vam1_Kind int NOT NULL REFERENCES Vam (V_Code),
@@ -555,7 +555,7 @@ BEGIN
     DECLARE @Mazaya float, @MazayaBimeh float, @MazayaMaliyat float, @KasrFiled float, @Vam float
     DECLARE @KolMazaya float, @PayeBimeh float, @MabBimeh float, @MabKarfarma float, @MabBikary float
     DECLARE @PayeMaliyat float, @MabMaliyat float, @Kosorat float, @Prdkhti float
-    DECLARE @YY varchar(2), @MM varchar(2), @No int
+    DECLARE @YY varchar(4), @MM varchar(2), @No int
 
     SELECT @Post = P_Post, @KindE = P_KindE, @Markz = P_Markz, @Vhed = P_Vhed, @Bimeh = P_Bimeh
         FROM Personly WHERE P_Code = @Code
@@ -598,10 +598,10 @@ BEGIN
         WHERE Maz_Code = @Code AND Maz_Year = @Year AND Maz_Mon = @Mon
 
     -- قسط های وام این ماه
-    SET @YY = dbo.SetCode(STR(@Year % 100), 2)
+    SET @YY = LTRIM(STR(@Year))
     SET @MM = dbo.SetCode(STR(@Mon + 1), 2)
     SELECT @Vam = ISNULL(SUM(Vam2_Mab), 0) FROM VamPerson2 JOIN VamPerson1 ON Vam1 = Vam2
-        WHERE Vam1_Code = @Code AND SUBSTRING(Vam2_Date, 1, 2) = @YY AND SUBSTRING(Vam2_Date, 4, 2) = @MM
+        WHERE Vam1_Code = @Code AND SUBSTRING(Vam2_Date, 1, 4) = @YY AND SUBSTRING(Vam2_Date, 6, 2) = @MM
 
     SET @KolMazaya = @Mazaya + @MabEzaf + @MabShab + @MabTatil + @MabNobat + @MabHokm
     SET @PayeBimeh = @MazayaBimeh + @MabEzaf + @MabShab + @MabTatil + @MabNobat + @MabHokm
@@ -647,10 +647,10 @@ BEGIN
         WHERE Maz_Code = @Code AND Maz_Year = @Year AND Maz_Mon = @Mon
     INSERT INTO Payment2 (P2_Payment, P2_Filed, P2_Year, P2_Mab, P2_Vam)
         SELECT @No, NULL, @Year, Vam2_Mab, Vam1_Kind FROM VamPerson2 JOIN VamPerson1 ON Vam1 = Vam2
-        WHERE Vam1_Code = @Code AND SUBSTRING(Vam2_Date, 1, 2) = @YY AND SUBSTRING(Vam2_Date, 4, 2) = @MM
+        WHERE Vam1_Code = @Code AND SUBSTRING(Vam2_Date, 1, 4) = @YY AND SUBSTRING(Vam2_Date, 6, 2) = @MM
     UPDATE VamPerson2 SET Vam2_DateP = Vam2_Date
         WHERE Vam2 IN (SELECT Vam1 FROM VamPerson1 WHERE Vam1_Code = @Code)
-          AND SUBSTRING(Vam2_Date, 1, 2) = @YY AND SUBSTRING(Vam2_Date, 4, 2) = @MM
+          AND SUBSTRING(Vam2_Date, 1, 4) = @YY AND SUBSTRING(Vam2_Date, 6, 2) = @MM
     RETURN 0
 END
 GO

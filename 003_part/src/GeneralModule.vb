@@ -12,8 +12,10 @@ Public Module GeneralModule
     ''' </summary>
     Sub New()
         Try
-            DBEMP.ConnectionString = ConnString & "FentedorEMP"
-            If DBEMP.State <> ConnectionState.Open Then DBEMP.Open()
+            If DBEMP.State <> ConnectionState.Open Then
+                DBEMP.ConnectionString = ConnString & "FentedorEMP"
+                DBEMP.Open()
+            End If
             GetMonthYearActive()
             GetMonthYearIn()
             ' The font comes from registry section "2" (name, size, style), defaulting to Tahoma,

@@ -158,7 +158,7 @@ Public Class dlgEmpEstekhdam
                          CStr(CInt(Functions.Bit(Me.chkMaliyat.Checked))) + ", " + _
                          GeneralModule.IsNullTextZero(Me.txtDarsadMaliyat.Text) + ", " + _
                          GeneralModule.IsNullTextZero(Me.txtKarfrma.Text) + ", " + _
-                         Functions.Money2Float(Me.txtMinHogh.Text) + ", " + _
+                         CStr(Functions.Money2Float(Me.txtMinHogh.Text)) + ", " + _
                          GeneralModule.IsNullTextMoney(Me.txtMinBimeh.Text) + ", " + _
                          GeneralModule.IsNullTextMoney(Me.txtMaxBimeh.Text) + ", " + _
                          GeneralModule.IsNullTextInt(Me.txtMaxEzaf.Text) + ", " + _
@@ -209,7 +209,7 @@ Public Class dlgEmpEstekhdam
                     "ES_Maliyat = " + CStr(CInt(Functions.Bit(Me.chkMaliyat.Checked))) + ", " + _
                     "ES_DrsadMaliyat = " + GeneralModule.IsNullTextZero(Me.txtDarsadMaliyat.Text) + ", " + _
                     "ES_KarFarma = " + GeneralModule.IsNullTextZero(Me.txtKarfrma.Text) + ", " + _
-                    "ES_MinHogh = " + Functions.Money2Float(Me.txtMinHogh.Text) + ", " + _
+                    "ES_MinHogh = " + CStr(Functions.Money2Float(Me.txtMinHogh.Text)) + ", " + _
                     "ES_MinBimeh = " + GeneralModule.IsNullTextMoney(Me.txtMinBimeh.Text) + ", " + _
                     "ES_MaxBimeh = " + GeneralModule.IsNullTextMoney(Me.txtMaxBimeh.Text) + ", " + _
                     "ES_MaxEzaf = " + GeneralModule.IsNullTextInt(Me.txtMaxEzaf.Text) + ", " + _

@@ -450,7 +450,7 @@ Partial Class dlgEmpKarkard1
         Me.txtDate1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.txtDate1.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDate1.Location = New System.Drawing.Point(3, 125)
-        Me.txtDate1.MaskType = Component_Library.MaskTextBox.Type.Numeric
+        Me.txtDate1.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDate1.MaxLength = 32767
         Me.txtDate1.MoveWithEnter = False
         Me.txtDate1.Name = "txtDate1"

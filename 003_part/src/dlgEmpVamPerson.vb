@@ -86,10 +86,10 @@ Public Class dlgEmpVamPerson
          Cmd.Parameters.AddWithValue("@Kind", CInt(txtVCode.Text))
          Cmd.Parameters.AddWithValue("@PCode", CInt(txtPCode.Text))
          Cmd.Parameters.AddWithValue("@Date", txtDate.Text)
-         ' Year is read from characters 0-1 and month from characters 3-4, so "03/07/15" gives
+         ' Year is read from characters 2-3 and month from characters 5-6, so "1403/07/15" gives
          ' Year 3 and Mon 7.
-         Cmd.Parameters.AddWithValue("@Year", CInt(txtDate.Text.Substring(0, 2)))
-         Cmd.Parameters.AddWithValue("@Mon", CInt(txtDate.Text.Substring(3, 2)))
+         Cmd.Parameters.AddWithValue("@Year", CInt(txtDate.Text.Substring(2, 2)))
+         Cmd.Parameters.AddWithValue("@Mon", CInt(txtDate.Text.Substring(5, 2)))
          Cmd.Parameters.AddWithValue("@DateS", txtDateS.Text)
          ' The new VamPerson1 identity becomes the Vam2 value of every installment row. It is an
          ' integer, so it is joined into the SQL text directly.
@@ -147,8 +147,8 @@ Public Class dlgEmpVamPerson
          Cmd.Parameters.AddWithValue("@Kind", CInt(txtVCode.Text))
          Cmd.Parameters.AddWithValue("@PCode", CInt(txtPCode.Text))
          Cmd.Parameters.AddWithValue("@Date", txtDate.Text)
-         Cmd.Parameters.AddWithValue("@Year", CInt(txtDate.Text.Substring(0, 2)))
-         Cmd.Parameters.AddWithValue("@Mon", CInt(txtDate.Text.Substring(3, 2)))
+         Cmd.Parameters.AddWithValue("@Year", CInt(txtDate.Text.Substring(2, 2)))
+         Cmd.Parameters.AddWithValue("@Mon", CInt(txtDate.Text.Substring(5, 2)))
          Cmd.Parameters.AddWithValue("@DateS", txtDateS.Text)
          Cmd.ExecuteNonQuery()
          Cmd.CommandText = "Insert Into VamPerson2 (Vam2, Vam2_Radif, Vam2_Date, Vam2_Mab) values (" & _

@@ -196,7 +196,7 @@ Partial Public Class empHokm
             MessageBox.ShowMessage(الماس.clsMessages.EnterX("تاریخ")) : txtDate.Focus() : Return False
         ElseIf SetCode(txtYear1.Text, 2) & "/" & SetCode(txtMon1.Text, 2) > SetCode(txtYear2.Text, 2) & "/" & SetCode(txtMon2.Text, 2) Then
             MessageBox.ShowMessage(الماس.clsMessages.NotValidX("تاریخ اجراء حکم")) : txtYear2.Focus() : Return False
-        ElseIf SetCode(txtYear2.Text, 2) & "/" & SetCode(txtMon2.Text, 2) < SetCode(Right(YearEmpActive, 2), 2) & "/" & SetCode(MonthEmpActive + 1, 2) Then
+        ElseIf SetCode(txtYear2.Text, 2) & "/" & SetCode(txtMon2.Text, 2) < SetCode(YearEmpActive Mod 100, 2) & "/" & SetCode(MonthEmpActive + 1, 2) Then
             MessageBox.ShowMessage(الماس.clsMessages.NotValidX("تاریخ اجراء حکم")) : txtYear1.Focus() : Return False
         ElseIf txtPCode.Text = "" Then
             MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد پرسنلی")) : txtPCode.Focus() : Return False

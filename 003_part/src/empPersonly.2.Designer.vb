@@ -847,7 +847,7 @@ Partial Class empPersonly
         Me.grdTakfol.CaptionForeColor = System.Drawing.Color.White
         Me.grdTakfol.CaptionText = "افراد تحت تکفل"
         Me.grdTakfol.ColumnResize = -1
-        Me.grdTakfol.DataMember = "Takfol"
+        Me.grdTakfol.DataMember = ""
         Me.grdTakfol.FlatMode = True
         Me.grdTakfol.ForeColor = System.Drawing.Color.FromArgb(CType(CType(156, Byte), Integer), CType(CType(86, Byte), Integer), CType(CType(84, Byte), Integer))
         Me.grdTakfol.GridLineColor = System.Drawing.Color.Tan

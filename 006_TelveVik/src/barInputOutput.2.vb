@@ -2,5 +2,5 @@ Imports System.Data.SqlClient 'Imported System.Data.SqlClient namespace
 Imports System.Drawing.Printing
 
 Partial Public Class barInputOutput
-    Inherits Fentedor_2.clsForm
+    Inherits clsForm
 End Class

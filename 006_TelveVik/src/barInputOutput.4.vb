@@ -71,9 +71,7 @@ Partial Public Class barInputOutput
             Me.grdInput.FocusCell(0, 0)
             Return False
         End If
-        ' Int floors both values before comparing. For example, Num 10.4 and Num2 10.9 both become
-        ' 10, so this check passes.
-        If Int(dtInput.Rows(0).Item("Num")) < Int(dtInput.Rows(0).Item("Num2")) Then
+        If CDbl(dtInput.Rows(0).Item("Num")) < CDbl(dtInput.Rows(0).Item("Num2")) Then
             MessageBox.ShowMessage(".مقدار خالص نمی تواند از مقدار ناخالص بیشتر باشد")
             Me.TabControl1.SelectedIndex = 0
             Me.grdInput.FocusCell(0, 5)
@@ -113,7 +111,7 @@ Partial Public Class barInputOutput
                 Me.grdOutput.FocusCell(NumOutput, 7)
                 Return False
             End If
-            If Int(drOutput("Num")) < Int(drOutput("Num2")) Then
+            If CDbl(drOutput("Num")) < CDbl(drOutput("Num2")) Then
                 MessageBox.ShowMessage(".مقدار خالص نمی تواند از مقدار ناخالص بیشتر باشد")
                 Me.TabControl1.SelectedIndex = 1
                 Me.grdOutput.FocusCell(NumOutput, 7)

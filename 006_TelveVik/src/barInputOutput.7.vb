@@ -182,7 +182,7 @@ Partial Public Class barInputOutput
         ' any other Tag is the percentage.
         If txtKomiceon.ReadOnly Or Asc(e.KeyChar) = Keys.Enter Then Exit Sub
         e.Handled = True
-        Dim f As New dlgStrInputValue(dlgStrInputValue.Type.Darsad)
+        Dim f As New dlgStrInputValue(dlgStrInputValue.Type.Porsant)
         f.rdbFix.Checked = IIf(txtKomiceon.Tag = 0, True, False)
         If txtKomiceon.Tag = 0 Then
             f.txtFix.Text = Int2Money(txtKomiceon.Text)

@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 Imports الماس
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class barInputOutput
-    Inherits Fentedor_COI.clsForm
+    Inherits clsForm
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -25,7 +25,7 @@ Public NotInheritable Class sysAbout
 
         lret = False
         Select Case Reg.FunR3(0)
-            Case RegStatus.PermanentRegistered, RegStatus.TemporaryRegistered
+            Case RegStatus.S, RegStatus.C, RegStatus.M
                 lret = True
                 lblCompanyName.Text = "رجیستر شده برای: " & Reg.Company_Name
                 lblSerialNumber.Text = "شماره سریال: " & Reg.Serial_Number
@@ -39,7 +39,7 @@ Public NotInheritable Class sysAbout
         ' its company and serial overwrite those shown above.
         UReg = New RegistryClient.RegistryClient(ProgramID, 1)
         Select Case UReg.FunR3(1)
-            Case RegStatus.PermanentRegistered, RegStatus.TemporaryRegistered
+            Case RegStatus.S, RegStatus.C, RegStatus.M
                 lret = True
                 lblCompanyName.Text = "رجیستر شده برای: " & UReg.Company_Name
                 lblSerialNumber.Text = "شماره سریال: " & UReg.Serial_Number

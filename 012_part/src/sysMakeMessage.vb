@@ -18,11 +18,11 @@ Public Class sysMakeMessage
     Private WithEvents PopupMenuPrsn As dlgAccMenuCode
 
     Private Sub txtFromGrp_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFromGrp.DropDown
-        PopupMenuFGrp = New dlgAccMenuCode(dlgAccMenuCode.BankName.Goroh, "", 0, sender)
+        PopupMenuFGrp = New dlgAccMenuCode(dlgAccMenuCode.BankName.GorohM, "", 0, sender)
     End Sub
 
     Private Sub txtTOGrp_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtToGrp.DropDown
-        PopupMenuTGrp = New dlgAccMenuCode(dlgAccMenuCode.BankName.Goroh, "", 0, sender)
+        PopupMenuTGrp = New dlgAccMenuCode(dlgAccMenuCode.BankName.GorohM, "", 0, sender)
     End Sub
 
     Private Sub txtMoshtari_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMoshtari.DropDown
@@ -77,8 +77,11 @@ Public Class sysMakeMessage
         Try
             dr.Read()
             txtFromGrp.Text = dr(1)
-            txtTitleFromGrp.Text = dr(0)
+            Dim sName As String = dr(0)
+            dr.Close()
+            txtTitleFromGrp.Text = sName
         Catch ex As Exception
+            dr.Close()
             txtFromGrp.Text = ""
             txtTitleFromGrp.Text = ""
         End Try
@@ -100,8 +103,11 @@ Public Class sysMakeMessage
         Try
             dr.Read()
             txtToGrp.Text = dr(1)
-            txtTitleToGrp.Text = dr(0)
+            Dim sName As String = dr(0)
+            dr.Close()
+            txtTitleToGrp.Text = sName
         Catch ex As Exception
+            dr.Close()
             txtToGrp.Text = ""
             txtTitleToGrp.Text = ""
         End Try
@@ -122,8 +128,11 @@ Public Class sysMakeMessage
         Try
             dr.Read()
             txtMoshtari.Text = dr(0)
-            txtMoshtariName.Text = dr(1)
+            Dim sName As String = dr(1)
+            dr.Close()
+            txtMoshtariName.Text = sName
         Catch ex As Exception
+            dr.Close()
             txtMoshtari.Text = ""
             txtMoshtariName.Text = ""
         End Try

@@ -28,11 +28,11 @@ Public Class sysMoveCoding
         If e.KeyCode = Windows.Forms.Keys.F1 Then
             Select Case mformName
                 Case frmName.Hsab
-                    Help.ShowHelp(Me, clsGeneralModule.HelpURL, "URL/امکانات/عمليات%20جابجايي%20کدينگ/کدينگ%20حسابداري.htm")
+                    Help.ShowHelp(Me, الماس.clsGeneralModule.HelpURL, "URL/امکانات/عمليات%20جابجايي%20کدينگ/کدينگ%20حسابداري.htm")
                 Case frmName.Kala
-                    Help.ShowHelp(Me, clsGeneralModule.HelpURL, "URL/امکانات/عمليات%20جابجايي%20کدينگ/کدينگ%20کالا.htm")
+                    Help.ShowHelp(Me, الماس.clsGeneralModule.HelpURL, "URL/امکانات/عمليات%20جابجايي%20کدينگ/کدينگ%20کالا.htm")
                 Case frmName.Moshtari
-                    Help.ShowHelp(Me, clsGeneralModule.HelpURL, "URL/امکانات/عمليات%20جابجايي%20کدينگ/کدينگ%20مشتري.htm")
+                    Help.ShowHelp(Me, الماس.clsGeneralModule.HelpURL, "URL/امکانات/عمليات%20جابجايي%20کدينگ/کدينگ%20مشتري.htm")
             End Select
         End If
     End Sub
@@ -132,7 +132,7 @@ Public Class sysMoveCoding
     End Sub
 
     Private Sub txtAcc1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAcc1.Leave
-        Dim cmd As New SqlCommand("", clsGeneralModule.DBYear)
+        Dim cmd As New SqlCommand("", الماس.clsGeneralModule.DBYear)
         Select Case mformName
             Case frmName.Hsab
                 cmd.CommandText = "SELECT O_Name FROM Onvan WHERE O_Acc = @Code and O_Sub = '0'"
@@ -159,7 +159,7 @@ Public Class sysMoveCoding
     End Sub
 
     Private Sub txtAcc2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAcc2.Leave
-        Dim cmd As New SqlCommand("", clsGeneralModule.DBYear)
+        Dim cmd As New SqlCommand("", الماس.clsGeneralModule.DBYear)
         Select Case mformName
             Case frmName.Hsab
                 cmd.CommandText = "SELECT O_Name FROM Onvan WHERE O_Acc = @Code and O_Sub = '0'"
@@ -212,7 +212,7 @@ Public Class sysMoveCoding
             Exit Sub
         End If
 
-        Dim cmd As New SqlCommand("", clsGeneralModule.DBYear)
+        Dim cmd As New SqlCommand("", الماس.clsGeneralModule.DBYear)
         Select Case mformName
             Case frmName.Hsab
                 cmd.CommandText = "Exec [dbo].[sys_MoveCoding] 'Onvan', 'O_Acc', @OldCode, @NewCode"
@@ -235,7 +235,7 @@ Public Class sysMoveCoding
 
         ' The command must carry this transaction because it runs on a connection with a pending
         ' local transaction; ExecuteNonQuery throws otherwise.
-        Dim tr As SqlTransaction = clsGeneralModule.DBYear.BeginTransaction
+        Dim tr As SqlTransaction = الماس.clsGeneralModule.DBYear.BeginTransaction
         cmd.Transaction = tr
         Try
             ' Every statement in the batch commits or rolls back together.

@@ -2,7 +2,7 @@ Imports Component_Library
 Imports الماس
 
 Partial Public Class sysMoveTo
-    Inherits Class_Library.clsForm
+    Inherits clsForm
 
     Private mFormName As FormName
     Private Indx As Integer = 0
@@ -38,11 +38,11 @@ Partial Public Class sysMoveTo
     Public Overrides Sub btnHelp_Click()
         Select Case mFormName
             Case FormName.MoveCheckD
-                Call Help.ShowHelp(Me, clsGeneralModule.HelpURL, "URL/دريافت-پرداخت/انتقال%20چک%20هاي%20دريافتي.htm")
+                Call Help.ShowHelp(Me, الماس.clsGeneralModule.HelpURL, "URL/دريافت-پرداخت/انتقال%20چک%20هاي%20دريافتي.htm")
             Case FormName.MoveCheckP
-                Call Help.ShowHelp(Me, clsGeneralModule.HelpURL, "URL/دريافت-پرداخت/انتقال%20چک%20هاي%20پرداختي.htm")
+                Call Help.ShowHelp(Me, الماس.clsGeneralModule.HelpURL, "URL/دريافت-پرداخت/انتقال%20چک%20هاي%20پرداختي.htm")
             Case FormName.Ghest
-                Call Help.ShowHelp(Me, clsGeneralModule.HelpURL, "URL/دريافت-پرداخت/انتقال%20اقساط%20سررسيد%20نشده.htm")
+                Call Help.ShowHelp(Me, الماس.clsGeneralModule.HelpURL, "URL/دريافت-پرداخت/انتقال%20اقساط%20سررسيد%20نشده.htm")
         End Select
     End Sub
     Private Sub sysMoveTo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -75,7 +75,7 @@ Partial Public Class sysMoveTo
                 txtYear.FlatComboStyle = CustomComboBox.styles.Standard
         End Select
 
-        grdHdr.Tip = clsGeneralModule.Tip
+        grdHdr.Tip = الماس.clsGeneralModule.Tip
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
 
         Call LoadYearInfo()
@@ -83,7 +83,7 @@ Partial Public Class sysMoveTo
     Private Sub LoadYearInfo()
         Dim dsTmp As New DataSet
         Dim dadTmp As _
-            New SqlClient.SqlDataAdapter("SELECT D_ID, D_Name FROM SysDaftar ", clsGeneralModule.DBBase)
+            New SqlClient.SqlDataAdapter("SELECT D_ID, D_Name FROM SysDaftar ", الماس.clsGeneralModule.DBBase)
         Dim row As DataRow
 
         dadTmp.Fill(dsTmp)
@@ -125,7 +125,7 @@ Partial Public Class sysMoveTo
 
         ' The ledger list comes from DBBase, but the rows to move are read from the current year
         ' through the same adapter on DBYear.
-        dadTmp.SelectCommand.Connection = clsGeneralModule.DBYear
+        dadTmp.SelectCommand.Connection = الماس.clsGeneralModule.DBYear
         ' Clearing first keeps rows from doubling when the list is reloaded after a year is
         ' created.
         dsHdr.Clear()
@@ -158,7 +158,7 @@ Partial Public Class sysMoveTo
     End Sub
     Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
         ' Only users with U_Add_DB may create a financial year.
-        If Not clsGeneralModule.sysAccess.U_Add_DB Then
+        If Not الماس.clsGeneralModule.sysAccess.U_Add_DB Then
             Class_Library.MessageBox.ShowMessage("!این کاربر اجازه ایجاد سال مالی را ندارید", Class_Library.MessageBox.MessageDlgType.Warning)
             Exit Sub
         End If
@@ -182,13 +182,13 @@ Partial Public Class sysMoveTo
         End If
 
         ' The target database name joins a fixed prefix, the chosen year and the ledger tag. For
-        ' example, year 1402 and tag 3 give ALMASACC14023.
-        Dim tmpNewDBName As String = "ALMASACC" & txtYear.Text & cmbDaftar.IteamTag()
+        ' example, year 1402 and tag 3 give FentedorACC14023.
+        Dim tmpNewDBName As String = "FentedorACC" & txtYear.Text & cmbDaftar.IteamTag()
         Dim cmd As _
-            New SqlClient.SqlCommand("Insert Into " & tmpNewDBName & ".." & tblName, clsGeneralModule.DBYear)
+            New SqlClient.SqlCommand("Insert Into " & tmpNewDBName & ".." & tblName, الماس.clsGeneralModule.DBYear)
         ' Both inserts share one transaction on DBYear, so a rollback undoes the first insert when
         ' the second fails.
-        Dim sqlTrans As SqlClient.SqlTransaction = clsGeneralModule.DBYear.BeginTransaction
+        Dim sqlTrans As SqlClient.SqlTransaction = الماس.clsGeneralModule.DBYear.BeginTransaction
 
         cmd.Transaction = sqlTrans
 
@@ -257,12 +257,12 @@ Partial Public Class sysMoveTo
     End Sub
     Private Sub cmbDaftar_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbDaftar.SelectedIndexChanged
         Dim dsTmp As New DataSet
-        Dim dadTmp As New SqlClient.SqlDataAdapter("", clsGeneralModule.DBBase)
+        Dim dadTmp As New SqlClient.SqlDataAdapter("", الماس.clsGeneralModule.DBBase)
         Dim row As DataRow
 
         ' Administrators see every year of the ledger. Other users see only years of companies
         ' linked to them.
-        If clsGeneralModule.sysLogin.IsAdministrator Then
+        If الماس.clsGeneralModule.sysLogin.IsAdministrator Then
             dadTmp.SelectCommand.CommandText = _
                 "Select Distinct Y_Year From SysYear " _
                     & " Inner Join UserCompany On Y_Company = C_ID " _
@@ -272,12 +272,12 @@ Partial Public Class sysMoveTo
             dadTmp.SelectCommand.CommandText = _
                 "Select * From SysYear Inner Join UserCompany On Y_Company = C_ID " _
                     & " Where U_No = @UserID and Y_Daftar = @Daftar"
-            dadTmp.SelectCommand.Parameters.AddWithValue("@UserID", clsGeneralModule.sysLogin.UserID)
+            dadTmp.SelectCommand.Parameters.AddWithValue("@UserID", الماس.clsGeneralModule.sysLogin.UserID)
             dadTmp.SelectCommand.Parameters.AddWithValue("@Daftar", cmbDaftar.IteamTag)
             ' For the user's own ledger the year now open is left out of the targets.
-            If cmbDaftar.IteamTag() = clsGeneralModule.sysLogin.DaftarCode Then
+            If cmbDaftar.IteamTag() = الماس.clsGeneralModule.sysLogin.DaftarCode Then
                 dadTmp.SelectCommand.CommandText &= " and Y_Year <> @YearMali"
-                dadTmp.SelectCommand.Parameters.AddWithValue("@YearMali", clsGeneralModule.sysLogin.YearMali)
+                dadTmp.SelectCommand.Parameters.AddWithValue("@YearMali", الماس.clsGeneralModule.sysLogin.YearMali)
             End If
             dadTmp.SelectCommand.CommandText &= " ORDER BY Y_Year DESC"
         End If

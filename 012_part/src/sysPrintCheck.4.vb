@@ -132,7 +132,7 @@ Partial Public Class sysPrintCheck
             ' With no stored font, B Davat at size 13 is used.
             fontName = IIf(dasprint.Item("FontName").ToString = "", "B Davat", dasprint.Item("FontName"))
             fontSize = IIf(dasprint.Item("FontSize").ToString = "", "13", dasprint.Item("FontSize"))
-            fontStyle = IIf(dasprint.Item("FontStyle").ToString = "", "13", "1")
+            fontStyle = IIf(dasprint.Item("FontStyle").ToString = "", "13", dasprint.Item("FontStyle"))
             ' txtFont shows name;size;style. Str puts a leading space before a non-negative size.
             txtFont.Text = fontName & ";" & Str(fontSize) & ";" & fontStyle.ToString
         End If
@@ -156,9 +156,9 @@ Partial Public Class sysPrintCheck
     End Sub
 
     Public Sub txtCheck_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCheck.Leave
-        ' The currency table is read from the AlmasMain database, while the cheque itself comes
+        ' The currency table is read from the FentedorMain database, while the cheque itself comes
         ' from the year database.
-        Dim cmd As New SqlClient.SqlCommand("SELECT * FROM [CHECK] Left Outer Join AlmasMain..Arz On A_Code = C_ArzType WHERE C_Check = @Check", DBYear)
+        Dim cmd As New SqlClient.SqlCommand("SELECT * FROM [CHECK] Left Outer Join FentedorMain..Arz On A_Code = C_ArzType WHERE C_Check = @Check", DBYear)
         cmd.Parameters.AddWithValue("@Check", txtCheck.Text)
         Dim das As SqlClient.SqlDataReader
         das = cmd.ExecuteReader
@@ -345,7 +345,7 @@ Partial Public Class sysPrintCheck
             txtCheck.Focus()
             Exit Sub
         Else
-            Dim cmd As New SqlClient.SqlCommand("Select * From [Check] Join AlmasMain..Bank on C_bank = BA_Code Where C_Check = @Check", DBYear)
+            Dim cmd As New SqlClient.SqlCommand("Select * From [Check] Join FentedorMain..Bank on C_bank = BA_Code Where C_Check = @Check", DBYear)
             cmd.Parameters.AddWithValue("@Check", txtCheck.Text)
             Dim das As SqlClient.SqlDataReader
 

@@ -55,14 +55,14 @@ Public Class sysRaas
         btnPrintEnabled = True
 
         ' When K_Float is nonzero, amounts accept that many decimal digits.
-        If clsGeneralModule.KindVahed.K_Float <> 0 Then
+        If الماس.clsGeneralModule.KindVahed.K_Float <> 0 Then
             colMab1.MaskType = Component_Library.DataGridTextBoxColumnControl.Type.Float
             colMab2.MaskType = Component_Library.DataGridTextBoxColumnControl.Type.Float
-            colMab1.MaxFloatLength = clsGeneralModule.KindVahed.K_Float
-            colMab2.MaxFloatLength = clsGeneralModule.KindVahed.K_Float
+            colMab1.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
+            colMab2.MaxFloatLength = الماس.clsGeneralModule.KindVahed.K_Float
         End If
 
-        grd.Tip = clsGeneralModule.Tip
+        grd.Tip = الماس.clsGeneralModule.Tip
         Me.WindowState = FormWindowState.Maximized
     End Sub
     Private Sub btnRowNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRowNew.Click
@@ -253,7 +253,7 @@ Public Class sysRaas
         ' A non-empty indxRpt means a report is already loading. OpenReport clears it on both
         ' success and failure.
         If Not indxRpt Is Nothing Then Exit Sub
-        If Not clsGeneralModule.sysAccess.U_List Then
+        If Not الماس.clsGeneralModule.sysAccess.U_List Then
             Class_Library.MessageBox.ShowMessage("!این کاربر اجازه چاپ ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
         End If
@@ -261,7 +261,7 @@ Public Class sysRaas
         ' Recalculate first so the labels passed to the report are current.
         colMab_txtLeave(Nothing, Nothing)
 
-        indxRpt = clsGeneralModule.frmMain.StartLoadReport("رأس گیری")
+        indxRpt = الماس.clsGeneralModule.frmMain.StartLoadReport("رأس گیری")
         OpenReport()
     End Sub
 
@@ -285,12 +285,12 @@ Public Class sysRaas
             r.Database.Tables(0).SetDataSource(dt)
 
             ''------parameter for Company Name----
-            discretPV.Value = IIf(clsGeneralModule.Prn_Msg.rowAcc.Item("PM_Title"), clsGeneralModule.sysLogin.CompanyName, "")
+            discretPV.Value = IIf(الماس.clsGeneralModule.Prn_Msg.rowAcc.Item("PM_Title"), الماس.clsGeneralModule.sysLogin.CompanyName, "")
             crPVS.Add(discretPV)
             r.DataDefinition.ParameterFields("SystemName").ApplyCurrentValues(crPVS)
 
             ''------parameter for K_float----
-            discretPV.Value = clsGeneralModule.KindVahed.K_Float
+            discretPV.Value = الماس.clsGeneralModule.KindVahed.K_Float
             crPVS.Add(discretPV)
             r.DataDefinition.ParameterFields("K_Float").ApplyCurrentValues(crPVS)
 
@@ -329,7 +329,7 @@ Public Class sysRaas
             crPVS.Add(discretPV)
             r.DataDefinition.ParameterFields("pvSum2").ApplyCurrentValues(crPVS)
 
-            clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+            الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
 
             frmReport = New sysViewReport("")
@@ -339,7 +339,7 @@ Public Class sysRaas
 
             frmReport = Nothing
         Catch eror As Exception
-            clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+            الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             MsgBox(eror.Message, MsgBoxStyle.Critical, "General Error")
         End Try

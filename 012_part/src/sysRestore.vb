@@ -66,7 +66,7 @@ Public Class sysRestore
         End If
 
 
-        If Strings.Left(Year, 8) = "FentedorACC" And chkMain.Checked Then
+        If Strings.Left(Year, 11) = "FentedorACC" And chkMain.Checked Then
             Exit Function
         End If
 
@@ -78,7 +78,7 @@ Public Class sysRestore
             End If
         End If
 
-        If Year = "َFentedorMain" And listYears.CheckedItems.Count > 0 Then
+        If Year = "FentedorMain" And listYears.CheckedItems.Count > 0 Then
             If ShowMessage("آیا مطمئن به بازیابی اطلاعات سیستمی بر روی اطلاعات سال مالی هستید؟", MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
                 Return True
             Else
@@ -86,9 +86,9 @@ Public Class sysRestore
             End If
         End If
 
-        If Strings.Left(Year, 8) = "FentedorACC" Then
-            If Not listYears.ItemTag(listYears.SelectedIndex).Substring(8, 4) = Year.Substring(8, 4) Then
-                If ShowMessage(clsMessages.RestoreOnDiffYear(Year.Substring(8, 4), listYears.ItemTag(listYears.SelectedIndex).Substring(8, 4)), MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
+        If Strings.Left(Year, 11) = "FentedorACC" Then
+            If Not listYears.ItemTag(listYears.SelectedIndex).Substring(11, 4) = Year.Substring(11, 4) Then
+                If ShowMessage(clsMessages.RestoreOnDiffYear(Year.Substring(11, 4), listYears.ItemTag(listYears.SelectedIndex).Substring(11, 4)), MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
                     Return True
                 Else
                     Return False

@@ -149,8 +149,8 @@ Public Class sysSearchInSanads
                                                    "'خروجی بار' As Kind,B2_No as no, B2_Datef As Date,B2_sharh as Shrh, " & _
                                                    "B2_Mab as Mab,0 FROM         dbo.Bar2 " & _
                                                     "Where" & _
-                                                     IIf(DF = "", "", " B2_Date >= @DF and ") & _
-                                                     IIf(DTo = "", "", " B2_Date <= @DT and ") & _
+                                                     IIf(DF = "", "", " B2_DateF >= @DF and ") & _
+                                                     IIf(DTo = "", "", " B2_DateF <= @DT and ") & _
                                                      IIf(txtMab.Text = "", "", " B2_Mab " & OP & "@Mab and ") & _
                                                      IIf(txtShrh.Text = "", "", " B2_Sharh Like @Shrh and ")
                     da.SelectCommand.CommandText = da.SelectCommand.CommandText.Substring(0, da.SelectCommand.CommandText.Length - 4)

@@ -80,8 +80,8 @@ Public Class sysUserAction
                 ' appear. The stock and payment queries use inner joins and drop such rows.
                 CMadapter.SelectCommand.CommandText = " Select 0 AS Radif, 'سند حسابداری' As Kind, Sanad.S_Sanad AS No, S_Date AS [Date], S_User As UserCode, " & _
                 " U_Name As UserName, Z_Name AS Markz, S_DateU As DateU, S_TimeU AS TimeU  From Sanad" & _
-                " Left Outer Join AlmasMain..[User] On S_User = U_No" & _
-                " Inner Join AlmasMain..Markaz On Z_Code = S_Markaz " & _
+                " Left Outer Join FentedorMain..[User] On S_User = U_No" & _
+                " Inner Join FentedorMain..Markaz On Z_Code = S_Markaz " & _
                 IIf(where = "", "    ", " Where " & IIf(strComp = "", "", " S_Sanad " & strComp & "@No and ") & _
                     IIf(txtUserName.Text = "", "", " S_User = @UserCode  and ") & _
                     IIf(DateF = "", "", " S_Date >= @DateF and ") & _
@@ -99,8 +99,8 @@ Public Class sysUserAction
                 " When 6 Then 'مرجوع فروش کالا' When 10 Then 'فاکتور فروش کالا' When 11 Then 'حواله انتقالي' When 15 Then 'فروش امانی کالا'" & _
                 "  When 12 Then 'تعديل کسر کالا' When 13 Then 'حواله مصرف کالا' When 14 Then 'مرجوع خريد کالا' END AS Kind, F_No AS No, F_Date As Date, " & _
                 " F_User As UserCode, U_Name As UserName, Z_Name AS Markz, F_DateU As DateU, F_TimeU AS TimeU" & _
-                "  From Factor1 Inner Join AlmasMain..[User] On F_User = U_No" & _
-                " Inner Join AlmasMain..Markaz On Z_Code = F_Mrkaz " & _
+                "  From Factor1 Inner Join FentedorMain..[User] On F_User = U_No" & _
+                " Inner Join FentedorMain..Markaz On Z_Code = F_Mrkaz " & _
                 IIf(where = "", "    ", " Where " & IIf(strComp = "", "", " F_No " & strComp & "@No and ") & _
                     IIf(txtUserName.Text = "", "", " F_User = @UserCode  and ") & _
                     IIf(DateF = "", "", " F_Date >= @DateF and ") & _
@@ -115,8 +115,8 @@ Public Class sysUserAction
                 " When 5 Then 'پراخت چکهاي سررسيد شده'  When 6 Then 'انتقال به حسابها' When 7 Then 'دفترچه قسط'" & _
                 " When 8 Then 'پرداخت چکهای مدت دار' End As Kind, P1_No As No, P1_Date As Date, " & _
                 "  P1_User As UserCode, U_Name As UserName, Z_Name AS Markz, P1_DateU As DateU, P1_TimeU AS TimeU" & _
-                "  From Payment1 Inner Join AlmasMain..[User] On P1_User = U_No" & _
-                " Inner Join AlmasMain..Markaz On Z_Code = P1_Markaz " & _
+                "  From Payment1 Inner Join FentedorMain..[User] On P1_User = U_No" & _
+                " Inner Join FentedorMain..Markaz On Z_Code = P1_Markaz " & _
                 IIf(where = "", "    ", " Where " & IIf(strComp = "", "", " P1_No " & strComp & "@No and ") & _
                     IIf(txtUserName.Text = "", "", " P1_User = @UserCode  and ") & _
                     IIf(DateF = "", "", " P1_Date >= @DateF and ") & _

@@ -17,7 +17,7 @@ Public Module UI
             Dim t As New Thread(Sub()
                                     Application.EnableVisualStyles()
                                     host = New Form With {.ShowInTaskbar = False, .Opacity = 0}
-                                    AddHandler host.Load, Sub() ready.Set()
+                                    AddHandler host.Shown, Sub() ready.Set()
                                     Dialogs.Start()
                                     Application.Run(host)
                                 End Sub)

@@ -1,0 +1,46 @@
+''' <summary>
+''' پنجره نمایش گزارش: گزارش آماده شده در CrView نمایش داده، چاپ یا صادر می شود.
+''' </summary>
+Public Class sysViewReport
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents CrView As CrystalDecisions.Windows.Forms.CrystalReportViewer
+
+    Public Sub New(ByVal Title As String)
+        MyBase.New()
+        InitializeComponent()
+        If Title <> "" Then Me.Text = Title
+        If frmMain IsNot Nothing AndAlso frmMain.IsMdiContainer Then Me.MdiParent = frmMain
+    End Sub
+
+    Private Sub InitializeComponent()
+        Me.CrView = New CrystalDecisions.Windows.Forms.CrystalReportViewer
+        Me.SuspendLayout()
+        '
+        'CrView
+        '
+        Me.CrView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CrView.Name = "CrView"
+        '
+        'sysViewReport
+        '
+        Me.ClientSize = New System.Drawing.Size(800, 560)
+        Me.Controls.Add(Me.CrView)
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.KeyPreview = True
+        Me.Name = "sysViewReport"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.Text = "نمایش گزارش"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.ResumeLayout(False)
+    End Sub
+
+    Private Sub sysViewReport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.Icon = GetResIcon("الماس.Diamond.ico")
+    End Sub
+
+    Private Sub sysViewReport_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape Then Me.Close()
+    End Sub
+
+End Class

@@ -1,0 +1,38 @@
+''' <summary>J1207: sysPhoneBook keeps groups and contacts; deleting a group moves its contacts up.</summary>
+Public Class PhoneBookTests
+    Inherits Part012Test
+
+    <Fact>
+    Public Sub GroupAndContactAreSavedAndDeletingTheGroupMovesTheContactUp()
+        Db.Execute("FentedorMain", "Delete From Phone Where Name = N'علی آزمون'; Delete From PhoneGrp Where Title = N'همکاران آزمون'")
+        UI.Run(Sub()
+                   Dim f As Form = Open(Menu("sysPhoneBook"))
+                   Dim tree As TreeView = Ctl(Of TreeView)(f, "TreeView")
+                   tree.SelectedNode = tree.Nodes(0)
+                   OnNextDialog(Sub(d As Form)
+                                    d.Controls.Find("txtName", True)(0).Text = "همکاران آزمون"
+                                    Click(d, "btnOK")
+                                End Sub)
+                   Click(f, "btnNewGrp")
+                   Dim grp As TreeNode = tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "همکاران آزمون")
+                   tree.SelectedNode = grp
+                   OnNextDialog(Sub(d As Form)
+                                    d.Controls.Find("txtName", True)(0).Text = "علی آزمون"
+                                    d.Controls.Find("txtTel1", True)(0).Text = "05131234567"
+                                    d.Controls.Find("txtMobil", True)(0).Text = "09151234567"
+                                    Click(d, "btnOK")
+                                End Sub)
+                   Click(f, "btnNew")
+                   Dim grpId As Integer = CInt(grp.Tag)
+                   Assert.Equal(grpId, CInt(Db.Scalar("FentedorMain", "Select GrpID From Phone Where Name = N'علی آزمون'")))
+                   Assert.Equal("09151234567", Db.Scalar("FentedorMain", "Select Mobile From Phone Where Name = N'علی آزمون'"))
+                   ' the group goes, its contact moves to the root
+                   tree.SelectedNode = grp
+                   Click(f, "btnDeleteGrp")
+                   Assert.Equal(0, CInt(Db.Scalar("FentedorMain", "Select Count(*) From PhoneGrp Where Title = N'همکاران آزمون'")))
+                   Assert.Equal(0, CInt(Db.Scalar("FentedorMain", "Select GrpID From Phone Where Name = N'علی آزمون'")))
+                   f.Close()
+               End Sub)
+    End Sub
+
+End Class
