@@ -128,16 +128,17 @@ BEGIN
     SELECT No FROM #Tavali ORDER BY No
 END
 GO
--- جابجایی کدینگ: کد @OldCode در ستون @Column جدول @Table به @NewCode تغییر می کند و در ستون هایی از
--- اسناد، چک ها، انبار، فاکتورها، اشخاص و نقد و بانک که این کد را نگه می دارند هم عوض می شود
--- (ستونی که نیست کنار گذاشته می شود؛ ستونی که با ON UPDATE CASCADE پیوند دارد پیش تر عوض شده است).
+-- جابجایی کدینگ: هر دو کد در کدینگ هست (sysMoveCoding کد تازه را هم می خواهد) و خود سطر کدینگ @Table دست نمی خورد؛
+-- کد @OldCode در ستون هایی از اسناد، چک ها، انبار، فاکتورها، اشخاص و نقد و بانک که آن را به کار برده اند به
+-- @NewCode تغییر می کند (پیام فراخوان). ستون های شناسنامه خود کد (MoshtariTkmili، Tashaboh، تحلیل خود کالا در
+-- KalaT) جابجا نمی شوند. فراخوان مشتری پس از جابجایی حساب، M_Acc مشتری کد قدیم را به حساب خودش برمی گرداند.
+-- (ستونی که نیست کنار گذاشته می شود.)
 CREATE PROCEDURE sys_MoveCoding @Table nvarchar(128), @Column nvarchar(128), @OldCode nvarchar(50), @NewCode nvarchar(50)
 AS
 BEGIN
     SET NOCOUNT ON
     DECLARE @Sql nvarchar(2000), @i int, @n int, @T nvarchar(128), @C nvarchar(128)
     CREATE TABLE #Ref (ID int IDENTITY(1, 1) NOT NULL, T nvarchar(128) NOT NULL, C nvarchar(128) NOT NULL)
-    INSERT INTO #Ref (T, C) VALUES (@Table, @Column)
     IF @Table = N'Onvan'
     BEGIN
         INSERT INTO #Ref (T, C) VALUES (N'SanadITM', N'Acc')
@@ -145,6 +146,7 @@ BEGIN
         INSERT INTO #Ref (T, C) VALUES (N'KAFactor', N'KA_Acc')
         INSERT INTO #Ref (T, C) VALUES (N'Check', N'C_Hesab')
         INSERT INTO #Ref (T, C) VALUES (N'Check', N'C_Hesab2')
+        INSERT INTO #Ref (T, C) VALUES (N'Payment1', N'P1_Acc1')
         INSERT INTO #Ref (T, C) VALUES (N'Payment1', N'P1_Acc2')
         INSERT INTO #Ref (T, C) VALUES (N'Payment2', N'P2_Acc')
         INSERT INTO #Ref (T, C) VALUES (N'Payment2', N'P2_Acc2')
@@ -163,15 +165,12 @@ BEGIN
     BEGIN
         INSERT INTO #Ref (T, C) VALUES (N'Factor2', N'FK_Kala')
         INSERT INTO #Ref (T, C) VALUES (N'KalaM', N'KM_Code')
-        INSERT INTO #Ref (T, C) VALUES (N'KalaT', N'KT_Code')
-        INSERT INTO #Ref (T, C) VALUES (N'KalaT', N'KT_Kala')
-        INSERT INTO #Ref (T, C) VALUES (N'Tashaboh', N'K_Code')
+        INSERT INTO #Ref (T, C) VALUES (N'KalaT', N'T_KalaITM')
         INSERT INTO #Ref (T, C) VALUES (N'Sefaresh2', N'S2_Kala')
         INSERT INTO #Ref (T, C) VALUES (N'Bar1', N'B_Kala')
     END
     IF @Table = N'Moshtari'
     BEGIN
-        INSERT INTO #Ref (T, C) VALUES (N'MoshtariTkmili', N'M_CodeM')
         INSERT INTO #Ref (T, C) VALUES (N'Factor1', N'F_Moshtari')
         INSERT INTO #Ref (T, C) VALUES (N'Payment1', N'P1_Moshtari')
         INSERT INTO #Ref (T, C) VALUES (N'Ghest', N'GH_Moshtari')

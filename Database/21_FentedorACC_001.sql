@@ -26,7 +26,7 @@ CREATE TABLE Anbar (
     A_Code int NOT NULL PRIMARY KEY,
     A_Name nvarchar(30) NOT NULL UNIQUE,
     A_NameA nvarchar(30) NULL,
-    A_Flag tinyint NULL DEFAULT 1,
+    A_Flag bit NULL DEFAULT 1,
     A_Acc1 varchar(8) NULL,
     A_Acc2 varchar(8) NULL,
     A_Acc3 varchar(8) NULL,
@@ -63,12 +63,12 @@ CREATE TABLE Kala (
     K_Omde float NULL,
     K_Fani nvarchar(30) NULL,
     K_Fani2 nvarchar(30) NULL,
-    K_Log tinyint NULL DEFAULT 1,
+    K_Log bit NULL DEFAULT 1,
     K_NameL nvarchar(60) NULL,
     K_Sharh nvarchar(200) NULL,
     K_Vazn float NULL,
     K_Barcode varchar(40) NULL,
-    K_IsBarcode tinyint NULL DEFAULT 1,
+    K_IsBarcode bit NULL DEFAULT 1,
     K_Darsad float NULL,
     K_Porsant float NULL,
     K_FMonth1 float NULL,
@@ -170,8 +170,8 @@ CREATE TABLE Moshtari (
     M_Meli varchar(30) NULL,
     M_Economy nvarchar(50) NULL,
     M_Sabt nvarchar(20) NULL,
-    M_Log tinyint NULL DEFAULT 1,
-    M_LogHsab tinyint NULL DEFAULT 1,
+    M_Log bit NULL DEFAULT 1,
+    M_LogHsab bit NULL DEFAULT 1,
     M_TelSMS tinyint NULL DEFAULT 0,
     M_Kol varchar(2) NULL,
     M_Moein varchar(2) NULL,
@@ -267,7 +267,7 @@ CREATE TABLE Factor1 (
 GO
 IF OBJECT_ID(N'Factor2') IS NULL
 CREATE TABLE Factor2 (
-    FK_Factor int NOT NULL REFERENCES Factor1 (F_Factor),
+    FK_Factor int NOT NULL REFERENCES Factor1 (F_Factor) ON DELETE CASCADE,
     FK_Radif int NOT NULL,
     FK_Kala int NOT NULL,
     FK_Sharh nvarchar(100) NULL,
@@ -289,7 +289,7 @@ CREATE TABLE Factor2 (
 GO
 IF OBJECT_ID(N'KAFactorL') IS NULL
 CREATE TABLE KAFactorL (
-    L_Factor int NOT NULL REFERENCES Factor1 (F_Factor),
+    L_Factor int NOT NULL REFERENCES Factor1 (F_Factor) ON DELETE CASCADE,
     L_KA int NOT NULL REFERENCES KAFactor (KA_Factor),
     L_Darsad float NULL,
     L_Sabet float NULL,
@@ -349,6 +349,60 @@ BEGIN
               ((F_Kind IN (10, 12, 13, 14, 15, 16) AND (@Anbar = -1 OR F_Anbar = @Anbar)) OR
                (F_Kind = 2 AND @Anbar <> -1 AND F_Anbar = @Anbar))
     RETURN Coalesce(@Moj, 0) + Coalesce(@In, 0) - Coalesce(@Out, 0)
+END
+GO
+-- گردش کالا تا تاریخ (گزارش گردش کالا): مقدار و مبلغ وارده و صادره یک کالا
+-- آرگومان ها: کالا، انبار (0 همه انبارها)، تا تاریخ (تاریخ ناقص یعنی بی حد)، مرکز (0 همه مراکز)
+CREATE FUNCTION GetVaredeNum (@Kala int, @Anbar int, @Date varchar(10), @Markaz int)
+RETURNS float
+AS
+BEGIN
+    DECLARE @Num float
+    IF CHARINDEX('_', @Date) > 0 SET @Date = '9999/99/99'
+    SELECT @Num = Sum(FK_Num) FROM Factor1 JOIN Factor2 ON F_Factor = FK_Factor
+        WHERE FK_Kala = @Kala AND F_Date <= @Date AND (@Markaz = 0 OR F_Mrkaz = @Markaz) AND
+              ((F_Kind IN (1, 3, 4, 5, 6, 7) AND (@Anbar = 0 OR F_Anbar = @Anbar)) OR
+               (F_Kind = 2 AND @Anbar <> 0 AND F_Anbar2 = @Anbar))
+    RETURN Coalesce(@Num, 0)
+END
+GO
+CREATE FUNCTION GetVaredeMab (@Kala int, @Anbar int, @Date varchar(10), @Markaz int)
+RETURNS float
+AS
+BEGIN
+    DECLARE @Mab float
+    IF CHARINDEX('_', @Date) > 0 SET @Date = '9999/99/99'
+    SELECT @Mab = Sum(FK_Num * FK_Mab) FROM Factor1 JOIN Factor2 ON F_Factor = FK_Factor
+        WHERE FK_Kala = @Kala AND F_Date <= @Date AND (@Markaz = 0 OR F_Mrkaz = @Markaz) AND
+              ((F_Kind IN (1, 3, 4, 5, 6, 7) AND (@Anbar = 0 OR F_Anbar = @Anbar)) OR
+               (F_Kind = 2 AND @Anbar <> 0 AND F_Anbar2 = @Anbar))
+    RETURN Coalesce(@Mab, 0)
+END
+GO
+CREATE FUNCTION GetSadereNum (@Kala int, @Anbar int, @Date varchar(10), @Markaz int)
+RETURNS float
+AS
+BEGIN
+    DECLARE @Num float
+    IF CHARINDEX('_', @Date) > 0 SET @Date = '9999/99/99'
+    SELECT @Num = Sum(FK_Num) FROM Factor1 JOIN Factor2 ON F_Factor = FK_Factor
+        WHERE FK_Kala = @Kala AND F_Date <= @Date AND (@Markaz = 0 OR F_Mrkaz = @Markaz) AND
+              ((F_Kind IN (10, 12, 13, 14, 15, 16) AND (@Anbar = 0 OR F_Anbar = @Anbar)) OR
+               (F_Kind = 2 AND @Anbar <> 0 AND F_Anbar = @Anbar))
+    RETURN Coalesce(@Num, 0)
+END
+GO
+CREATE FUNCTION GetSadereMab (@Kala int, @Anbar int, @Date varchar(10), @Markaz int)
+RETURNS float
+AS
+BEGIN
+    DECLARE @Mab float
+    IF CHARINDEX('_', @Date) > 0 SET @Date = '9999/99/99'
+    SELECT @Mab = Sum(FK_Num * FK_Mab) FROM Factor1 JOIN Factor2 ON F_Factor = FK_Factor
+        WHERE FK_Kala = @Kala AND F_Date <= @Date AND (@Markaz = 0 OR F_Mrkaz = @Markaz) AND
+              ((F_Kind IN (10, 12, 13, 14, 15, 16) AND (@Anbar = 0 OR F_Anbar = @Anbar)) OR
+               (F_Kind = 2 AND @Anbar <> 0 AND F_Anbar = @Anbar))
+    RETURN Coalesce(@Mab, 0)
 END
 GO
 -- موجودی به واحد کلی (کارتن): موجودی تقسیم بر ضریب کالا

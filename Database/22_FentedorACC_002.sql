@@ -41,7 +41,7 @@ CREATE TABLE Payment1 (
     P1_Kind tinyint NOT NULL,
     P1_No bigint NOT NULL,
     P1_Date char(10) NULL,
-    P1_Moshtari int NULL REFERENCES Moshtari (M_Code),
+    P1_Moshtari int NULL REFERENCES Moshtari (M_Code) ON UPDATE CASCADE,
     P1_Acc1 varchar(8) NULL,
     P1_Acc2 varchar(8) NULL,
     P1_Sum money NULL DEFAULT 0,
@@ -64,7 +64,7 @@ CREATE TABLE Payment2 (
     P2_Acc varchar(8) NULL,
     P2_Acc2 varchar(8) NULL,
     P2_Shrh nvarchar(100) NULL,
-    FOREIGN KEY (P2_Kind, P2_No) REFERENCES Payment1 (P1_Kind, P1_No)
+    FOREIGN KEY (P2_Kind, P2_No) REFERENCES Payment1 (P1_Kind, P1_No) ON DELETE CASCADE
 )
 GO
 
@@ -73,7 +73,7 @@ GO
 -- ترتیب ستون ها همان ترتیب درج cbnGhest است (انتقال به سال بعد با Select * درج می کند).
 IF OBJECT_ID(N'Ghest') IS NULL
 CREATE TABLE Ghest (
-    GH_Moshtari int NOT NULL REFERENCES Moshtari (M_Code),
+    GH_Moshtari int NOT NULL REFERENCES Moshtari (M_Code) ON UPDATE CASCADE,
     GH_No int NOT NULL,
     GH_Date char(10) NOT NULL,
     GH_Mab float NOT NULL DEFAULT 0,

@@ -172,7 +172,22 @@ Public Module clsGeneralModule
         End Try
     End Sub
 
+    ''' <summary>
+    ''' هنگام خروج: اگر مسیر پشتیبان گیری در گزینه ها تعیین شده باشد از سال مالی جاری نسخه پشتیبان
+    ''' گرفته می شود؛ سپس اتصال ها بسته می شوند.
+    ''' </summary>
     Private Sub SaveBackupOnExit()
+        If sysInfo.backupPath <> "" And sysLogin.DBName <> "" And DBYear.State = ConnectionState.Open Then
+            Try
+                If Not Directory.Exists(sysInfo.backupPath) Then Directory.CreateDirectory(sysInfo.backupPath)
+                Dim cmd As New SqlCommand("BACKUP DATABASE [" & sysLogin.DBName.Replace("]", "]]") & "] TO DISK = @Disk WITH INIT", DBYear)
+                cmd.CommandTimeout = 600
+                cmd.Parameters.AddWithValue("@Disk", Path.Combine(sysInfo.backupPath, sysLogin.DBName & ".bak"))
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                Class_Library.MessageBox.ShowMessage(".تهیه نسخه پشتیبان هنگام خروج انجام نشد" & vbCrLf & ex.Message, Class_Library.MessageBox.MessageDlgType.Warning)
+            End Try
+        End If
         Try
             If DBYear.State = ConnectionState.Open Then DBYear.Close()
             If DBEMP.State = ConnectionState.Open Then DBEMP.Close()
@@ -238,7 +253,7 @@ Public Module clsGeneralModule
     ''' اطلاعات کاربر وارد شده و سال مالی انتخاب شده.
     ''' </summary>
     Public Class sysLogin
-        Public Shared UserID As Integer
+        Public Shared UserID As String = ""
         Public Shared UserName As String = ""
         Public Shared UserKind As Integer
         Public Shared IsAdministrator As Boolean

@@ -182,7 +182,7 @@ Public Class dlgLogin
             End If
         End If
 
-        sysLogin.UserID = row("U_No")
+        sysLogin.UserID = row("U_No").ToString
         sysLogin.UserName = row("U_Name").ToString
         sysLogin.UserKind = IIf(row("U_Kind") Is DBNull.Value, 0, row("U_Kind"))
         sysLogin.IsAdministrator = (sysLogin.UserKind = UserKind.Admin)

@@ -10,7 +10,15 @@ Public Class sysViewReport
         MyBase.New()
         InitializeComponent()
         If Title <> "" Then Me.Text = Title
-        If frmMain IsNot Nothing AndAlso frmMain.IsMdiContainer Then Me.MdiParent = frmMain
+    End Sub
+
+    ''' <summary>
+    ''' Shown as a window of the main form; ShowDialog (the reports built on their own thread) keeps it
+    ''' a top-level form, since a modal form can't be a child window.
+    ''' </summary>
+    Public Shadows Sub Show()
+        If frmMain IsNot Nothing AndAlso frmMain.IsMdiContainer AndAlso Not frmMain.InvokeRequired Then Me.MdiParent = frmMain
+        MyBase.Show()
     End Sub
 
     Private Sub InitializeComponent()

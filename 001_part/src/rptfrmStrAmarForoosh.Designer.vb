@@ -103,7 +103,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateFrom.Location = New System.Drawing.Point(134, 21)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Numeric
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -116,7 +116,7 @@ Partial Class rptfrmStrAmarForoosh
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Flat
         Me.txtDateTo.Location = New System.Drawing.Point(17, 21)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Numeric
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

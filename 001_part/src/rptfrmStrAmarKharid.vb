@@ -59,27 +59,27 @@ Partial Public Class rptfrmStrAmarKharid
         ' and none returned gives 10. MabKol does the same for FK_Num * FK_mab: 10 × 500 − 3 × 500
         ' = 3500.
         Str_SQL = _
-         "SELECT Factor2.FK_Kala as Code, Kala.K_Name as Name,K_Fani as fani, Kala.K_Vahed as Vahed," & _
+         "SELECT F2.FK_Kala as Code, Kala.K_Name as Name,K_Fani as fani, Kala.K_Vahed as Vahed," & _
          "  (SELECT     SUM(dbo.Factor2.FK_Num)  " & _
          "FROM dbo.Kala INNER JOIN dbo.Factor2 ON dbo.Kala.K_Code = dbo.Factor2.FK_Kala INNER JOIN dbo.Factor1 ON dbo.Factor2.FK_Factor = dbo.Factor1.F_Factor INNER JOIN dbo.Moshtari ON dbo.Factor1.F_Moshtari = dbo.Moshtari.M_Code " & _
-         " WHERE     (dbo.Kala.K_Code = Factor2.FK_Kala) AND (dbo.Factor1.F_Kind = 1)" + str_share + " ) - CASE WHEN " & _
+         " WHERE     (dbo.Kala.K_Code = F2.FK_Kala) AND (dbo.Factor1.F_Kind = 1)" + str_share + " ) - CASE WHEN " & _
             "    ((SELECT     SUM(dbo.Factor2.FK_Num) " & _
          "FROM dbo.Kala INNER JOIN dbo.Factor2 ON dbo.Kala.K_Code = dbo.Factor2.FK_Kala INNER JOIN dbo.Factor1 ON dbo.Factor2.FK_Factor = dbo.Factor1.F_Factor INNER JOIN dbo.Moshtari ON dbo.Factor1.F_Moshtari = dbo.Moshtari.M_Code " & _
-         "    WHERE      (dbo.Kala.K_Code = Factor2.FK_Kala) AND (dbo.Factor1.F_Kind = 14)" + str_share + ")) IS NULL THEN 0 ELSE " & _
+         "    WHERE      (dbo.Kala.K_Code = F2.FK_Kala) AND (dbo.Factor1.F_Kind = 14)" + str_share + ")) IS NULL THEN 0 ELSE " & _
          " (SELECT     SUM(dbo.Factor2.FK_Num)  " & _
          "FROM dbo.Kala INNER JOIN dbo.Factor2 ON dbo.Kala.K_Code = dbo.Factor2.FK_Kala INNER JOIN dbo.Factor1 ON dbo.Factor2.FK_Factor = dbo.Factor1.F_Factor INNER JOIN dbo.Moshtari ON dbo.Factor1.F_Moshtari = dbo.Moshtari.M_Code " & _
-         "    WHERE     (dbo.Kala.K_Code = Factor2.FK_Kala) AND (dbo.Factor1.F_Kind = 14)" + str_share + ") END AS Num, " & _
+         "    WHERE     (dbo.Kala.K_Code = F2.FK_Kala) AND (dbo.Factor1.F_Kind = 14)" + str_share + ") END AS Num, " & _
          " (SELECT     SUM(dbo.Factor2.FK_Num * dbo.Factor2.FK_mab) AS Expr1  " & _
          "FROM dbo.Kala INNER JOIN dbo.Factor2 ON dbo.Kala.K_Code = dbo.Factor2.FK_Kala INNER JOIN dbo.Factor1 ON dbo.Factor2.FK_Factor = dbo.Factor1.F_Factor INNER JOIN dbo.Moshtari ON dbo.Factor1.F_Moshtari = dbo.Moshtari.M_Code " & _
-         "    WHERE     (dbo.Kala.K_Code = Factor2.FK_Kala) AND (dbo.Factor1.F_Kind = 1)" + str_share + ") - CASE WHEN " & _
+         "    WHERE     (dbo.Kala.K_Code = F2.FK_Kala) AND (dbo.Factor1.F_Kind = 1)" + str_share + ") - CASE WHEN " & _
          " ((SELECT     SUM(dbo.Factor2.FK_Num * dbo.Factor2.FK_mab) AS Expr1  " & _
          "FROM dbo.Kala INNER JOIN dbo.Factor2 ON dbo.Kala.K_Code = dbo.Factor2.FK_Kala INNER JOIN dbo.Factor1 ON dbo.Factor2.FK_Factor = dbo.Factor1.F_Factor INNER JOIN dbo.Moshtari ON dbo.Factor1.F_Moshtari = dbo.Moshtari.M_Code " & _
-         "     WHERE      (dbo.Kala.K_Code = Factor2.FK_Kala) AND (dbo.Factor1.F_Kind = 14)" + str_share + ")) IS NULL THEN 0 ELSE " & _
+         "     WHERE      (dbo.Kala.K_Code = F2.FK_Kala) AND (dbo.Factor1.F_Kind = 14)" + str_share + ")) IS NULL THEN 0 ELSE " & _
          " (SELECT     SUM(dbo.Factor2.FK_Num * dbo.Factor2.FK_mab) AS Expr1  " & _
          "FROM dbo.Kala INNER JOIN dbo.Factor2 ON dbo.Kala.K_Code = dbo.Factor2.FK_Kala INNER JOIN dbo.Factor1 ON dbo.Factor2.FK_Factor = dbo.Factor1.F_Factor INNER JOIN dbo.Moshtari ON dbo.Factor1.F_Moshtari = dbo.Moshtari.M_Code " & _
-         "    WHERE     (dbo.Kala.K_Code = Factor2.FK_Kala) AND (dbo.Factor1.F_Kind = 14)" + str_share + ") END AS MabKol  " & _
-         " FROM  Factor2 Join Kala On Factor2.FK_Kala = Kala.K_Code Join  " & _
-         " Factor1 ON Factor2.FK_Factor = Factor1.F_Factor   " & _
+         "    WHERE     (dbo.Kala.K_Code = F2.FK_Kala) AND (dbo.Factor1.F_Kind = 14)" + str_share + ") END AS MabKol  " & _
+         " FROM  Factor2 F2 Join Kala On F2.FK_Kala = Kala.K_Code Join  " & _
+         " Factor1 ON F2.FK_Factor = Factor1.F_Factor   " & _
          "Join dbo.Moshtari ON dbo.Factor1.F_Moshtari = dbo.Moshtari.M_Code   WHERE (Factor1.F_Kind = 1) "
 
         myAPT = New SqlClient.SqlDataAdapter(Str_SQL, DBYear)
@@ -104,9 +104,9 @@ Partial Public Class rptfrmStrAmarKharid
         ' With the overall-unit option, K_Zarib joins the grouping, so one item can appear as
         ' several rows, one per K_Zarib value. HAVING drops groups whose purchase quantity sum is
         ' not positive.
-        myAPT.SelectCommand.CommandText += " GROUP BY Factor2.FK_Kala, Kala.K_Name,K_Fani, Kala.K_Vahed " & _
+        myAPT.SelectCommand.CommandText += " GROUP BY F2.FK_Kala, Kala.K_Name,K_Fani, Kala.K_Vahed " & _
                                            IIf(rdbKoli.Checked, ", K_Zarib ", "") & _
-                                           "Having  SUM(Factor2.FK_Num) > 0 "
+                                           "Having  SUM(F2.FK_Num) > 0 "
 
 
         Dim dtsT As New DataSet()

@@ -89,7 +89,7 @@ Partial Class rptfrmStrAnbar
         Me.txtDateFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Normal
         Me.txtDateFrom.Location = New System.Drawing.Point(58, 18)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Numeric
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -113,7 +113,7 @@ Partial Class rptfrmStrAnbar
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Normal
         Me.txtDateTo.Location = New System.Drawing.Point(58, 44)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Numeric
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

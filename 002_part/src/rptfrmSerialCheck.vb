@@ -72,7 +72,7 @@ Public Class rptfrmSerialCheck
                                       " When 7 Then 'پرداخت شد' When 8 Then 'باطل شده' " & _
                                       " When 9 Then 'امانی - تضمینی' End As C_KindName, " & _
                                       "Case When BA_Code Is null Then C_Bank + ' ' + C_Shobeh Else BA_Name End AS C_BnkShobe, " & _
-                                      " C_DateC, C_Mab, C_Name, C_DateV, C_Sharh From [Check] Left Outer Join AlmasMain..Bank On C_Bank = BA_Code " & _
+                                      " C_DateC, C_Mab, C_Name, C_DateV, C_Sharh From [Check] Left Outer Join FentedorMain..Bank On C_Bank = BA_Code " & _
                                       str.Substring(0, str.Length - 4), DBYear)
             cmd1.SelectCommand.Parameters.AddWithValue("@CheckFrom", Convert.ToInt64(txtCheckFrom.Text))
             cmd1.SelectCommand.Parameters.AddWithValue("@CheckTo", Convert.ToInt64(txtCheckTo.Text))

@@ -76,7 +76,7 @@ Partial Class rptfrmArzHsbTafPrsn
         'cmbArz
         '
         Me.cmbArz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.cmbArz.FlatComboStyle = Component_Library.CustomComboBox.styles.[New]
+        Me.cmbArz.FlatComboStyle = Component_Library.CustomComboBox.styles.FlatBlue
         Me.cmbArz.Location = New System.Drawing.Point(19, 28)
         Me.cmbArz.Name = "cmbArz"
         Me.cmbArz.Size = New System.Drawing.Size(84, 21)
@@ -99,7 +99,7 @@ Partial Class rptfrmArzHsbTafPrsn
         '
         Me.cmbKindSanad.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbKindSanad.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbKindSanad.FlatComboStyle = Component_Library.CustomComboBox.styles.[New]
+        Me.cmbKindSanad.FlatComboStyle = Component_Library.CustomComboBox.styles.FlatBlue
         Me.cmbKindSanad.Items.AddRange(New Object() {"همه اسناد", "اسناد حسابداري", "اسناد نقد و بانك", "اسناد انبار"})
         Me.cmbKindSanad.Location = New System.Drawing.Point(178, 77)
         Me.cmbKindSanad.Name = "cmbKindSanad"
@@ -173,7 +173,7 @@ Partial Class rptfrmArzHsbTafPrsn
         'txtCode
         '
         Me.txtCode.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtCode.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
+        Me.txtCode.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtCode.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.txtCode.Location = New System.Drawing.Point(317, 19)
         Me.txtCode.MaskType = Component_Library.MaskTextBox.Type.Numeric
@@ -200,7 +200,7 @@ Partial Class rptfrmArzHsbTafPrsn
         'cmbMarkaz
         '
         Me.cmbMarkaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
+        Me.cmbMarkaz.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.cmbMarkaz.Location = New System.Drawing.Point(317, 47)
         Me.cmbMarkaz.MaskType = Component_Library.MaskTextBox.Type.None
         Me.cmbMarkaz.MaxLength = 32767
@@ -239,7 +239,7 @@ Partial Class rptfrmArzHsbTafPrsn
         '
         'txtDateTo
         '
-        Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
+        Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtDateTo.Location = New System.Drawing.Point(32, 46)
         Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
@@ -251,7 +251,7 @@ Partial Class rptfrmArzHsbTafPrsn
         '
         'txtDateFrom
         '
-        Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.[New]
+        Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.FlatBlue
         Me.txtDateFrom.Location = New System.Drawing.Point(31, 18)
         Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6

@@ -104,7 +104,7 @@ Public Class misCheck
                 " Case When P2_Mab > 0 Then P2_Mab Else C_Mab End As Mab, " & _
                 " Case When P2_No is null Then C_Name When P1_Moshtari is null Then ( Select O_Name From Onvan Where O_Acc = P1_Acc2 ) Else" & _
                 " (Select M_Name From Payment1 Inner Join Moshtari On P1_Moshtari = M_Code Where P1_No = P2_No and P1_Kind = P2_Kind) End As Name, * " & _
-                " From [Check] Left Outer Join Payment2 On C_Check = P2_Check Left Outer Join AlmasMain..Bank On C_Bank = BA_Code " & _
+                " From [Check] Left Outer Join Payment2 On C_Check = P2_Check Left Outer Join FentedorMain..Bank On C_Bank = BA_Code " & _
                 " Left Outer Join Payment1 On P1_Kind = P2_Kind and P1_No = P2_No "
             ' The adapter is reused on every refresh, so old parameters must be cleared before
             ' adding new ones, or "@Check" would be added twice.
@@ -180,7 +180,7 @@ Public Class misCheck
         Dim cmdSelectCode As New SqlClient.SqlCommand("Select *,Case C_Kind When 0 Then 'وصول شد' When 1 Then 'در جریان وصول' " & _
                     " When 2 Then 'انتقال به حساب' When 3 Then 'خرج شد' When 4 Then 'برگشت شده' When 5 Then 'مرجوع شده'" & _
                     " When 6 Then 'درجریان پرداخت' " & _
-                    " When 7 Then 'پرداخت شد' End As C_KindName From [Check] Left Outer Join Main..Arz On A_Code = C_ArzType Where C_Check = @Check", clsGeneralModule.DBYear)
+                    " When 7 Then 'پرداخت شد' End As C_KindName From [Check] Left Outer Join FentedorMain..Arz On A_Code = C_ArzType Where C_Check = @Check", clsGeneralModule.DBYear)
         cmdSelectCode.Parameters.AddWithValue("@Check", Me.cmbCheck.Text)
         Dim drMoshtari As SqlClient.SqlDataReader = cmdSelectCode.ExecuteReader
         Try

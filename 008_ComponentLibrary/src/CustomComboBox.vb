@@ -117,4 +117,16 @@ Public Class CustomComboBox
         End If
     End Sub
 
+    ''' <summary>
+    ''' Like .NET's ComboBox: an item that is not in the list leaves the selection as it is (Mono clears it).
+    ''' </summary>
+    Public Shadows Property SelectedItem() As Object
+        Get
+            Return MyBase.SelectedItem
+        End Get
+        Set(ByVal value As Object)
+            If value Is Nothing OrElse Items.IndexOf(value) >= 0 Then MyBase.SelectedItem = value
+        End Set
+    End Property
+
 End Class

@@ -167,6 +167,29 @@ Public Class DataGridControl
     End Property
 
     ''' <summary>
+    ''' The grid's source. As in .NET's DataGrid, a DataMember the new source lacks is cleared and
+    ''' one it has is kept (Mono throws for the first and drops the second).
+    ''' </summary>
+    Public Shadows Property DataSource() As Object
+        Get
+            Return MyBase.DataSource
+        End Get
+        Set(ByVal Value As Object)
+            Dim member As String = Me.DataMember
+            If member <> "" AndAlso Not Value Is Nothing AndAlso Not Me.BindingContext Is Nothing Then
+                Try
+                    Dim bm As BindingManagerBase = Me.BindingContext(Value, member)
+                Catch
+                    member = ""
+                    MyBase.DataMember = ""
+                End Try
+            End If
+            MyBase.DataSource = Value
+            If member <> "" AndAlso MyBase.DataMember <> member Then MyBase.DataMember = member
+        End Set
+    End Property
+
+    ''' <summary>
     ''' The table style FocusCell and the fitting use when none is named; an index outside
     ''' TableStyles falls back to the first style.
     ''' </summary>
@@ -204,11 +227,32 @@ Public Class DataGridControl
     ''' style <paramref name="styleIndex"/>.
     ''' </summary>
     Public Sub FocusCell(ByVal styleIndex As Integer, ByVal row As Integer, ByVal column As Integer)
-        Me.CurrentCell = New DataGridCell(row, column)
+        ' As .NET's DataGrid: nothing while the grid has no window yet, no rows (the new row counts) or no columns;
+        ' a cell outside them goes to the nearest one.
         Dim style As DataGridTableStyle = TableStyleAt(styleIndex)
-        If Not style Is Nothing AndAlso column < style.GridColumnStyles.Count Then
-            Me.BeginEdit(style.GridColumnStyles(column), row)
-        End If
+        If style Is Nothing OrElse Me.ListManager Is Nothing OrElse Not Me.IsHandleCreated Then Exit Sub
+        Dim rows As Integer = Me.ListManager.Count
+        Dim list As IBindingList = TryCast(Me.ListManager.List, IBindingList)
+        If Not list Is Nothing AndAlso list.AllowNew And Not (Me.ReadOnly Or style.ReadOnly) Then rows += 1
+        If rows = 0 Or style.GridColumnStyles.Count = 0 Then Exit Sub
+        row = Math.Max(0, Math.Min(row, rows - 1))
+        column = Math.Max(0, Math.Min(column, style.GridColumnStyles.Count - 1))
+        ShowRows()
+        Me.CurrentCell = New DataGridCell(row, column)
+        Me.BeginEdit(style.GridColumnStyles(column), row)
+    End Sub
+
+    ''' <summary>
+    ''' Mono's DataGrid misses rows added to an empty DataView that takes no new rows (its own
+    ''' position change fails first): the list is read again so each row has its grid row.
+    ''' </summary>
+    Private Sub ShowRows()
+        If Me.ListManager Is Nothing OrElse Me.ListManager.Count = 0 Then Exit Sub
+        Try
+            Me.GetCellBounds(Me.ListManager.Count - 1, 0)
+        Catch ex As IndexOutOfRangeException
+            Me.ListManager.Refresh()
+        End Try
     End Sub
 
     Private Function TableStyleAt(ByVal index As Integer) As DataGridTableStyle
@@ -231,6 +275,19 @@ Public Class DataGridControl
         If style.RowHeadersVisible Then used += style.RowHeaderWidth
         Dim rest As Integer = Me.ClientSize.Width - used - SystemInformation.VerticalScrollBarWidth - 4
         If rest > 20 Then style.GridColumnStyles(mColumnResize).Width = rest
+    End Sub
+
+    ''' <summary>
+    ''' .NET's DataGrid opens the current cell on Enter only where it has a row; Mono's also opens
+    ''' one on an empty list that takes no new rows and fails there.
+    ''' </summary>
+    Protected Overrides Sub OnEnter(ByVal e As System.EventArgs)
+        ShowRows()
+        Try
+            MyBase.OnEnter(e)
+        Catch ex As IndexOutOfRangeException
+            Me.CancelEditing()
+        End Try
     End Sub
 
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)

@@ -78,6 +78,11 @@ Public Class DataGridTextBoxColumnControl
     Private mMaxFixLength As Integer
     Private WithEvents btnMenu As New Button
     Private WithEvents PopupDate As PopupCalendar
+    ''' <summary>
+    ''' True while the text is set from code (txt, the grid opening a cell): cmbDateTextChanged is
+    ''' only for the user's typing and the calendar.
+    ''' </summary>
+    Private mSetting As Boolean
 #End Region
 
 #Region "Events"
@@ -90,7 +95,7 @@ Public Class DataGridTextBoxColumnControl
     ''' </summary>
     Public Event btnClick(ByVal sender As Object, ByVal e As System.EventArgs)
     ''' <summary>
-    ''' The text of a date cell changed, by typing or from the calendar.
+    ''' The user changed the text of a date cell, by typing or from the calendar.
     ''' </summary>
     Public Event cmbDateTextChanged(ByVal text As String)
 #End Region
@@ -166,7 +171,12 @@ Public Class DataGridTextBoxColumnControl
             Return Me.TextBox.Text
         End Get
         Set(ByVal Value As String)
-            Me.TextBox.Text = Value
+            mSetting = True
+            Try
+                Me.TextBox.Text = Value
+            Finally
+                mSetting = False
+            End Try
         End Set
     End Property
 #End Region
@@ -192,10 +202,15 @@ Public Class DataGridTextBoxColumnControl
     End Property
 
     Protected Overloads Overrides Sub Edit(ByVal source As CurrencyManager, ByVal rowNum As Integer, ByVal bounds As Rectangle, ByVal [readOnly] As Boolean, ByVal displayText As String, ByVal cellIsVisible As Boolean)
-        MyBase.Edit(source, rowNum, bounds, [readOnly], displayText, cellIsVisible)
-        If Me.TextBox.Text = "" AndAlso mDefaultValue <> "" AndAlso Not ([readOnly] Or Me.ReadOnly) Then
-            Me.TextBox.Text = mDefaultValue
-        End If
+        mSetting = True
+        Try
+            MyBase.Edit(source, rowNum, bounds, [readOnly], displayText, cellIsVisible)
+            If Me.TextBox.Text = "" AndAlso mDefaultValue <> "" AndAlso Not ([readOnly] Or Me.ReadOnly) Then
+                Me.TextBox.Text = mDefaultValue
+            End If
+        Finally
+            mSetting = False
+        End Try
         ' The button shows only where a form handles btnClick.
         If btnClickEvent Is Nothing Or Not cellIsVisible Or [readOnly] Or Me.ReadOnly Then
             btnMenu.Visible = False
@@ -264,7 +279,7 @@ Public Class DataGridTextBoxColumnControl
     End Sub
 
     Private Sub TextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If IsDate Then RaiseEvent cmbDateTextChanged(Me.TextBox.Text)
+        If IsDate And Not mSetting Then RaiseEvent cmbDateTextChanged(Me.TextBox.Text)
     End Sub
 
     Private Sub TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)

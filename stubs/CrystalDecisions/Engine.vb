@@ -428,16 +428,18 @@ Namespace CrystalDecisions.CrystalReports.Engine
         End Sub
 
         ''' <summary>
-        ''' DataTable خود آن، DataView ردیف های دیده شده اش، DataSet جدول اولش و هر فهرست دیگر
+        ''' رونوشتی از DataTable، DataView ردیف های دیده شده اش، DataSet جدول اولش و هر فهرست دیگر
         ''' یک ردیف برای هر عضو با ستونی برای هر ویژگی آن.
         ''' </summary>
         Public Sub SetDataSource(ByVal val As Object)
+            ' The runtime takes the rows at this moment: a copy, so the program refilling its table
+            ' later does not change a report already given them.
             If TypeOf val Is DataTable Then
-                Data = val
+                Data = CType(val, DataTable).Copy()
             ElseIf TypeOf val Is DataView Then
                 Data = CType(val, DataView).ToTable()
             ElseIf TypeOf val Is DataSet Then
-                Data = CType(val, DataSet).Tables(0)
+                Data = CType(val, DataSet).Tables(0).Copy()
             ElseIf TypeOf val Is IEnumerable Then
                 Data = New DataTable
                 For Each Item As Object In CType(val, IEnumerable)

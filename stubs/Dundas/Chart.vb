@@ -1,6 +1,7 @@
 ' Stand-in for the Dundas Chart for Windows Forms (Dundas.Charting.WinControl.Chart): the real control is a
 ' renderer that can't be had here. This is a plain control with the members the 005 forms call: DataBind reads
-' the series' X and Y members from DataSource into their points, and OnPaint draws them simply as bars with
+' the series' X and Y members from DataSource into their points (again before drawing or reading the points
+' when DataSource or a series' members changed since, as the real chart does), and OnPaint draws them simply as bars with
 ' their values, the axis labels, titles and legend. 3D, skins, shadows and the toolbar are kept, not drawn.
 Imports System.ComponentModel
 Imports System.Drawing.Drawing2D
@@ -18,6 +19,7 @@ Namespace Dundas.Charting.WinControl
         Private ReadOnly mUI As New ChartUI
         Private ReadOnly mBorderSkin As New BorderSkin
         Private mDataSource As Object
+        Private mBound As Boolean = True
         Private WithEvents ScrollX As New HScrollBar
 
         Public Palette As ChartColorPalette = ChartColorPalette.BrightPastel
@@ -42,6 +44,7 @@ Namespace Dundas.Charting.WinControl
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
             BackColor = Color.White
+            mSeries.Owner = Me
             ScrollX.Dock = DockStyle.Bottom
             ScrollX.Visible = False
             Controls.Add(ScrollX)
@@ -94,6 +97,7 @@ Namespace Dundas.Charting.WinControl
             End Get
             Set(ByVal value As Object)
                 mDataSource = value
+                NeedBind()
             End Set
         End Property
 
@@ -102,6 +106,7 @@ Namespace Dundas.Charting.WinControl
         ''' یک نقطه با برچسب ValueMemberX و مقدارهای ValueMembersY. مقدار DBNull نقطه خالی است.
         ''' </summary>
         Public Sub DataBind()
+            mBound = True
             Dim Rows As IEnumerable = Nothing
             If TypeOf mDataSource Is IListSource Then
                 Rows = CType(mDataSource, IListSource).GetList()
@@ -109,7 +114,7 @@ Namespace Dundas.Charting.WinControl
                 Rows = CType(mDataSource, IEnumerable)
             End If
             For Each s As Series In mSeries
-                s.Points.Clear()
+                s.BoundPoints.Clear()
                 If Rows Is Nothing OrElse s.ValueMembersY = "" Then Continue For
                 Dim Members As String() = s.ValueMembersY.Split(","c)
                 For Each Row As Object In Rows
@@ -127,10 +132,23 @@ Namespace Dundas.Charting.WinControl
                             p.YValues(i) = Convert.ToDouble(y)
                         End If
                     Next
-                    s.Points.Add(p)
+                    s.BoundPoints.Add(p)
                 Next
             Next
             Invalidate()
+        End Sub
+
+        ''' <summary>
+        ''' منبع داده یا ستون های یک سری عوض شده است: نمودار اصلی پیش از رسم (یا خواندن نقطه ها)
+        ''' دوباره از DataSource می خواند، هرچند DataBind پیش از تعیین ستون ها خوانده شده باشد.
+        ''' </summary>
+        Friend Sub NeedBind()
+            mBound = False
+            Invalidate()
+        End Sub
+
+        Friend Sub BindIfNeeded()
+            If Not mBound AndAlso mDataSource IsNot Nothing Then DataBind()
         End Sub
 
         Private Shared Function MemberValue(ByVal Row As Object, ByVal Member As String) As Object
@@ -207,6 +225,7 @@ Namespace Dundas.Charting.WinControl
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
+            BindIfNeeded()
             Dim g As Graphics = e.Graphics
             g.SmoothingMode = SmoothingMode.AntiAlias
             Dim Bounds As Rectangle = ClientRectangle

@@ -279,21 +279,53 @@ Namespace Dundas.Charting.WinControl
         Public Font As New Font("Tahoma", 8.25!)
         Public LabelFormat As String = ""
         Public ShadowOffset As Integer
+        Private mValueMemberX As String = ""
+        Private mValueMembersY As String = ""
+        Public XValueType As ChartValueTypes
+        Public YValueType As ChartValueTypes
+        ''' <summary>
+        ''' نموداری که این سری در آن است؛ تغییر ستون ها آن را به خواندن دوباره منبع داده وا می دارد.
+        ''' </summary>
+        Friend Chart As Chart
+
         ''' <summary>
         ''' ستون داده ای که برچسب محور X از آن خوانده می شود.
         ''' </summary>
-        Public ValueMemberX As String = ""
+        Public Property ValueMemberX() As String
+            Get
+                Return mValueMemberX
+            End Get
+            Set(ByVal value As String)
+                mValueMemberX = value
+                If Chart IsNot Nothing Then Chart.NeedBind()
+            End Set
+        End Property
+
         ''' <summary>
         ''' ستون (یا ستون های جدا شده با ویرگول) مقدارهای Y.
         ''' </summary>
-        Public ValueMembersY As String = ""
-        Public XValueType As ChartValueTypes
-        Public YValueType As ChartValueTypes
+        Public Property ValueMembersY() As String
+            Get
+                Return mValueMembersY
+            End Get
+            Set(ByVal value As String)
+                mValueMembersY = value
+                If Chart IsNot Nothing Then Chart.NeedBind()
+            End Set
+        End Property
 
         ''' <summary>
-        ''' نقطه هایی که Chart.DataBind از منبع داده ساخته است.
+        ''' نقطه هایی که Chart.DataBind از منبع داده ساخته است؛ اگر منبع داده یا ستون ها پس از آخرین
+        ''' DataBind عوض شده اند، نمودار پیش از دادن آنها دوباره می خواند (مانند نمودار اصلی).
         ''' </summary>
         Public ReadOnly Property Points() As DataPointCollection
+            Get
+                If Chart IsNot Nothing Then Chart.BindIfNeeded()
+                Return mPoints
+            End Get
+        End Property
+
+        Friend ReadOnly Property BoundPoints() As DataPointCollection
             Get
                 Return mPoints
             End Get
@@ -302,6 +334,20 @@ Namespace Dundas.Charting.WinControl
 
     Public Class SeriesCollection
         Inherits Collection(Of Series)
+
+        Friend Owner As Chart
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As Series)
+            MyBase.InsertItem(index, item)
+            item.Chart = Owner
+            If Owner IsNot Nothing Then Owner.NeedBind()
+        End Sub
+
+        Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As Series)
+            MyBase.SetItem(index, item)
+            item.Chart = Owner
+            If Owner IsNot Nothing Then Owner.NeedBind()
+        End Sub
     End Class
 
     Public Class ChartAreaCollection

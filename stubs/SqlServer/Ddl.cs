@@ -129,7 +129,8 @@ public sealed partial class Session
                         if (notNull) sb.Append(" NOT NULL");
                     }
                     var fk = c.Constraints.OfType<ForeignKeyConstraintDefinition>().FirstOrDefault();
-                    if (fk != null && dflt == null) sb.Append($" REFERENCES {Translator.Q(fk.ReferenceTableName.BaseIdentifier.Value)}" + (fk.ReferencedTableColumns.Count > 0 ? "(" + string.Join(",", fk.ReferencedTableColumns.Select(x => Translator.Q(x.Value))) + ")" : ""));
+                    if (fk != null && dflt == null) sb.Append($" REFERENCES {Translator.Q(fk.ReferenceTableName.BaseIdentifier.Value)}" + (fk.ReferencedTableColumns.Count > 0 ? "(" + string.Join(",", fk.ReferencedTableColumns.Select(x => Translator.Q(x.Value))) + ")" : "")
+                        + (fk.DeleteAction == DeleteUpdateAction.Cascade ? " ON DELETE CASCADE" : "") + (fk.UpdateAction == DeleteUpdateAction.Cascade ? " ON UPDATE CASCADE" : ""));
                     Exec(sb.ToString());
                     if (c.IdentityOptions != null) Exec($"UPDATE {r.Sql} SET {Translator.Q(c.ColumnIdentifier.Value)} = rowid");
                     if (c.Constraints.OfType<UniqueConstraintDefinition>().Any())
@@ -523,7 +524,18 @@ public sealed partial class Session
         if (TranCount > 0) throw new SqlError(3021, "Cannot perform a backup or restore operation within a transaction.");
         var existing = Srv.Canon(name);
         bool replace = rs.Options.Any(o => o.OptionKind == RestoreOptionKind.Replace);
-        if (existing != null && existing.Equals(Db, StringComparison.OrdinalIgnoreCase) && f.Depth == 0 && !InRpc && false) throw new SqlError(3101, "Exclusive access could not be obtained because the database is in use.");
+        if (existing != null)
+        {
+            if (existing.Equals(Db, StringComparison.OrdinalIgnoreCase)) throw new SqlError(3102, $"RESTORE cannot process database '{existing}' because it is in use by this session. It is recommended that the master database be used when performing this operation.");
+            // Connections the client has just closed (Close, ClearAllPools) end on their own threads: they are waited
+            // for a while; a connection still using the database then makes the restore fail as SQL Server's does.
+            var until = DateTime.UtcNow.AddSeconds(10);
+            while (Srv.InUse(existing, this))
+            {
+                if (DateTime.UtcNow > until) throw new SqlError(3101, "Exclusive access could not be obtained because the database is in use.");
+                Thread.Sleep(50);
+            }
+        }
         if (existing != null && _attached.ContainsKey(existing)) { Exec($"DETACH DATABASE {Translator.Q(existing)}"); _attached.Remove(existing); _lru.Remove(existing); }
         Srv.Restore(existing ?? name, path);
         W.Message(3014, 1, 0, $"RESTORE DATABASE successfully processed (stand-in: {path} copied to {existing ?? name}).", false, f.ProcName, rs.StartLine);

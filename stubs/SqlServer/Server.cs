@@ -17,6 +17,13 @@ public sealed class Server
 
     public Server(string dataDir) { DataDir = Path.GetFullPath(dataDir); Directory.CreateDirectory(DataDir); }
 
+    /// The open sessions (connections); a session leaves only after its SQLite connection is closed.
+    public readonly System.Collections.Concurrent.ConcurrentDictionary<Session, byte> Sessions = new();
+
+    /// Whether another session has db as its database context (the database is in use, as RESTORE sees it).
+    public bool InUse(string db, Session except)
+        => Sessions.Keys.Any(s => s != except && string.Equals(s.Db, db, StringComparison.OrdinalIgnoreCase));
+
     public string FilePath(string db) => Path.Combine(DataDir, db + "_Data.mdf");
 
     /// The databases in the data folder, in a stable order (dbid = 5, 6, ... by name).
@@ -88,7 +95,7 @@ public sealed class Server
         using var src = new SqliteConnection($"Data Source={FilePath(n)};Pooling=False");
         using var dst = new SqliteConnection($"Data Source={full};Pooling=False");
         src.Open(); dst.Open();
-        src.BackupDatabase(dst);
+        Copy(src, dst, n);
         using var cmd = dst.CreateCommand(); cmd.CommandText = "PRAGMA journal_mode=DELETE"; cmd.ExecuteNonQuery();
     }
 
@@ -105,9 +112,25 @@ public sealed class Server
             src.Open(); dst.Open();
             try { using var chk = src.CreateCommand(); chk.CommandText = "SELECT count(*) FROM sqlite_master"; chk.ExecuteScalar(); }
             catch (SqliteException) { throw new SqlError(3241, "The media family on device '" + file + "' is incorrectly formed. SQL Server cannot process this media family."); }
-            src.BackupDatabase(dst);
+            Copy(src, dst, n);
             using var cmd = dst.CreateCommand(); cmd.CommandText = "PRAGMA journal_mode=WAL;" + string.Format(CatalogDdl, "main"); cmd.ExecuteNonQuery();
             BumpGen(n);
+        }
+    }
+
+    /// SQLite's online backup from src into dst. A lock another connection holds for a moment (a closing session's
+    /// checkpoint, a commit) is waited for, as SQL Server waits for its locks; one that stays means the database is in use.
+    static void Copy(SqliteConnection src, SqliteConnection dst, string db)
+    {
+        var until = DateTime.UtcNow.AddSeconds(15);
+        while (true)
+        {
+            try { src.BackupDatabase(dst); return; }
+            catch (SqliteException e) when ((e.SqliteErrorCode & 0xFF) is 5 or 6)
+            {
+                if (DateTime.UtcNow > until) throw new SqlError(3101, "Exclusive access could not be obtained because the database is in use.");
+                Thread.Sleep(50);
+            }
         }
     }
 }

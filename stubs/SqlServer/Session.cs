@@ -51,7 +51,7 @@ public sealed partial class Session : IDisposable
     const int MaxAttached = 10;
     static readonly CultureInfo Inv = CultureInfo.InvariantCulture;
 
-    public Session(Server srv, int spid) { Srv = srv; Spid = spid; Open(); }
+    public Session(Server srv, int spid) { Srv = srv; Spid = spid; Open(); Srv.Sessions[this] = 0; }
 
     void Open()
     {
@@ -63,7 +63,7 @@ public sealed partial class Session : IDisposable
         _attached.Clear(); _lru.Clear();
     }
 
-    public void Dispose() { try { if (TranCount > 0) Exec("ROLLBACK"); } catch { } Conn?.Dispose(); }
+    public void Dispose() { try { if (TranCount > 0) Exec("ROLLBACK"); } catch { } try { Conn?.Dispose(); } finally { Srv.Sessions.TryRemove(this, out _); } }
 
     /// sp_reset_connection: fresh SQLite connection (drops #temp tables), no transaction, login database.
     public void Reset()

@@ -16,7 +16,22 @@ public sealed class Src
 public sealed class Scope
 {
     public Scope Parent; public List<Src> Srcs = new();
+    public int From; // Srcs before this index are out of sight (an ON clause sees only the tables of its own join)
     public Scope(Scope parent) { Parent = parent; }
+    /// T-SQL binding of an unqualified column: the innermost scope whose tables in sight hold it; two tables there holding it is error 209.
+    /// null: not found, or a table there has unknown columns (left to SQLite).
+    public (Src src, Scope at)? Bind(string col)
+    {
+        for (var s = this; s != null; s = s.Parent)
+        {
+            var seen = s.Srcs.Skip(s.From).ToList();
+            var hits = seen.Where(x => x.Cols != null && x.Cols.Any(c => string.Equals(c.Name, col, StringComparison.OrdinalIgnoreCase))).ToList();
+            if (hits.Count > 1) throw new SqlError(209, $"Ambiguous column name '{col}'.", abort: true);
+            if (hits.Count == 1) return (hits[0], s);
+            if (seen.Any(x => x.Cols == null)) return null;
+        }
+        return null;
+    }
     public TT Lookup(IList<Identifier> ids)
     {
         string col = ids[^1].Value;
@@ -190,7 +205,17 @@ public sealed partial class Translator
             t = TT.Unknown; return "NULL";
         }
         t = sc?.Lookup(ids) ?? TT.Unknown;
-        if (ids.Count == 1) return Q(ids[0].Value);
+        if (ids.Count == 1)
+        {
+            // qualify it with the table T-SQL binds it to, so SQLite (which sees every table of the FROM) cannot bind it elsewhere
+            var b = sc?.Bind(ids[0].Value);
+            if (b == null) return Q(ids[0].Value);
+            var (src, at) = b.Value;
+            t = src.Cols.First(c => string.Equals(c.Name, ids[0].Value, StringComparison.OrdinalIgnoreCase)).Type;
+            for (var s = sc; s != at; s = s.Parent)
+                if (s.Srcs.Any(x => string.Equals(x.Alias, src.Alias, StringComparison.OrdinalIgnoreCase))) return Q(ids[0].Value);
+            return Q(src.Alias) + "." + Q(ids[0].Value);
+        }
         return Q(ids[^2].Value) + "." + Q(ids[^1].Value);
     }
 
@@ -491,7 +516,9 @@ public sealed partial class Translator
     string Offset(OffsetClause oc, Scope sc) => $" LIMIT {(oc.FetchExpression != null ? E(oc.FetchExpression, sc, out _) : "-1")} OFFSET {E(oc.OffsetExpression, sc, out _)}";
 
     string OrderBy(OrderByClause ob, Scope sc, List<OutCol> cols)
-        => "ORDER BY " + string.Join(",", ob.OrderByElements.Select(el => E(el.Expression, sc, out _) + (el.SortOrder == SortOrder.Descending ? " DESC" : "")));
+        => "ORDER BY " + string.Join(",", ob.OrderByElements.Select(el => (el.Expression is ColumnReferenceExpression { MultiPartIdentifier.Identifiers.Count: 1 } cr && cols != null && cols.Any(c => string.Equals(c.Name, cr.MultiPartIdentifier.Identifiers[0].Value, StringComparison.OrdinalIgnoreCase))
+            ? Q(cr.MultiPartIdentifier.Identifiers[0].Value) // a bare name binds to the select list first (SQLite does the same with an unqualified name)
+            : E(el.Expression, sc, out _)) + (el.SortOrder == SortOrder.Descending ? " DESC" : "")));
 
     public Scope LastScope;
 
@@ -584,9 +611,11 @@ public sealed partial class Translator
                 }
             case QualifiedJoin qj:
                 {
+                    int from = sc.Srcs.Count, from0 = sc.From;
                     var a = TableRef(qj.FirstTableReference, sc); var b = TableRef(qj.SecondTableReference, sc);
                     string j = qj.QualifiedJoinType switch { QualifiedJoinType.Inner => "INNER JOIN", QualifiedJoinType.LeftOuter => "LEFT JOIN", QualifiedJoinType.RightOuter => "RIGHT JOIN", _ => "FULL JOIN" };
-                    return $"{a} {j} {b} ON {B(qj.SearchCondition, sc)}";
+                    sc.From = from; // the ON clause sees only the tables joined so far in this join
+                    try { return $"{a} {j} {b} ON {B(qj.SearchCondition, sc)}"; } finally { sc.From = from0; }
                 }
             case UnqualifiedJoin uj:
                 {

@@ -45,7 +45,20 @@ Public Module Dialogs
                 box.DialogResult = Answer
             ElseIf OnModal IsNot Nothing Then
                 handled.Add(f)
-                OnModal(f)
+                ' Posted, so that this tick ends first and the next ones answer what the handler opens.
+                Dim handler As Action(Of Form) = OnModal
+                f.BeginInvoke(New MethodInvoker(Sub() handler(f)))
+            ElseIf f.InvokeRequired AndAlso f.GetType().Name = "MessageBoxForm" Then
+                ' A MsgBox of a thread the program starts itself (a report built on its own thread) is out
+                ' of the tests' reach: it is recorded and answered like the program's boxes, so that its
+                ' thread ends; a thread left waiting in it reads the window events the UI thread waits for.
+                Dim text As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                SyncLock Messages
+                    Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                End SyncLock
+                handled.Add(f)
+                Dim result As DialogResult = Answer
+                f.BeginInvoke(New MethodInvoker(Sub() f.DialogResult = result))
             End If
         Next
         handled.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)

@@ -46,13 +46,17 @@ Public Module Part001
 
     ''' <summary>Fills the next modal dialog with fill, then makes sure it is closed.</summary>
     Public Sub OnNextDialog(ByVal fill As Action(Of Form))
+        ' The dialog is filled from its own message loop, not from the timer that found it, so the
+        ' message boxes it opens are answered in turn.
         Dialogs.OnModal = Sub(d As Form)
                               Dialogs.OnModal = Nothing
-                              Try
-                                  fill(d)
-                              Finally
-                                  If Not d.IsDisposed AndAlso d.Visible Then d.Close()
-                              End Try
+                              d.BeginInvoke(New MethodInvoker(Sub()
+                                                                  Try
+                                                                      fill(d)
+                                                                  Finally
+                                                                      If Not d.IsDisposed AndAlso d.Visible Then d.Close()
+                                                                  End Try
+                                                              End Sub))
                           End Sub
     End Sub
 
@@ -81,13 +85,16 @@ Public Module Part001
         Exec("Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Acc) Values (710001, 71, N'شخص آزمون یک', '01010001'); " & _
              "Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Acc) Values (710002, 71, N'شخص آزمون دو', '01010002')")
         ' purchase 20 of goods 1 at 1200 into warehouse 71, sale 8 at 1500 and 2 at 1600 from it,
-        ' transfer 5 from 71 to 72, purchase 10 of goods 2, sales return 1
-        Doc(1, 1, 1, "1400/01/10", 71, 710001, New Object() {71001, 20, 1200})
-        Doc(2, 1, 10, "1400/01/20", 71, 710002, New Object() {71001, 8, 1500})
-        Doc(3, 2, 10, "1400/02/05", 71, 710002, New Object() {71001, 2, 1600, 71002, 3, 2600})
-        Doc(4, 1, 2, "1400/02/06", 71, Nothing, New Object() {71001, 5, 1200}, 72)
-        Doc(5, 2, 1, "1400/02/10", 71, 710001, New Object() {71002, 10, 2100})
-        Doc(6, 1, 6, "1400/02/15", 71, 710002, New Object() {71002, 1, 2600})
+        ' transfer 5 from 71 to 72, purchase 10 of goods 2 at 2100, sales return 1 at 2600
+        Doc(1, 1, 1, "1403/01/10", 71, 710001, New Object() {71001, 20, 1200})
+        Doc(2, 1, 10, "1403/01/20", 71, 710002, New Object() {71001, 8, 1500})
+        Doc(3, 2, 10, "1403/02/05", 71, 710002, New Object() {71001, 2, 1600, 71002, 3, 2600})
+        Doc(4, 1, 2, "1403/02/06", 71, Nothing, New Object() {71001, 5, 1200}, 72)
+        Doc(5, 2, 1, "1403/02/10", 71, 710001, New Object() {71002, 10, 2100})
+        Doc(6, 1, 6, "1403/02/15", 71, 710002, New Object() {71002, 1, 2600})
+        ' warehouse 72: purchase 40 of goods 3 at 700, sale 6 at 950
+        Doc(7, 3, 1, "1403/02/20", 72, 710002, New Object() {72001, 40, 700})
+        Doc(8, 3, 10, "1403/03/01", 72, 710001, New Object() {72001, 6, 950})
     End Sub
 
     Public Sub Doc(ByVal id As Integer, ByVal no As Integer, ByVal kind As Integer, ByVal dt As String, ByVal anbar As Integer, ByVal prsn As Object, ByVal lines() As Object, Optional ByVal anbar2 As Object = Nothing)
@@ -95,8 +102,8 @@ Public Module Part001
         For i As Integer = 0 To lines.Length - 1 Step 3
             sum += CDbl(lines(i + 1)) * CDbl(lines(i + 2))
         Next
-        Exec("Insert Into Factor1 (F_Factor, F_No, F_Kind, F_Date, F_Anbar, F_Anbar2, F_Moshtari, F_Mrkaz, F_Mab, F_MabKol, F_User, F_Print) " & _
-             "Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 1, @p7, @p7, 1, 0)", id, no, kind, dt, anbar, If(anbar2, DBNull.Value), If(prsn, DBNull.Value), sum)
+        Exec("Insert Into Factor1 (F_Factor, F_No, F_Kind, F_Date, F_Anbar, F_Anbar2, F_Moshtari, F_Mrkaz, F_Mab, F_MabKol, F_User, F_DateU, F_TimeU, F_Print) " & _
+             "Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 1, @p7, @p7, 1, @p3, '10:00:00', 0)", id, no, kind, dt, anbar, If(anbar2, DBNull.Value), If(prsn, DBNull.Value), sum)
         For i As Integer = 0 To lines.Length - 1 Step 3
             Exec("Insert Into Factor2 (FK_Factor, FK_Radif, FK_Kala, FK_Num, FK_Mab) Values (@p0, @p1, @p2, @p3, @p4)", id, i \ 3 + 1, lines(i), lines(i + 1), lines(i + 2))
         Next
@@ -104,7 +111,7 @@ Public Module Part001
 
     '''<summary>The report the last report window shows (the form sets CrView.ReportSource).</summary>
     Public Function LastReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument
-        Dim found As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
+        Dim found As CrystalDecisions.CrystalReports.Engine.ReportDocument = modalReport
         For Each f As Form In Application.OpenForms
             If TypeOf f Is الماس.sysViewReport Then found = CType(f, الماس.sysViewReport).CrView.ReportSource
         Next
@@ -135,14 +142,38 @@ Public Module Part001
     '''<summary>Opens a report form as the menu does, fills it, clicks its report button and returns the report shown.</summary>
     Public Function RunReport(ByVal f As Form, ByVal fill As Action(Of Form), Optional ByVal button As String = "btnReport") As CrystalDecisions.CrystalReports.Engine.ReportDocument
         CloseReports()
+        modalReport = Nothing
         Open(f)
         If fill IsNot Nothing Then fill(f)
+        ' A message the form shows with MsgBox (its error path) is recorded and closed.
+        If Dialogs.OnModal Is Nothing Then Dialogs.OnModal = AddressOf CloseMsgBox
         Click(f, button)
-        UI.Pump()
+        ' Some forms build their report on a thread of their own: wait for its window.
+        For i As Integer = 1 To 100
+            UI.Pump()
+            If modalReport IsNot Nothing OrElse Application.OpenForms.OfType(Of الماس.sysViewReport)().Any() OrElse Dialogs.Messages.Count > 0 Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
         Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = LastReport()
         f.Close()
         Return rpt
     End Function
+
+    Private modalReport As CrystalDecisions.CrystalReports.Engine.ReportDocument
+
+    Private Sub CloseMsgBox(ByVal d As Form)
+        ' A report window some forms show modally (from their own thread) is kept as the last report.
+        If TypeOf d Is الماس.sysViewReport Then
+            modalReport = CType(d, الماس.sysViewReport).CrView.ReportSource
+            d.BeginInvoke(New MethodInvoker(AddressOf d.Close))
+            Return
+        End If
+        Dim fi As FieldInfo = d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        SyncLock Dialogs.Messages
+            Dialogs.Messages.Add(d.Text & ": " & If(fi Is Nothing, "", CStr(fi.GetValue(d))))
+        End SyncLock
+        d.BeginInvoke(New MethodInvoker(AddressOf d.Close))
+    End Sub
 
     '''<summary>Sum of a column of a report table.</summary>
     Public Function SumOf(ByVal dt As DataTable, ByVal column As String, Optional ByVal filter As String = "") As Double
@@ -151,6 +182,72 @@ Public Module Part001
             If Not IsDBNull(r(column)) Then s += CDbl(r(column))
         Next
         Return s
+    End Function
+
+    '''<summary>A form's field or WithEvents property (a DataView, a DataSet) by its name.</summary>
+    Public Function Member(ByVal f As Object, ByVal name As String) As Object
+        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim p As PropertyInfo = f.GetType().GetProperty(name, flags)
+        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
+        Dim t As Type = f.GetType()
+        While t IsNot Nothing
+            Dim fi As FieldInfo = t.GetField(name, flags Or BindingFlags.DeclaredOnly)
+            If fi IsNot Nothing Then Return fi.GetValue(f)
+            t = t.BaseType
+        End While
+        Throw New Exception("member not found: " & name)
+    End Function
+
+    '''<summary>Makes the grid's current row the row of the view whose column holds key, as a click on it does.</summary>
+    Public Sub SelectRow(ByVal f As Form, ByVal grid As String, ByVal view As String, ByVal column As String, ByVal key As Object)
+        Dim dv As DataView = CType(Member(f, view), DataView)
+        For i As Integer = 0 To dv.Count - 1
+            If CStr(dv(i)(column)) = CStr(key) Then
+                Dim g As DataGrid = Ctl(Of DataGrid)(f, grid)
+                If TypeOf g Is Component_Library.DataGridControl Then
+                    CType(g, Component_Library.DataGridControl).FocusCell(i, 0)
+                Else
+                    g.CurrentCell = New DataGridCell(i, 0)
+                End If
+                UI.Pump()
+                Return
+            End If
+        Next
+        Throw New Exception("row not found: " & CStr(key))
+    End Sub
+
+    '''<summary>Ticks document kinds in a form's kind tree: the given children of its first node, or all of them.</summary>
+    Public Sub CheckKinds(ByVal f As Form, ByVal tree As String, ByVal ParamArray indices() As Integer)
+        Dim root As TreeNode = Ctl(Of TreeView)(f, tree).Nodes(0)
+        If indices.Length = 0 Then root.Checked = True
+        For i As Integer = 0 To root.Nodes.Count - 1
+            root.Nodes(i).Checked = indices.Length = 0 OrElse Array.IndexOf(indices, i) >= 0
+        Next
+    End Sub
+
+    '''<summary>Types a code into a box and leaves it, as the user does, so its title is looked up.</summary>
+    Public Sub Enter(ByVal f As Form, ByVal name As String, ByVal value As String)
+        Dim c As Control = Ctl(Of Control)(f, name)
+        c.Text = value
+        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    '''<summary>A report table as text, for failure messages.</summary>
+    Public Function Dump(ByVal dt As DataTable) As String
+        Dim sb As New System.Text.StringBuilder
+        sb.Append(String.Join(",", dt.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
+        For Each r As DataRow In dt.Rows
+            sb.Append(" | ").Append(String.Join(",", r.ItemArray.Select(Function(v) Convert.ToString(v))))
+        Next
+        Return sb.ToString
+    End Function
+
+    '''<summary>The value of column in the report row whose key column holds key.</summary>
+    Public Function Cell(ByVal dt As DataTable, ByVal keyColumn As String, ByVal key As Object, ByVal column As String) As Double
+        For Each r As DataRow In dt.Rows
+            If Convert.ToString(r(keyColumn)).Trim = Convert.ToString(key) Then Return If(IsDBNull(r(column)), 0, CDbl(r(column)))
+        Next
+        Throw New Exception("no row " & Convert.ToString(key) & " in " & Dump(dt))
     End Function
 
 End Module

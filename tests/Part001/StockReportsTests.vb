@@ -19,7 +19,7 @@ Public Class StockReportsTests
         Assert.Equal(5.0, CDbl(Value("Select dbo.GetMojodi(71001, 72, '____/__/__')")))
         Assert.Equal(20.0, CDbl(Value("Select dbo.GetMojodi(71001, -1, '____/__/__')")))
         ' up to the end of the first month: 10 + 20 - 8
-        Assert.Equal(22.0, CDbl(Value("Select dbo.GetMojodi(71001, 71, '1400/01/31')")))
+        Assert.Equal(22.0, CDbl(Value("Select dbo.GetMojodi(71001, 71, '1403/01/31')")))
         Assert.Equal(1200.0, CDbl(Value("Select dbo.GetLastKharid(71001, -1, '____/__/__')")))
         ' (10 * 1000 + 20 * 1200) / 30
         Assert.Equal(34000.0 / 30, CDbl(Value("Select dbo.AvgVazni(71001, -1, '____/__/__')")), 6)

@@ -3,6 +3,7 @@
 ''' cheques 24501001.. of the year database, opened from their menu leaves.
 ''' </summary>
 Public Class CheckTests
+    Implements IDisposable
 
     Public Sub New()
         Program.SignIn()
@@ -11,6 +12,11 @@ Public Class CheckTests
         Cbn.Exec("Insert Into [Check] (C_Check, C_DateC, C_Bank, C_Shobeh, C_Mab, C_Kind, C_Name, C_Sharh) Values (24501001, '1403/05/10', '1', N'مرکزی', 1500000, 1, N'چک آزمون یک', N'بابت فروش')")
         Cbn.Exec("Insert Into [Check] (C_Check, C_DateC, C_Bank, C_Shobeh, C_Mab, C_Kind, C_Name) Values (24501002, '1403/05/20', '9', N'شعبه آزمون', 2500000, 6, N'چک آزمون دو')")
         Cbn.Exec("Insert Into [Check] (C_Check, C_DateC, C_Bank, C_Shobeh, C_Mab, C_Kind, C_Name) Values (24501004, '1403/06/01', '2', N'بازار', 700000, 8, N'چک آزمون سه')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        UI.Run(Sub() Cbn.CloseReports())
+        Cbn.Exec("Delete From Payment2 Where P2_Check Between 24501001 And 24501099; Delete From [Check] Where C_Check Between 24501001 And 24501099")
     End Sub
 
     <Fact>

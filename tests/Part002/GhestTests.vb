@@ -3,6 +3,7 @@
 ''' person 24501 of the year database, opened from the menu leaves.
 ''' </summary>
 Public Class GhestTests
+    Implements IDisposable
 
     Public Sub New()
         Program.SignIn()
@@ -10,6 +11,10 @@ Public Class GhestTests
         Cbn.Exec("Delete From Ghest Where GH_Moshtari In (24501, 24502); Delete From Moshtari Where M_Code In (24501, 24502)")
         Cbn.Exec("Insert Into Moshtari (M_Code, M_Name, M_Tel1, M_Mobil, M_Log) Values (24501, N'وام گیرنده آزمون', '021555', '0912000', 1)")
         Cbn.Exec("Insert Into Moshtari (M_Code, M_Name, M_Log) Values (24502, N'وام گیرنده دوم', 1)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cbn.Exec("Delete From Ghest Where GH_Moshtari In (24501, 24502); Delete From Moshtari Where M_Code In (24501, 24502)")
     End Sub
 
     <Fact>

@@ -12,11 +12,11 @@ Public Class EmpParamtrTests
         Hgh.SeedBase()
     End Sub
 
-    ''' <summary>Opens the list, clicks Add, fills the dialog with fill and closes the list.</summary>
+    ''' <summary>Opens the list, clicks Add, fills the dialog with fill, confirms it and closes the list.</summary>
     Private Sub AddThrough(ByVal mode As empParamtr.frmName, ByVal fill As Action(Of Form))
         UI.Run(Sub()
                    Dim f As empParamtr = Hgh.Open(New empParamtr(mode))
-                   Hgh.OnNextDialog(fill)
+                   Hgh.OnNextDialog(fill, "btnOK")
                    Hgh.Click(f, "btnAdd")
                    f.Close()
                End Sub)
@@ -27,7 +27,6 @@ Public Class EmpParamtrTests
         AddThrough(mode, Sub(d)
                              Hgh.SetText(d, "txtCode", "95")
                              Hgh.SetText(d, "txtName", name)
-                             Hgh.Click(d, "btnOK")
                          End Sub)
         Assert.Equal(name, Hgh.Value("Select " & fldName & " From " & table & " Where " & fldCode & " = 95"))
     End Sub
@@ -39,29 +38,27 @@ Public Class EmpParamtrTests
 
     <Fact>
     Public Sub J309_LeaveTypeIsAddedWithItsCoefficients()
-        Hgh.Exec("Delete From Morkhsy Where Mor_Code = 95")
+        Hgh.Exec("Delete From Morkhsy Where Mor_Code = 95 Or Mor_Name = N'استحقاقی جدید'")
         AddThrough(empParamtr.frmName.Morkhsi, Sub(d)
                                                    Hgh.SetText(d, "txtCode", "95")
-                                                   Hgh.SetText(d, "txtName", "استحقاقی آزمون")
+                                                   Hgh.SetText(d, "txtName", "استحقاقی جدید")
                                                    Hgh.SetText(d, "txtZribKsrKar", "1")
                                                    Hgh.SetText(d, "txtZribJrime", "2")
                                                    Hgh.SetText(d, "txtSghfSal", "26")
-                                                   Hgh.Click(d, "btnOK")
                                                End Sub)
         Dim r As DataRow = Hgh.Rows("Select * From Morkhsy Where Mor_Code = 95").Rows(0)
-        Assert.Equal("استحقاقی آزمون", r("Mor_Name"))
+        Assert.Equal("استحقاقی جدید", r("Mor_Name"))
         Assert.Equal(26.0, CDbl(r("Mor_SghfSal")))
     End Sub
 
     <Fact>
     Public Sub J310_MissionTypeIsAddedWithItsDailyRate()
-        Hgh.Exec("Delete From Mamoriat Where Mam_Code = 95")
+        Hgh.Exec("Delete From Mamoriat Where Mam_Code = 95 Or Mam_Name = N'ماموریت شهرستان'")
         AddThrough(empParamtr.frmName.Mamoriat, Sub(d)
                                                     Hgh.SetText(d, "txtCode", "95")
                                                     Hgh.SetText(d, "txtName", "ماموریت شهرستان")
                                                     Hgh.SetText(d, "txtMab", "250000")
                                                     Hgh.Ctl(Of CheckBox)(d, "chkBimeh").Checked = True
-                                                    Hgh.Click(d, "btnOK")
                                                 End Sub)
         Dim r As DataRow = Hgh.Rows("Select * From Mamoriat Where Mam_Code = 95").Rows(0)
         Assert.Equal(250000.0, CDbl(r("Mam_Mab")))
@@ -91,12 +88,11 @@ Public Class EmpParamtrTests
 
     <Fact>
     Public Sub J315_BankBranchIsAddedWithItsBranchCode()
-        Hgh.Exec("Delete From Bank Where Ban_Code = 95")
+        Hgh.Exec("Delete From Bank Where Ban_Code = 95 Or Ban_Name = N'ملت آزمون'")
         AddThrough(empParamtr.frmName.Bank, Sub(d)
                                                 Hgh.SetText(d, "txtCode", "95")
                                                 Hgh.SetText(d, "txtName", "ملت آزمون")
                                                 Hgh.SetText(d, "txtShbe", "1234")
-                                                Hgh.Click(d, "btnOK")
                                             End Sub)
         Dim r As DataRow = Hgh.Rows("Select * From Bank Where Ban_Code = 95").Rows(0)
         Assert.Equal("ملت آزمون", r("Ban_Name"))
@@ -110,14 +106,13 @@ Public Class EmpParamtrTests
 
     <Fact>
     Public Sub J317_CentreIsAddedWithItsWorkshopData()
-        Hgh.Exec("Delete From Markz Where Mar_Code = 95")
+        Hgh.Exec("Delete From Markz Where Mar_Code = 95 Or Mar_Name = N'کارگاه دوم آزمون'")
         AddThrough(empParamtr.frmName.Markz, Sub(d)
                                                  Hgh.SetText(d, "txtCode", "95")
                                                  Hgh.SetText(d, "txtName", "کارگاه دوم آزمون")
                                                  Hgh.SetText(d, "txtNo", "4455")
                                                  Hgh.SetText(d, "txtNameKar", "کارفرما")
                                                  Hgh.SetText(d, "txtAddress", "اصفهان")
-                                                 Hgh.Click(d, "btnOK")
                                              End Sub)
         Dim r As DataRow = Hgh.Rows("Select * From Markz Where Mar_Code = 95").Rows(0)
         Assert.Equal("4455", r("Mar_No"))
@@ -126,7 +121,7 @@ Public Class EmpParamtrTests
 
     <Fact>
     Public Sub J318_EmploymentTypeIsAddedWithItsRules()
-        Hgh.Exec("Delete From Estekhdam Where ES_Code = 95")
+        Hgh.Exec("Delete From Estekhdam Where ES_Code = 95 Or ES_Name = N'پیمانی آزمون'")
         AddThrough(empParamtr.frmName.Estekhdam, Sub(d)
                                                      Hgh.SetText(d, "txtCode", "95")
                                                      Hgh.SetText(d, "txtName", "پیمانی آزمون")
@@ -135,7 +130,6 @@ Public Class EmpParamtrTests
                                                      Hgh.SetText(d, "txtMinHogh", "120000")
                                                      Hgh.SetText(d, "txtKolKar", "8")
                                                      Hgh.SetText(d, "txtZribEzafkr", "140")
-                                                     Hgh.Click(d, "btnOK")
                                                  End Sub)
         Dim r As DataRow = Hgh.Rows("Select * From Estekhdam Where ES_Code = 95").Rows(0)
         Assert.Equal("پیمانی آزمون", r("ES_Name"))
@@ -159,7 +153,6 @@ Public Class EmpParamtrTests
                                                     Hgh.SetText(d, "txtMon", "5")
                                                     Hgh.SetText(d, "txtKarkrd", "3")
                                                     Hgh.SetText(d, "txtEzafkar", "10")
-                                                    Hgh.Click(d, "btnOK")
                                                 End Sub)
         Dim r As DataRow = Hgh.Rows("Select * From Moavghe Where Mo_Code = 901").Rows(0)
         Assert.Equal(99, CInt(r("Mo_Year")))

@@ -98,7 +98,8 @@ Friend NotInheritable Class ArzUI
     Public Shared Function ReportRows(ByVal rpt As ReportDocument) As List(Of String())
         Dim lines() As String = ReportText(rpt).Replace(vbCr, "").Split(CChar(vbLf))
         Dim rows As New List(Of String())
-        Dim i As Integer = Array.FindIndex(lines, Function(l) l.StartsWith("Table1 ("))
+        ' parameters first, then a blank line, the table's name line and its header row
+        Dim i As Integer = Array.IndexOf(lines, "") + 1
         For j As Integer = i + 1 To lines.Length - 1
             If lines(j) = "" Then Exit For
             rows.Add(lines(j).Split(CChar(vbTab)))

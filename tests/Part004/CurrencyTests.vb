@@ -70,25 +70,25 @@ Public Class CurrencyTests
 
     <Fact>
     Public Sub PersonsCurrencyAccountDetailedAndSummary()
-        Dim riz As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
-        Dim koli As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
+        Dim riz As List(Of String()) = Nothing
+        Dim koli As List(Of String()) = Nothing
         UI.Run(Sub()
                    ArzUI.CloseReports()
                    ArzUI.OnNextDialog(Sub(d)
                                           ArzUI.SetText(d, "txtCode", "24503")
                                           ArzUI.Click(d, "btnOK")
-                                          riz = ArzUI.LastReport()
+                                          riz = ArzUI.ReportRows(ArzUI.LastReport())
                                           ArzUI.Ctl(Of RadioButton)(d, "rbKoli").Checked = True
                                           ArzUI.Click(d, "btnOK")
-                                          koli = ArzUI.LastReport()
+                                          koli = ArzUI.ReportRows(ArzUI.LastReport())
                                       End Sub)
                    ArzUI.OpenLeaf(402)
                End Sub)
-        Dim rows As List(Of String()) = ArzUI.ReportRows(riz)
+        Dim rows As List(Of String()) = riz
         ' dollars of centre 1 only: 100 in, 40 out
         Assert.Equal(New String() {"فروش ارزی", "دریافت ارز"}, Column(rows, "Sharh"))
         Assert.Equal(New String() {"100", "60"}, Column(rows, "Mande"))
-        rows = ArzUI.ReportRows(koli)
+        rows = koli
         Assert.Equal(New String() {"دلار"}, Column(rows, "ArzName"))
         Assert.Equal(New String() {"100"}, Column(rows, "Bed"))
         Assert.Equal(New String() {"40"}, Column(rows, "Bes"))

@@ -1,0 +1,36 @@
+Imports Component_Library
+
+''' <summary>The grid's table styles as the parts' designers add them: several at once, all unnamed.</summary>
+Public Class DataGridStyleTests
+
+    <Fact>
+    Public Sub UnnamedStylesGoInAndTheOneNamedAfterTheTableShowsItsOwnColumns()
+        UI.Run(Sub()
+                   Dim frm As New Form
+                   Dim grd As New DataGridControl
+                   frm.Controls.Add(grd)
+                   Dim styles(2) As DataGridTableStyleControl
+                   For i As Integer = 0 To 2
+                       styles(i) = New DataGridTableStyleControl
+                       styles(i).GridColumnStyles.Add(New DataGridTextBoxColumnControl With {.MappingName = "Code"})
+                   Next
+                   styles(1).GridColumnStyles.Add(New DataGridTextBoxColumnControl With {.MappingName = "Name"})
+                   grd.TableStyles.AddRange(styles)
+                   Assert.Equal("", grd.TableStyles(2).MappingName)
+                   frm.Show()
+
+                   Dim dt As New DataTable("tblName")
+                   dt.Columns.Add("Code")
+                   dt.Columns.Add("Name")
+                   dt.Columns.Add("Other")
+                   dt.Rows.Add("1", "یک", "x")
+                   grd.DataSource = dt.DefaultView
+                   grd.TableStyles(1).MappingName = dt.TableName
+                   UI.Pump()
+                   Assert.Equal("یک", grd(0, 1))
+                   Assert.Equal(2, grd.TableStyles(1).GridColumnStyles.Count)
+                   frm.Close()
+               End Sub)
+    End Sub
+
+End Class

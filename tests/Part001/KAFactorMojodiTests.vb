@@ -1,0 +1,66 @@
+Imports انبار
+
+''' <summary>
+''' J109: an invoice addition through strKAFactor with its ledger account (str_Ins2KAFactor);
+''' J110: opening stock of an item in a warehouse through strMojodi, then a second entry of it refused.
+''' </summary>
+Public Class KAFactorMojodiTests
+
+    Public Sub New()
+        Program.SignIn()
+        Dialogs.Reset()
+    End Sub
+
+    <Fact>
+    Public Sub AdditionIsSavedWithItsAccount()
+        Exec("Delete From KAFactor Where KA_Factor = 9; Delete From Onvan Where O_Acc = '80020009'")
+        UI.Run(Sub()
+                   Dim f As strKAFactor = Open(New strKAFactor)
+                   Click(f, "btnNew")
+                   SetText(f, "txtCode", "9")
+                   SetText(f, "txtName", "حمل و نقل")
+                   SetText(f, "txtCodeK", "80")
+                   Raise(f, "txtCodeK_Leave")
+                   SetText(f, "txtCodeM", "02")
+                   Raise(f, "txtCodeM_Leave")
+                   SetText(f, "txtDarsad", "5")
+                   Ctl(Of RadioButton)(f, "txtkind").Checked = True
+                   Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Dim dt As DataTable = Db.Query(YearDb, "Select KA_Name, KA_Kind, KA_Darsad, KA_Acc From KAFactor Where KA_Factor = 9")
+        Assert.True(dt.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal("حمل و نقل", dt.Rows(0)("KA_Name"))
+        Assert.True(CBool(dt.Rows(0)("KA_Kind")))
+        Assert.Equal(5.0, CDbl(dt.Rows(0)("KA_Darsad")))
+        Assert.Equal("80020009", dt.Rows(0)("KA_Acc"))
+        Assert.Equal("حمل و نقل", Value("Select O_Name From Onvan Where O_Acc = '80020009'"))
+    End Sub
+
+    <Fact>
+    Public Sub OpeningStockIsSavedOncePerWarehouse()
+        SeedStock()
+        Exec("Delete From KalaM Where KM_Code = 72001 And KM_Anbar = 71")
+        UI.Run(Sub()
+                   For i As Integer = 1 To 2
+                       Dim f As strMojodi = Open(New strMojodi)
+                       Click(f, "btnNew")
+                       SetText(f, "cmbtp2Anbar", "71")
+                       Raise(f, "cmbtp2Anbar_Leave")
+                       SetText(f, "txtCode", "72001")
+                       Raise(f, "txtcode_Leave")
+                       SetText(f, "txtMoj", "12")
+                       SetText(f, "txtArzesh", "800")
+                       SetText(f, "txtMin", "3")
+                       Click(f, "btnOK")
+                       f.Close()
+                   Next
+               End Sub)
+        Dim dt As DataTable = Db.Query(YearDb, "Select KM_Moj, KM_Arzesh, KM_MinMoj From KalaM Where KM_Code = 72001 And KM_Anbar = 71")
+        Assert.True(dt.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal(12.0, CDbl(dt.Rows(0)("KM_Moj")))
+        Assert.Equal(800.0, CDbl(dt.Rows(0)("KM_Arzesh")))
+        Assert.Contains(".كالا در این انبار وجود دارد", Dialogs.Messages)
+    End Sub
+
+End Class

@@ -1,0 +1,62 @@
+Imports انبار
+
+''' <summary>J101: goods through strKala: a new item saved under its group, edited, an empty name refused, deleted.</summary>
+Public Class KalaTests
+
+    Public Sub New()
+        Program.SignIn()
+        Dialogs.Reset()
+        ' The item is the only one, so it is the list's first row (Mono's DataGrid keeps its current row at the first).
+        Exec("Delete From KalaM; Delete From KalaT; Delete From Tashaboh; Delete From Sefaresh2; Delete From Kala; Delete From GorohK Where GK_Code = 61")
+        Exec("Insert Into GorohK Values (61, N'گروه کالای آزمون', 1, 1, 0)")
+    End Sub
+
+    <Fact>
+    Public Sub NewItemIsSavedEditedAndDeleted()
+        UI.Run(Sub()
+                   Dim f As strKala = Open(New strKala)
+                   Click(f, "btnNew")
+                   SetText(f, "cmbGrp", "61")
+                   Raise(f, "cmbGrp_Leave")
+                   Assert.Equal("001", Ctl(Of Control)(f, "txtCode").Text)
+                   SetText(f, "txtName", "پیچ آزمون")
+                   SetText(f, "cmbVahed", "عدد")
+                   SetText(f, "txtForoshM", "1,500")
+                   SetText(f, "cmbArz", "1")
+                   Raise(f, "cmbArz_Leave")
+                   SetText(f, "txtArzMab", "2")
+                   Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Dim dt As DataTable = Db.Query(YearDb, "Select K_Code, K_Name, K_Vahed, K_ForoshM From Kala Where K_Goroh = 61")
+        Assert.True(dt.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal(61001, CInt(dt.Rows(0)("K_Code")))
+        Assert.Equal("پیچ آزمون", dt.Rows(0)("K_Name"))
+        Assert.Equal("عدد", dt.Rows(0)("K_Vahed"))
+        Assert.Equal(1500.0, CDbl(dt.Rows(0)("K_ForoshM")))
+
+        UI.Run(Sub()
+                   Dim f As strKala = Open(New strKala)
+                   SelectRow(f, "grdKala", "dvKala", "K_Code", 61001)
+                   Click(f, "btnEdit")
+                   SetText(f, "txtName", "پیچ آزمون ۲")
+                   Click(f, "btnOK")
+                   Click(f, "btnEdit")
+                   SetText(f, "txtName", "")
+                   Click(f, "btnOK")
+                   Click(f, "btnCancel")
+                   f.Close()
+               End Sub)
+        Assert.True("پیچ آزمون ۲" = CStr(Value("Select K_Name From Kala Where K_Code = 61001")), String.Join(" | ", Dialogs.Messages))
+        Assert.Contains(".عنوان كالا را وارد نمایید", Dialogs.Messages)
+
+        UI.Run(Sub()
+                   Dim f As strKala = Open(New strKala)
+                   SelectRow(f, "grdKala", "dvKala", "K_Code", 61001)
+                   Click(f, "btnDelete")
+                   f.Close()
+               End Sub)
+        Assert.Equal(0, CInt(Value("Select Count(*) From Kala Where K_Code = 61001")))
+    End Sub
+
+End Class

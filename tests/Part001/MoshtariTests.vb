@@ -1,0 +1,53 @@
+Imports انبار
+
+''' <summary>J102: a person through strMoshtaris with its ledger account (str_Ins2Moshtari), edited, an empty name refused.</summary>
+Public Class MoshtariTests
+
+    Public Sub New()
+        Program.SignIn()
+        Dialogs.Reset()
+        Exec("Delete From MoshtariTkmili Where M_CodeM In (Select M_Code From Moshtari Where M_Goroh = 1); Delete From Moshtari Where M_Goroh = 1; " & _
+             "Delete From Onvan Where O_Acc Like '1301____'; Delete From GorohM Where GM_Code = 1")
+        Exec("Insert Into GorohM Values (1, N'مشتریان', 1, 1, 0)")
+    End Sub
+
+    <Fact>
+    Public Sub NewPersonGetsItsAccount()
+        UI.Run(Sub()
+                   Dim f As strMoshtaris = Open(New strMoshtaris)
+                   Click(f, "btnNew")
+                   SetText(f, "cmbtp2GrpMoshtari", "1")
+                   Raise(f, "cmbtp2GrpMoshtari_Leave")
+                   SetText(f, "txtName", "علی محمدی")
+                   SetText(f, "txtTel1", "02188776655")
+                   SetText(f, "txtCodeK", "13")
+                   Raise(f, "txtCodeK_Leave")
+                   Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Dim dt As DataTable = Db.Query(YearDb, "Select M_Code, M_Name, M_Tel1, M_Acc From Moshtari Where M_Goroh = 1")
+        Assert.True(dt.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
+        Dim acc As String = CStr(dt.Rows(0)("M_Acc"))
+        Assert.Equal("علی محمدی", dt.Rows(0)("M_Name"))
+        Assert.Equal("02188776655", dt.Rows(0)("M_Tel1"))
+        Assert.StartsWith("1301", acc)
+        Assert.Equal("علی محمدی", Value("Select O_Name From Onvan Where O_Acc = @p0", acc))
+
+        Dim code As Integer = CInt(dt.Rows(0)("M_Code"))
+        UI.Run(Sub()
+                   Dim f As strMoshtaris = Open(New strMoshtaris)
+                   SelectRow(f, "grdMoshtari", "dvMoshtari", "M_Code", code)
+                   Click(f, "btnEdit")
+                   SetText(f, "txtTel1", "02111112222")
+                   Click(f, "btnOK")
+                   Click(f, "btnEdit")
+                   SetText(f, "txtName", "")
+                   Click(f, "btnOK")
+                   Click(f, "btnCancel")
+                   f.Close()
+               End Sub)
+        Assert.Equal("02111112222", Value("Select M_Tel1 From Moshtari Where M_Code = @p0", code))
+        Assert.Contains(".عنوان شخص را وارد نمایید", Dialogs.Messages)
+    End Sub
+
+End Class

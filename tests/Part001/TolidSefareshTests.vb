@@ -1,0 +1,85 @@
+Imports انبار
+
+''' <summary>
+''' J111: a bill of materials through strAnalizTolid; J112: a purchase-order request through
+''' strSefaresh; J113: its fulfilment recorded through strSabtSefaresh.
+''' </summary>
+Public Class TolidSefareshTests
+
+    Public Sub New()
+        Program.SignIn()
+        Dialogs.Reset()
+        SeedStock()
+    End Sub
+
+    <Fact>
+    Public Sub BillOfMaterialsIsSaved()
+        UI.Run(Sub()
+                   Dim f As strAnalizTolid = Open(New strAnalizTolid)
+                   Click(f, "btnNew")
+                   SetText(f, "txtKala", "72001")
+                   Raise(f, "txtKala_Leave")
+                   SetText(f, "txtTTolid", "10")
+                   SetText(f, "txtHTolid", "500")
+                   Dim dt As DataTable = Member(f, "dtITM")
+                   dt.Rows(0)("FK_Kala") = "71001"
+                   dt.Rows(0)("FK_Name") = "کالای آزمون یک"
+                   dt.Rows(0)("FK_Num") = "2"
+                   dt.Rows(0)("FK_Mab") = "1,200"
+                   Click(f, "btnSave")
+                   f.Close()
+               End Sub)
+        Dim t As DataTable = Db.Query(YearDb, "Select T_KalaITM, T_Num, T_Mab From KalaT Where T_Kala = 72001")
+        Assert.True(t.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal(71001, CInt(t.Rows(0)("T_KalaITM")))
+        Assert.Equal(2.0, CDbl(t.Rows(0)("T_Num")))
+        Assert.Equal(1200.0, CDbl(t.Rows(0)("T_Mab")))
+        Dim k As DataTable = Db.Query(YearDb, "Select K_Tolid, K_HTolid, K_HTmam From Kala Where K_Code = 72001")
+        Assert.Equal(10.0, CDbl(k.Rows(0)("K_Tolid")))
+        Assert.Equal(500.0, CDbl(k.Rows(0)("K_HTolid")))
+        Assert.Equal(2900.0, CDbl(k.Rows(0)("K_HTmam")))
+    End Sub
+
+    <Fact>
+    Public Sub OrderRequestIsSavedAndItsFulfilmentRecorded()
+        Dim no As Integer
+        UI.Run(Sub()
+                   Dim f As strSefaresh = Open(New strSefaresh)
+                   Click(f, "btnNew")
+                   no = CInt(Ctl(Of Control)(f, "txtNo").Text)
+                   SetText(f, "txtDate", "1403/02/01")
+                   SetText(f, "txtForoshande", "شرکت پخش")
+                   Dim dt As DataTable = Member(f, "dtITM")
+                   dt.Rows(0)("S2_Kala") = "71002"
+                   dt.Rows(0)("K_Name") = "کالای آزمون دو"
+                   dt.Rows(0)("S2_Num") = "30"
+                   Click(f, "btnSave")
+                   f.Close()
+               End Sub)
+        Dim s As DataTable = Db.Query(YearDb, "Select S1_Date, S1_Foroshande, S2_Kala, S2_Num, S2_Kind From Sefaresh1 Join Sefaresh2 On S2_No = S1_No Where S1_No = @p0", no)
+        Assert.True(s.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal("1403/02/01", s.Rows(0)("S1_Date"))
+        Assert.Equal(71002, CInt(s.Rows(0)("S2_Kala")))
+        Assert.Equal(30.0, CDbl(s.Rows(0)("S2_Num")))
+        Assert.Equal(0, CInt(s.Rows(0)("S2_Kind")))
+
+        UI.Run(Sub()
+                   Dim f As strSabtSefaresh = Open(New strSabtSefaresh)
+                   OnNextDialog(Sub(d)
+                                    Ctl(Of ComboBox)(d, "cmbKind").SelectedIndex = 2
+                                    SetText(d, "txtDate", "1403/02/20")
+                                    SetText(d, "txtNum2", "25")
+                                    Click(d, "btnOK")
+                                End Sub)
+                   Click(f, "btnSabt")
+                   f.Close()
+               End Sub)
+        Dim r As DataTable = Db.Query(YearDb, "Select S2_Kind, S2_DateR, S2_Num2 From Sefaresh2 Where S2_No = @p0", no)
+        Assert.True(CInt(r.Rows(0)("S2_Kind")) = 2, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal("1403/02/20", r.Rows(0)("S2_DateR"))
+        Assert.Equal(25.0, CDbl(r.Rows(0)("S2_Num2")))
+        ' fewer received than ordered: the dialog asked before saving
+        Assert.Contains("تعداد وارد شده از مقدار سفارش کمتر است. آیا مایل به ادامه کار هستید؟", Dialogs.Messages)
+    End Sub
+
+End Class

@@ -1,0 +1,42 @@
+''' <summary>J1201: sysChoseYear creates a fiscal year through dlgSysChoseYear (a new year database) and deletes it.</summary>
+Public Class ChoseYearTests
+    Inherits Part012Test
+
+    <Fact>
+    Public Sub YearIsCreatedAndDeleted()
+        Db.Execute("FentedorMain", "Delete From SysYear Where Y_Year = 1410")
+        If CInt(Db.Scalar("FentedorMain", "Select Count(*) From master..sysdatabases Where name = 'FentedorACC14101'")) > 0 Then
+            Db.Execute("FentedorMain", "Drop Database FentedorACC14101")
+        End If
+        UI.Run(Sub()
+                   Dim f As Form = Open(Menu("sysChoseYear"))
+                   ' the dialog's OK shows a message of its own, so it is pressed after the dialog is filled
+                   Dialogs.OnModal = Sub(d As Form)
+                                         Dialogs.OnModal = Nothing
+                                         ' Mono's SelectedItem = 0 (not an item) clears the ledger the dialog chose; the user picks it
+                                         Ctl(Of ComboBox)(d, "cmbDaftar").SelectedIndex = 0
+                                         Ctl(Of NumericUpDown)(d, "txtYear").Value = 1410
+                                         SetText(d, "txtDateF", "1410/01/01")
+                                         SetText(d, "txtDateE", "1410/12/29")
+                                         Check(d, "chkmoveCoding", True)
+                                         d.BeginInvoke(New Action(Sub()
+                                                                      Click(d, "btnOK")
+                                                                      If d.Visible Then d.Close()
+                                                                  End Sub))
+                                     End Sub
+                   Click(f, "btnCreate")
+                   Assert.Equal("!سال مالی '1410' ایجاد شد", Dialogs.Last)
+                   Assert.Equal("FentedorACC14101", Db.Scalar("FentedorMain", "Select Y_DBName From SysYear Where Y_Year = 1410"))
+                   Assert.Equal(0, CInt(Db.Scalar("FentedorACC14101", "Select Count(*) From Sanad")))
+
+                   Dim years As ComboBox = Ctl(Of ComboBox)(f, "cmbYear")
+                   years.SelectedIndex = years.Items.IndexOf(years.Items.Cast(Of Object).First(Function(y) y.ToString = "1410"))
+                   Click(f, "btnDelete")
+                   Assert.Equal(الماس.clsMessages.Information_DelDB("1410"), Dialogs.Last)
+                   f.Close()
+               End Sub)
+        Assert.Equal(0, CInt(Db.Scalar("FentedorMain", "Select Count(*) From SysYear Where Y_Year = 1410")))
+        Assert.Equal(0, CInt(Db.Scalar("FentedorMain", "Select Count(*) From master..sysdatabases Where name = 'FentedorACC14101'")))
+    End Sub
+
+End Class
