@@ -79,6 +79,8 @@ Public Class DataGridControl
     Private mTableStylesIndex As Integer = 0
     Private mLastRow As Integer = -1
     Private mTipCell As New DataGridCell(-1, -1)
+    Private mPositionManager As CurrencyManager
+    Private mHeldMove As Boolean
     Private WithEvents ToolTip As New ToolTip
 #End Region
 
@@ -184,6 +186,7 @@ Public Class DataGridControl
                     MyBase.DataMember = ""
                 End Try
             End If
+            WatchPosition(Value, member)
             MyBase.DataSource = Value
             If member <> "" AndAlso MyBase.DataMember <> member Then MyBase.DataMember = member
         End Set
@@ -255,6 +258,54 @@ Public Class DataGridControl
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Mono's DataGrid moves to the list's new position before it reads the list's new rows (a
+    ''' DataView given its table); the move fails there, the view swallows the error and the grid
+    ''' keeps its current cell locked (its field MovingCell), so no later move (CurrentCell,
+    ''' FocusCell, the list's Position, a click) takes. Handlers put ahead of the grid's hold that
+    ''' move until the grid has read the rows, as .NET's grid does.
+    ''' </summary>
+    Private Shared ReadOnly MovingCell As System.Reflection.FieldInfo = GetType(DataGrid).GetField("setting_current_cell", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)
+
+    Private Sub WatchPosition(ByVal source As Object, ByVal member As String)
+        Dim manager As CurrencyManager = Nothing
+        If Not MovingCell Is Nothing AndAlso Not source Is Nothing AndAlso Not Me.BindingContext Is Nothing Then
+            Try
+                manager = CType(Me.BindingContext(source, member), CurrencyManager)
+            Catch
+            End Try
+        End If
+        If manager Is mPositionManager Then Exit Sub
+        If Not mPositionManager Is Nothing Then
+            RemoveHandler mPositionManager.PositionChanged, AddressOf ListPositionChanged
+            RemoveHandler mPositionManager.ItemChanged, AddressOf ListItemChanged
+        End If
+        mPositionManager = manager
+        If Not manager Is Nothing Then
+            AddHandler manager.PositionChanged, AddressOf ListPositionChanged
+            AddHandler manager.ItemChanged, AddressOf ListItemChanged
+        End If
+    End Sub
+
+    Private Sub ListPositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Not sender Is Me.ListManager OrElse Me.ListManager.Count = 0 OrElse CBool(MovingCell.GetValue(Me)) Then Exit Sub
+        Try
+            Me.GetCellBounds(Me.ListManager.Count - 1, 0)
+        Catch ex As IndexOutOfRangeException
+            MovingCell.SetValue(Me, True)
+            mHeldMove = True
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The list tells the grid to read its rows right after the position: the held move is let go.
+    ''' </summary>
+    Private Sub ListItemChanged(ByVal sender As Object, ByVal e As ItemChangedEventArgs)
+        If Not mHeldMove Then Exit Sub
+        mHeldMove = False
+        MovingCell.SetValue(Me, False)
+    End Sub
+
     Private Function TableStyleAt(ByVal index As Integer) As DataGridTableStyle
         If Me.TableStyles.Count = 0 Then Return Nothing
         If index < 0 Or index >= Me.TableStyles.Count Then index = 0
@@ -288,6 +339,11 @@ Public Class DataGridControl
         Catch ex As IndexOutOfRangeException
             Me.CancelEditing()
         End Try
+    End Sub
+
+    Protected Overrides Sub OnBindingContextChanged(ByVal e As System.EventArgs)
+        WatchPosition(Me.DataSource, Me.DataMember)
+        MyBase.OnBindingContextChanged(e)
     End Sub
 
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)

@@ -19,6 +19,9 @@ Public Class FormattableBooleanColumn
         e.BackBrush = backBrush
         e.ForeBrush = foreBrush
         RaiseEvent SetCellFormat(Me, e)
+        ' A brush the handler leaves empty keeps the column's own.
+        If e.BackBrush Is Nothing Then e.BackBrush = backBrush
+        If e.ForeBrush Is Nothing Then e.ForeBrush = foreBrush
         MyBase.Paint(g, bounds, source, rowNum, e.BackBrush, e.ForeBrush, alignToRight)
     End Sub
 

@@ -18,6 +18,9 @@ Public Class FormattableTextBoxColumn
         e.BackBrush = backBrush
         e.ForeBrush = foreBrush
         RaiseEvent SetCellFormat(Me, e)
+        ' A brush the handler leaves empty keeps the column's own.
+        If e.BackBrush Is Nothing Then e.BackBrush = backBrush
+        If e.ForeBrush Is Nothing Then e.ForeBrush = foreBrush
         If e.UseBaseClassDrawing AndAlso e.TextFont Is Nothing Then
             MyBase.Paint(g, bounds, source, rowNum, e.BackBrush, e.ForeBrush, alignToRight)
         Else

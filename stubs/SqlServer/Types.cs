@@ -223,6 +223,8 @@ public static class Conv
     public static long ToLong(object v) => v switch
     {
         long l => l, int i => i, double f => (long)Math.Truncate(f), decimal m => (long)Math.Truncate(m), bool b => b ? 1 : 0,
+        // As in SQL Server, an empty or blank string converts to 0.
+        string s when s.Trim().Length == 0 => 0,
         string s => long.TryParse(s.Trim(), NumberStyles.Integer, Inv, out var x) ? x : decimal.TryParse(s.Trim(), NumberStyles.Float, Inv, out var dd) && !s.Contains('.') ? (long)dd
             : throw new SqlError(245, $"Conversion failed when converting the varchar value '{s}' to data type int."),
         DateTime d => (long)(d - Epoch1900).TotalDays, _ => 0

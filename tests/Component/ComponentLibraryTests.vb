@@ -84,4 +84,37 @@ Public Class ComponentLibraryTests
                End Sub)
     End Sub
 
+    ''' <summary>A grid bound to an empty view that gets its table when the form loads (as strKala does) still moves its current row.</summary>
+    <Fact>
+    Public Sub GridWhoseViewGetsItsTableLaterMovesItsCurrentRow()
+        UI.Run(Sub()
+                   Dim table As New DataTable("Kala")
+                   table.Columns.Add("K_Code")
+                   table.Rows.Add("101")
+                   table.Rows.Add("102")
+                   table.Rows.Add("103")
+                   Dim view As New DataView With {.AllowNew = False}
+                   Dim form As New Form With {.ShowInTaskbar = False}
+                   Dim grid As New DataGridControl With {.Bounds = New Rectangle(0, 0, 300, 150), .ReadOnly = True}
+                   Dim style As New DataGridTableStyleControl With {.MappingName = "Kala"}
+                   style.GridColumnStyles.Add(New DataGridTextBoxColumnControl With {.MappingName = "K_Code", .Width = 60})
+                   grid.TableStyles.Add(style)
+                   form.Controls.Add(grid)
+                   grid.DataSource = view
+                   AddHandler form.Load, Sub(o, e) view.Table = table
+                   form.Show()
+                   UI.Pump()
+
+                   grid.FocusCell(2, 0)
+                   Assert.Equal("103", grid.CurrentItem(0).ToString)
+                   grid.CurrentCell = New DataGridCell(1, 0)
+                   Assert.Equal(1, grid.CurrentRowIndex)
+                   CType(form.BindingContext(view), CurrencyManager).Position = 0
+                   Assert.Equal(0, grid.CurrentCell.RowNumber)
+
+                   form.Close()
+                   form.Dispose()
+               End Sub)
+    End Sub
+
 End Class

@@ -51,6 +51,10 @@ Public Class StartTests
         Try
             Dim titles As List(Of String) = UI.Run(Function()
                                                        Assert.True(Program.Login("کاربر1", "رمز"))
+                                                       ' Windows other tests left open would stand in the window list.
+                                                       For Each child As Form In frmMain.MdiChildren
+                                                           child.Close()
+                                                       Next
                                                        frmMain.CreateMenu()
                                                        Dim l As New List(Of String)
                                                        For Each it As ToolStripItem In frmMain.MainMenuStrip.Items

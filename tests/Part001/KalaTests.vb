@@ -1,13 +1,13 @@
 Imports انبار
 
-''' <summary>J101: goods through strKala: a new item saved under its group, edited, an empty name refused, deleted.</summary>
+''' <summary>J101: goods through strKala: a new item saved under its group, edited, an empty name refused, deleted; an item on a document kept.</summary>
 Public Class KalaTests
 
     Public Sub New()
         Program.SignIn()
         Dialogs.Reset()
         ' The item is the only one, so it is the list's first row (Mono's DataGrid keeps its current row at the first).
-        Exec("Delete From KalaM; Delete From KalaT; Delete From Tashaboh; Delete From Sefaresh2; Delete From Kala; Delete From GorohK Where GK_Code = 61")
+        Exec("Delete From Bar1; Delete From KAFactorL; Delete From Factor2; Delete From Factor1; Delete From KalaM; Delete From KalaT; Delete From Tashaboh; Delete From Sefaresh2; Delete From Kala; Delete From GorohK Where GK_Code = 61")
         Exec("Insert Into GorohK Values (61, N'گروه کالای آزمون', 1, 1, 0)")
     End Sub
 
@@ -57,6 +57,19 @@ Public Class KalaTests
                    f.Close()
                End Sub)
         Assert.Equal(0, CInt(Value("Select Count(*) From Kala Where K_Code = 61001")))
+    End Sub
+
+    <Fact>
+    Public Sub ItemOnADocumentIsNotDeleted()
+        Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed) Values (61001, 61, N'مهره آزمون', N'عدد')")
+        Doc(61, 1, 10, "1403/01/15", Nothing, Nothing, New Object() {61001, 1, 500})
+        UI.Run(Sub()
+                   Dim f As strKala = Open(New strKala)
+                   Click(f, "btnDelete")
+                   f.Close()
+               End Sub)
+        Assert.Equal(1, CInt(Value("Select Count(*) From Kala Where K_Code = 61001")))
+        Assert.Contains("!کالا دارای گردش می باشد، نمی توان آن را حذف نمود", Dialogs.Messages)
     End Sub
 
 End Class

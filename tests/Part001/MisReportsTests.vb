@@ -156,6 +156,9 @@ Public Class MisReportsTests
     Public Sub J159_ProfitPerInvoice()
         Dim dt As DataTable = Run(New rptfrmStrSoodFactor, Nothing)
         Assert.True(dt.Rows.Count = 3, Dump(dt))
+        ' invoice 1: 12000 less 8 at the weighted cost 1133.33; invoice 3: 5700 less 6 at 700
+        Assert.Equal(2933.33, Cell(dt, "NoP", 1, "F_Sood"), 2)
+        Assert.Equal(1500.0, Cell(dt, "NoP", 3, "F_Sood"), 2)
     End Sub
 
     <Fact>
@@ -175,7 +178,9 @@ Public Class MisReportsTests
                                                                CheckKinds(f, "lstVarede", 1)
                                                                CheckKinds(f, "lstSadere", 0)
                                                            End Sub)
-        Assert.True(dt.Rows.Count >= 1, Dump(dt))
+        ' the three sales lines and the transfer out of warehouse 71
+        Assert.True(dt.Rows.Count = 4, Dump(dt))
+        Assert.Equal(18.0, SumOf(dt, "مقدار"))
     End Sub
 
 End Class

@@ -97,13 +97,13 @@ Public Module Part001
         Doc(8, 3, 10, "1403/03/01", 72, 710001, New Object() {72001, 6, 950})
     End Sub
 
-    Public Sub Doc(ByVal id As Integer, ByVal no As Integer, ByVal kind As Integer, ByVal dt As String, ByVal anbar As Integer, ByVal prsn As Object, ByVal lines() As Object, Optional ByVal anbar2 As Object = Nothing)
+    Public Sub Doc(ByVal id As Integer, ByVal no As Integer, ByVal kind As Integer, ByVal dt As String, ByVal anbar As Object, ByVal prsn As Object, ByVal lines() As Object, Optional ByVal anbar2 As Object = Nothing)
         Dim sum As Double = 0
         For i As Integer = 0 To lines.Length - 1 Step 3
             sum += CDbl(lines(i + 1)) * CDbl(lines(i + 2))
         Next
         Exec("Insert Into Factor1 (F_Factor, F_No, F_Kind, F_Date, F_Anbar, F_Anbar2, F_Moshtari, F_Mrkaz, F_Mab, F_MabKol, F_User, F_DateU, F_TimeU, F_Print) " & _
-             "Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 1, @p7, @p7, 1, @p3, '10:00:00', 0)", id, no, kind, dt, anbar, If(anbar2, DBNull.Value), If(prsn, DBNull.Value), sum)
+             "Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 1, @p7, @p7, 1, @p3, '10:00:00', 0)", id, no, kind, dt, If(anbar, DBNull.Value), If(anbar2, DBNull.Value), If(prsn, DBNull.Value), sum)
         For i As Integer = 0 To lines.Length - 1 Step 3
             Exec("Insert Into Factor2 (FK_Factor, FK_Radif, FK_Kala, FK_Num, FK_Mab) Values (@p0, @p1, @p2, @p3, @p4)", id, i \ 3 + 1, lines(i), lines(i + 1), lines(i + 2))
         Next

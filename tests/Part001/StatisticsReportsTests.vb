@@ -164,6 +164,8 @@ Public Class StatisticsReportsTests
                                                             Ctl(Of RadioButton)(f, "rbWPrice").Checked = True
                                                         End Sub)
         Assert.True(dt.Rows.Count = 2, Dump(dt))
+        Assert.Equal(15.0, Cell(dt, "Code", 71001, "Mojodi"))
+        Assert.Equal(13.0, Cell(dt, "Code", 71002, "Mojodi"))
     End Sub
 
     <Fact>
@@ -204,6 +206,8 @@ Public Class StatisticsReportsTests
     Public Sub J134_QuarterlySales()
         Dim dt As DataTable = Run(New rptfrmStrFasli, Nothing)
         Assert.True(dt.Rows.Count = 2, Dump(dt))
+        Assert.Equal(23000.0, Cell(dt, "M_Code", 710002, "Mab"))
+        Assert.Equal(2600.0, Cell(dt, "M_Code", 710002, "MabMrjo"))
     End Sub
 
     <Fact>
@@ -212,6 +216,20 @@ Public Class StatisticsReportsTests
         Assert.True(dt.Rows.Count = 3, Dump(dt))
         Assert.Equal(20.0, Cell(dt, "Expr2", 71001, "NumF"))
         Assert.Equal(28000.0, Cell(dt, "Expr2", 72001, "SumF"))
+    End Sub
+
+    <Fact>
+    Public Sub J136_CommissionGoods()
+        Dim dt As DataTable = Run(New rptfrmStrHagholamalKar, Sub(f)
+                                                                Enter(f, "cmbPrsn", "710001")
+                                                                SetText(f, "txtDarsad", "10")
+                                                                Dim goods As DataTable = Member(f, "dt")
+                                                                goods.Select("K_Code = 71001")(0)("Check") = 1
+                                                            End Sub)
+        Assert.True(dt.Rows.Count = 1, Dump(dt))
+        ' bought 20 from the person, plus the opening stock of 10 since no start date is entered
+        Assert.Equal(30.0, Cell(dt, "K_Code", 71001, "NumV"))
+        Assert.Equal(10.0, Cell(dt, "K_Code", 71001, "NumS"))
     End Sub
 
     <Fact>
@@ -240,6 +258,8 @@ Public Class StatisticsReportsTests
     Public Sub J139_IncomingGoods()
         Dim dt As DataTable = Run(New rptfrmStrVarede, Sub(f) CheckKinds(f, "chKindSanad", 1))
         Assert.True(dt.Rows.Count = 3, Dump(dt))
+        Assert.Equal(24000.0, Cell(dt, "Code", 71001, "MabR"))
+        Assert.Equal(40.0, Cell(dt, "Code", 72001, "Moj"))
         Dim l As DataTable = Run(New rptfrmStrListVaredeSadere(rptfrmStrListVaredeSadere.RptName.RptListVarede), Sub(f) CheckKinds(f, "chKindSanadVarede", 1))
         Assert.True(l.Rows.Count = 3, Dump(l))
     End Sub
@@ -248,6 +268,8 @@ Public Class StatisticsReportsTests
     Public Sub J140_OutgoingGoods()
         Dim dt As DataTable = Run(New rptfrmStrSadere, Sub(f) CheckKinds(f, "chKindSanadSadere", 0))
         Assert.True(dt.Rows.Count = 3, Dump(dt))
+        Assert.Equal(10.0, Cell(dt, "Code", 71001, "moj"))
+        Assert.Equal(15200.0, Cell(dt, "Code", 71001, "MabR"))
         Dim l As DataTable = Run(New rptfrmStrListVaredeSadere(rptfrmStrListVaredeSadere.RptName.RptListSadere), Sub(f) CheckKinds(f, "chKindSanadSadere", 0))
         Assert.True(l.Rows.Count = 3, Dump(l))
     End Sub

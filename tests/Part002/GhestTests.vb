@@ -8,43 +8,43 @@ Public Class GhestTests
     Public Sub New()
         Program.SignIn()
         Dialogs.Reset()
-        Cbn.Exec("Delete From Ghest Where GH_Moshtari In (24501, 24502); Delete From Moshtari Where M_Code In (24501, 24502)")
-        Cbn.Exec("Insert Into Moshtari (M_Code, M_Name, M_Tel1, M_Mobil, M_Log) Values (24501, N'وام گیرنده آزمون', '021555', '0912000', 1)")
-        Cbn.Exec("Insert Into Moshtari (M_Code, M_Name, M_Log) Values (24502, N'وام گیرنده دوم', 1)")
+        PartUI.Exec("Delete From Ghest Where GH_Moshtari In (24501, 24502); Delete From Moshtari Where M_Code In (24501, 24502)")
+        PartUI.Exec("Insert Into Moshtari (M_Code, M_Name, M_Tel1, M_Mobil, M_Log) Values (24501, N'وام گیرنده آزمون', '021555', '0912000', 1)")
+        PartUI.Exec("Insert Into Moshtari (M_Code, M_Name, M_Log) Values (24502, N'وام گیرنده دوم', 1)")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Cbn.Exec("Delete From Ghest Where GH_Moshtari In (24501, 24502); Delete From Moshtari Where M_Code In (24501, 24502)")
+        PartUI.Exec("Delete From Ghest Where GH_Moshtari In (24501, 24502); Delete From Moshtari Where M_Code In (24501, 24502)")
     End Sub
 
     <Fact>
     Public Sub NewBookletIsSavedWithAnInstalmentAMonth()
         UI.Run(Sub()
-                   Dim f As Form = Cbn.OpenLeaf(202)
+                   Dim f As Form = PartUI.OpenLeaf(202)
                    ' without a person the booklet is refused
-                   Cbn.Click(f, "btnSave")
+                   PartUI.Click(f, "btnSave")
                    Assert.Contains(".کد مشتری را وارد نمایید", Dialogs.Messages)
 
-                   Cbn.SetText(f, "txtMoshtari", "24501")
-                   Cbn.Leave(f, "txtMoshtari")
-                   Assert.Equal("وام گیرنده آزمون", Cbn.Ctl(Of Label)(f, "txtMoshtariTitle").Text)
-                   Cbn.SetText(f, "txtMeliV", "0012345678")
-                   Cbn.SetText(f, "txtDateV", "1403/01/20")
-                   Cbn.SetText(f, "txtMabV", "3,000,000")
-                   Dim grd As DataGrid = Cbn.Ctl(Of DataGrid)(f, "grd")
+                   PartUI.SetText(f, "txtMoshtari", "24501")
+                   PartUI.Leave(f, "txtMoshtari")
+                   Assert.Equal("وام گیرنده آزمون", PartUI.Ctl(Of Label)(f, "txtMoshtariTitle").Text)
+                   PartUI.SetText(f, "txtMeliV", "0012345678")
+                   PartUI.SetText(f, "txtDateV", "1403/01/20")
+                   PartUI.SetText(f, "txtMabV", "3,000,000")
+                   Dim grd As DataGrid = PartUI.Ctl(Of DataGrid)(f, "grd")
                    grd.Item(0, 1) = "1403/02/01"
                    grd.Item(0, 2) = "1000000"
                    grd.Item(0, 5) = "قسط خودرو"
                    ' each new row copies amount and note and moves the date on a month
-                   Cbn.Click(f, "btnRowNew")
-                   Cbn.Click(f, "btnRowNew")
-                   Assert.Equal("3", Cbn.Ctl(Of Label)(f, "lblCount").Text)
-                   Cbn.Click(f, "btnSave")
+                   PartUI.Click(f, "btnRowNew")
+                   PartUI.Click(f, "btnRowNew")
+                   Assert.Equal("3", PartUI.Ctl(Of Label)(f, "lblCount").Text)
+                   PartUI.Click(f, "btnSave")
                    Assert.Contains("!اطلاعات قسط ذخیره شد", Dialogs.Messages)
                    Assert.DoesNotContain("مبلغ وام با جمع اقساط برابر نیست", Dialogs.Messages)
                    f.Close()
                End Sub)
-        Dim dt As DataTable = Db.Query(Cbn.YearDb, "Select GH_No, GH_Date, GH_Mab, GH_DateV, GH_Shrh, GH_CODEMELI, GH_DATEVAM, GH_MABKOLVAM From Ghest Where GH_Moshtari = 24501 Order By GH_No")
+        Dim dt As DataTable = Db.Query(PartUI.YearDb, "Select GH_No, GH_Date, GH_Mab, GH_DateV, GH_Shrh, GH_CODEMELI, GH_DATEVAM, GH_MABKOLVAM From Ghest Where GH_Moshtari = 24501 Order By GH_No")
         Assert.Equal(3, dt.Rows.Count)
         Assert.Equal(New String() {"1403/02/01", "1403/03/01", "1403/04/01"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("GH_Date").ToString).ToArray)
         For Each r As DataRow In dt.Rows
@@ -58,29 +58,29 @@ Public Class GhestTests
 
     <Fact>
     Public Sub PaidDateIsSetOnTheChosenInstalment()
-        Cbn.Exec("Insert Into Ghest (GH_Moshtari, GH_No, GH_Date, GH_Mab, GH_DateV, GH_Shrh) Values (24501, 1, '1403/02/01', 1000000, '____/__/__', N'قسط'); " & _
+        PartUI.Exec("Insert Into Ghest (GH_Moshtari, GH_No, GH_Date, GH_Mab, GH_DateV, GH_Shrh) Values (24501, 1, '1403/02/01', 1000000, '____/__/__', N'قسط'); " & _
                  "Insert Into Ghest (GH_Moshtari, GH_No, GH_Date, GH_Mab, GH_DateV, GH_Shrh) Values (24501, 2, '1403/03/01', 1000000, '____/__/__', N'قسط'); " & _
                  "Insert Into Ghest (GH_Moshtari, GH_No, GH_Date, GH_Mab, GH_DateV, GH_Shrh) Values (24502, 1, '1403/02/15', 400000, '1403/02/15', N'قسط')")
         UI.Run(Sub()
-                   Dim f As Form = Cbn.OpenLeaf(203)
-                   Cbn.SetText(f, "txtMoshtari", "24501")
-                   Cbn.Ctl(Of RadioButton)(f, "rdbNotV").Checked = True
+                   Dim f As Form = PartUI.OpenLeaf(203)
+                   PartUI.SetText(f, "txtMoshtari", "24501")
+                   PartUI.Ctl(Of RadioButton)(f, "rdbNotV").Checked = True
                    UI.Pump()
-                   Assert.Equal("2", Cbn.Ctl(Of Label)(f, "lblCount").Text)
-                   Assert.Equal("2,000,000", Cbn.Ctl(Of Label)(f, "lblSum").Text)
-                   Dim grd As DataGrid = Cbn.Ctl(Of DataGrid)(f, "grd")
+                   Assert.Equal("2", PartUI.Ctl(Of Label)(f, "lblCount").Text)
+                   Assert.Equal("2,000,000", PartUI.Ctl(Of Label)(f, "lblSum").Text)
+                   Dim grd As DataGrid = PartUI.Ctl(Of DataGrid)(f, "grd")
                    grd.CurrentRowIndex = 0
-                   Cbn.OnNextDialog(Sub(d)
-                                        Cbn.SetText(d, "txtDate", "1403/02/03")
-                                        Cbn.Click(d, "btnOK")
+                   PartUI.OnNextDialog(Sub(d)
+                                        PartUI.SetText(d, "txtDate", "1403/02/03")
+                                        PartUI.Click(d, "btnOK")
                                     End Sub)
-                   Cbn.Click(f, "btnDateV")
-                   Assert.Equal("1", Cbn.Ctl(Of Label)(f, "lblCount").Text)
-                   Assert.Equal("1,000,000", Cbn.Ctl(Of Label)(f, "lblSum").Text)
+                   PartUI.Click(f, "btnDateV")
+                   Assert.Equal("1", PartUI.Ctl(Of Label)(f, "lblCount").Text)
+                   Assert.Equal("1,000,000", PartUI.Ctl(Of Label)(f, "lblSum").Text)
                    f.Close()
                End Sub)
-        Assert.Equal("1403/02/03", Cbn.Value("Select GH_DateV From Ghest Where GH_Moshtari = 24501 And GH_No = 1").ToString)
-        Assert.Equal("____/__/__", Cbn.Value("Select GH_DateV From Ghest Where GH_Moshtari = 24501 And GH_No = 2").ToString)
+        Assert.Equal("1403/02/03", PartUI.Value("Select GH_DateV From Ghest Where GH_Moshtari = 24501 And GH_No = 1").ToString)
+        Assert.Equal("____/__/__", PartUI.Value("Select GH_DateV From Ghest Where GH_Moshtari = 24501 And GH_No = 2").ToString)
     End Sub
 
 End Class

@@ -16,55 +16,55 @@ Public Class ManagementTests
         Dialogs.Reset()
         Clean()
         ' ledger
-        MisUI.Exec("Insert Into Goroh (GH_Code, GH_Name, GH_Kind) Values (2451, N'درآمد آزمون', 3); Insert Into Goroh (GH_Code, GH_Name, GH_Kind) Values (2452, N'هزینه آزمون', 4)")
-        MisUI.Exec("Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Sub) Values ('9701', N'درآمد فروش آزمون', 2451, 0); Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Sub) Values ('97010001', N'فروش نقدی آزمون', 2451, 0); " & _
+        PartUI.Exec("Insert Into Goroh (GH_Code, GH_Name, GH_Kind) Values (2451, N'درآمد آزمون', 3); Insert Into Goroh (GH_Code, GH_Name, GH_Kind) Values (2452, N'هزینه آزمون', 4)")
+        PartUI.Exec("Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Sub) Values ('9701', N'درآمد فروش آزمون', 2451, 0); Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Sub) Values ('97010001', N'فروش نقدی آزمون', 2451, 0); " & _
                    "Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Sub) Values ('9702', N'هزینه اداری آزمون', 2452, 0); Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Sub) Values ('97020001', N'آب و برق آزمون', 2452, 0)")
         Doc(2450501, "1403/07/05", 300000)
         Doc(2450502, "1403/07/20", 200000)
         ' goods
-        MisUI.Exec("Insert Into GorohK (GK_Code, GK_Name) Values (2451, N'کالای مدیریت آزمون'); Insert Into Anbar (A_Code, A_Name, A_Flag) Values (2451, N'انبار مدیریت آزمون', 0)")
-        MisUI.Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed, K_ForoshM, K_ForoshH, K_FMonth, K_FMonth2) Values (24511, 2451, N'کالای مدیریت یک', N'عدد', 1800, 1700, 10, 20); " & _
+        PartUI.Exec("Insert Into GorohK (GK_Code, GK_Name) Values (2451, N'کالای مدیریت آزمون'); Insert Into Anbar (A_Code, A_Name, A_Flag) Values (2451, N'انبار مدیریت آزمون', 0)")
+        PartUI.Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed, K_ForoshM, K_ForoshH, K_FMonth, K_FMonth2) Values (24511, 2451, N'کالای مدیریت یک', N'عدد', 1800, 1700, 10, 20); " & _
                    "Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed, K_ForoshM, K_FMonth) Values (24512, 2451, N'کالای مدیریت دو', N'عدد', 1000, 3)")
-        MisUI.Exec("Insert Into KalaM (KM_Code, KM_Anbar, KM_Moj, KM_Arzesh) Values (24511, 2451, 5, 1000); Insert Into KalaM (KM_Code, KM_Anbar, KM_Moj, KM_Arzesh) Values (24512, 2451, 0, 0)")
-        MisUI.Exec("Insert Into GorohT (T_Code, T_Name) Values (2451, N'مشابه های آزمون'); Insert Into Tashaboh (T_Code, K_Code) Values (2451, 24511); Insert Into Tashaboh (T_Code, K_Code) Values (2451, 24512)")
+        PartUI.Exec("Insert Into KalaM (KM_Code, KM_Anbar, KM_Moj, KM_Arzesh) Values (24511, 2451, 5, 1000); Insert Into KalaM (KM_Code, KM_Anbar, KM_Moj, KM_Arzesh) Values (24512, 2451, 0, 0)")
+        PartUI.Exec("Insert Into GorohT (T_Code, T_Name) Values (2451, N'مشابه های آزمون'); Insert Into Tashaboh (T_Code, K_Code) Values (2451, 24511); Insert Into Tashaboh (T_Code, K_Code) Values (2451, 24512)")
         Factor(2450601, 1, "1403/02/10", 24511, 10, 1200)
         Factor(2450602, 10, "1403/02/20", 24511, 4, 1500)
         Factor(2450603, 10, "1403/03/05", 24511, 2, 1600, 24512, 1, 900)
         Factor(2450604, 6, "1403/03/06", 24511, 1, 1500)
         Factor(2450605, 10, "1403/03/25", 24512, 2, 900)
         ' persons, receipts and payments, cheques
-        MisUI.Exec("Insert Into Moshtari (M_Code, M_Name, M_Log) Values (24505, N'صاحب چک آزمون', 1)")
-        MisUI.Exec("Insert Into Payment1 (P1_Kind, P1_No, P1_Date, P1_Moshtari, P1_Sum, P1_DateU, P1_TimeU) Values (1, 2450701, '1403/04/02', 24505, 100000, '1403/04/02', '10:00:00'); " & _
+        PartUI.Exec("Insert Into Moshtari (M_Code, M_Name, M_Log) Values (24505, N'صاحب چک آزمون', 1)")
+        PartUI.Exec("Insert Into Payment1 (P1_Kind, P1_No, P1_Date, P1_Moshtari, P1_Sum, P1_DateU, P1_TimeU) Values (1, 2450701, '1403/04/02', 24505, 100000, '1403/04/02', '10:00:00'); " & _
                    "Insert Into Payment1 (P1_Kind, P1_No, P1_Date, P1_Moshtari, P1_Sum, P1_DateU, P1_TimeU) Values (1, 2450702, '1403/04/28', 24505, 50000, '1403/04/28', '10:00:00'); " & _
                    "Insert Into Payment1 (P1_Kind, P1_No, P1_Date, P1_Acc2, P1_Sum, P1_DateU, P1_TimeU) Values (2, 2450703, '1403/04/10', '97020001', 70000, '1403/04/10', '10:00:00')")
-        MisUI.Exec("Insert Into [Check] (C_Check, C_DateC, C_Bank, C_Shobeh, C_Mab, C_Kind, C_Name, C_Hesab) Values (24505001, '1403/08/12', '1', N'مرکزی', 400000, 1, N'چک یک', '97010001'); " & _
+        PartUI.Exec("Insert Into [Check] (C_Check, C_DateC, C_Bank, C_Shobeh, C_Mab, C_Kind, C_Name, C_Hesab) Values (24505001, '1403/08/12', '1', N'مرکزی', 400000, 1, N'چک یک', '97010001'); " & _
                    "Insert Into [Check] (C_Check, C_DateC, C_Bank, C_Shobeh, C_Mab, C_Kind, C_Name, C_Hesab) Values (24505002, '1403/08/14', '1', N'مرکزی', 600000, 1, N'چک دو', '97010001'); " & _
                    "Insert Into [Check] (C_Check, C_DateC, C_Bank, C_Shobeh, C_Mab, C_Kind, C_Name, C_Hesab) Values (24505003, '1403/08/12', '2', N'بازار', 250000, 6, N'چک سه', '97010001'); " & _
                    "Insert Into [Check] (C_Check, C_DateC, C_Bank, C_Shobeh, C_Mab, C_Kind, C_Name, C_Hesab) Values (24505010, @p0, '1', N'مرکزی', 120000, 6, N'چک امروز', '97020001')", Today)
-        MisUI.Exec("Insert Into Payment1 (P1_Kind, P1_No, P1_Date, P1_Moshtari, P1_Sum, P1_DateU, P1_TimeU) Values (1, 2450711, '1403/08/01', 24505, 400000, '1403/08/01', '09:00:00'); " & _
+        PartUI.Exec("Insert Into Payment1 (P1_Kind, P1_No, P1_Date, P1_Moshtari, P1_Sum, P1_DateU, P1_TimeU) Values (1, 2450711, '1403/08/01', 24505, 400000, '1403/08/01', '09:00:00'); " & _
                    "Insert Into Payment2 (P2_Kind, P2_No, P2_Check, P2_KindC, P2_Mab) Values (1, 2450711, 24505001, 1, 400000); " & _
                    "Insert Into Payment1 (P1_Kind, P1_No, P1_Date, P1_Acc2, P1_Sum, P1_DateU, P1_TimeU) Values (4, 2450712, '1403/08/05', '97020001', 400000, '1403/08/05', '09:00:00'); " & _
                    "Insert Into Payment2 (P2_Kind, P2_No, P2_Check, P2_KindC, P2_Mab) Values (4, 2450712, 24505001, 2, 400000)")
     End Sub
 
     Private Sub Clean()
-        MisUI.Exec("Delete From Payment2 Where P2_No Between 2450701 And 2450799 Or P2_Check Between 24505001 And 24505099; Delete From Payment1 Where P1_No Between 2450701 And 2450799; " & _
+        PartUI.Exec("Delete From Payment2 Where P2_No Between 2450701 And 2450799 Or P2_Check Between 24505001 And 24505099; Delete From Payment1 Where P1_No Between 2450701 And 2450799; " & _
                    "Delete From [Check] Where C_Check Between 24505001 And 24505099; Delete From Moshtari Where M_Code = 24505")
-        MisUI.Exec("Delete From Factor2 Where FK_Factor Between 2450601 And 2450699; Delete From Factor1 Where F_Factor Between 2450601 And 2450699; " & _
+        PartUI.Exec("Delete From Factor2 Where FK_Factor Between 2450601 And 2450699; Delete From Factor1 Where F_Factor Between 2450601 And 2450699; " & _
                    "Delete From Tashaboh Where T_Code = 2451; Delete From GorohT Where T_Code = 2451; Delete From KalaM Where KM_Anbar = 2451; " & _
                    "Delete From Kala Where K_Code In (24511, 24512); Delete From Anbar Where A_Code = 2451; Delete From GorohK Where GK_Code = 2451")
-        MisUI.Exec("Delete From SanadITM Where S_Sanad Between 2450501 And 2450599; Delete From Sanad Where S_Sanad Between 2450501 And 2450599; " & _
+        PartUI.Exec("Delete From SanadITM Where S_Sanad Between 2450501 And 2450599; Delete From Sanad Where S_Sanad Between 2450501 And 2450599; " & _
                    "Delete From Onvan Where O_Acc In ('9701', '97010001', '9702', '97020001'); Delete From Goroh Where GH_Code In (2451, 2452)")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        UI.Run(Sub() MisUI.CloseReports())
+        UI.Run(Sub() PartUI.CloseReports())
         Clean()
     End Sub
 
     Private Sub Doc(ByVal no As Integer, ByVal dt As String, ByVal mab As Double)
-        MisUI.Exec("Insert Into Sanad (S_Sanad, S_Date) Values (@p0, @p1)", no, dt)
-        MisUI.Exec("Insert Into SanadITM (S_Sanad, Radif, Acc, Bed, Bes) Values (@p0, 1, '97020001', @p1, 0); Insert Into SanadITM (S_Sanad, Radif, Acc, Bed, Bes) Values (@p0, 2, '97010001', 0, @p1)", no, mab)
+        PartUI.Exec("Insert Into Sanad (S_Sanad, S_Date) Values (@p0, @p1)", no, dt)
+        PartUI.Exec("Insert Into SanadITM (S_Sanad, Radif, Acc, Bed, Bes) Values (@p0, 1, '97020001', @p1, 0); Insert Into SanadITM (S_Sanad, Radif, Acc, Bed, Bes) Values (@p0, 2, '97010001', 0, @p1)", no, mab)
     End Sub
 
     Private Sub Factor(ByVal id As Integer, ByVal kind As Integer, ByVal dt As String, ByVal ParamArray lines() As Object)
@@ -72,15 +72,15 @@ Public Class ManagementTests
         For i As Integer = 0 To lines.Length - 1 Step 3
             sum += CDbl(lines(i + 1)) * CDbl(lines(i + 2))
         Next
-        MisUI.Exec("Insert Into Factor1 (F_Factor, F_No, F_Kind, F_Date, F_Anbar, F_Mab, F_MabKol) Values (@p0, @p0, @p1, @p2, 2451, @p3, @p3)", id, kind, dt, sum)
+        PartUI.Exec("Insert Into Factor1 (F_Factor, F_No, F_Kind, F_Date, F_Anbar, F_Mab, F_MabKol) Values (@p0, @p0, @p1, @p2, 2451, @p3, @p3)", id, kind, dt, sum)
         For i As Integer = 0 To lines.Length - 1 Step 3
-            MisUI.Exec("Insert Into Factor2 (FK_Factor, FK_Radif, FK_Kala, FK_Num, FK_Mab) Values (@p0, @p1, @p2, @p3, @p4)", id, i \ 3 + 1, lines(i), lines(i + 1), lines(i + 2))
+            PartUI.Exec("Insert Into Factor2 (FK_Factor, FK_Radif, FK_Kala, FK_Num, FK_Mab) Values (@p0, @p1, @p2, @p3, @p4)", id, i \ 3 + 1, lines(i), lines(i + 1), lines(i + 2))
         Next
     End Sub
 
     ''' <summary>The (X label, Y of series 0, Y of series 1) points of a chart.</summary>
     Private Shared Function Points(ByVal f As Form, ByVal chart As String) As Dictionary(Of String, Double())
-        Dim c As Chart = MisUI.Ctl(Of Chart)(f, chart)
+        Dim c As Chart = PartUI.Ctl(Of Chart)(f, chart)
         Dim d As New Dictionary(Of String, Double())
         For i As Integer = 0 To c.Series(0).Points.Count - 1
             d(c.Series(0).Points(i).AxisLabel) = New Double() {c.Series(0).Points(i).YValues(0), c.Series(1).Points(i).YValues(0)}
@@ -90,17 +90,17 @@ Public Class ManagementTests
 
     ''' <summary>The rows a grid shows, as the view bound to it.</summary>
     Private Shared Function GridRows(ByVal f As Form, ByVal grid As String) As DataRowView()
-        Dim src As Object = MisUI.Ctl(Of DataGrid)(f, grid).DataSource
+        Dim src As Object = PartUI.Ctl(Of DataGrid)(f, grid).DataSource
         Dim dv As DataView = If(TypeOf src Is DataView, CType(src, DataView), CType(src, DataTable).DefaultView)
         Return dv.Cast(Of DataRowView).ToArray
     End Function
 
     Private Shared Function ChartOf(ByVal leaf As Integer, ByVal dateFrom As String, ByVal dateTo As String, ByVal chart As String) As Dictionary(Of String, Double())
         Return UI.Run(Function()
-                          Dim f As Form = MisUI.OpenLeaf(leaf)
+                          Dim f As Form = PartUI.OpenLeaf(leaf)
                           If dateFrom IsNot Nothing Then
-                              MisUI.SetText(f, "txtDateFrom", dateFrom)
-                              MisUI.SetText(f, "txtDateTo", dateTo)
+                              PartUI.SetText(f, "txtDateFrom", dateFrom)
+                              PartUI.SetText(f, "txtDateTo", dateTo)
                           End If
                           Dim p As Dictionary(Of String, Double()) = Points(f, chart)
                           f.Close()
@@ -135,10 +135,10 @@ Public Class ManagementTests
     <Fact>
     Public Sub J504_PurchasesAndSalesOfEachItemInARange()
         Dim p As Dictionary(Of String, Double()) = UI.Run(Function()
-                                                               Dim f As Form = MisUI.OpenLeaf(504)
-                                                               MisUI.SetText(f, "txtKala1", "24511")
-                                                               MisUI.SetText(f, "txtKala2", "24512")
-                                                               MisUI.Leave(f, "txtKala2")
+                                                               Dim f As Form = PartUI.OpenLeaf(504)
+                                                               PartUI.SetText(f, "txtKala1", "24511")
+                                                               PartUI.SetText(f, "txtKala2", "24512")
+                                                               PartUI.Leave(f, "txtKala2")
                                                                Dim r As Dictionary(Of String, Double()) = Points(f, "Chart1")
                                                                f.Close()
                                                                Return r
@@ -151,10 +151,10 @@ Public Class ManagementTests
     <Fact>
     Public Sub J505_SpringSalesAgainstTheForecast()
         Dim p As Dictionary(Of String, Double()) = UI.Run(Function()
-                                                               Dim f As Form = MisUI.OpenLeaf(505)
-                                                               MisUI.SetText(f, "txtKala1", "24511")
-                                                               MisUI.SetText(f, "txtKala2", "24512")
-                                                               MisUI.Leave(f, "txtKala2")
+                                                               Dim f As Form = PartUI.OpenLeaf(505)
+                                                               PartUI.SetText(f, "txtKala1", "24511")
+                                                               PartUI.SetText(f, "txtKala2", "24512")
+                                                               PartUI.Leave(f, "txtKala2")
                                                                Dim r As Dictionary(Of String, Double()) = Points(f, "Chart1")
                                                                f.Close()
                                                                Return r
@@ -178,14 +178,14 @@ Public Class ManagementTests
 
     <Fact>
     Public Sub J506_ReceiptsAndPaymentsOfEachMonth()
-        Dim rows As DataTable = Db.Query(MisUI.YearDb, "Select * From Payment1 Where P1_No In (2450701, 2450702, 2450703)")
+        Dim rows As DataTable = Db.Query(PartUI.YearDb, "Select * From Payment1 Where P1_No In (2450701, 2450702, 2450703)")
         Dim d As Dictionary(Of String, Double()) = MonthDelta(506,
             Sub()
                 For Each r As DataRow In rows.Rows
-                    MisUI.Exec("Insert Into Payment1 (P1_Kind, P1_No, P1_Date, P1_Sum) Values (@p0, @p1, @p2, @p3)", r("P1_Kind"), r("P1_No"), r("P1_Date"), r("P1_Sum"))
+                    PartUI.Exec("Insert Into Payment1 (P1_Kind, P1_No, P1_Date, P1_Sum) Values (@p0, @p1, @p2, @p3)", r("P1_Kind"), r("P1_No"), r("P1_Date"), r("P1_Sum"))
                 Next
             End Sub,
-            Sub() MisUI.Exec("Delete From Payment1 Where P1_No In (2450701, 2450702, 2450703)"))
+            Sub() PartUI.Exec("Delete From Payment1 Where P1_No In (2450701, 2450702, 2450703)"))
         Dim tir As String = Class_Library.clsDate.GetMonthName("4")
         Assert.Equal(New Double() {150000, 70000}, d(tir))
     End Sub
@@ -199,7 +199,7 @@ Public Class ManagementTests
                 Factor(2450603, 10, "1403/03/05", 24511, 2, 1600, 24512, 1, 900)
                 Factor(2450605, 10, "1403/03/25", 24512, 2, 900)
             End Sub,
-            Sub() MisUI.Exec("Delete From Factor2 Where FK_Factor In (2450601, 2450602, 2450603, 2450605); Delete From Factor1 Where F_Factor In (2450601, 2450602, 2450603, 2450605)"))
+            Sub() PartUI.Exec("Delete From Factor2 Where FK_Factor In (2450601, 2450602, 2450603, 2450605); Delete From Factor1 Where F_Factor In (2450601, 2450602, 2450603, 2450605)"))
         Assert.Equal(New Double() {12000, 6000}, d(Class_Library.clsDate.GetMonthName("2")))
         Assert.Equal(New Double() {0, 4100 + 1800}, d(Class_Library.clsDate.GetMonthName("3")))
     End Sub
@@ -207,9 +207,9 @@ Public Class ManagementTests
     <Fact>
     Public Sub J508_MovementOfACheque()
         Dim rows As DataRowView() = UI.Run(Function()
-                                               Dim f As Form = MisUI.OpenLeaf(508)
-                                               MisUI.SetText(f, "cmbCheck", "24505001")
-                                               MisUI.Leave(f, "cmbCheck")
+                                               Dim f As Form = PartUI.OpenLeaf(508)
+                                               PartUI.SetText(f, "cmbCheck", "24505001")
+                                               PartUI.Leave(f, "cmbCheck")
                                                Dim r As DataRowView() = GridRows(f, "grdCbtAnbar")
                                                f.Close()
                                                Return r
@@ -227,10 +227,10 @@ Public Class ManagementTests
     <Fact>
     Public Sub J509_DailyTurnoverOfEachAccount()
         Dim rows As DataRowView() = UI.Run(Function()
-                                               Dim f As Form = MisUI.OpenLeaf(509)
-                                               MisUI.SetText(f, "txtDateFrom", "1403/07/01")
-                                               MisUI.SetText(f, "txtDateTo", "1403/07/31")
-                                               MisUI.Click(f, "btnOK")
+                                               Dim f As Form = PartUI.OpenLeaf(509)
+                                               PartUI.SetText(f, "txtDateFrom", "1403/07/01")
+                                               PartUI.SetText(f, "txtDateTo", "1403/07/31")
+                                               PartUI.Click(f, "btnOK")
                                                Dim r As DataRowView() = GridRows(f, "grdCbtPrsn")
                                                f.Close()
                                                Return r
@@ -249,14 +249,14 @@ Public Class ManagementTests
         Dim rows As DataRowView() = Nothing
         Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         UI.Run(Sub()
-                   MisUI.CloseReports()
-                   Dim f As Form = MisUI.OpenLeaf(510)
-                   MisUI.SetText(f, "txtGrpFrom", "2451")
-                   MisUI.SetText(f, "txtGrpTo", "2451")
-                   MisUI.Click(f, "btnOK")
+                   PartUI.CloseReports()
+                   Dim f As Form = PartUI.OpenLeaf(510)
+                   PartUI.SetText(f, "txtGrpFrom", "2451")
+                   PartUI.SetText(f, "txtGrpTo", "2451")
+                   PartUI.Click(f, "btnOK")
                    rows = GridRows(f, "grd")
                    CType(f, الماس.clsForm).btnPrint_Click()
-                   rpt = MisUI.LastReport()
+                   rpt = PartUI.LastReport()
                    f.Close()
                End Sub)
         Dim one As DataRowView = rows.Single(Function(r) CInt(r("K_Code")) = 24511)
@@ -266,16 +266,16 @@ Public Class ManagementTests
         Assert.Equal(7700.0, CDbl(one("SumForosh")))
         Assert.Equal(1200.0, CDbl(one("MidVarede")))
         Assert.Equal(2700.0, CDbl(rows.Single(Function(r) CInt(r("K_Code")) = 24512)("SumForosh")))
-        Assert.Equal("12000", MisUI.ReportParam(rpt, "SumKharid"))
-        Assert.Equal("10400", MisUI.ReportParam(rpt, "SumForosh"))
+        Assert.Equal("12000", PartUI.ReportParam(rpt, "SumKharid"))
+        Assert.Equal("10400", PartUI.ReportParam(rpt, "SumForosh"))
     End Sub
 
     <Fact>
     Public Sub J511_StockOfTheSubstitutesOfAnItem()
         Dim rows As DataRowView() = UI.Run(Function()
-                                               Dim f As Form = MisUI.OpenLeaf(511)
-                                               MisUI.SetText(f, "cmbKala", "24511")
-                                               MisUI.Leave(f, "cmbKala")
+                                               Dim f As Form = PartUI.OpenLeaf(511)
+                                               PartUI.SetText(f, "cmbKala", "24511")
+                                               PartUI.Leave(f, "cmbKala")
                                                Dim r As DataRowView() = GridRows(f, "grdCbtAnbar")
                                                f.Close()
                                                Return r
@@ -294,24 +294,24 @@ Public Class ManagementTests
         Dim footer As String = ""
         Dim dayCheques As String() = Nothing
         UI.Run(Sub()
-                   MisUI.CloseReports()
-                   Dim f As Form = MisUI.OpenLeaf(512)
-                   MisUI.SetText(f, "txtDateFrom", "1403/08/01")
-                   MisUI.SetText(f, "txtDateTo", "1403/08/30")
+                   PartUI.CloseReports()
+                   Dim f As Form = PartUI.OpenLeaf(512)
+                   PartUI.SetText(f, "txtDateFrom", "1403/08/01")
+                   PartUI.SetText(f, "txtDateTo", "1403/08/30")
                    ' printing before the first refresh
-                   MisUI.Click(f, "btnPrint")
-                   rpt = MisUI.LastReport()
-                   MisUI.Click(f, "btnOK")
+                   PartUI.Click(f, "btnPrint")
+                   rpt = PartUI.LastReport()
+                   PartUI.Click(f, "btnOK")
                    rows = GridRows(f, "grdCbtCheck")
                    ' the cheques of a day, from the day's row
-                   Dim grd As DataGrid = MisUI.Ctl(Of DataGrid)(f, "grdCbtCheck")
+                   Dim grd As DataGrid = PartUI.Ctl(Of DataGrid)(f, "grdCbtCheck")
                    grd.CurrentRowIndex = Array.FindIndex(rows, Function(r) r("Date").ToString.Trim = "1403/08/12")
-                   MisUI.Click(f, "btnRiz")
+                   PartUI.Click(f, "btnRiz")
                    Dim riz As Form = Application.OpenForms.Cast(Of Form).Last(Function(x) x.Name = "dlgManageCheck")
-                   dayCheques = CType(MisUI.Ctl(Of DataGridView)(riz, "grdCheck").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray
+                   dayCheques = CType(PartUI.Ctl(Of DataGridView)(riz, "grdCheck").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray
                    riz.Close()
-                   footer = MisUI.Ctl(Of Label)(f, "txtNumChV").Text & "|" & MisUI.Ctl(Of Label)(f, "txtSumMabV").Text & "|" & _
-                            MisUI.Ctl(Of Label)(f, "txtSumChP").Text & "|" & MisUI.Ctl(Of Label)(f, "txtSumMabP").Text
+                   footer = PartUI.Ctl(Of Label)(f, "txtNumChV").Text & "|" & PartUI.Ctl(Of Label)(f, "txtSumMabV").Text & "|" & _
+                            PartUI.Ctl(Of Label)(f, "txtSumChP").Text & "|" & PartUI.Ctl(Of Label)(f, "txtSumMabP").Text
                    f.Close()
                End Sub)
         Dim day12 As DataRowView = rows.Single(Function(r) r("Date").ToString.Trim = "1403/08/12")
@@ -321,16 +321,16 @@ Public Class ManagementTests
         Assert.Equal("شنبه", day12("Week").ToString)
         Assert.Equal("2|1,000,000|1|250,000", footer)
         Assert.Equal(New String() {"24505001", "24505003"}, dayCheques)
-        Assert.Equal(3, MisUI.ReportRows(rpt).Count - 1)
+        Assert.Equal(3, PartUI.ReportRows(rpt).Count - 1)
     End Sub
 
     <Fact>
     Public Sub J513_StockOfAnItemInEachWarehouse()
         Dim rows As DataRowView() = UI.Run(Function()
-                                               Dim f As Form = MisUI.OpenLeaf(513)
-                                               MisUI.SetText(f, "cmbKala", "24511")
-                                               MisUI.SetText(f, "txtDateTo", "1403/12/29")
-                                               MisUI.Click(f, "btnOK")
+                                               Dim f As Form = PartUI.OpenLeaf(513)
+                                               PartUI.SetText(f, "cmbKala", "24511")
+                                               PartUI.SetText(f, "txtDateTo", "1403/12/29")
+                                               PartUI.Click(f, "btnOK")
                                                Dim r As DataRowView() = GridRows(f, "grdCbtAnbar")
                                                f.Close()
                                                Return r
@@ -345,9 +345,9 @@ Public Class ManagementTests
     <Fact>
     Public Sub J514_TodaysChequesAreOnTheDashboard()
         Dim payable As String() = UI.Run(Function()
-                                             Dim f As Form = MisUI.OpenLeaf(514)
+                                             Dim f As Form = PartUI.OpenLeaf(514)
                                              UI.Pump(20)
-                                             Dim tree As TreeView = MisUI.Ctl(Of TreeView)(f, "trvTodayReminder")
+                                             Dim tree As TreeView = PartUI.Ctl(Of TreeView)(f, "trvTodayReminder")
                                              Dim r As String() = tree.Nodes("ndCheckP").Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray
                                              f.Close()
                                              Return r
@@ -359,14 +359,14 @@ Public Class ManagementTests
     Public Sub J515_InstantProfitAndLossAtTheIntermediateLevel()
         Dim rows As List(Of String()) = Nothing
         UI.Run(Sub()
-                   MisUI.CloseReports()
-                   MisUI.OnNextDialog(Sub(d)
-                                          MisUI.Ctl(Of RadioButton)(d, "rbMon").Checked = True
-                                          MisUI.SetText(d, "txtDateTo", "1403/07/31")
-                                          MisUI.Click(d, "btnOK")
-                                          rows = MisUI.ReportRows(MisUI.LastReport())
+                   PartUI.CloseReports()
+                   PartUI.OnNextDialog(Sub(d)
+                                          PartUI.Ctl(Of RadioButton)(d, "rbMon").Checked = True
+                                          PartUI.SetText(d, "txtDateTo", "1403/07/31")
+                                          PartUI.Click(d, "btnOK")
+                                          rows = PartUI.ReportRows(PartUI.LastReport())
                                       End Sub)
-                   MisUI.OpenLeaf(515)
+                   PartUI.OpenLeaf(515)
                End Sub)
         Dim head As List(Of String) = rows(0).ToList
         Dim income As String() = rows.Single(Function(r) r(head.IndexOf("O_Acc")) = "9701")
@@ -379,15 +379,15 @@ Public Class ManagementTests
     Public Sub J516_CountAndSumOfChequesPerAccountAndStatus()
         Dim rows As List(Of String()) = Nothing
         UI.Run(Sub()
-                   MisUI.CloseReports()
-                   MisUI.OnNextDialog(Sub(d)
-                                          MisUI.Ctl(Of CheckBox)(d, "chkAll").Checked = True
-                                          MisUI.SetText(d, "txtAcc1", "97010001")
-                                          MisUI.Leave(d, "txtAcc1")
-                                          MisUI.Click(d, "btnOK")
-                                          rows = MisUI.ReportRows(MisUI.LastReport())
+                   PartUI.CloseReports()
+                   PartUI.OnNextDialog(Sub(d)
+                                          PartUI.Ctl(Of CheckBox)(d, "chkAll").Checked = True
+                                          PartUI.SetText(d, "txtAcc1", "97010001")
+                                          PartUI.Leave(d, "txtAcc1")
+                                          PartUI.Click(d, "btnOK")
+                                          rows = PartUI.ReportRows(PartUI.LastReport())
                                       End Sub)
-                   MisUI.OpenLeaf(516)
+                   PartUI.OpenLeaf(516)
                End Sub)
         Dim head As List(Of String) = rows(0).ToList
         Assert.Equal(3, rows.Count)

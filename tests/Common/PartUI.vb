@@ -2,11 +2,11 @@ Imports System.Reflection
 Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>
-''' What the currency tests share: the year database of the session, opening a menu leaf as
+''' What the tests of the parts share: the year database of the session, opening a menu leaf as
 ''' the main window does, a form's controls by name, clicking as the user does, and the report
 ''' the last report window shows. A class, so its names don't meet other test folders' modules.
 ''' </summary>
-Friend NotInheritable Class ArzUI
+Friend NotInheritable Class PartUI
 
     Public Shared ReadOnly Property YearDb() As String
         Get
