@@ -6,11 +6,29 @@ Public Class sysViewReport
 
     Public WithEvents CrView As CrystalDecisions.Windows.Forms.CrystalReportViewer
 
-    Public Sub New(ByVal Title As String)
+    ''' <summary>
+    ''' PrintCommand: SQL run on the year database each time the user prints the report from this window
+    ''' (a reprinted invoice counts its prints); "" for none.
+    ''' </summary>
+    Public Sub New(ByVal PrintCommand As String)
         MyBase.New()
         InitializeComponent()
-        If Title <> "" Then Me.Text = Title
+        CType(CrView, ReportViewer).PrintCommand = PrintCommand
     End Sub
+
+    Private Class ReportViewer
+        Inherits CrystalDecisions.Windows.Forms.CrystalReportViewer
+
+        Public PrintCommand As String
+
+        Public Overrides Sub PrintReport()
+            MyBase.PrintReport()
+            If PrintCommand <> "" Then
+                Dim cmd As New SqlClient.SqlCommand(PrintCommand, DBYear)
+                cmd.ExecuteNonQuery()
+            End If
+        End Sub
+    End Class
 
     ''' <summary>
     ''' Shown as a window of the main form; ShowDialog (the reports built on their own thread) keeps it
@@ -22,7 +40,7 @@ Public Class sysViewReport
     End Sub
 
     Private Sub InitializeComponent()
-        Me.CrView = New CrystalDecisions.Windows.Forms.CrystalReportViewer
+        Me.CrView = New ReportViewer
         Me.SuspendLayout()
         '
         'CrView

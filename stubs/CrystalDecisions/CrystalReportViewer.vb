@@ -179,7 +179,7 @@ Namespace CrystalDecisions.Windows.Forms
         ''' <summary>
         ''' متن گزارش را به چاپگری که در پنجره چاپ برگزیده شود می فرستد.
         ''' </summary>
-        Public Sub PrintReport()
+        Public Overridable Sub PrintReport()
             If Report Is Nothing Then Return
             Using Dialog As New PrintDialog
                 Dialog.Document = Report.MakePrintDocument()
