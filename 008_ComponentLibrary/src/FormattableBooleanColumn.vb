@@ -3,7 +3,7 @@
 ''' BoolValueChanged once a changed value is written to the row.
 ''' </summary>
 Public Class FormattableBooleanColumn
-    Inherits System.Windows.Forms.DataGridBoolColumn
+    Inherits DataGridBoolColumnControl
 
     Public Event SetCellFormat As FormatCellEventHandler
     Public Event BoolValueChanged As BoolValueChangedEventHandler

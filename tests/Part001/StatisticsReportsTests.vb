@@ -16,14 +16,25 @@ Public Class StatisticsReportsTests
         Return UI.Run(Function() ReportData(RunReport(f, fill, button), table))
     End Function
 
+    ''' <summary>Moves to the check box of the good's row, clicks it and leaves the grid, as the user ticks (or unticks) a good.</summary>
+    Private Shared Sub Tick(ByVal f As Form, ByVal grid As String, ByVal view As String, ByVal key As String, ByVal value As String)
+        Dim g As DataGrid = Ctl(Of DataGrid)(f, grid)
+        Dim dv As DataView = Member(f, view)
+        Dim row As Integer = Enumerable.Range(0, dv.Count).First(Function(i) CStr(dv(i)(key)) = value)
+        Dim col As Integer = g.TableStyles(0).GridColumnStyles.IndexOf(g.TableStyles(0).GridColumnStyles("Check"))
+        g.CurrentCell = New DataGridCell(row, col)
+        Dim r As Rectangle = g.GetCellBounds(row, col)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})
+        PartUI.Leave(f, grid)
+    End Sub
+
     <Fact>
     Public Sub J118_OrderSheetOfTickedGoods()
         Dim dt As DataTable = Run(New rptfrmAccSQR, Sub(f)
                                                       Enter(f, "cmbAnbar", "71")
                                                       Ctl(Of CheckBox)(f, "ch_mojodi").Checked = True
                                                       Ctl(Of CheckBox)(f, "ch_kharid").Checked = True
-                                                      Dim goods As DataTable = Member(f, "dtrptSQR")
-                                                      goods.Select("Code = '71001'")(0)("Check") = 1
+                                                      Tick(f, "grdCbtPrsn", "dvrptSQR", "Code", "71001")
                                                   End Sub, "btnOK")
         ' stock and last purchase price in warehouse 71 of the ticked goods only
         Assert.True(dt.Rows.Count = 1, Dump(dt))
@@ -223,8 +234,10 @@ Public Class StatisticsReportsTests
         Dim dt As DataTable = Run(New rptfrmStrHagholamalKar, Sub(f)
                                                                 Enter(f, "cmbPrsn", "710001")
                                                                 SetText(f, "txtDarsad", "10")
-                                                                Dim goods As DataTable = Member(f, "dt")
-                                                                goods.Select("K_Code = 71001")(0)("Check") = 1
+                                                                Tick(f, "grdKala", "dv", "K_Code", "71001")
+                                                                Tick(f, "grdKala", "dv", "K_Code", "71002")
+                                                                ' a second click unticks it
+                                                                Tick(f, "grdKala", "dv", "K_Code", "71002")
                                                             End Sub)
         Assert.True(dt.Rows.Count = 1, Dump(dt))
         ' bought 20 from the person, plus the opening stock of 10 since no start date is entered
