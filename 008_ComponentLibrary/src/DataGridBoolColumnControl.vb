@@ -21,6 +21,7 @@ Public Class DataGridBoolColumnControl
     ''' </summary>
     Protected Overrides Function GetColumnValueAtRow(ByVal source As CurrencyManager, ByVal rowNum As Integer) As Object
         If Not OnMono OrElse rowNum >= source.Count Then Return MyBase.GetColumnValueAtRow(source, rowNum)
+        Me.CheckValidDataSource(source)
         Dim value As Object = Me.PropertyDescriptor.GetValue(source.List(rowNum))
         If Object.Equals(value, Me.TrueValue) Then Return Me.TrueValue
         If Object.Equals(value, Me.FalseValue) Then Return False
@@ -36,6 +37,7 @@ Public Class DataGridBoolColumnControl
             MyBase.SetColumnValueAtRow(source, rowNum, value)
             Exit Sub
         End If
+        Me.CheckValidDataSource(source)
         Dim row As Object = source.List(rowNum)
         If TypeOf row Is System.ComponentModel.IEditableObject Then CType(row, System.ComponentModel.IEditableObject).BeginEdit()
         Me.PropertyDescriptor.SetValue(row, IIf(value Is Nothing, DBNull.Value, value))
