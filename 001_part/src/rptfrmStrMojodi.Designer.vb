@@ -507,7 +507,7 @@ Partial Class rptfrmStrMojodi
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.flag
         Me.txtDateTo.Location = New System.Drawing.Point(50, 16)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Digit
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

@@ -120,7 +120,7 @@ Partial Class rptfrmStrSoodFactor
         Me.txtDateTo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.normal
         Me.txtDateTo.Location = New System.Drawing.Point(65, 52)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.HMTime
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

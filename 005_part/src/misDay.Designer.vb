@@ -90,7 +90,7 @@ Partial Class misDay
         Me.txtDateFrom.AutoSize = True
         Me.txtDateFrom.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtDateFrom.Location = New System.Drawing.Point(153, 21)
-        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.Digit
+        Me.txtDateFrom.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateFrom.MaxLength = 6
         Me.txtDateFrom.MoveWithEnter = False
         Me.txtDateFrom.Name = "txtDateFrom"
@@ -113,7 +113,7 @@ Partial Class misDay
         Me.txtDateTo.AutoSize = True
         Me.txtDateTo.FlatComboStyle = Component_Library.PopupComboBox.styles.Office2003
         Me.txtDateTo.Location = New System.Drawing.Point(19, 20)
-        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.Digit
+        Me.txtDateTo.MaskType = Component_Library.MaskTextBox.Type.LongDate
         Me.txtDateTo.MaxLength = 6
         Me.txtDateTo.MoveWithEnter = False
         Me.txtDateTo.Name = "txtDateTo"

@@ -113,10 +113,15 @@ Public Class MisReportsTests
 
     <Fact>
     Public Sub J155_Stock()
+        ' stock on a typed date: goods 1 before its sale of 1403/02/05 and the transfer, goods 2 before its purchase
         Dim dt As DataTable = Run(New rptfrmStrMojodi, Sub(f)
                                                          Enter(f, "cmbAnbar", "71")
-                                                         SetText(f, "txtDateTo", "1403/12/29")
+                                                         TypeIn(f, "txtDateTo", "1403/02/01")
                                                      End Sub)
+        Assert.Equal(22.0, Cell(dt, "KM_Code", 71001, "KM_Moj"))
+        Assert.Equal(5.0, Cell(dt, "KM_Code", 71002, "KM_Moj"))
+        ' the date left empty: up to the year's end
+        dt = Run(New rptfrmStrMojodi, Sub(f) Enter(f, "cmbAnbar", "71"))
         Assert.True(dt.Rows.Count >= 2, Dump(dt))
         Assert.Equal(15.0, Cell(dt, "KM_Code", 71001, "KM_Moj"))
         Assert.Equal(13.0, Cell(dt, "KM_Code", 71002, "KM_Moj"))
@@ -159,6 +164,10 @@ Public Class MisReportsTests
         ' invoice 1: 12000 less 8 at the weighted cost 1133.33; invoice 3: 5700 less 6 at 700
         Assert.Equal(2933.33, Cell(dt, "NoP", 1, "F_Sood"), 2)
         Assert.Equal(1500.0, Cell(dt, "NoP", 3, "F_Sood"), 2)
+        ' up to a typed date: the invoice of 1403/03/01 is left out
+        dt = Run(New rptfrmStrSoodFactor, Sub(f) TypeIn(f, "txtDateTo", "1403/02/05"))
+        Assert.True(dt.Rows.Count = 2, Dump(dt))
+        Assert.Equal(2933.33, Cell(dt, "NoP", 1, "F_Sood"), 2)
     End Sub
 
     <Fact>

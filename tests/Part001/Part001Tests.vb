@@ -232,6 +232,17 @@ Public Module Part001
         GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
+    '''<summary>Types keys into a box (a date box's own text box) as the keyboard does: each goes through its KeyPress first.</summary>
+    Public Sub TypeIn(ByVal f As Form, ByVal name As String, ByVal keys As String)
+        Dim c As Control = Ctl(Of Control)(f, name)
+        Dim box As TextBox = If(TryCast(c, TextBox), c.Controls.OfType(Of TextBox)().First())
+        For Each k As Char In keys
+            Dim e As New KeyPressEventArgs(k)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {e})
+            If Not e.Handled Then box.SelectedText = k
+        Next
+    End Sub
+
     '''<summary>A report table as text, for failure messages.</summary>
     Public Function Dump(ByVal dt As DataTable) As String
         Dim sb As New System.Text.StringBuilder

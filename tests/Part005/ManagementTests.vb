@@ -228,8 +228,7 @@ Public Class ManagementTests
     Public Sub J509_DailyTurnoverOfEachAccount()
         Dim rows As DataRowView() = UI.Run(Function()
                                                Dim f As Form = PartUI.OpenLeaf(509)
-                                               PartUI.SetText(f, "txtDateFrom", "1403/07/01")
-                                               PartUI.SetText(f, "txtDateTo", "1403/07/31")
+                                               Part001.TypeIn(f, "txtDateFrom", "1403/07/01")
                                                PartUI.Click(f, "btnOK")
                                                Dim r As DataRowView() = GridRows(f, "grdCbtPrsn")
                                                f.Close()
@@ -242,6 +241,16 @@ Public Class ManagementTests
         Assert.Equal("500,000", sale("Bes").ToString)
         Assert.Equal("بس", sale("IsBed").ToString)
         Assert.Equal("بد", rows.Single(Function(r) r("No").ToString = "97020001")("IsBed").ToString)
+        ' up to a typed date: the first document alone
+        rows = UI.Run(Function()
+                          Dim f As Form = PartUI.OpenLeaf(509)
+                          Part001.TypeIn(f, "txtDateTo", "1403/07/10")
+                          PartUI.Click(f, "btnOK")
+                          Dim r As DataRowView() = GridRows(f, "grdCbtPrsn")
+                          f.Close()
+                          Return r
+                      End Function)
+        Assert.Equal("2450501", rows.Single(Function(r) r("No").ToString = "97010001")("ToNo").ToString)
     End Sub
 
     <Fact>
