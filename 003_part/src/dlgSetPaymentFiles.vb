@@ -7,7 +7,7 @@ Public Class dlgSetPaymentFiles
 
     Private sw As Boolean = False
     Private errorList As String
-    Private Sub dlgSetPaymentFiles_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub dlgSetPaymentFiles_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
         ' Activated fires whenever the dialog regains focus, so this flag keeps the payroll from
         ' running more than once.
         If sw = True Then Exit Sub

@@ -28,13 +28,7 @@ Public Class PayrollTests
     End Sub
 
     Private Sub RunPayroll()
-        UI.Run(Sub()
-                   Dim d As New dlgSetPaymentFiles
-                   ' the window manager activates a dialog once it is shown; Xvfb has none
-                   AddHandler d.Shown, Sub() Hgh.Invoke(d, "OnActivated", EventArgs.Empty)
-                   d.ShowDialog()
-                   d.Dispose()
-               End Sub)
+        UI.Run(Sub() PartUI.OpenLeaf(327))
     End Sub
 
     <Fact>
