@@ -14,6 +14,8 @@ Partial Public Class empPersonly
 
     Private Sub empPersonly_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Cursor = Cursors.WaitCursor
+        ' cmP moves the grid also while its tab was never shown; Mono's grid needs its handle for that.
+        Dim h As IntPtr = grdPersonly.Handle
         SetForm()
         EnableForm(False)
         If txtPCode.Text <> "" Then

@@ -91,6 +91,22 @@ Public Class EmpPersonlyTests
     End Sub
 
     <Fact>
+    Public Sub J302_AnotherCodeOnTheTabShowsThatPersonsRows()
+        Hgh.Exec("Insert Into Takfol (T_Code, T_NameT, T_Nsbat) Values (901, N'زهرا رضایی', 2); " & _
+                 "Insert Into Takfol (T_Code, T_NameT, T_Nsbat) Values (902, N'سارا احمدی', 2)")
+        UI.Run(Sub()
+                   Dim f As Form = PartUI.OpenLeaf(302)
+                   Hgh.SetText(f, "txtPCode", "902")
+                   PartUI.Leave(f, "txtPCode")
+                   Dim rows As DataView = Hgh.Ctl(Of DataGrid)(f, "grdTakfol").DataSource
+                   Assert.Equal(1, rows.Count)
+                   Assert.Equal("سارا احمدی", rows(0)("T_NameT"))
+                   Assert.Equal("سارا احمدی", Hgh.Ctl(Of Control)(f, "txtT_NameT").Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J303_LeaveIsRecorded()
         Dim code As Long = AddRow(empPersonly.tpName.Morkhsi, Sub(f)
                                                Hgh.SetText(f, "txtMo_Kind", "90")
