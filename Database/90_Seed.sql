@@ -263,3 +263,10 @@ INSERT INTO SysYear (Y_Year, Y_Daftar, Y_Company, Y_DateF, Y_DateE, Y_DBName, Y_
 GO
 EXEC sys_CreateDB N'FentedorACC14031'
 GO
+
+-- ==================== ماه جاری حقوق ====================
+-- ماه حقوق سال مالی 1403: ماه صفر (ماه ها از صفر)، ماه فعال و ماه اجرای حقوق، چنانکه بستن ماه (emp_ExportDataMon) می نویسد.
+USE FentedorEMP
+GO
+INSERT INTO MonthHgh ([Year], [Month], Active, InMonth) VALUES (1403, 0, 1, 1)
+GO

@@ -94,14 +94,15 @@ Public NotInheritable Class Hgh
 
     ''' <summary>
     ''' An employment type (7% insurance, 20% employer, 3% unemployment, brackets tax, overtime
-    ''' 140%, 8 hours a day), a centre, a unit, a post, a degree and two people, 901 and 902; payroll
-    ''' month 1403 month index 0 is the active and the run month.
+    ''' 140%, 8 hours a day), a centre, a unit, a post, a degree and two people, 901 and 902; the
+    ''' seeded payroll month, 1403 month index 0, is again the active and the run month, read as the
+    ''' program reads it.
     ''' </summary>
     Public Shared Sub SeedBase()
         Exec("Delete From Payment2; Delete From Payment1; Delete From VamPerson2; Delete From VamPerson1; Delete From Hokm1; " & _
              "Delete From Mazaya; Delete From Karkrd1; Delete From Karkrd2; Delete From Maliyat; Delete From Filed; Delete From Moavghe; " & _
              "Delete From Takfol; Delete From MorkhsyP; Delete From MamoriatP; Delete From Tahsil; Delete From Amozesh; Delete From Lbaskar; " & _
-             "Delete From Personly; Delete From MonthHgh")
+             "Delete From Personly; Delete From MonthHgh Where Not ([Year] = 1403 and [Month] = 0); Update MonthHgh Set Active = 1, InMonth = 1")
         Exec("Delete From Estekhdam Where ES_Code = 90; Delete From Markz Where Mar_Code = 90; Delete From Vahed Where Vah_Code = 90; " & _
              "Delete From Post Where Pos_Code = 90; Delete From Madrak Where Mad_Code = 90; Delete From Vam Where V_Code = 90")
         Exec("Insert Into Estekhdam (ES_Code, ES_Name, ES_Bimeh, ES_Bikary, ES_Maliyat, ES_DrsadMaliyat, ES_KarFarma, ES_MinHogh, ES_ZribEzafKr, ES_KolKR, ES_ZribShabKari, ES_Zaribtatilkari, Es_MoafMaliat) " & _
@@ -111,15 +112,8 @@ Public NotInheritable Class Hgh
              "Insert Into Madrak Values (90, N'کارشناسی آزمون'); Insert Into Vam Values (90, N'وام آزمون')")
         Exec("Insert Into Personly (P_Code, P_Name, P_Family, P_KindE, P_Markz, P_Vhed, P_Post, P_DateT, P_Shnas) Values (901, N'علی', N'رضایی', 90, 90, 90, 90, '1360/05/01', N'11'); " & _
              "Insert Into Personly (P_Code, P_Name, P_Family, P_KindE, P_Markz, P_Vhed, P_Post, P_DateT, P_Shnas) Values (902, N'مریم', N'احمدی', 90, 90, 90, 90, '1365/02/01', N'12')")
-        Exec("Insert Into MonthHgh Values (1403, 0, 1, 1)")
-        ActiveMonth(1403, 0)
-    End Sub
-
-    Public Shared Sub ActiveMonth(ByVal year As Integer, ByVal month As Integer)
-        حقوق_و_دستمزد.GeneralModule.YearEmpActive = year
-        حقوق_و_دستمزد.GeneralModule.MonthEmpActive = month
-        حقوق_و_دستمزد.GeneralModule.YearEmpIn = year
-        حقوق_و_دستمزد.GeneralModule.MonthEmpIn = month
+        حقوق_و_دستمزد.GeneralModule.GetMonthYearActive()
+        حقوق_و_دستمزد.GeneralModule.GetMonthYearIn()
     End Sub
 
     ''' <summary>
