@@ -325,11 +325,13 @@ BEGIN
     EXEC sp_executesql @Sql, N'@Disk nvarchar(260), @Data nvarchar(260), @Log nvarchar(260)', @Disk, @Data, @Log
 END
 GO
--- پایگاه سال مالی اگر هست کاری نمی شود؛ وگرنه خطا، تا فراخوان آن را بسازد.
+-- پایگاه سال مالی اگر هست خطا (مانند پیوست پایگاهی که هست)، تا فراخوان بگوید سال هست؛ وگرنه خطا، تا فراخوان آن را بسازد.
 CREATE PROCEDURE sys_AttachDB @dbName nvarchar(128)
 AS
 BEGIN
-    IF NOT EXISTS (SELECT * FROM master..sysdatabases WHERE name = @dbName)
+    IF EXISTS (SELECT * FROM master..sysdatabases WHERE name = @dbName)
+        RAISERROR (N'پایگاه اطلاعات سال مالی وجود دارد.', 16, 1)
+    ELSE
         RAISERROR (N'پایگاه اطلاعات سال مالی وجود ندارد.', 16, 1)
 END
 GO
