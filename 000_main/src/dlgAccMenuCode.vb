@@ -108,7 +108,7 @@ Public Class dlgAccMenuCode
                 dt = Fill("Select K_Code As Code, K_Name As Title From Kala", DBYear)
                 Me.Text = "کالا"
             Case BankName.Moshtari
-                dt = Fill("Select M_Code As Code, M_Name As Title From Moshtari", DBYear)
+                dt = Fill("Select M_Code As Code, M_Name As Title From Moshtari Where 1 = 1" & Filter, DBYear)
                 Me.Text = "اشخاص"
             Case BankName.Markaz
                 dt = Fill("Select Z_Code As Code, Z_Name As Title From Markaz", DBBase)
