@@ -115,7 +115,7 @@ Public Class dlgAccArz
 
     Private Sub CalcRial()
         Dim a, q As Double
-        If Double.TryParse(Class_Library.Functions.Money2Float(txtArz.Text & ""), a) And Double.TryParse(txtEqual.Text, q) Then
+        If Double.TryParse(txtArz.Text, a) And Double.TryParse(txtEqual.Text, q) Then
             txtRial.Text = Class_Library.Functions.Int2Money(Math.Round(a * q))
         Else
             txtRial.Text = ""
@@ -128,7 +128,7 @@ Public Class dlgAccArz
             Class_Library.MessageBox.ShowMessage(EnterX("نوع ارز"), Class_Library.MessageBox.MessageDlgType.Warning)
             Exit Sub
         End If
-        If Not Double.TryParse(Class_Library.Functions.Money2Float(txtArz.Text & ""), d) Then
+        If Not Double.TryParse(txtArz.Text, d) Then
             Class_Library.MessageBox.ShowMessage(NotValidX("مبلغ ارزی"), Class_Library.MessageBox.MessageDlgType.Warning)
             txtArz.Focus()
             Exit Sub
