@@ -376,11 +376,15 @@ Public Class RegistryClient
 
     Private Function wmiProcessorInfo() As String
         Dim str As String = ""
-        For Each s In GetObject("winmgmts:{impersonationLevel=impersonate}").InstancesOf("Win32_Processor")
-            str = str & s.processorid & vbCrLf
-        Next
-        wmiProcessorInfo = Trim(str)
-        Return wmiProcessorInfo.Substring(0, Len(Trim(str)) - 2)
+        Try
+            For Each s In GetObject("winmgmts:{impersonationLevel=impersonate}").InstancesOf("Win32_Processor")
+                str = str & s.processorid & vbCrLf
+            Next
+            wmiProcessorInfo = Trim(str)
+            Return wmiProcessorInfo.Substring(0, Len(Trim(str)) - 2)
+        Catch ex As Exception
+            Return ""
+        End Try
     End Function
 
     Public Function GetHardID() As String
