@@ -39,4 +39,27 @@ Public Class ChoseYearTests
         Assert.Equal(0, CInt(Db.Scalar("FentedorMain", "Select Count(*) From master..sysdatabases Where name = 'FentedorACC14101'")))
     End Sub
 
+    <Fact>
+    Public Sub ExistingYearIsRefusedAndLeftAsItIs()
+        Dim accounts As Integer = CInt(Db.Scalar("FentedorACC14031", "Select Count(*) From Onvan"))
+        UI.Run(Sub()
+                   ' the menu leaf shows the year choice as a dialog, and its «ایجاد سال مالی» another
+                   PartUI.OnNextDialog(Sub(f)
+                                           PartUI.OnNextDialog(Sub(d)
+                                                                   Ctl(Of ComboBox)(d, "cmbDaftar").SelectedIndex = 0
+                                                                   Ctl(Of NumericUpDown)(d, "txtYear").Value = 1403
+                                                                   SetText(d, "txtDateF", "1403/01/01")
+                                                                   SetText(d, "txtDateE", "1403/12/29")
+                                                                   Check(d, "chkmoveCoding", False)
+                                                                   Click(d, "btnOK")
+                                                               End Sub)
+                                           Click(f, "btnCreate")
+                                       End Sub)
+                   PartUI.OpenLeaf(1201)
+               End Sub)
+        Assert.Equal("!سال مالی وارد شده، وجود دارد", Dialogs.Last)
+        Assert.Equal(1, CInt(Db.Scalar("FentedorMain", "Select Count(*) From SysYear Where Y_Year = 1403")))
+        Assert.Equal(accounts, CInt(Db.Scalar("FentedorACC14031", "Select Count(*) From Onvan")))
+    End Sub
+
 End Class

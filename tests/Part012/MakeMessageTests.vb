@@ -4,11 +4,12 @@ Public Class MakeMessageTests
 
     <Fact>
     Public Sub MessagesAreQueuedForTheGroupAndDeleted()
-        Exec("Delete From SMS; Delete From Moshtari Where M_Code In (910001, 910002, 910003); Delete From GorohM Where GM_Code = 91")
+        Exec("Delete From SMS; Delete From Moshtari Where M_Code Between 910001 And 910004; Delete From GorohM Where GM_Code = 91")
         Exec("Insert Into GorohM (GM_Code, GM_Name) Values (91, N'مشتریان پیامک'); " & _
              "Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Mobil, M_TelSMS) Values (910001, 91, N'مشتری یک', '09121110001', 1); " & _
              "Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Mobil, M_TelSMS) Values (910002, 91, N'مشتری دو', '09121110002', NULL); " & _
-             "Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Mobil, M_TelSMS) Values (910003, 91, N'بی پیامک', '09121110003', 0)")
+             "Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Mobil, M_TelSMS) Values (910003, 91, N'بی پیامک', '09121110003', 0); " & _
+             "Insert Into Moshtari (M_Code, M_Name) Values (910004, N'بی گروه')")
         UI.Run(Sub()
                    Dim f As Form = Open(Menu("sysMakeMessage"))
                    SetText(f, "txtFromGrp", "91")
@@ -16,6 +17,12 @@ Public Class MakeMessageTests
                    SetText(f, "txtToGrp", "91")
                    Invoke(f, "txtToGrp_Leave", Nothing, EventArgs.Empty)
                    Assert.Equal(2, CType(Field(f, "dtMake"), DataTable).Rows.Count)
+                   ' Down in the person box opens its picker with only the persons of the groups
+                   Dim box As Control = Ctl(Of Control)(Ctl(Of Control)(f, "txtMoshtari"), "MaskTextBox1")
+                   GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyEventArgs(Keys.Down)})
+                   Dim picker As Form = CType(Field(f, "_PopupMenuPrsn"), Form)
+                   Assert.Equal(3, Ctl(Of DataGridView)(picker, "grdMenu").Rows.Count)
+                   picker.Close()
                    SetText(f, "txtMessage", "تخفیف ویژه")
                    SetText(f, "txtDate", "1499/01/01")
                    SetText(f, "txtTime", "10:30")
