@@ -44,7 +44,7 @@ BEGIN
         Sharh nvarchar(200) NULL,
         Bed float NOT NULL,
         Bes float NOT NULL,
-        Mande bigint NULL,
+        Mande float NULL,
         SumBed float NULL,
         SumBes float NULL,
         ArzBes float NULL,

@@ -4,9 +4,6 @@
 USE FentedorACC
 GO
 
--- پیش بینی فروش فصل اول (misAccChart؛ فصل های دوم تا چهارم K_FMonth2 تا K_FMonth4)
-IF OBJECT_ID(N'Kala') IS NOT NULL AND COL_LENGTH(N'Kala', N'K_FMonth') IS NULL ALTER TABLE Kala ADD K_FMonth float NULL
-GO
 IF OBJECT_ID(N'Kala') IS NOT NULL AND COL_LENGTH(N'Kala', N'K_FMonth2') IS NULL ALTER TABLE Kala ADD K_FMonth2 float NULL
 GO
 IF OBJECT_ID(N'Kala') IS NOT NULL AND COL_LENGTH(N'Kala', N'K_FMonth3') IS NULL ALTER TABLE Kala ADD K_FMonth3 float NULL

@@ -194,8 +194,9 @@ Public Class misAccChart
             KalaWhere = KalaWhere.Substring(0, KalaWhere.Length - 4)
         End If
         Dim ds As New DataSet, dv As DataView
-        ' Season index 0 to 3 selects months 01-03, 04-06, 07-09 or 10-12 and forecast column
-        ' K_FMonth, K_FMonth2, K_FMonth3 or K_FMonth4. Any other index falls into the last branch.
+        ' Season index 0 to 3 selects months 01-03, 04-06, 07-09 or 10-12 and the forecast, the sum
+        ' of that season's three K_FMonthN. Any other index falls into the last branch.
+        Dim Pishbini As String = IIf(cmbFsl.SelectedIndex = 0, "(K_FMonth1 + K_FMonth2 + K_FMonth3)", IIf(cmbFsl.SelectedIndex = 1, "(K_FMonth4 + K_FMonth5 + K_FMonth6)", IIf(cmbFsl.SelectedIndex = 2, "(K_FMonth7 + K_FMonth8 + K_FMonth9)", "(K_FMonth10 + K_FMonth11 + K_FMonth12)")))
         ' The month is read from characters 6-7 of F_Date, the "____/__/__" layout. Two-digit
         ' zero-padded months compare correctly as strings.
         Dim ada As New SqlClient.SqlDataAdapter("Select K_Name As Name, " & _
@@ -204,10 +205,10 @@ Public Class misAccChart
          "              and SubString(F_Date, 6, 2) >= " & IIf(cmbFsl.SelectedIndex = 0, "'01'", IIf(cmbFsl.SelectedIndex = 1, "'04'", IIf(cmbFsl.SelectedIndex = 2, "'07'", "'10'"))) & _
          "             and SubString(F_Date, 6, 2) <= " & IIf(cmbFsl.SelectedIndex = 0, "'03'", IIf(cmbFsl.SelectedIndex = 1, "'06'", IIf(cmbFsl.SelectedIndex = 2, "'09'", "'12'"))) & _
          ") AS SumBed, " & _
-         IIf(cmbFsl.SelectedIndex = 0, "K_FMonth", IIf(cmbFsl.SelectedIndex = 1, "K_FMonth2", IIf(cmbFsl.SelectedIndex = 2, "K_FMonth3", "K_FMonth4"))) & _
+         Pishbini & _
          " As SumBes" & _
          " From Kala As K1 " & _
-         " Where not K_FMonth is null and K_FMonth <> 0 " & _
+         " Where " & Pishbini & " <> 0 " & _
          IIf(KalaWhere = "", "", " and " & KalaWhere) & _
          " Order By Name", DBYear)
         ada.SelectCommand.Parameters.AddWithValue("@Kala1", Val(txtKala1.Text))

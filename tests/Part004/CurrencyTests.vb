@@ -44,6 +44,7 @@ Public Class CurrencyTests
 
     <Fact>
     Public Sub PersonStatementInDollarsOfCentreOneWithTheBalanceBroughtForward()
+        Doc(2450305, "1403/03/20", 1, -250000, -0.5, 1, "دریافت نیم دلار")
         Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         UI.Run(Sub()
                    PartUI.CloseReports()
@@ -59,10 +60,10 @@ Public Class CurrencyTests
                End Sub)
         Assert.Contains(".عنوان شخص را وارد نمایید", Dialogs.Messages)
         Dim rows As List(Of String()) = PartUI.ReportRows(rpt)
-        Assert.Equal(New String() {"مانده از قبل", "دریافت ارز"}, Column(rows, "Sharh"))
-        Assert.Equal(New String() {"100", "0"}, Column(rows, "Bed"))
-        Assert.Equal(New String() {"0", "40"}, Column(rows, "Bes"))
-        Assert.Equal(New String() {"100", "60"}, Column(rows, "Mande"))
+        Assert.Equal(New String() {"مانده از قبل", "دریافت ارز", "دریافت نیم دلار"}, Column(rows, "Sharh"))
+        Assert.Equal(New String() {"100", "0", "0"}, Column(rows, "Bed"))
+        Assert.Equal(New String() {"0", "40", "0.5"}, Column(rows, "Bes"))
+        Assert.Equal(New String() {"100", "60", "59.5"}, Column(rows, "Mande"))
         Assert.Equal("شخص ارزی آزمون - 24503", PartUI.ReportParam(rpt, "pvName"))
         Assert.Equal("تلفن: 021777", PartUI.ReportParam(rpt, "pvTel"))
         UI.Run(Sub() PartUI.CloseReports())

@@ -23,8 +23,8 @@ Public Class ManagementTests
         Doc(2450502, "1403/07/20", 200000)
         ' goods
         PartUI.Exec("Insert Into GorohK (GK_Code, GK_Name) Values (2451, N'کالای مدیریت آزمون'); Insert Into Anbar (A_Code, A_Name, A_Flag) Values (2451, N'انبار مدیریت آزمون', 0)")
-        PartUI.Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed, K_ForoshM, K_ForoshH, K_FMonth, K_FMonth2) Values (24511, 2451, N'کالای مدیریت یک', N'عدد', 1800, 1700, 10, 20); " & _
-                   "Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed, K_ForoshM, K_FMonth) Values (24512, 2451, N'کالای مدیریت دو', N'عدد', 1000, 3)")
+        PartUI.Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed, K_ForoshM, K_ForoshH) Values (24511, 2451, N'کالای مدیریت یک', N'عدد', 1800, 1700); " & _
+                   "Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed, K_ForoshM) Values (24512, 2451, N'کالای مدیریت دو', N'عدد', 1000)")
         PartUI.Exec("Insert Into KalaM (KM_Code, KM_Anbar, KM_Moj, KM_Arzesh) Values (24511, 2451, 5, 1000); Insert Into KalaM (KM_Code, KM_Anbar, KM_Moj, KM_Arzesh) Values (24512, 2451, 0, 0)")
         PartUI.Exec("Insert Into GorohT (T_Code, T_Name) Values (2451, N'مشابه های آزمون'); Insert Into Tashaboh (T_Code, K_Code) Values (2451, 24511); Insert Into Tashaboh (T_Code, K_Code) Values (2451, 24512)")
         Factor(2450601, 1, "1403/02/10", 24511, 10, 1200)
@@ -149,18 +149,36 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
-    Public Sub J505_SpringSalesAgainstTheForecast()
-        Dim p As Dictionary(Of String, Double()) = UI.Run(Function()
-                                                               Dim f As Form = PartUI.OpenLeaf(505)
-                                                               PartUI.SetText(f, "txtKala1", "24511")
-                                                               PartUI.SetText(f, "txtKala2", "24512")
-                                                               PartUI.Leave(f, "txtKala2")
-                                                               Dim r As Dictionary(Of String, Double()) = Points(f, "Chart1")
-                                                               f.Close()
-                                                               Return r
-                                                           End Function)
-        Assert.Equal(New Double() {6, 10}, p("کالای مدیریت یک"))
-        Assert.Equal(New Double() {3, 3}, p("کالای مدیریت دو"))
+    Public Sub J505_SeasonSalesAgainstTheMonthlyForecastOfTheGoodsForm()
+        UI.Run(Sub()
+                   Dim k As Form = PartUI.OpenLeaf(101)
+                   SelectRow(k, "grdKala", "dvKala", "K_Code", 24511)
+                   PartUI.Click(k, "btnEdit")
+                   PartUI.OnNextDialog(Sub(d)
+                                          PartUI.SetText(d, "txtFMonth1", "5")
+                                          PartUI.SetText(d, "txtFMonth2", "6")
+                                          PartUI.SetText(d, "txtFMonth3", "7.5")
+                                          PartUI.SetText(d, "txtFMonth4", "4")
+                                          PartUI.Click(d, "btnOK")
+                                      End Sub)
+                   PartUI.Click(k, "btnFMonth")
+                   PartUI.Click(k, "btnOK")
+                   k.Close()
+               End Sub)
+        Dim p() As Dictionary(Of String, Double()) = UI.Run(Function()
+                                                                 Dim f As Form = PartUI.OpenLeaf(505)
+                                                                 PartUI.SetText(f, "txtKala1", "24511")
+                                                                 PartUI.SetText(f, "txtKala2", "24512")
+                                                                 PartUI.Leave(f, "txtKala2")
+                                                                 Dim spring As Dictionary(Of String, Double()) = Points(f, "Chart1")
+                                                                 PartUI.Ctl(Of ComboBox)(f, "cmbFsl").SelectedIndex = 1
+                                                                 Dim r() As Dictionary(Of String, Double()) = {spring, Points(f, "Chart1")}
+                                                                 f.Close()
+                                                                 Return r
+                                                             End Function)
+        Assert.Equal(New Double() {6, 18.5}, p(0)("کالای مدیریت یک"))
+        Assert.False(p(0).ContainsKey("کالای مدیریت دو"))
+        Assert.Equal(New Double() {0, 4}, p(1)("کالای مدیریت یک"))
     End Sub
 
     ''' <summary>The monthly charts count every document of a month, not only its last day's.</summary>
