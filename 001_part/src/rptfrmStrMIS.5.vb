@@ -153,11 +153,11 @@ Partial Public Class rptfrmStrMIS
 
                 ' Select returns a separate array, so matching rows can be removed without
                 ' changing the collection being looped over.
-                Dim drRows() As DataRow = ds.Tables(0).Select("Num101 = 0 and Num102 = 0 and Num103 = 0 and Num104 = 0 and Num105 = 0 and Num106 = 0 and Num107 = 0 and Num108 = 0 and Num109 = 0 and Num110 >= 0 and Num111 = 0 and Num112 = 0")
+                Dim drRows() As DataRow = ds.Tables(0).Select("Num101 = 0 and Num102 = 0 and Num103 = 0 and Num104 = 0 and Num105 = 0 and Num106 = 0 and Num107 = 0 and Num108 = 0 and Num109 = 0 and Num110 = 0 and Num111 = 0 and Num112 = 0")
                 For Each drRow As DataRow In drRows
                     ds.Tables(0).Rows.Remove(drRow)
                 Next
-                Dim drRows1() As DataRow = ds.Tables(1).Select("Num201 = 0 and Num202 = 0 and Num203 = 0 and Num204 = 0 and Num205 = 0 and Num206 = 0 and Num207 = 0 and Num208 = 0 and Num209 = 0 and Num210 >= 0 and Num211 = 0 and Num212 = 0")
+                Dim drRows1() As DataRow = ds.Tables(1).Select("Num201 = 0 and Num202 = 0 and Num203 = 0 and Num204 = 0 and Num205 = 0 and Num206 = 0 and Num207 = 0 and Num208 = 0 and Num209 = 0 and Num210 = 0 and Num211 = 0 and Num212 = 0")
                 For Each drRow As DataRow In drRows1
                     ds.Tables(1).Rows.Remove(drRow)
                 Next

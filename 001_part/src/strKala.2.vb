@@ -381,10 +381,12 @@ Partial Public Class strKala
             If (CInt(Me.txtMin.ValueOfMoney) <> 0 And CInt(Me.txtMax.ValueOfMoney) <> 0) And CInt(Me.txtMin.ValueOfMoney) > CInt(Me.txtMax.ValueOfMoney) Then
                 Class_Library.MessageBox.ShowMessage(".حداكثر مقدار باید از حداقل مقدار بیشتر باشد", Class_Library.MessageBox.MessageDlgType.Information)
                 Me.txtMax.Focus()
+                Return False
             ElseIf (CInt(Me.txtMin.ValueOfMoney) <> 0 And CInt(Me.txtMin.ValueOfMoney) > CInt(Me.txtForoshM.ValueOfMoney)) Or _
                     (CInt(Me.txtMax.ValueOfMoney) And CInt(Me.txtMax.ValueOfMoney) < CInt(Me.txtForoshM.ValueOfMoney)) Then
                 Class_Library.MessageBox.ShowMessage(".بازه حداقل و حداکثر می بایست در رنج قیمتها قرار داشته باشد", Class_Library.MessageBox.MessageDlgType.Information)
                 Me.txtForoshM.Focus()
+                Return False
             End If
 
 

@@ -1,6 +1,6 @@
 Imports انبار
 
-''' <summary>J101: goods through strKala: a new item saved under its group, edited, an empty name refused, deleted; an item on a document kept.</summary>
+''' <summary>J101: goods through strKala: a new item refused with its maximum below its minimum or its price outside them, then saved under its group, edited, an empty name refused, deleted; an item on a document kept.</summary>
 Public Class KalaTests
 
     Public Sub New()
@@ -25,6 +25,15 @@ Public Class KalaTests
                    SetText(f, "cmbArz", "1")
                    Raise(f, "cmbArz_Leave")
                    SetText(f, "txtArzMab", "2")
+                   ' a maximum below the minimum, then a price outside min..max: refused, not saved
+                   SetText(f, "txtMin", "9,000")
+                   SetText(f, "txtMax", "7,000")
+                   Click(f, "btnOK")
+                   SetText(f, "txtMin", "7,000")
+                   SetText(f, "txtMax", "9,000")
+                   Click(f, "btnOK")
+                   Assert.Equal(0, CInt(Value("Select Count(*) From Kala Where K_Goroh = 61")))
+                   SetText(f, "txtForoshM", "8,000")
                    Click(f, "btnOK")
                    f.Close()
                End Sub)
@@ -33,7 +42,9 @@ Public Class KalaTests
         Assert.Equal(61001, CInt(dt.Rows(0)("K_Code")))
         Assert.Equal("پیچ آزمون", dt.Rows(0)("K_Name"))
         Assert.Equal("عدد", dt.Rows(0)("K_Vahed"))
-        Assert.Equal(1500.0, CDbl(dt.Rows(0)("K_ForoshM")))
+        Assert.Equal(8000.0, CDbl(dt.Rows(0)("K_ForoshM")))
+        Assert.Contains(".حداكثر مقدار باید از حداقل مقدار بیشتر باشد", Dialogs.Messages)
+        Assert.Contains(".بازه حداقل و حداکثر می بایست در رنج قیمتها قرار داشته باشد", Dialogs.Messages)
 
         UI.Run(Sub()
                    Dim f As strKala = Open(New strKala)

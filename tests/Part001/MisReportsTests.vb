@@ -60,10 +60,28 @@ Public Class MisReportsTests
 
     <Fact>
     Public Sub J146_SalesOfTwoYears()
-        Dim dt As DataTable = Mis(rptfrmStrMIS.RptName.RptDiffForsoh)
-        Assert.True(dt.Rows.Count = 3, Dump(dt))
-        Dim other As DataTable = Mis(rptfrmStrMIS.RptName.RptDiffForsoh, Nothing, 1)
-        Assert.True(other.Rows.Count = 3, Dump(other))
+        ' the year 1404 made as «ایجاد سال مالی» makes it; in each year a good sold only in month 10
+        DropYear1404()
+        Db.Execute("FentedorMain", "Exec sys_CreateDB 'FentedorACC14041'; Exec sys_Ins2Year 1, 1404, '1404/01/01', '1404/12/29', 1, 'FentedorACC14041'")
+        Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed) Values (72002, 72, N'کالای آزمون چهار', N'عدد'); Insert Into KalaM (KM_Code, KM_Anbar, KM_Moj) Values (72002, 72, 0)")
+        Doc(9, 4, 10, "1403/10/05", 72, 710001, New Object() {72002, 3, 950})
+        Db.Execute("FentedorACC14041", "Insert Into GorohK Values (72, N'گروه آزمون ب', 1, 1, 0); Insert Into Anbar (A_Code, A_Name, A_Flag) Values (72, N'انبار آزمون دو', 1); " & _
+                   "Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed) Values (72003, 72, N'کالای سال دوم', N'عدد'); Insert Into KalaM (KM_Code, KM_Anbar, KM_Moj) Values (72003, 72, 0); " & _
+                   "Insert Into Factor1 (F_Factor, F_No, F_Kind, F_Date, F_Anbar, F_Mrkaz, F_Mab, F_MabKol, F_User, F_DateU, F_TimeU, F_Print) Values (1, 1, 10, '1404/10/05', 72, 1, 3800, 3800, 1, '1404/10/05', '10:00:00', 0); " & _
+                   "Insert Into Factor2 (FK_Factor, FK_Radif, FK_Kala, FK_Num, FK_Mab) Values (1, 1, 72003, 4, 950)")
+        Dim second As Action(Of Form) = Sub(f) SetText(f, "txtYear2", "1404")
+        Dim dt As DataTable = Mis(rptfrmStrMIS.RptName.RptDiffForsoh, second)
+        Dim other As DataTable = Mis(rptfrmStrMIS.RptName.RptDiffForsoh, second, 1)
+        DropYear1404()
+        Assert.True(dt.Rows.Count = 4, Dump(dt))
+        Assert.Equal(3.0, Cell(dt, "K_Code", 72002, "Num110"))
+        Assert.True(other.Rows.Count = 1, Dump(other))
+        Assert.Equal(4.0, Cell(other, "K_Code", 72003, "Num210"))
+    End Sub
+
+    Private Shared Sub DropYear1404()
+        Db.Execute("FentedorMain", "Delete From SysYear Where Y_Year = 1404")
+        If CInt(Db.Scalar("FentedorMain", "Select Count(*) From master..sysdatabases Where name = 'FentedorACC14041'")) > 0 Then Db.Execute("FentedorMain", "Drop Database FentedorACC14041")
     End Sub
 
     <Fact>
