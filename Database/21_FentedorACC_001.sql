@@ -524,11 +524,11 @@ GO
 -- ==================== روال ها ====================
 -- حساب تفصیلی (Onvan) برای شخص یا کسورات و اضافات: اگر نیست ساخته می شود. کد و عنوان به کار رفته برمی گردد.
 CREATE PROCEDURE str_Ins2Moshtari
-    @Code varchar(6), @GrpHsb int, @Kind int, @Title varchar(300), @Acc varchar(8), @Grp int,
+    @Code varchar(6), @GrpHsb int, @Kind int, @Title nvarchar(300), @Acc varchar(8), @Grp int,
     @Name nvarchar(300), @Kol varchar(2), @Mon varchar(2), @Taf varchar(4), @Atbar int,
     @Tel1 varchar(15), @Tel2 varchar(15), @Mob varchar(11), @Tel3 varchar(15), @Tel4 varchar(15),
     @Mob2 varchar(11), @Meli varchar(30), @Log tinyint, @Loghsb tinyint, @Hamkar tinyint,
-    @Adress varchar(50), @Sharh varchar(max), @picture varbinary(max), @Lan int, @NameL varchar(30),
+    @Adress nvarchar(50), @Sharh nvarchar(max), @picture varbinary(max), @Lan int, @NameL nvarchar(30),
     @Onvan int, @SMS tinyint, @TitleTaf varchar(300) OUTPUT, @CodeTaf varchar(4) OUTPUT
 AS
 BEGIN
@@ -545,12 +545,12 @@ BEGIN
 END
 GO
 CREATE PROCEDURE str_EditMoshtari
-    @Code varchar(6), @GrpHsb int, @Kind int, @Title varchar(30), @Acc varchar(8), @Grp int,
+    @Code varchar(6), @GrpHsb int, @Kind int, @Title nvarchar(30), @Acc varchar(8), @Grp int,
     @Name nvarchar(30), @Kol varchar(2), @Mon varchar(2), @Taf varchar(4), @Atbar int,
     @Tel1 varchar(15), @Tel2 varchar(15), @Mob varchar(11), @Tel3 varchar(15), @Tel4 varchar(15),
     @Mob2 varchar(11), @Meli varchar(24), @Economy nvarchar(50), @Sabt nvarchar(20), @Log tinyint,
-    @Loghsb tinyint, @Hamkar tinyint, @Adress varchar(50), @Sharh varchar(max), @picture varbinary(max),
-    @Lan int, @NameL varchar(30), @Onvan int, @SMS tinyint,
+    @Loghsb tinyint, @Hamkar tinyint, @Adress nvarchar(50), @Sharh nvarchar(max), @picture varbinary(max),
+    @Lan int, @NameL nvarchar(30), @Onvan int, @SMS tinyint,
     @TitleTaf varchar(30) OUTPUT, @CodeTaf varchar(4) OUTPUT
 AS
 BEGIN
@@ -573,9 +573,9 @@ BEGIN
 END
 GO
 CREATE PROCEDURE str_Ins2KAFactor
-    @Acc varchar(8), @Code varchar(2), @Name varchar(30), @Kol varchar(2), @Mon varchar(2), @Taf varchar(4),
-    @Title varchar(30), @GrpHsb int, @Kind int, @Darsad float, @Sabet float, @KindFact bit,
-    @TitleTaf varchar(30) OUTPUT, @CodeTaf varchar(4) OUTPUT
+    @Acc varchar(8), @Code varchar(2), @Name nvarchar(30), @Kol varchar(2), @Mon varchar(2), @Taf varchar(4),
+    @Title nvarchar(30), @GrpHsb int, @Kind int, @Darsad float, @Sabet float, @KindFact bit,
+    @TitleTaf nvarchar(30) OUTPUT, @CodeTaf varchar(4) OUTPUT
 AS
 BEGIN
     SET @Acc = @Kol + @Mon + @Taf
@@ -596,9 +596,9 @@ BEGIN
 END
 GO
 CREATE PROCEDURE str_EditKAFactor
-    @Acc varchar(8), @Code varchar(2), @Name varchar(30), @Kol varchar(2), @Mon varchar(2), @Taf varchar(4),
-    @Title varchar(30), @GrpHsb int, @Kind int, @Darsad float, @Sabet float, @KindFact bit,
-    @TitleTaf varchar(30) OUTPUT, @CodeTaf varchar(4) OUTPUT
+    @Acc varchar(8), @Code varchar(2), @Name nvarchar(30), @Kol varchar(2), @Mon varchar(2), @Taf varchar(4),
+    @Title nvarchar(30), @GrpHsb int, @Kind int, @Darsad float, @Sabet float, @KindFact bit,
+    @TitleTaf nvarchar(30) OUTPUT, @CodeTaf varchar(4) OUTPUT
 AS
 BEGIN
     DECLARE @OldAcc varchar(8)

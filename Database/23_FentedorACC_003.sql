@@ -4,7 +4,7 @@ GO
 -- حساب تفصیلی @Kol + @Mon + @Taf پرسنل (O_Kind = 10، گروه حساب معین بالای آن) اگر نیست با عنوان
 -- @Title ساخته می شود؛ کد تفصیلی به کار رفته برگردانده می شود.
 CREATE PROCEDURE emp_SetAcc4Person
-    @Kol varchar(2), @Mon varchar(2), @Taf varchar(4), @Title varchar(40)
+    @Kol varchar(2), @Mon varchar(2), @Taf varchar(4), @Title nvarchar(40)
 AS
 BEGIN
     DECLARE @Acc varchar(8), @Goroh int

@@ -96,7 +96,7 @@ Partial Class empPersonly
         '
         Me.cmdSetAcc4Person.CommandText = "[emp_SetAcc4Person]"
         Me.cmdSetAcc4Person.CommandType = System.Data.CommandType.StoredProcedure
-        Me.cmdSetAcc4Person.Parameters.AddRange(New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@RETURN_VALUE", System.Data.SqlDbType.NVarChar, 4, System.Data.ParameterDirection.ReturnValue, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Current, Nothing), New System.Data.SqlClient.SqlParameter("@Kol", System.Data.SqlDbType.VarChar, 2), New System.Data.SqlClient.SqlParameter("@Mon", System.Data.SqlDbType.VarChar, 2), New System.Data.SqlClient.SqlParameter("@Taf", System.Data.SqlDbType.VarChar, 4), New System.Data.SqlClient.SqlParameter("@Title", System.Data.SqlDbType.VarChar, 40)})
+        Me.cmdSetAcc4Person.Parameters.AddRange(New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@RETURN_VALUE", System.Data.SqlDbType.NVarChar, 4, System.Data.ParameterDirection.ReturnValue, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Current, Nothing), New System.Data.SqlClient.SqlParameter("@Kol", System.Data.SqlDbType.VarChar, 2), New System.Data.SqlClient.SqlParameter("@Mon", System.Data.SqlDbType.VarChar, 2), New System.Data.SqlClient.SqlParameter("@Taf", System.Data.SqlDbType.VarChar, 4), New System.Data.SqlClient.SqlParameter("@Title", System.Data.SqlDbType.NVarChar, 40)})
         '
         'btnNext
         '

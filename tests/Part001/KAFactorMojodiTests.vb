@@ -18,7 +18,7 @@ Public Class KAFactorMojodiTests
                    Dim f As strKAFactor = Open(New strKAFactor)
                    Click(f, "btnNew")
                    SetText(f, "txtCode", "9")
-                   SetText(f, "txtName", "حمل و نقل")
+                   SetText(f, "txtName", "هزینه حمل")
                    SetText(f, "txtCodeK", "80")
                    Raise(f, "txtCodeK_Leave")
                    SetText(f, "txtCodeM", "02")
@@ -30,11 +30,11 @@ Public Class KAFactorMojodiTests
                End Sub)
         Dim dt As DataTable = Db.Query(YearDb, "Select KA_Name, KA_Kind, KA_Darsad, KA_Acc From KAFactor Where KA_Factor = 9")
         Assert.True(dt.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
-        Assert.Equal("حمل و نقل", dt.Rows(0)("KA_Name"))
+        Assert.Equal("هزینه حمل", dt.Rows(0)("KA_Name"))
         Assert.True(CBool(dt.Rows(0)("KA_Kind")))
         Assert.Equal(5.0, CDbl(dt.Rows(0)("KA_Darsad")))
         Assert.Equal("80020009", dt.Rows(0)("KA_Acc"))
-        Assert.Equal("حمل و نقل", Value("Select O_Name From Onvan Where O_Acc = '80020009'"))
+        Assert.Equal("هزینه حمل", Value("Select O_Name From Onvan Where O_Acc = '80020009'"))
     End Sub
 
     <Fact>
