@@ -529,7 +529,7 @@ CREATE PROCEDURE str_Ins2Moshtari
     @Tel1 varchar(15), @Tel2 varchar(15), @Mob varchar(11), @Tel3 varchar(15), @Tel4 varchar(15),
     @Mob2 varchar(11), @Meli varchar(30), @Log tinyint, @Loghsb tinyint, @Hamkar tinyint,
     @Adress nvarchar(50), @Sharh nvarchar(max), @picture varbinary(max), @Lan int, @NameL nvarchar(30),
-    @Onvan int, @SMS tinyint, @TitleTaf varchar(300) OUTPUT, @CodeTaf varchar(4) OUTPUT
+    @Onvan int, @SMS tinyint, @TitleTaf nvarchar(300) OUTPUT, @CodeTaf varchar(4) OUTPUT
 AS
 BEGIN
     SET @Acc = @Kol + @Mon + @Taf
@@ -551,7 +551,7 @@ CREATE PROCEDURE str_EditMoshtari
     @Mob2 varchar(11), @Meli varchar(24), @Economy nvarchar(50), @Sabt nvarchar(20), @Log tinyint,
     @Loghsb tinyint, @Hamkar tinyint, @Adress nvarchar(50), @Sharh nvarchar(max), @picture varbinary(max),
     @Lan int, @NameL nvarchar(30), @Onvan int, @SMS tinyint,
-    @TitleTaf varchar(30) OUTPUT, @CodeTaf varchar(4) OUTPUT
+    @TitleTaf nvarchar(30) OUTPUT, @CodeTaf varchar(4) OUTPUT
 AS
 BEGIN
     SET @Acc = @Kol + @Mon + @Taf
