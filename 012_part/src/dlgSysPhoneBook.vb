@@ -177,7 +177,17 @@ Friend Class dlgSysPhoneBook
         LoadKeyboardLayout("00000430", 1)
     End Sub
 
-    Private Declare Function LoadKeyboardLayout Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+    Private Declare Function LoadKeyboardLayoutA Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+    ''' <summary>
+    ''' Where user32 is missing (under Mono) the layout is left as it is and nothing is thrown.
+    ''' </summary>
+    Private Function LoadKeyboardLayout(ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+        Try
+            Return LoadKeyboardLayoutA(pwszKLID, flags)
+        Catch ex As TypeLoadException ' EntryPointNotFoundException, DllNotFoundException
+            Return 0
+        End Try
+    End Function
 
     Private Sub txtEmail_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEmail.Leave
         LoadKeyboardLayout("00000429", 1)

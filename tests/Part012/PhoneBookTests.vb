@@ -20,9 +20,19 @@ Public Class PhoneBookTests
                                     d.Controls.Find("txtName", True)(0).Text = "علی آزمون"
                                     d.Controls.Find("txtTel1", True)(0).Text = "05131234567"
                                     d.Controls.Find("txtMobil", True)(0).Text = "09151234567"
+                                    ' the e-mail box is entered by Tab and by mouse (its Enter and Leave switch the keyboard layout)
+                                    Dim email As TextBox = Ctl(Of TextBox)(d, "txtEmail")
+                                    Ctl(Of Control)(d, "txtPost").Focus()
+                                    d.SelectNextControl(d.ActiveControl, True, True, True, True)
+                                    Assert.True(email.Focused)
+                                    Ctl(Of Control)(d, "txtAdress").Focus()
+                                    email.Focus()
+                                    TypeIn(email, "ali@example.com")
+                                    Ctl(Of Control)(d, "txtAdress").Focus()
                                     Click(d, "btnOK")
                                 End Sub)
                    Click(f, "btnNew")
+                   Assert.Equal("ali@example.com", Db.Scalar("FentedorMain", "Select Email From Phone Where Name = N'علی آزمون'"))
                    Dim grpId As Integer = CInt(grp.Tag)
                    Assert.Equal(grpId, CInt(Db.Scalar("FentedorMain", "Select GrpID From Phone Where Name = N'علی آزمون'")))
                    Assert.Equal("09151234567", Db.Scalar("FentedorMain", "Select Mobile From Phone Where Name = N'علی آزمون'"))
