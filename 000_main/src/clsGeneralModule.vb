@@ -265,7 +265,7 @@ Public Module clsGeneralModule
         Public Shared CompanyWeb As String = ""
         Public Shared DaftarCode As Object
         Public Shared DaftarName As String = ""
-        Public Shared YearMali As String = ""
+        Public Shared YearMali As String = Nothing
         Public Shared DateF As String = ""
         Public Shared DateE As String = ""
         Public Shared MarkzCode As Object

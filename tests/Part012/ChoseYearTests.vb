@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>J1201: sysChoseYear creates a fiscal year through dlgSysChoseYear (a new year database) and deletes it.</summary>
 Public Class ChoseYearTests
     Inherits Part012Test
@@ -8,11 +10,13 @@ Public Class ChoseYearTests
         If CInt(Db.Scalar("FentedorMain", "Select Count(*) From master..sysdatabases Where name = 'FentedorACC14101'")) > 0 Then
             Db.Execute("FentedorMain", "Drop Database FentedorACC14101")
         End If
+        Dim proposed As String = Nothing
         UI.Run(Sub()
                    Dim f As Form = Open(Menu("sysChoseYear"))
                    ' the dialog's OK shows a message of its own, so it is pressed after the dialog is filled
                    Dialogs.OnModal = Sub(d As Form)
                                          Dialogs.OnModal = Nothing
+                                         proposed = Ctl(Of NumericUpDown)(d, "txtYear").Text
                                          ' Mono's SelectedItem = 0 (not an item) clears the ledger the dialog chose; the user picks it
                                          Ctl(Of ComboBox)(d, "cmbDaftar").SelectedIndex = 0
                                          Ctl(Of NumericUpDown)(d, "txtYear").Value = 1410
@@ -24,7 +28,23 @@ Public Class ChoseYearTests
                                                                       If d.Visible Then d.Close()
                                                                   End Sub))
                                      End Sub
-                   Click(f, "btnCreate")
+                   ' right after login, before any year is open: sysLogin as the start makes it, then the login fills it
+                   Dim fields() As FieldInfo = GetType(الماس.sysLogin).GetFields(BindingFlags.Public Or BindingFlags.Static)
+                   Dim session() As Object = fields.Select(Function(fi) fi.GetValue(Nothing)).ToArray
+                   Try
+                       For Each fi As FieldInfo In fields
+                           fi.SetValue(Nothing, Nothing)
+                       Next
+                       GetType(الماس.sysLogin).TypeInitializer.Invoke(Nothing, Nothing)
+                       Assert.True(Program.Login(AdminName, AdminPassword))
+                       Click(f, "btnCreate")
+                   Finally
+                       For i As Integer = 0 To fields.Length - 1
+                           fields(i).SetValue(Nothing, session(i))
+                       Next
+                   End Try
+                   ' with no year it proposes the current date's year
+                   Assert.Equal(الماس.GetDate.Substring(0, 4), proposed)
                    Assert.Equal("!سال مالی '1410' ایجاد شد", Dialogs.Last)
                    Assert.Equal("FentedorACC14101", Db.Scalar("FentedorMain", "Select Y_DBName From SysYear Where Y_Year = 1410"))
                    Assert.Equal(0, CInt(Db.Scalar("FentedorACC14101", "Select Count(*) From Sanad")))
