@@ -211,6 +211,16 @@ Partial Public Class strKala
     ''' Ansi and the "LoadKeyboardLayoutA" alias must stay paired, so the layout id string is passed
     ''' as the single-byte text that the A entry point of user32 expects.
     ''' </summary>
-    Private Declare Ansi Function LoadKeyboardLayout Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+    Private Declare Ansi Function LoadKeyboardLayoutA Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+    ''' <summary>
+    ''' Where user32 is missing (under Mono) the layout is left as it is and nothing is thrown.
+    ''' </summary>
+    Private Function LoadKeyboardLayout(ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+        Try
+            Return LoadKeyboardLayoutA(pwszKLID, flags)
+        Catch ex As TypeLoadException ' EntryPointNotFoundException, DllNotFoundException
+            Return 0
+        End Try
+    End Function
 
 End Class

@@ -39,7 +39,17 @@ Partial Public Class strMojodi
     ''' The Alias binds the ANSI entry point, so the layout ID string is marshalled as ANSI
     ''' characters.
     ''' </summary>
-    Private Declare Function LoadKeyboardLayout Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+    Private Declare Function LoadKeyboardLayoutA Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+    ''' <summary>
+    ''' Where user32 is missing (under Mono) the layout is left as it is and nothing is thrown.
+    ''' </summary>
+    Private Function LoadKeyboardLayout(ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+        Try
+            Return LoadKeyboardLayoutA(pwszKLID, flags)
+        Catch ex As TypeLoadException ' EntryPointNotFoundException, DllNotFoundException
+            Return 0
+        End Try
+    End Function
     Dim dsMojodi As New DataSet
     ''' <summary>
     ''' The adapter is built with empty command text, and field initializers run before the

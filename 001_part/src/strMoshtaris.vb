@@ -119,7 +119,17 @@ Partial Public Class strMoshtaris
     ''' The A alias is the ANSI entry point, so the String argument is marshalled as ANSI text. The
     ''' layout identifier goes in as a string of hexadecimal digits, not as a number.
     ''' </summary>
-    Private Declare Function LoadKeyboardLayout Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+    Private Declare Function LoadKeyboardLayoutA Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+    ''' <summary>
+    ''' Where user32 is missing (under Mono) the layout is left as it is and nothing is thrown.
+    ''' </summary>
+    Private Function LoadKeyboardLayout(ByVal pwszKLID As String, ByVal flags As Integer) As Integer
+        Try
+            Return LoadKeyboardLayoutA(pwszKLID, flags)
+        Catch ex As TypeLoadException ' EntryPointNotFoundException, DllNotFoundException
+            Return 0
+        End Try
+    End Function
 
     ''' <summary>
     ''' InitializeComponent must run before any control field is touched. Until it does, every

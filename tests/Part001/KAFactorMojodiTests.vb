@@ -44,6 +44,9 @@ Public Class KAFactorMojodiTests
         UI.Run(Sub()
                    For i As Integer = 1 To 2
                        Dim f As strMojodi = Open(New strMojodi)
+                       ' the search box, which switches the keyboard layout, is entered and left
+                       FocusOn(f, "txtSearch")
+                       FocusOn(f)
                        Click(f, "btnNew")
                        SetText(f, "cmbtp2Anbar", "71")
                        Raise(f, "cmbtp2Anbar_Leave")

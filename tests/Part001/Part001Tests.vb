@@ -232,6 +232,12 @@ Public Module Part001
         GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
+    '''<summary>Moves the focus as the user does: onto the named box (a click on it) or, without a name, on to the next box (Tab); the form runs the boxes' Leave and Enter.</summary>
+    Public Sub FocusOn(ByVal f As Form, Optional ByVal name As String = Nothing)
+        If name Is Nothing Then f.SelectNextControl(f.ActiveControl, True, True, True, True) Else Ctl(Of Control)(f, name).Select()
+        UI.Pump()
+    End Sub
+
     '''<summary>Types keys into a box (a date box's own text box) as the keyboard does: each goes through its KeyPress first.</summary>
     Public Sub TypeIn(ByVal f As Form, ByVal name As String, ByVal keys As String)
         Dim c As Control = Ctl(Of Control)(f, name)
