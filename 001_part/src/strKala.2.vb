@@ -176,6 +176,8 @@ Partial Public Class strKala
             Exit Sub
         End If
         ClearForm()
+        ' A new item starts with no monthly forecasts, not with those SetInf loaded for the item shown last.
+        fMonth1 = 0 : fMonth2 = 0 : fMonth3 = 0 : fMonth4 = 0 : fMonth5 = 0 : fMonth6 = 0 : fMonth7 = 0 : fMonth8 = 0 : fMonth9 = 0 : fMonth10 = 0 : fMonth11 = 0 : fMonth12 = 0
         status = Type.[New]
         tabpage.SelectedIndex = 1
         EnabledForm(True)

@@ -84,6 +84,37 @@ Public Class KalaTests
     End Sub
 
     <Fact>
+    Public Sub NewItemAfterAShownOneHasNoForecasts()
+        Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed, K_FMonth1, K_FMonth12) Values (61001, 61, N'مهره آزمون', N'عدد', 5, 7)")
+        UI.Run(Sub()
+                   Dim f As strKala = Open(New strKala)
+                   SelectRow(f, "grdKala", "dvKala", "K_Code", 61001)
+                   Raise(f, "grdKala_DoubleClick")
+                   For i As Integer = 0 To 1
+                       Click(f, "btnNew")
+                       SetText(f, "cmbGrp", "61")
+                       Raise(f, "cmbGrp_Leave")
+                       SetText(f, "txtName", "پیچ آزمون " & i)
+                       SetText(f, "cmbVahed", "عدد")
+                       ' the second new item gets its forecast through the form's dialog
+                       If i = 1 Then
+                           OnNextDialog(Sub(d)
+                                            SetText(d, "txtFMonth3", "9")
+                                            Click(d, "btnOK")
+                                        End Sub)
+                           Click(f, "btnFMonth")
+                       End If
+                       Click(f, "btnOK")
+                   Next
+                   f.Close()
+               End Sub)
+        Dim dt As DataTable = Db.Query(YearDb, "Select " & String.Join(" + ", Enumerable.Range(1, 12).Select(Function(m) "IsNull(K_FMonth" & m & ", 0)")) & " From Kala Where K_Code In (61002, 61003) Order By K_Code")
+        Assert.True(dt.Rows.Count = 2, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal(0.0, CDbl(dt.Rows(0)(0)))
+        Assert.Equal(9.0, CDbl(dt.Rows(1)(0)))
+    End Sub
+
+    <Fact>
     Public Sub ItemOnADocumentIsNotDeleted()
         Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed) Values (61001, 61, N'مهره آزمون', N'عدد')")
         Doc(61, 1, 10, "1403/01/15", Nothing, Nothing, New Object() {61001, 1, 500})
