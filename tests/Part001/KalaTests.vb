@@ -27,7 +27,7 @@ Public Class KalaTests
                    FocusOn(f, "cmbVahed")
                    FocusOn(f)
                    TypeIn(f, "txtBarcode", "6260001000011")
-                   For Each box As String In {"txtFani", "txtFani2", "txtNameL"}
+                   For Each box As String In {"txtFani", "txtFani2"}
                        FocusOn(f, box)
                        TypeIn(f, box, "M8")
                    Next
