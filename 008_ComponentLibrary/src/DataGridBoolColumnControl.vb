@@ -43,4 +43,13 @@ Public Class DataGridBoolColumnControl
         Me.PropertyDescriptor.SetValue(row, IIf(value Is Nothing, DBNull.Value, value))
     End Sub
 
+    ''' <summary>
+    ''' An empty grid, left after a click into it, has no row to write into; Mono's column would
+    ''' also ask the grid for the bounds of a cell it does not have.
+    ''' </summary>
+    Protected Overrides Function Commit(ByVal dataSource As CurrencyManager, ByVal rowNum As Integer) As Boolean
+        If rowNum >= dataSource.Count Then Return True
+        Return MyBase.Commit(dataSource, rowNum)
+    End Function
+
 End Class

@@ -233,6 +233,9 @@ Public Class MaskTextBox
                 iAscKey = TypeIsDigit(iAscKey)
             Case type.SmallDate, type.LongDate
                 mMaskType = type.LongDate
+                ' A text not of the mask's length (the short empty date "__/__/__" some forms write)
+                ' gives way to the blank mask at the first digit, so the date is typed in its long form.
+                If iAscKey >= 48 And iAscKey <= 57 And Me.Text.Length <> txtDate.Length Then Me.Text = txtDate
                 iAscKey = TypeIsDate(iAscKey)
             Case type.HMTime
                 iAscKey = TypeIsTime(iAscKey)
