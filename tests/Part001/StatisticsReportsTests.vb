@@ -246,6 +246,26 @@ Public Class StatisticsReportsTests
     End Sub
 
     <Fact>
+    Public Sub J136_EmptyGoodsGridIsClickedAndLeft()
+        ' no commission goods, so the grid opens with no row (K_Log is put back afterwards)
+        Exec("Update Kala Set K_Log = Null Where K_Log = 1")
+        Try
+            UI.Run(Sub()
+                       Dim f As Form = Open(New rptfrmStrHagholamalKar)
+                       Dim g As DataGrid = Ctl(Of DataGrid)(f, "grdKala")
+                       Assert.Equal(0, CType(Member(f, "dv"), DataView).Count)
+                       g.Focus()
+                       GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 20, g.Height \ 2, 0)})
+                       PartUI.Leave(f, "grdKala")
+                       Assert.False(f.IsDisposed)
+                       f.Close()
+                   End Sub)
+        Finally
+            Exec("Update Kala Set K_Log = 1 Where K_Log Is Null")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J137_CommissionKardexOfAPerson()
         Dim dt As DataTable = Run(New rptfrmStrKardeXprsn, Sub(f)
                                                              Enter(f, "cmbPrsn", "710001")

@@ -197,4 +197,33 @@ Public Class EmpPersonlyTests
         Assert.Equal("سایز بزرگ", r("L_Shrh"))
     End Sub
 
+    <Fact>
+    Public Sub J303_TypedDatesAreKeptAndAnUntouchedOneIsAskedFor()
+        Dim code As Long = AddRow(empPersonly.tpName.Morkhsi, Sub(f)
+                                               Hgh.SetText(f, "txtMo_Kind", "90")
+                                               Hgh.Leave(f, "txtMo_Kind")
+                                               TypeDate(f, "txtMo_DateS", "14030501")
+                                               ' the end date still holds the form's empty date
+                                               Hgh.Click(f, "btnOKMorkhsi")
+                                               TypeDate(f, "txtMo_DateE", "14030503")
+                                           End Sub, "btnOKMorkhsi")
+        Assert.Contains(".تاریخ خاتمه را وارد نمایید", Dialogs.Messages)
+        Dim r As DataRow = Hgh.Rows("Select * From MorkhsyP Where Mo_Code = @p0", code).Rows(0)
+        Assert.Equal("1403/05/01", r("Mo_DateS"))
+        Assert.Equal("1403/05/03", r("Mo_DateE"))
+        Assert.Equal(3.0, CDbl(r("Mo_Roz")))
+    End Sub
+
+    ''' <summary>Clicks into a date box, types the digits as the keyboard does and leaves the box.</summary>
+    Private Shared Sub TypeDate(ByVal f As Form, ByVal name As String, ByVal digits As String)
+        Dim box As Component_Library.MaskTextBox = Hgh.Ctl(Of Control)(f, name).Controls.OfType(Of Component_Library.MaskTextBox)().First()
+        box.Focus()
+        For Each c As Char In digits
+            Dim e As New KeyPressEventArgs(c)
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {e})
+            If Not e.Handled Then box.SelectedText = c
+        Next
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
+    End Sub
+
 End Class
