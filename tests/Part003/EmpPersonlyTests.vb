@@ -47,9 +47,20 @@ Public Class EmpPersonlyTests
                        Hgh.Leave(f, c)
                    Next
                    Hgh.Click(f, "btnOK")
+                   ' a second person, entered after «جدید», takes the same codes as the first
+                   Hgh.Click(f, "btnAdd")
+                   Hgh.SetText(f, "txtFamily", "نوری")
+                   Hgh.SetText(f, "txtName", "سارا")
+                   Hgh.SetText(f, "txtShnas", "5678")
+                   For Each c As String In New String() {"txtKindE", "txtMarkz", "txtVahed", "txtPost"}
+                       Hgh.SetText(f, c, "90")
+                       Hgh.Leave(f, c)
+                   Next
+                   Hgh.Click(f, "btnOK")
                    f.Close()
                End Sub)
         Assert.Contains(".اطلاعات پرسنل با شماره 903 ثبت شد", Dialogs.Messages)
+        Assert.Contains(".اطلاعات پرسنل با شماره 904 ثبت شد", Dialogs.Messages)
         Dim r As DataRow = Hgh.Rows("Select * From Personly Where P_Code = 903").Rows(0)
         Assert.Equal("کریمی", r("P_Family"))
         Assert.Equal("محمد", r("P_Pdar"))
