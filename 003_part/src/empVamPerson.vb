@@ -44,6 +44,9 @@ Public Class empVamPerson
         dtVam1.Clear()
         cmdVam1.Fill(dtVam1)
         cmdVam2.Fill(dtVam2)
+        ' The grid's CurrencyManager is told the list was refilled, so the grid shows the loans
+        ' and points at the first one even when the list was empty before.
+        cm.Refresh()
     End Sub
     Private Sub SetDataTable()
         dtVam1.Columns.Add("Vam1")

@@ -46,6 +46,13 @@ Public Class PayrollTests
                                         Hgh.SetText(d, "txtNo", "3")
                                     End Sub, "btnOK")
                    Hgh.Click(f, "btnAdd")
+                   ' the loan shows in the list at once, and «ویرایش» opens it
+                   UI.Pump()
+                   Assert.Equal(1, Hgh.Ctl(Of DataGrid)(f, "grd").VisibleRowCount)
+                   Dim edited As String = Nothing
+                   Hgh.OnNextDialog(Sub(d) edited = Hgh.Ctl(Of Control)(d, "txtPName").Text)
+                   Hgh.Click(f, "btnEdit")
+                   Assert.Equal("رضایی علی", edited)
                    f.Close()
                End Sub)
         Assert.Equal("", String.Join(" | ", Dialogs.Messages))
