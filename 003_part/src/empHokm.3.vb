@@ -390,9 +390,8 @@ Partial Public Class empHokm
             Exit Sub
         End If
 
-        ' Only a code picked from the field popup is looked up. PopupField_Closed sets codeFil,
-        ' and it is reset below, so a code typed straight into the cell gets only the blank check
-        ' at the end.
+        ' A code picked from the field popup (PopupField_Closed) or typed into the cell
+        ' (column_txtKeyDown) sets codeFil, and it is reset below.
         If codeFil <> "" Then
             Dim dr As SqlClient.SqlDataReader
             Dim cmd As New SqlClient.SqlCommand("Select * FROM Filed Where Fil_Code = @FilCode and Fil_Year = @Year", DBEMP)

@@ -14,7 +14,7 @@ Partial Public Class empHokm
         ElseIf e.Control And e.KeyCode = Keys.Delete And btnDelRow.Visible Then
             btnDelRow_Click(Nothing, Nothing)
         ElseIf (Not grdITM.ReadOnly And (e.KeyCode = Keys.F10 Or e.KeyCode = Keys.Space)) Or (e.KeyCode = Keys.Enter And colFilCode.txt = "") Then
-            If grdITM.CurrentCell.ColumnNumber = 1 Then colFilCode_btnClick(Nothing, Nothing)
+            If grdITM.CurrentCell.ColumnNumber = 2 Then colFilCode_btnClick(Nothing, Nothing)
         ElseIf e.Control And e.KeyCode = Keys.S Then 'For Save
             btnOK_Click(Nothing, Nothing)
         ElseIf (e.Control And e.KeyCode = Keys.Delete) And btnDelete.Visible Then
@@ -27,7 +27,7 @@ Partial Public Class empHokm
             btnPrint_Click()
         ElseIf e.KeyCode = Keys.F1 Then
             btnHelp_Click()
-        ElseIf Not colFilCode.ReadOnly And grdITM.CurrentCell.ColumnNumber = 1 And (Class_Library.Functions.KeyIsNumber(e.KeyValue) Or e.KeyValue = 8 Or e.KeyValue = 13 Or e.KeyValue = 46) Then
+        ElseIf Not colFilCode.ReadOnly And grdITM.CurrentCell.ColumnNumber = 2 And (Class_Library.Functions.KeyIsNumber(e.KeyValue) Or e.KeyValue = 8 Or e.KeyValue = 13 Or e.KeyValue = 46) Then
             Select Case e.KeyCode
                 Case Keys.NumPad0 To Keys.NumPad9
                     ' NumPad keys take the last character of the key name, for example NumPad7
@@ -229,7 +229,7 @@ Partial Public Class empHokm
             ' the only line. CalcSum_txtLeave has already turned empty amounts into 0, so "0"
             ' matches here.
             Dim I As Integer = dtITM.Rows.Count - 1
-            If I > 0 AndAlso grdITM(I, 1).ToString = "" AndAlso grdITM(I, 5) = "0" Then
+            If I > 0 AndAlso grdITM(I, 2).ToString = "" AndAlso grdITM(I, 5) = "0" Then
                 dtITM.Rows(I).Delete()
             End If
             For I = 0 To dtITM.Rows.Count - 1
@@ -239,9 +239,9 @@ Partial Public Class empHokm
                 If (dtITM.Rows(I)("H2_Mab2").ToString = "" Or dtITM.Rows(I)("H2_Mab2") = "0") Then Continue For
 
                 If dtITM.Rows(I)("Fil_Code").ToString = "" Then
-                    MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد فیلد حقوق")) : grdITM.FocusCell(0, I, 1) : Return False
+                    MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد فیلد حقوق")) : grdITM.FocusCell(0, I, 2) : Return False
                 ElseIf dtITM.Rows(I)("Fil_Name").ToString = "" Then
-                    MessageBox.ShowMessage(الماس.clsMessages.NotValidX("کد فیلد حقوق")) : grdITM.FocusCell(0, I, 1) : Return False
+                    MessageBox.ShowMessage(الماس.clsMessages.NotValidX("کد فیلد حقوق")) : grdITM.FocusCell(0, I, 2) : Return False
                 ElseIf dtITM.Rows(I)("H2_Mab2").ToString = "" Or dtITM.Rows(I)("H2_Mab2") = "0" Then
                     MessageBox.ShowMessage(الماس.clsMessages.EnterX("مبلغ")) : grdITM.FocusCell(0, I, 5) : Return False
                 End If

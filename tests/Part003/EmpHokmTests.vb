@@ -15,6 +15,24 @@ Public Class EmpHokmTests
         Hgh.Exec("Insert Into Mazaya Values (901, 1403, 0, 1, 500000, 1); Insert Into Mazaya Values (901, 1403, 0, 2, 2000000, 1)")
     End Sub
 
+    ''' <summary>Enters the line's cell as a click does and types keys into its edit box, each through KeyDown and KeyPress.</summary>
+    Private Shared Sub TypeInCell(ByVal grid As DataGrid, ByVal column As Integer, ByVal keys As String)
+        grid.CurrentCell = New DataGridCell(grid.CurrentRowIndex, column)
+        UI.Pump()
+        Dim box As TextBox = CType(grid.TableStyles(0).GridColumnStyles(column), DataGridTextBoxColumn).TextBox
+        For Each k As Char In keys
+            PressKey(box, CType(AscW(k), Keys))
+            Dim press As New KeyPressEventArgs(k)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {press})
+            If Not press.Handled Then box.SelectedText = k
+        Next
+    End Sub
+
+    Private Shared Sub PressKey(ByVal c As Control, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(key)})
+        UI.Pump()
+    End Sub
+
     <Fact>
     Public Sub J322_DecreeIsSavedPrintedAndPaid()
         Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
@@ -36,13 +54,19 @@ Public Class EmpHokmTests
                    Hgh.SetText(f, "txtYear2", "03")
                    Hgh.SetText(f, "txtMon2", "1")
                    Hgh.SetText(f, "txtShrh", "افزایش سالانه")
-                   ' the line as the grid leaves it once field 1 is picked and the new amount typed
-                   Dim dt As DataTable = f.GetType().GetField("dtITM", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                   dt.Rows(0)("Fil_Code") = "1"
-                   dt.Rows(0)("Fil_Name") = "حقوق پایه"
-                   dt.Rows(0)("H2_Mab1") = "500,000"
-                   dt.Rows(0)("H2_Mab2") = "600,000"
-                   dt.Rows(0)("H2_Repet") = True
+                   ' field 1 typed into the line's «کد فیلد» is looked up as the cell is left
+                   Dim grid As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grdITM")
+                   TypeInCell(grid, 2, "1")
+                   TypeInCell(grid, 5, "")
+                   Assert.Equal("حقوق پایه", grid(0, 3).ToString)
+                   ' F10 on the code cell opens the field picker, closed again with Esc
+                   TypeInCell(grid, 2, "")
+                   PressKey(CType(grid.TableStyles(0).GridColumnStyles(2), DataGridTextBoxColumn).TextBox, Keys.F10)
+                   Dim picker As Control = f.GetType().GetField("_PopupField", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                   Assert.True(picker IsNot Nothing AndAlso picker.Visible, "no field picker")
+                   PressKey(Hgh.Ctl(Of Control)(picker, "grdCode"), Keys.Escape)
+                   TypeInCell(grid, 5, "600000")
+                   TypeInCell(grid, 6, "")
                    Hgh.Click(f, "btnOK")
                    f.btnPrint_Click()
                    UI.Pump()
