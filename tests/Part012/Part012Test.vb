@@ -39,15 +39,6 @@ Public MustInherit Class Part012Test
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Types keys into a box as the keyboard does: each goes through its KeyPress first.</summary>
-    Protected Shared Sub TypeIn(ByVal box As TextBox, ByVal keys As String)
-        For Each k As Char In keys
-            Dim e As New KeyPressEventArgs(k)
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {e})
-            If Not e.Handled Then box.SelectedText = k
-        Next
-    End Sub
-
     ''' <summary>Calls a form's own (private) method with the given arguments.</summary>
     Protected Shared Function Invoke(ByVal f As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, args)

@@ -27,7 +27,7 @@ Public Class PhoneBookTests
                                     Assert.True(email.Focused)
                                     Ctl(Of Control)(d, "txtAdress").Focus()
                                     email.Focus()
-                                    TypeIn(email, "ali@example.com")
+                                    Part001.TypeIn(d, "txtEmail", "ali@example.com")
                                     Ctl(Of Control)(d, "txtAdress").Focus()
                                     Click(d, "btnOK")
                                 End Sub)
