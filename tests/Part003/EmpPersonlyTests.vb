@@ -229,11 +229,7 @@ Public Class EmpPersonlyTests
     Private Shared Sub TypeDate(ByVal f As Form, ByVal name As String, ByVal digits As String)
         Dim box As Component_Library.MaskTextBox = Hgh.Ctl(Of Control)(f, name).Controls.OfType(Of Component_Library.MaskTextBox)().First()
         box.Focus()
-        For Each c As Char In digits
-            Dim e As New KeyPressEventArgs(c)
-            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {e})
-            If Not e.Handled Then box.SelectedText = c
-        Next
+        Part001.TypeIn(f, name, digits)
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
     End Sub
 
