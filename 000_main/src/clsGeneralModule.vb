@@ -409,7 +409,7 @@ Public Module clsGeneralModule
     ''' </summary>
     Public Class barcode
         Public Shared CodeStart As Integer = 2
-        Public Shared CodeLen As Integer = 5
+        Public Shared CodeLen As Integer = 6
     End Class
 
     ''' <summary>

@@ -120,7 +120,7 @@ Public Class dlgAccMenuCode
                 dt = Fill("Select Code_mantagh As Code, Name_mantagh As Title From Mantagh", DBYear)
                 Me.Text = "منطقه"
             Case BankName.Vahed
-                dt = Fill("Select Vah_Code As Code, Vah_Name As Title From Vahed", DBYear)
+                dt = Fill("Select V_Code As Code, V_Name As Title From Vahed", DBYear)
                 Me.Text = "واحد سنجش"
             Case BankName.Arz
                 dt = Fill("Select A_Code As Code, A_Name As Title From Arz", DBBase)

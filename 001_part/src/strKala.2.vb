@@ -176,8 +176,9 @@ Partial Public Class strKala
             Exit Sub
         End If
         ClearForm()
-        ' A new item starts with no monthly forecasts, not with those SetInf loaded for the item shown last.
+        ' A new item starts with no monthly forecasts and no barcode, not with those SetInf loaded for the item shown last.
         fMonth1 = 0 : fMonth2 = 0 : fMonth3 = 0 : fMonth4 = 0 : fMonth5 = 0 : fMonth6 = 0 : fMonth7 = 0 : fMonth8 = 0 : fMonth9 = 0 : fMonth10 = 0 : fMonth11 = 0 : fMonth12 = 0
+        txtBarcode.Text = "" : BarCodeCtrl1.BarCode = ""
         status = Type.[New]
         tabpage.SelectedIndex = 1
         EnabledForm(True)
@@ -368,7 +369,7 @@ Partial Public Class strKala
             Me.txtBarcode.Focus()
             Return False
         ElseIf Me.chkBarcode.Checked AndAlso _
-            Me.txtBarcode.Text > 0 AndAlso _
+            Me.txtBarcode.Text <> "" AndAlso Me.txtBarcode.Text > 0 AndAlso _
              Me.txtBarcode.Text.Substring(الماس.clsGeneralModule.barcode.CodeStart, الماس.clsGeneralModule.barcode.CodeLen) <> Class_Library.Functions.SetCode(IIf(Me.txtCode.Text.Length > 3, Me.txtCode.Text, Me.cmbGrp.Text & Me.txtCode.Text), 6) Then
             Class_Library.MessageBox.ShowMessage(".کدکالای بارکد معتبر نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
             Me.txtBarcode.Focus()

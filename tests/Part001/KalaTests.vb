@@ -1,6 +1,6 @@
 Imports انبار
 
-''' <summary>J101: goods through strKala: a new item refused with its maximum below its minimum or its price outside them, then saved under its group, edited, an empty name refused, deleted; an item on a document kept.</summary>
+''' <summary>J101: goods through strKala: a new item refused with its maximum below its minimum or its price outside them, then saved under its group, edited, an empty name refused, deleted; units from their pickers; a weighted barcode checked against the item's code; an item on a document kept.</summary>
 Public Class KalaTests
 
     Public Sub New()
@@ -84,8 +84,8 @@ Public Class KalaTests
     End Sub
 
     <Fact>
-    Public Sub NewItemAfterAShownOneHasNoForecasts()
-        Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed, K_FMonth1, K_FMonth12) Values (61001, 61, N'مهره آزمون', N'عدد', 5, 7)")
+    Public Sub NewItemAfterAShownOneHasNoForecastsNorBarcode()
+        Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed, K_FMonth1, K_FMonth12, K_Barcode) Values (61001, 61, N'مهره آزمون', N'عدد', 5, 7, '6260001000011')")
         UI.Run(Sub()
                    Dim f As strKala = Open(New strKala)
                    SelectRow(f, "grdKala", "dvKala", "K_Code", 61001)
@@ -108,10 +108,74 @@ Public Class KalaTests
                    Next
                    f.Close()
                End Sub)
-        Dim dt As DataTable = Db.Query(YearDb, "Select " & String.Join(" + ", Enumerable.Range(1, 12).Select(Function(m) "IsNull(K_FMonth" & m & ", 0)")) & " From Kala Where K_Code In (61002, 61003) Order By K_Code")
+        Dim dt As DataTable = Db.Query(YearDb, "Select " & String.Join(" + ", Enumerable.Range(1, 12).Select(Function(m) "IsNull(K_FMonth" & m & ", 0)")) & ", K_Barcode From Kala Where K_Code In (61002, 61003) Order By K_Code")
         Assert.True(dt.Rows.Count = 2, String.Join(" | ", Dialogs.Messages))
         Assert.Equal(0.0, CDbl(dt.Rows(0)(0)))
+        Assert.Equal("", dt.Rows(0)("K_Barcode").ToString)
         Assert.Equal(9.0, CDbl(dt.Rows(1)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub UnitsArePickedFromTheirDropDowns()
+        Exec("Delete From Vahed Where V_Code = 61; Insert Into Vahed (V_Code, V_Name) Values (61, N'کارتن آزمون')")
+        الماس.clsGeneralModule.KindVahed.K_Vahed = 2
+        Try
+            UI.Run(Sub()
+                       Dim f As strKala = Open(New strKala)
+                       Click(f, "btnNew")
+                       SetText(f, "cmbGrp", "61")
+                       Raise(f, "cmbGrp_Leave")
+                       SetText(f, "txtName", "پیچ آزمون")
+                       ' Down in the unit box opens its list; the unit is found by its name and taken with Enter
+                       For Each n As String In {"", "2"}
+                           Key(Ctl(Of Control)(Ctl(Of Control)(f, "cmbVahed" & n), "MaskTextBox1"), Keys.Down)
+                           Dim picker As Form = CType(Member(f, "PopupMenuV" & n), Form)
+                           TypeIn(picker, "txtFilter", "کارتن")
+                           Key(picker, Keys.Enter)
+                           UI.Pump()
+                       Next
+                       Click(f, "btnOK")
+                       f.Close()
+                   End Sub)
+        Finally
+            الماس.clsGeneralModule.KindVahed.K_Vahed = 1
+        End Try
+        Dim dt As DataTable = Db.Query(YearDb, "Select K_Vahed, K_VahedKoli From Kala Where K_Code = 61001")
+        Assert.True(dt.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal("کارتن آزمون", dt.Rows(0)("K_Vahed"))
+        Assert.Equal("کارتن آزمون", dt.Rows(0)("K_VahedKoli"))
+    End Sub
+
+    <Fact>
+    Public Sub WeightedBarcodeMustHoldTheItemsCode()
+        UI.Run(Sub()
+                   Dim f As strKala = Open(New strKala)
+                   ' an empty barcode box, then a barcode with another code at CodeStart, then one with the item's own
+                   For Each barcode As String In {"", "2099999900000000000"}
+                       Click(f, "btnNew")
+                       SetText(f, "cmbGrp", "61")
+                       Raise(f, "cmbGrp_Leave")
+                       SetText(f, "txtName", "ترازو آزمون " & barcode)
+                       SetText(f, "cmbVahed", "کیلو")
+                       Click(f, "chkBarcode")
+                       TypeIn(f, "txtBarcode", barcode)
+                       Click(f, "btnOK")
+                   Next
+                   SetText(f, "txtBarcode", "")
+                   TypeIn(f, "txtBarcode", "2006100200000000000")
+                   Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Dim dt As DataTable = Db.Query(YearDb, "Select K_Barcode From Kala Where K_Goroh = 61 And K_IsBarcode = 0 Order By K_Code")
+        Assert.True(dt.Rows.Count = 2, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal("", dt.Rows(0)("K_Barcode"))
+        Assert.Equal("2006100200000000000", dt.Rows(1)("K_Barcode"))
+        Assert.Contains(".کدکالای بارکد معتبر نمی باشد", Dialogs.Messages)
+    End Sub
+
+    ''' <summary>A key pressed in the control, through its OnKeyDown.</summary>
+    Private Shared Sub Key(ByVal c As Control, ByVal k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(k)})
     End Sub
 
     <Fact>
