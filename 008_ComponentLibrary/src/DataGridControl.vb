@@ -346,6 +346,15 @@ Public Class DataGridControl
         MyBase.OnBindingContextChanged(e)
     End Sub
 
+    ''' <summary>
+    ''' A grid given its source before it is on its form (a form's SizeChanged, as InitializeComponent sets
+    ''' ClientSize) gets no BindingContextChanged under Mono: its position is watched once it has a parent.
+    ''' </summary>
+    Protected Overrides Sub OnParentChanged(ByVal e As System.EventArgs)
+        WatchPosition(Me.DataSource, Me.DataMember)
+        MyBase.OnParentChanged(e)
+    End Sub
+
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
         MyBase.OnResize(e)
         FitColumn()
