@@ -234,8 +234,10 @@ Public Class MaskTextBox
             Case type.SmallDate, type.LongDate
                 mMaskType = type.LongDate
                 ' A text not of the mask's length (the short empty date "__/__/__" some forms write)
-                ' gives way to the blank mask at the first digit, so the date is typed in its long form.
+                ' gives way to the blank mask at the first digit, so the date is typed in its long form;
+                ' Backspace leaves it as it is, so the form still sees it as empty.
                 If iAscKey >= 48 And iAscKey <= 57 And Me.Text.Length <> txtDate.Length Then Me.Text = txtDate
+                If iAscKey = 8 And Me.Text.Length <> txtDate.Length Then iAscKey = 0
                 iAscKey = TypeIsDate(iAscKey)
             Case type.HMTime
                 iAscKey = TypeIsTime(iAscKey)
@@ -504,6 +506,8 @@ Public Class MaskTextBox
             tmpText = Me.SelectedText
             pos = Me.SelectionStart
 
+            ' Delete leaves a text not of the mask's length (the forms' short empty date "__/__/__") as it is.
+            If Me.Text.Length <> txtDate.Length Then e.Handled = True : Exit Sub
             ' Delete at the end of the mask does nothing.
             If pos = txtLength And Me.SelectionLength = 0 Then Exit Sub
 

@@ -214,7 +214,8 @@ Public Class EmpPersonlyTests
                                                Hgh.SetText(f, "txtMo_Kind", "90")
                                                Hgh.Leave(f, "txtMo_Kind")
                                                TypeDate(f, "txtMo_DateS", "14030501")
-                                               ' the end date still holds the form's empty date
+                                               ' the end date still holds the form's empty date, Delete and Backspace in it too
+                                               TypeDate(f, "txtMo_DateE", ChrW(8), Keys.Delete)
                                                Hgh.Click(f, "btnOKMorkhsi")
                                                TypeDate(f, "txtMo_DateE", "14030503")
                                            End Sub, "btnOKMorkhsi")
@@ -225,10 +226,13 @@ Public Class EmpPersonlyTests
         Assert.Equal(3.0, CDbl(r("Mo_Roz")))
     End Sub
 
-    ''' <summary>Clicks into a date box, types the digits as the keyboard does and leaves the box.</summary>
-    Private Shared Sub TypeDate(ByVal f As Form, ByVal name As String, ByVal digits As String)
+    ''' <summary>Clicks into a date box, presses key (Delete) if given, types the digits as the keyboard does and leaves the box.</summary>
+    Private Shared Sub TypeDate(ByVal f As Form, ByVal name As String, ByVal digits As String, Optional ByVal key As Keys = Keys.None)
         Dim box As Component_Library.MaskTextBox = Hgh.Ctl(Of Control)(f, name).Controls.OfType(Of Component_Library.MaskTextBox)().First()
         box.Focus()
+        Dim down As New KeyEventArgs(key)
+        If key <> Keys.None Then GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {down})
+        If key <> Keys.None And Not down.Handled Then box.SelectedText = ""
         Part001.TypeIn(f, name, digits)
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
     End Sub
