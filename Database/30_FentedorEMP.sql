@@ -365,7 +365,7 @@ GO
 -- ==================== حکم کارگزینی ====================
 -- H1_Year1/H1_Mon1 صدور، H1_Year2/H1_Mon2 اجرا و H1_Year3/H1_Mon3 پایان (سال دو رقمی، ماه از یک).
 CREATE TABLE Hokm1 (
-    H1_No int NOT NULL PRIMARY KEY,
+    H1_No nvarchar(15) NOT NULL PRIMARY KEY,
     H1_Code bigint NOT NULL,
     H1_Date varchar(10) NULL,
     H1_Mon1 int NULL,
@@ -386,7 +386,7 @@ CREATE TABLE Hokm1 (
 GO
 -- H2_State: 0 تغییر مبلغ، 1 افزودن فیلد، 2 حذف فیلد. ذخیره حکم فقط Hokm1 را پاک می کند.
 CREATE TABLE Hokm2 (
-    H2_No int NOT NULL REFERENCES Hokm1 (H1_No) ON DELETE CASCADE,
+    H2_No nvarchar(15) NOT NULL REFERENCES Hokm1 (H1_No) ON DELETE CASCADE,
     H2_Radif int NOT NULL,
     H2_Filed int NOT NULL,
     H2_Year int NOT NULL,
@@ -514,7 +514,7 @@ BEGIN
     -- حکم های اجرا شده در ماه پیشین
     UPDATE Mazaya SET Maz_Mab = (SELECT TOP 1 H2_Mab2 FROM Hokm2 JOIN Hokm1 ON H1_No = H2_No
                                  WHERE H1_Code = Maz_Code AND H2_Filed = Maz_No AND H2_State = 0
-                                   AND H1_Year2 = @OldYear % 100 AND H1_Mon2 = @OldMonth + 1 ORDER BY H1_No DESC)
+                                   AND H1_Year2 = @OldYear % 100 AND H1_Mon2 = @OldMonth + 1 ORDER BY LEN(H1_No) DESC, H1_No DESC)
         WHERE Maz_Year = @Year AND Maz_Mon = @Month
           AND EXISTS (SELECT * FROM Hokm2 JOIN Hokm1 ON H1_No = H2_No
                       WHERE H1_Code = Maz_Code AND H2_Filed = Maz_No AND H2_State = 0

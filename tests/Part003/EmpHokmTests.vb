@@ -33,6 +33,41 @@ Public Class EmpHokmTests
         UI.Pump()
     End Sub
 
+    ''' <summary>Presses the mouse on the middle of r, as a click does (clicks 1) or a double-click (clicks 2, then DoubleClick).</summary>
+    Private Shared Sub MouseDown(ByVal c As Control, ByVal r As Rectangle, Optional ByVal clicks As Integer = 1)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, clicks, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})
+        If clicks = 2 Then GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+        UI.Pump()
+    End Sub
+
+    ''' <summary>«اضافه», a decree of person 901 with the base codes 90 and one line typed in, «تایید».</summary>
+    Private Shared Sub SaveDecree(ByVal f As empHokm, ByVal no As String, ByVal field As String, ByVal amount As String)
+        Try
+            Hgh.Click(f, "btnNew")
+        Catch ex As TargetInvocationException When TypeOf ex.InnerException Is IndexOutOfRangeException
+            ' Mono's DataGrid has not laid out the line just added (as in J322_DecreeIsSavedPrintedAndPaid).
+        End Try
+        Hgh.SetText(f, "txtNo", no)
+        Hgh.SetText(f, "txtPCode", "901")
+        Hgh.Leave(f, "txtPCode")
+        Hgh.SetText(f, "txtDate", "1403/01/" & no.PadLeft(2, "0"c))
+        For Each c As String In New String() {"txtYear1", "txtMon1", "txtYear2", "txtMon2", "txtKindE", "txtMdrak", "txtMarkz", "txtVahed", "txtPost"}
+            Hgh.SetText(f, c, If(c.StartsWith("txtYear"), "03", If(c.StartsWith("txtMon"), "1", "90")))
+            Hgh.Leave(f, c)
+        Next
+        Dim grid As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grdITM")
+        TypeInCell(grid, 2, field)
+        TypeInCell(grid, 5, amount)
+        TypeInCell(grid, 6, "")
+        Hgh.Click(f, "btnOK")
+    End Sub
+
+    ''' <summary>Clicks the tab of the decree list, which then lists the decrees saved meanwhile.</summary>
+    Private Shared Sub ShowList(ByVal f As empHokm)
+        Dim tabs As TabControl = Hgh.Ctl(Of TabControl)(f, "TabPage")
+        MouseDown(tabs, tabs.GetTabRect(0))
+    End Sub
+
     <Fact>
     Public Sub J322_DecreeIsSavedPrintedAndPaid()
         Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
@@ -93,6 +128,37 @@ Public Class EmpHokmTests
         Hgh.Exec("exec dbo.emp_SetPaymentFiles 901, 1403, 0")
         Assert.Equal(100000.0, CDbl(Hgh.Value("Select P1_Mab_Hokm From Payment1 Where P1_Code = 901")))
         Assert.Equal(17100000.0, CDbl(Hgh.Value("Select P1_Mab_KolMazaya From Payment1 Where P1_Code = 901")))
+    End Sub
+
+    <Fact>
+    Public Sub J322_SecondDecreeWithListedOnesIsSavedAndListedDecreeOpens()
+        Dim titles As New List(Of String)
+        UI.Run(Sub()
+                   Dim f As empHokm = Hgh.Open(New empHokm)
+                   SaveDecree(f, "9", "1", "600000")
+                   ShowList(f)
+                   ' a second decree, with the first one listed and the same codes
+                   SaveDecree(f, "10", "1", "700000")
+                   Assert.Equal("", Dialogs.Last)
+                   titles.Add(f.Text)
+                   ShowList(f)
+                   ' the second decree's row clicked and «ویرایش», «انصراف», then the first one's row double-clicked
+                   Dim grid As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grdHdr")
+                   MouseDown(grid, grid.GetCellBounds(1, 1))
+                   Hgh.Click(f, "btnEdit")
+                   titles.Add(f.Text & " " & Hgh.Ctl(Of Control)(f, "txtNo").Text)
+                   Hgh.Click(f, "btnCancel")
+                   MouseDown(grid, grid.GetCellBounds(0, 1), 2)
+                   titles.Add(f.Text & " " & Hgh.Ctl(Of Control)(f, "txtNo").Text)
+                   f.Close()
+               End Sub)
+        Assert.Equal("", String.Join(" | ", Dialogs.Messages))
+        Assert.Equal(New String() {" نمایش حکم کارگزینی 9", " ویرایش حکم کارگزینی 10 10", " نمایش حکم کارگزینی 9 9"}, titles.ToArray)
+        Assert.Equal(700000.0, CDbl(Hgh.Value("Select H2_Mab2 From Hokm2 Where H2_No = '10'")))
+        Assert.Equal(90, CInt(Hgh.Value("Select H1_KindE From Hokm1 Where H1_No = '10'")))
+        ' closing the month takes the field's amount from the decree with the greater number, 10 after 9
+        Hgh.Exec("exec emp_ExportDataMon 1403, 1")
+        Assert.Equal(700000.0, CDbl(Hgh.Value("Select Maz_Mab From Mazaya Where Maz_Code = 901 and Maz_Mon = 1 and Maz_No = 1")))
     End Sub
 
 End Class
