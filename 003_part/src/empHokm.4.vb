@@ -233,11 +233,6 @@ Partial Public Class empHokm
                 dtITM.Rows(I).Delete()
             End If
             For I = 0 To dtITM.Rows.Count - 1
-                ' Lines with no code, or with an empty or zero amount, are skipped rather than
-                ' reported.
-                If Not dtITM.Rows(I)("Fil_Code").ToString <> "" Then Continue For
-                If (dtITM.Rows(I)("H2_Mab2").ToString = "" Or dtITM.Rows(I)("H2_Mab2") = "0") Then Continue For
-
                 If dtITM.Rows(I)("Fil_Code").ToString = "" Then
                     MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد فیلد حقوق")) : grdITM.FocusCell(0, I, 2) : Return False
                 ElseIf dtITM.Rows(I)("Fil_Name").ToString = "" Then

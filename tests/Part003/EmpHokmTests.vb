@@ -161,4 +161,15 @@ Public Class EmpHokmTests
         Assert.Equal(700000.0, CDbl(Hgh.Value("Select Maz_Mab From Mazaya Where Maz_Code = 901 and Maz_Mon = 1 and Maz_No = 1")))
     End Sub
 
+    <Fact>
+    Public Sub J322_BadFieldCodeIsRefused()
+        UI.Run(Sub()
+                   Dim f As empHokm = Hgh.Open(New empHokm)
+                   SaveDecree(f, "9", "99", "600000")
+                   f.Close()
+               End Sub)
+        Assert.Equal(".کد فیلد حقوق را وارد نمایید", String.Join(" | ", Dialogs.Messages))
+        Assert.Equal(0, CInt(Hgh.Value("Select Count(*) From Hokm1")))
+    End Sub
+
 End Class
