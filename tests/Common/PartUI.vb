@@ -53,6 +53,19 @@ Friend NotInheritable Class PartUI
         UI.Pump()
     End Sub
 
+    ''' <summary>Presses a key in the control, through its OnKeyDown.</summary>
+    Public Shared Sub PressKey(ByVal c As Control, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(key)})
+        UI.Pump()
+    End Sub
+
+    ''' <summary>Presses the mouse on the middle of r, as a click does (clicks 1) or a double-click (clicks 2, then DoubleClick).</summary>
+    Public Shared Sub MouseDown(ByVal c As Control, ByVal r As Rectangle, Optional ByVal clicks As Integer = 1)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, clicks, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})
+        If clicks = 2 Then GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+        UI.Pump()
+    End Sub
+
     ''' <summary>
     ''' Fills the next modal form with fill, posted to its own message loop so that the message boxes
     ''' it raises are answered too; the form is closed afterwards if fill left it open.

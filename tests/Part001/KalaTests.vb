@@ -128,10 +128,10 @@ Public Class KalaTests
                        SetText(f, "txtName", "پیچ آزمون")
                        ' Down in the unit box opens its list; the unit is found by its name and taken with Enter
                        For Each n As String In {"", "2"}
-                           Key(Ctl(Of Control)(Ctl(Of Control)(f, "cmbVahed" & n), "MaskTextBox1"), Keys.Down)
+                           PartUI.PressKey(Ctl(Of Control)(Ctl(Of Control)(f, "cmbVahed" & n), "MaskTextBox1"), Keys.Down)
                            Dim picker As Form = CType(Member(f, "PopupMenuV" & n), Form)
                            TypeIn(picker, "txtFilter", "کارتن")
-                           Key(picker, Keys.Enter)
+                           PartUI.PressKey(picker, Keys.Enter)
                            UI.Pump()
                        Next
                        Click(f, "btnOK")
@@ -171,11 +171,6 @@ Public Class KalaTests
         Assert.Equal("", dt.Rows(0)("K_Barcode"))
         Assert.Equal("2006100200000000000", dt.Rows(1)("K_Barcode"))
         Assert.Contains(".کدکالای بارکد معتبر نمی باشد", Dialogs.Messages)
-    End Sub
-
-    ''' <summary>A key pressed in the control, through its OnKeyDown.</summary>
-    Private Shared Sub Key(ByVal c As Control, ByVal k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(k)})
     End Sub
 
     <Fact>

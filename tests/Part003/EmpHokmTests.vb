@@ -21,23 +21,11 @@ Public Class EmpHokmTests
         UI.Pump()
         Dim box As TextBox = CType(grid.TableStyles(0).GridColumnStyles(column), DataGridTextBoxColumn).TextBox
         For Each k As Char In keys
-            PressKey(box, CType(AscW(k), Keys))
+            PartUI.PressKey(box, CType(AscW(k), Keys))
             Dim press As New KeyPressEventArgs(k)
             GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {press})
             If Not press.Handled Then box.SelectedText = k
         Next
-    End Sub
-
-    Private Shared Sub PressKey(ByVal c As Control, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(key)})
-        UI.Pump()
-    End Sub
-
-    ''' <summary>Presses the mouse on the middle of r, as a click does (clicks 1) or a double-click (clicks 2, then DoubleClick).</summary>
-    Private Shared Sub MouseDown(ByVal c As Control, ByVal r As Rectangle, Optional ByVal clicks As Integer = 1)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, clicks, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})
-        If clicks = 2 Then GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-        UI.Pump()
     End Sub
 
     ''' <summary>«اضافه», a decree of person 901 with the base codes 90 and one line typed in, «تایید».</summary>
@@ -65,7 +53,7 @@ Public Class EmpHokmTests
     ''' <summary>Clicks the tab of the decree list, which then lists the decrees saved meanwhile.</summary>
     Private Shared Sub ShowList(ByVal f As empHokm)
         Dim tabs As TabControl = Hgh.Ctl(Of TabControl)(f, "TabPage")
-        MouseDown(tabs, tabs.GetTabRect(0))
+        PartUI.MouseDown(tabs, tabs.GetTabRect(0))
     End Sub
 
     <Fact>
@@ -96,10 +84,10 @@ Public Class EmpHokmTests
                    Assert.Equal("حقوق پایه", grid(0, 3).ToString)
                    ' F10 on the code cell opens the field picker, closed again with Esc
                    TypeInCell(grid, 2, "")
-                   PressKey(CType(grid.TableStyles(0).GridColumnStyles(2), DataGridTextBoxColumn).TextBox, Keys.F10)
+                   PartUI.PressKey(CType(grid.TableStyles(0).GridColumnStyles(2), DataGridTextBoxColumn).TextBox, Keys.F10)
                    Dim picker As Control = f.GetType().GetField("_PopupField", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                    Assert.True(picker IsNot Nothing AndAlso picker.Visible, "no field picker")
-                   PressKey(Hgh.Ctl(Of Control)(picker, "grdCode"), Keys.Escape)
+                   PartUI.PressKey(Hgh.Ctl(Of Control)(picker, "grdCode"), Keys.Escape)
                    TypeInCell(grid, 5, "600000")
                    TypeInCell(grid, 6, "")
                    Hgh.Click(f, "btnOK")
@@ -144,11 +132,11 @@ Public Class EmpHokmTests
                    ShowList(f)
                    ' the second decree's row clicked and «ویرایش», «انصراف», then the first one's row double-clicked
                    Dim grid As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grdHdr")
-                   MouseDown(grid, grid.GetCellBounds(1, 1))
+                   PartUI.MouseDown(grid, grid.GetCellBounds(1, 1))
                    Hgh.Click(f, "btnEdit")
                    titles.Add(f.Text & " " & Hgh.Ctl(Of Control)(f, "txtNo").Text)
                    Hgh.Click(f, "btnCancel")
-                   MouseDown(grid, grid.GetCellBounds(0, 1), 2)
+                   PartUI.MouseDown(grid, grid.GetCellBounds(0, 1), 2)
                    titles.Add(f.Text & " " & Hgh.Ctl(Of Control)(f, "txtNo").Text)
                    f.Close()
                End Sub)

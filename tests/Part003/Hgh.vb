@@ -30,8 +30,7 @@ Public NotInheritable Class Hgh
     ''' <summary>Clicks a row of the grid through its mouse path, as the user does.</summary>
     Public Shared Sub ClickRow(ByVal f As Control, ByVal name As String, ByVal row As Integer)
         Dim g As DataGrid = Ctl(Of DataGrid)(f, name)
-        Dim r As Rectangle = g.GetCellBounds(row, 1)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})
+        PartUI.MouseDown(g, g.GetCellBounds(row, 1))
     End Sub
 
     ''' <summary>Raises the control's Leave, as moving the focus away does.</summary>
