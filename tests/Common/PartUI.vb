@@ -53,11 +53,13 @@ Friend NotInheritable Class PartUI
         UI.Pump()
     End Sub
 
-    ''' <summary>Presses a key in the control, through its OnKeyDown.</summary>
-    Public Shared Sub PressKey(ByVal c As Control, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(key)})
+    ''' <summary>Presses a key in the control, through its OnKeyDown; whether the control handled it.</summary>
+    Public Shared Function PressKey(ByVal c As Control, ByVal key As Keys) As Boolean
+        Dim down As New KeyEventArgs(key)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {down})
         UI.Pump()
-    End Sub
+        Return down.Handled
+    End Function
 
     ''' <summary>Presses the mouse on the middle of r, as a click does (clicks 1) or a double-click (clicks 2, then DoubleClick).</summary>
     Public Shared Sub MouseDown(ByVal c As Control, ByVal r As Rectangle, Optional ByVal clicks As Integer = 1)

@@ -230,9 +230,7 @@ Public Class EmpPersonlyTests
     Private Shared Sub TypeDate(ByVal f As Form, ByVal name As String, ByVal digits As String, Optional ByVal key As Keys = Keys.None)
         Dim box As Component_Library.MaskTextBox = Hgh.Ctl(Of Control)(f, name).Controls.OfType(Of Component_Library.MaskTextBox)().First()
         box.Focus()
-        Dim down As New KeyEventArgs(key)
-        If key <> Keys.None Then GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {down})
-        If key <> Keys.None And Not down.Handled Then box.SelectedText = ""
+        If key <> Keys.None AndAlso Not PartUI.PressKey(box, key) Then box.SelectedText = ""
         Part001.TypeIn(f, name, digits)
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
     End Sub

@@ -19,7 +19,7 @@ Public Class MakeMessageTests
                    Assert.Equal(2, CType(Field(f, "dtMake"), DataTable).Rows.Count)
                    ' Down in the person box opens its picker with only the persons of the groups
                    Dim box As Control = Ctl(Of Control)(Ctl(Of Control)(f, "txtMoshtari"), "MaskTextBox1")
-                   GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyEventArgs(Keys.Down)})
+                   PartUI.PressKey(box, Keys.Down)
                    Dim picker As Form = CType(Field(f, "_PopupMenuPrsn"), Form)
                    Assert.Equal(3, Ctl(Of DataGridView)(picker, "grdMenu").Rows.Count)
                    picker.Close()
