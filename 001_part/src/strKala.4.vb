@@ -39,7 +39,8 @@ Partial Public Class strKala
                 cmd.Parameters.AddWithValue("@foroshMsrf", " " & txtForoshMsrf.ValueOfMoney)
             Else
                 ' The update never touches K_Code or K_Goroh, so an item keeps its code and group.
-                ' It matches the row on txtCode.Text alone.
+                ' It matches the row on the stored code, built as in CheckInformation: straight after
+                ' an insert the code box still holds the short code.
                 cmd.CommandText = "Update Kala Set K_Name = @name, K_Mali = @mali, K_Vahed = @vahed" & _
                                  IIf(KindVahed.K_Vahed = 2, ", K_VahedKoli = @vahedKoli ,K_Zarib = @zarib", "") & _
                                  " , K_Arz = @arz, K_ArzMab = @arzMab, K_Fani = @fani, K_Fani2 = @fani2" & _
@@ -56,7 +57,7 @@ Partial Public Class strKala
                 ' The picture is written on every update, so an item with no picture gets NULL in
                 ' K_Pic.
                 cmd.Parameters.Add(New SqlClient.SqlParameter("@picture", SqlDbType.Image)).Value = IIf(txtPic.Image Is Nothing, DBNull.Value, arrImage)
-                cmd.Parameters.AddWithValue("@code", txtCode.Text)
+                cmd.Parameters.AddWithValue("@code", IIf(txtCode.Text.Length > 3, txtCode.Text, cmbGrp.Text & txtCode.Text))
                 cmd.Parameters.AddWithValue("@foroshMsrf", txtForoshMsrf.ValueOfMoney)
             End If
             cmd.Parameters.AddWithValue("@vahed", cmbVahed.Text)
