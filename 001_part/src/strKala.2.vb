@@ -83,6 +83,8 @@ Partial Public Class strKala
         Me.dvKala.Table = Me.dsKala.Tables(0)
         ' K_Vahed = 2 selects the table style with second-unit columns. A DataGrid table style
         ' applies only when its MappingName equals the table name.
+        ' DGrdTbst2 has a name of its own in the designer: Mono's grid takes a style named "" for
+        ' the view before it has a table, and empties that style's columns when the table comes.
         If الماس.clsGeneralModule.KindVahed.K_Vahed = 2 Then
             Me.grdKala.SetColumnSize = 1
             Me.DGrdTbst2.MappingName = Me.dvKala.Table.TableName

@@ -445,6 +445,7 @@ Partial Class strKala
         Me.DGrdTbst2.HeaderBackColor = System.Drawing.Color.Green
         Me.DGrdTbst2.HeaderForeColor = System.Drawing.Color.WhiteSmoke
         Me.DGrdTbst2.LinkColor = System.Drawing.Color.Teal
+        Me.DGrdTbst2.MappingName = "KALA2"
         Me.DGrdTbst2.RowHeaderWidth = 16
         Me.DGrdTbst2.SchemeColor = Component_Library.DataGridTableStyleControl.Scheme.Default
         Me.DGrdTbst2.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(172, Byte), Integer), CType(CType(65, Byte), Integer))

@@ -144,6 +144,8 @@ Partial Public Class strMojodi
 
         ' A grid table style applies only when its MappingName equals the bound table's name.
         ' K_Vahed = 2 picks the style with the second unit.
+        ' DGrdTbst2 has a name of its own in the designer: Mono's grid takes a style named "" for
+        ' the view before it has a table, and empties that style's columns when the table comes.
         dvMojodi.Table = dsMojodi.Tables(0)
         Try
 

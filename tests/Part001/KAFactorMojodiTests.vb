@@ -2,7 +2,7 @@ Imports انبار
 
 ''' <summary>
 ''' J109: an invoice addition through strKAFactor with its ledger account (str_Ins2KAFactor);
-''' J110: opening stock of an item in a warehouse through strMojodi, then a second entry of it refused.
+''' J110: opening stock of an item in a warehouse through strMojodi, then a second entry of it refused; with two units its list shows the two-unit columns.
 ''' </summary>
 Public Class KAFactorMojodiTests
 
@@ -64,6 +64,24 @@ Public Class KAFactorMojodiTests
         Assert.Equal(12.0, CDbl(dt.Rows(0)("KM_Moj")))
         Assert.Equal(800.0, CDbl(dt.Rows(0)("KM_Arzesh")))
         Assert.Contains(".كالا در این انبار وجود دارد", Dialogs.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub TwoUnitListShowsItsColumns()
+        SeedStock()
+        الماس.clsGeneralModule.KindVahed.K_Vahed = 2
+        Try
+            UI.Run(Sub()
+                       Dim f As strMojodi = Open(New strMojodi)
+                       Dim g As DataGrid = Ctl(Of DataGrid)(f, "grdMojodi")
+                       Dim cols As GridColumnStylesCollection = g.TableStyles(CType(g.DataSource, DataView).Table.TableName).GridColumnStyles
+                       Assert.Equal("واحد كلي|مقدار كلي", cols(3).HeaderText & "|" & cols(4).HeaderText)
+                       Assert.Equal("کالای آزمون یک", g(0, 2))
+                       f.Close()
+                   End Sub)
+        Finally
+            الماس.clsGeneralModule.KindVahed.K_Vahed = 1
+        End Try
     End Sub
 
 End Class

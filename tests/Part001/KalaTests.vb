@@ -1,6 +1,6 @@
 Imports انبار
 
-''' <summary>J101: goods through strKala: a new item refused with its maximum below its minimum or its price outside them, then saved under its group, edited, an empty name refused, deleted; units from their pickers; a weighted barcode checked against the item's code; an item on a document kept.</summary>
+''' <summary>J101: goods through strKala: a new item refused with its maximum below its minimum or its price outside them, then saved under its group and edited straight away, edited, an empty name refused, deleted; units from their pickers and the two-unit list's columns; a weighted barcode checked against the item's code; an item on a document kept.</summary>
 Public Class KalaTests
 
     Public Sub New()
@@ -47,12 +47,16 @@ Public Class KalaTests
                    Assert.Equal(0, CInt(Value("Select Count(*) From Kala Where K_Goroh = 61")))
                    SetText(f, "txtForoshM", "8,000")
                    Click(f, "btnOK")
+                   ' «ویرایش» straight after the save edits the item just saved
+                   Click(f, "btnEdit")
+                   SetText(f, "txtName", "پیچ آزمون ۱")
+                   Click(f, "btnOK")
                    f.Close()
                End Sub)
         Dim dt As DataTable = Db.Query(YearDb, "Select K_Code, K_Name, K_Vahed, K_ForoshM, K_Barcode From Kala Where K_Goroh = 61")
         Assert.True(dt.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
         Assert.Equal(61001, CInt(dt.Rows(0)("K_Code")))
-        Assert.Equal("پیچ آزمون", dt.Rows(0)("K_Name"))
+        Assert.Equal("پیچ آزمون ۱", dt.Rows(0)("K_Name"))
         Assert.Equal("6260001000011", dt.Rows(0)("K_Barcode"))
         Assert.Equal("عدد", dt.Rows(0)("K_Vahed"))
         Assert.Equal(8000.0, CDbl(dt.Rows(0)("K_ForoshM")))
@@ -135,6 +139,10 @@ Public Class KalaTests
                            UI.Pump()
                        Next
                        Click(f, "btnOK")
+                       ' the list shows the two-unit style's columns under their headers
+                       Dim g As DataGrid = Ctl(Of DataGrid)(f, "grdKala")
+                       Assert.Equal("واحد كلي", g.TableStyles(CType(g.DataSource, DataView).Table.TableName).GridColumnStyles(4).HeaderText)
+                       Assert.Equal("کارتن آزمون", g(0, 4))
                        f.Close()
                    End Sub)
         Finally
