@@ -23,6 +23,7 @@ Public Class DataGridRowSelectedBoolColumn
 
     Public Sub New()
         MyBase.New()
+        If Not DataGridBoolColumnControl.EditingRow Is Nothing Then DataGridBoolColumnControl.EditingRow.SetValue(Me, -1)
     End Sub
 
     Protected Overloads Overrides Sub Edit(ByVal source As CurrencyManager, ByVal rowNum As Integer, ByVal bounds As Rectangle, ByVal [readOnly] As Boolean, ByVal displayText As String, ByVal cellIsVisible As Boolean)

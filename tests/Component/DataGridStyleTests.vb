@@ -33,4 +33,37 @@ Public Class DataGridStyleTests
                End Sub)
     End Sub
 
+    ''' <summary>J104: the first row's check boxes are drawn from its flags, like the second row's.</summary>
+    <Fact>
+    Public Sub TheFirstRowDrawsItsTickedBoxes()
+        UI.Run(Sub()
+                   Dim frm As New Form
+                   Dim grd As New DataGridControl With {.Width = 400}
+                   frm.Controls.Add(grd)
+                   Dim ts As New DataGridTableStyleControl With {.MappingName = "GorohK"}
+                   ts.GridColumnStyles.Add(New DataGridTextBoxColumnControl With {.MappingName = "Name"})
+                   ts.GridColumnStyles.Add(New DataGridRowSelectedBoolColumn With {.MappingName = "A"})
+                   ts.GridColumnStyles.Add(New DataGridBoolColumnControl With {.MappingName = "B"})
+                   ts.GridColumnStyles.Add(New FormattableBooleanColumn With {.MappingName = "C"})
+                   grd.TableStyles.Add(ts)
+                   Dim dt As New DataTable("GorohK")
+                   dt.Columns.Add("Name")
+                   For Each c As String In {"A", "B", "C"}
+                       dt.Columns.Add(c, GetType(Boolean))
+                   Next
+                   dt.Rows.Add("41", True, True, True)
+                   dt.Rows.Add("42", True, True, True)
+                   grd.DataSource = dt
+                   frm.Show()
+                   UI.Pump()
+                   Dim bmp As New Bitmap(grd.Width, grd.Height)
+                   grd.DrawToBitmap(bmp, New Rectangle(0, 0, grd.Width, grd.Height))
+                   Dim dark As Func(Of Rectangle, Integer) = Function(r) Enumerable.Range(0, r.Width * r.Height).Count(Function(p) bmp.GetPixel(r.X + p Mod r.Width, r.Y + p \ r.Width).GetBrightness < 0.3)
+                   For col As Integer = 1 To 3
+                       Assert.Equal(dark(grd.GetCellBounds(1, col)), dark(grd.GetCellBounds(0, col)))
+                   Next
+                   frm.Close()
+               End Sub)
+    End Sub
+
 End Class
