@@ -373,11 +373,11 @@ Public Class MaskTextBox
                         ' Pads from the current text so the mask length is kept, e.g. typing 0 at
                         ' position 5 of "1234/__/__" gives "1234/0" plus "_/__".
                         tmpText = tmpText + Me.Text.Substring(tmpText.Length, txtLength - tmpText.Length)
-                        ' A later digit typed on a separator takes the branch above and is written
-                        ' past it.
+                        ' After the last digit before a separator the caret steps past it; a digit
+                        ' typed on a separator takes the branch above and is written past it.
                         If txtLength = 8 And (pos = 1 Or pos = 4) Then
                             pos = pos + 1
-                        ElseIf txtLength = 10 And (pos = 5 Or pos = 8) Then
+                        ElseIf txtLength = 10 And (pos = 3 Or pos = 6) Then
                             pos = pos + 1
                         End If
                     End If

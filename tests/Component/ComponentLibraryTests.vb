@@ -44,6 +44,16 @@ Public Class ComponentLibraryTests
     End Sub
 
     <Fact>
+    Public Sub DateBoxTakesADigitTypedAfterBackspace()
+        UI.Run(Sub()
+                   Dim box As New TypedMaskTextBox With {.MaskType = MaskTextBox.Type.LongDate}
+                   box.Type("14030501" & ChrW(8) & ChrW(8) & "01")
+                   Assert.Equal("1403/05/01", box.Text)
+                   box.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GridBoundToTableMovesRowsAndRaisesItsEvents()
         UI.Run(Sub()
                    Dim table As New DataTable("Kala")
