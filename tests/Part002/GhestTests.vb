@@ -29,7 +29,12 @@ Public Class GhestTests
                    PartUI.Leave(f, "txtMoshtari")
                    Assert.Equal("وام گیرنده آزمون", PartUI.Ctl(Of Label)(f, "txtMoshtariTitle").Text)
                    PartUI.SetText(f, "txtMeliV", "0012345678")
-                   PartUI.SetText(f, "txtDateV", "1403/01/20")
+                   ' the loan date the pick emptied is left empty, then typed
+                   Dim dateV As Control = PartUI.Ctl(Of Control)(f, "txtDateV")
+                   PartUI.Leave(dateV, "MaskTextBox1")
+                   Assert.Equal("", dateV.Text)
+                   Part001.TypeIn(f, "txtDateV", "14030120")
+                   PartUI.Leave(dateV, "MaskTextBox1")
                    PartUI.SetText(f, "txtMabV", "3,000,000")
                    Dim grd As DataGrid = PartUI.Ctl(Of DataGrid)(f, "grd")
                    grd.Item(0, 1) = "1403/02/01"
@@ -52,6 +57,7 @@ Public Class GhestTests
             Assert.Equal("____/__/__", r("GH_DateV").ToString)
             Assert.Equal("قسط خودرو", r("GH_Shrh").ToString)
             Assert.Equal("0012345678", r("GH_CODEMELI").ToString)
+            Assert.Equal("1403/01/20", r("GH_DATEVAM").ToString)
             Assert.Equal(3000000.0, CDbl(r("GH_MABKOLVAM")))
         Next
     End Sub
