@@ -669,7 +669,8 @@ Public Class MaskTextBox
         If Me.MaskType = type.SmallDate Or Me.MaskType = type.LongDate Then
 
 
-            ' An untouched mask, or no text at all (cbnGhest clears its loan date to ""), counts as empty and may be left.
+            ' An untouched mask, or no text at all (cbnGhest clears its loan date to ""), counts as
+            ' empty and may be left.
             If Me.Text = "____/__/__" Or Me.Text = "__/__/__" Or Me.Text = "" Then
                 Exit Sub
             End If
