@@ -184,6 +184,17 @@ Partial Public Class empHokm
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        If dvHdr.Count = 0 Or Not btnDelete.Visible Then Exit Sub
+        If Not sysAccess.U_Del Then MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", MessageBox.MessageDlgType.Information) : Exit Sub
+
+        ' The list deletes its current decree, the detail tab the decree shown in txtNo. Its Hokm2
+        ' lines go with the Hokm1 row (ON DELETE CASCADE).
+        Dim no As String = IIf(TabPage.SelectedIndex = 0, dvHdr(cm.Position)("H1_No"), txtNo.Text)
+        If MessageBox.ShowMessage(الماس.clsMessages.Question_Del("حکم کارگزینی " & no), MessageBox.MessageDlgType.Question) <> DialogResult.OK Then Exit Sub
+        Dim cmd As New SqlClient.SqlCommand("Delete From Hokm1 Where H1_No = @No", DBEMP)
+        cmd.Parameters.AddWithValue("@No", no)
+        cmd.ExecuteNonQuery()
+        TabPage.SelectedIndex = 0 : btnRefresh_Click()
     End Sub
 
     Private Function CheckInformation() As Boolean

@@ -150,6 +150,34 @@ Public Class EmpHokmTests
     End Sub
 
     <Fact>
+    Public Sub J322_ListedDecreeIsDeletedWithItsLinesAfterTheQuestion()
+        Dim listed As String = ""
+        UI.Run(Sub()
+                   Dim f As empHokm = Hgh.Open(New empHokm)
+                   SaveDecree(f, "9", "1", "600000")
+                   ShowList(f)
+                   SaveDecree(f, "10", "1", "700000")
+                   ShowList(f)
+                   ' decree 9's row clicked, «حذف» answered «انصراف», then «حذف» again answered «تایید»
+                   Dim grid As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grdHdr")
+                   PartUI.MouseDown(grid, grid.GetCellBounds(0, 1))
+                   Dialogs.Answer = DialogResult.Cancel
+                   Hgh.Click(f, "btnDelete")
+                   Assert.Equal(2, CInt(Hgh.Value("Select Count(*) From Hokm2")))
+                   Dialogs.Answer = DialogResult.OK
+                   Hgh.Click(f, "btnDelete")
+                   listed = grid(0, 0).ToString
+                   f.Close()
+               End Sub)
+        Assert.Equal("آیا حکم کارگزینی 9 حذف شود؟ | آیا حکم کارگزینی 9 حذف شود؟", String.Join(" | ", Dialogs.Messages))
+        Assert.Equal("10", listed)
+        Assert.Equal(0, CInt(Hgh.Value("Select Count(*) From Hokm1 Where H1_No = '9'")))
+        ' decree 9's line went with it, decree 10's stays
+        Assert.Equal("10", Hgh.Value("Select H2_No From Hokm2"))
+        Assert.Equal(1, CInt(Hgh.Value("Select Count(*) From Hokm2")))
+    End Sub
+
+    <Fact>
     Public Sub J322_BadFieldCodeIsRefused()
         UI.Run(Sub()
                    Dim f As empHokm = Hgh.Open(New empHokm)
