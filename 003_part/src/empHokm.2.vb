@@ -181,10 +181,10 @@ Partial Public Class empHokm
                 grdITM.ReadOnly = False
 
             Case Type.Show
-                ' The current row's value is added to the title only when the second tab is
-                ' selected.
+                ' The number of the decree on screen (txtNo) is added to the title only when the
+                ' second tab is selected.
                 If TabPage.SelectedIndex = 1 Then
-                    lblTitle.Text = " نمایش حکم کارگزینی " + grdHdr.CurrentItem(0)
+                    lblTitle.Text = " نمایش حکم کارگزینی " + txtNo.Text
                 Else
                     lblTitle.Text = " حکم کارگزینی"
                 End If

@@ -141,7 +141,7 @@ Public Class EmpHokmTests
                    f.Close()
                End Sub)
         Assert.Equal("", String.Join(" | ", Dialogs.Messages))
-        Assert.Equal(New String() {" نمایش حکم کارگزینی 9", " ویرایش حکم کارگزینی 10 10", " نمایش حکم کارگزینی 9 9"}, titles.ToArray)
+        Assert.Equal(New String() {" نمایش حکم کارگزینی 10", " ویرایش حکم کارگزینی 10 10", " نمایش حکم کارگزینی 9 9"}, titles.ToArray)
         Assert.Equal(700000.0, CDbl(Hgh.Value("Select H2_Mab2 From Hokm2 Where H2_No = '10'")))
         Assert.Equal(90, CInt(Hgh.Value("Select H1_KindE From Hokm1 Where H1_No = '10'")))
         ' closing the month takes the field's amount from the decree with the greater number, 10 after 9
