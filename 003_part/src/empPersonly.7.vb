@@ -15,6 +15,9 @@ Partial Public Class empPersonly
         Dim memP As IO.MemoryStream 'Creating An Object IO.MemoryStream For Saving Th Picture Into Database
 
         Dim cmd As New SqlClient.SqlCommand("", DBEMP)
+        ' GeneralModule reads the payroll months at its first use; a save that comes first in the
+        ' session must have them read before the transaction, which refuses commands outside it.
+        GeneralModule.GetMonthYearActive() : GeneralModule.GetMonthYearIn()
         Dim SqlTr As SqlTransaction = DBEMP.BeginTransaction
         cmd.Transaction = SqlTr
 

@@ -29,7 +29,7 @@ Public Class EmpHokmTests
     End Sub
 
     ''' <summary>«اضافه», a decree of person 901 with the base codes 90 and one line typed in, «تایید».</summary>
-    Private Shared Sub SaveDecree(ByVal f As empHokm, ByVal no As String, ByVal field As String, ByVal amount As String)
+    Friend Shared Sub SaveDecree(ByVal f As empHokm, ByVal no As String, ByVal field As String, ByVal amount As String)
         Try
             Hgh.Click(f, "btnNew")
         Catch ex As TargetInvocationException When TypeOf ex.InnerException Is IndexOutOfRangeException

@@ -102,9 +102,9 @@ Public NotInheritable Class Hgh
     ''' An employment type (7% insurance, 20% employer, 3% unemployment, brackets tax, overtime
     ''' 140%, 8 hours a day), a centre, a unit, a post, a degree and two people, 901 and 902; the
     ''' seeded payroll month, 1403 month index 0, is again the active and the run month, read as the
-    ''' program reads it.
+    ''' program reads it (unless readMonths is False: the program has not read them yet).
     ''' </summary>
-    Public Shared Sub SeedBase()
+    Public Shared Sub SeedBase(Optional ByVal readMonths As Boolean = True)
         Exec("Delete From Payment2; Delete From Payment1; Delete From VamPerson2; Delete From VamPerson1; Delete From Hokm1; " & _
              "Delete From Mazaya; Delete From Karkrd1; Delete From Karkrd2; Delete From Maliyat; Delete From Filed; Delete From Moavghe; " & _
              "Delete From Takfol; Delete From MorkhsyP; Delete From MamoriatP; Delete From Tahsil; Delete From Amozesh; Delete From Lbaskar; " & _
@@ -118,6 +118,7 @@ Public NotInheritable Class Hgh
              "Insert Into Madrak Values (90, N'کارشناسی آزمون'); Insert Into Vam Values (90, N'وام آزمون')")
         Exec("Insert Into Personly (P_Code, P_Name, P_Family, P_KindE, P_Markz, P_Vhed, P_Post, P_DateT, P_Shnas) Values (901, N'علی', N'رضایی', 90, 90, 90, 90, '1360/05/01', N'11'); " & _
              "Insert Into Personly (P_Code, P_Name, P_Family, P_KindE, P_Markz, P_Vhed, P_Post, P_DateT, P_Shnas) Values (902, N'مریم', N'احمدی', 90, 90, 90, 90, '1365/02/01', N'12')")
+        If Not readMonths Then Return
         حقوق_و_دستمزد.GeneralModule.GetMonthYearActive()
         حقوق_و_دستمزد.GeneralModule.GetMonthYearIn()
     End Sub
