@@ -31,31 +31,30 @@ Public Class EmpPersonlyTests
         Return code
     End Function
 
+    ''' <summary>A person's names and the base codes 90, each code box left as the user leaves it.</summary>
+    Friend Shared Sub FillPerson(ByVal f As empPersonly, ByVal family As String, ByVal name As String, ByVal shnas As String)
+        Hgh.SetText(f, "txtFamily", family)
+        Hgh.SetText(f, "txtName", name)
+        Hgh.SetText(f, "txtShnas", shnas)
+        For Each c As String In New String() {"txtKindE", "txtMarkz", "txtVahed", "txtPost"}
+            Hgh.SetText(f, c, "90")
+            Hgh.Leave(f, c)
+        Next
+    End Sub
+
     <Fact>
     Public Sub J301_PersonIsAddedWithTheNextCode()
         UI.Run(Sub()
                    Dim f As empPersonly = Hgh.Open(New empPersonly(empPersonly.tpName.Personl))
                    Hgh.Click(f, "btnAdd")
                    Assert.Equal("903", Hgh.Ctl(Of Control)(f, "txtPCode").Text)
-                   Hgh.SetText(f, "txtFamily", "کریمی")
-                   Hgh.SetText(f, "txtName", "حسن")
-                   Hgh.SetText(f, "txtShnas", "1234")
+                   FillPerson(f, "کریمی", "حسن", "1234")
                    Hgh.SetText(f, "txtPdar", "محمد")
                    Hgh.Ctl(Of RadioButton)(f, "rdbGensF").Checked = True
-                   For Each c As String In New String() {"txtKindE", "txtMarkz", "txtVahed", "txtPost"}
-                       Hgh.SetText(f, c, "90")
-                       Hgh.Leave(f, c)
-                   Next
                    Hgh.Click(f, "btnOK")
                    ' a second person, entered after «جدید», takes the same codes as the first
                    Hgh.Click(f, "btnAdd")
-                   Hgh.SetText(f, "txtFamily", "نوری")
-                   Hgh.SetText(f, "txtName", "سارا")
-                   Hgh.SetText(f, "txtShnas", "5678")
-                   For Each c As String In New String() {"txtKindE", "txtMarkz", "txtVahed", "txtPost"}
-                       Hgh.SetText(f, c, "90")
-                       Hgh.Leave(f, c)
-                   Next
+                   FillPerson(f, "نوری", "سارا", "5678")
                    Hgh.Click(f, "btnOK")
                    f.Close()
                End Sub)

@@ -17,13 +17,7 @@ Public Class PayrollFirstJobTests
         UI.Run(Sub()
                    Dim p As empPersonly = Hgh.Open(New empPersonly(empPersonly.tpName.Personl))
                    Hgh.Click(p, "btnAdd")
-                   Hgh.SetText(p, "txtFamily", "کریمی")
-                   Hgh.SetText(p, "txtName", "حسن")
-                   Hgh.SetText(p, "txtShnas", "1234")
-                   For Each c As String In New String() {"txtKindE", "txtMarkz", "txtVahed", "txtPost"}
-                       Hgh.SetText(p, c, "90")
-                       Hgh.Leave(p, c)
-                   Next
+                   EmpPersonlyTests.FillPerson(p, "کریمی", "حسن", "1234")
                    Hgh.Click(p, "btnOK")
                    p.Close()
                    ' J331 opens on the active year; a field is added there
