@@ -130,7 +130,7 @@ Public Class empHghParamt
     End Sub
 
     Private Sub AddBoolColumn(ByVal mapping As String, ByVal header As String)
-        Dim col As New DataGridBoolColumn
+        Dim col As New Component_Library.DataGridBoolColumnControl
         col.MappingName = mapping
         col.HeaderText = header
         col.Width = 50

@@ -151,7 +151,7 @@ Partial Public Class empHokm
                 grdITM.ReadOnly = False
 
             Case Type.Edit
-                lblTitle.Text = " ویرایش حکم کارگزینی " + grdHdr.CurrentItem(0)
+                lblTitle.Text = " ویرایش حکم کارگزینی " + IIf(TabPage.SelectedIndex = 0, grdHdr.CurrentItem(0), txtNo.Text)
                 txtNo.Enabled = True
                 txtDate.Enabled = True
                 txtYear1.Enabled = True

@@ -19,11 +19,10 @@ End Class
 ''' A check-box column that selects the row instead of changing the value.
 ''' </summary>
 Public Class DataGridRowSelectedBoolColumn
-    Inherits System.Windows.Forms.DataGridBoolColumn
+    Inherits DataGridBoolColumnControl
 
     Public Sub New()
         MyBase.New()
-        If Not DataGridBoolColumnControl.EditingRow Is Nothing Then DataGridBoolColumnControl.EditingRow.SetValue(Me, -1)
     End Sub
 
     Protected Overloads Overrides Sub Edit(ByVal source As CurrencyManager, ByVal rowNum As Integer, ByVal bounds As Rectangle, ByVal [readOnly] As Boolean, ByVal displayText As String, ByVal cellIsVisible As Boolean)

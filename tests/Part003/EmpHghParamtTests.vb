@@ -54,6 +54,28 @@ Public Class EmpHghParamtTests
         Assert.Equal(1, shown)
     End Sub
 
+    ''' <summary>J331: the list's first field draws its «اضافه» tick, as the second does.</summary>
+    <Fact>
+    Public Sub J331_FirstListedFieldDrawsItsFlag()
+        For Each code As String In {"1", "2"}
+            Through(empHghParamt.frmName.Filed, "", "btnAdd", Sub(d)
+                                                                  Hgh.SetText(d, "txtCode", code)
+                                                                  Hgh.SetText(d, "txtOnvan", "فیلد " & code)
+                                                                  Hgh.Ctl(Of RadioButton)(d, "rdbEzaf").Checked = True
+                                                              End Sub)
+        Next
+        UI.Run(Sub()
+                   Dim f As empHghParamt = Hgh.Open(New empHghParamt(empHghParamt.frmName.Filed))
+                   Hgh.Ctl(Of NumericUpDown)(f, "txtYear").Value = 1403
+                   UI.Pump()
+                   Dim grd As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grd")
+                   ' «اضافه» (column 3) ticked in both rows, «بیمه» (column 4) in neither
+                   Assert.True(Hgh.Dark(grd, 1, 3) > Hgh.Dark(grd, 1, 4), "the second field is not ticked")
+                   Assert.Equal(Hgh.Dark(grd, 1, 3), Hgh.Dark(grd, 0, 3))
+                   f.Close()
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J332_MonthlyWorkIsRecordedForAPerson()
         Dim shown As Integer = Through(empHghParamt.frmName.Karkrd, "901", "btnAdd", Sub(d)

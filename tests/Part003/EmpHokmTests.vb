@@ -129,10 +129,14 @@ Public Class EmpHokmTests
                    SaveDecree(f, "10", "1", "700000")
                    Assert.Equal("", Dialogs.Last)
                    titles.Add(f.Text)
+                   ' «ویرایش» and «انصراف» on the saved decree's own tab
+                   Hgh.Click(f, "btnEdit")
+                   titles.Add(f.Text)
+                   Hgh.Click(f, "btnCancel")
                    ShowList(f)
-                   ' the second decree's row clicked and «ویرایش», «انصراف», then the first one's row double-clicked
+                   ' the first decree's row clicked and «ویرایش», «انصراف», then its row double-clicked
                    Dim grid As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grdHdr")
-                   PartUI.MouseDown(grid, grid.GetCellBounds(1, 1))
+                   PartUI.MouseDown(grid, grid.GetCellBounds(0, 1))
                    Hgh.Click(f, "btnEdit")
                    titles.Add(f.Text & " " & Hgh.Ctl(Of Control)(f, "txtNo").Text)
                    Hgh.Click(f, "btnCancel")
@@ -141,7 +145,7 @@ Public Class EmpHokmTests
                    f.Close()
                End Sub)
         Assert.Equal("", String.Join(" | ", Dialogs.Messages))
-        Assert.Equal(New String() {" نمایش حکم کارگزینی 10", " ویرایش حکم کارگزینی 10 10", " نمایش حکم کارگزینی 9 9"}, titles.ToArray)
+        Assert.Equal(New String() {" نمایش حکم کارگزینی 10", " ویرایش حکم کارگزینی 10", " ویرایش حکم کارگزینی 9 9", " نمایش حکم کارگزینی 9 9"}, titles.ToArray)
         Assert.Equal(700000.0, CDbl(Hgh.Value("Select H2_Mab2 From Hokm2 Where H2_No = '10'")))
         Assert.Equal(90, CInt(Hgh.Value("Select H1_KindE From Hokm1 Where H1_No = '10'")))
         ' closing the month takes the field's amount from the decree with the greater number, 10 after 9

@@ -62,6 +62,12 @@ Public Class PayrollTests
                    Hgh.OnNextDialog(Sub(d) edited = Hgh.Ctl(Of Control)(d, "txtPName").Text, "btnOK")
                    Hgh.Click(f, "btnEdit")
                    Assert.Equal("احمدی مریم", edited)
+                   ' once the first loan's instalments are all paid, «بازخوانی» ticks its «اتمام وام» and not the other's
+                   Hgh.Exec("Update VamPerson2 Set Vam2_DateP = '1403/04/01' Where Vam2 In (Select Vam1 From VamPerson1 Where Vam1_Code = 901)")
+                   f.btnRefresh_Click()
+                   UI.Pump()
+                   Dim grd As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grd")
+                   Assert.True(Hgh.Dark(grd, 0, 7) > Hgh.Dark(grd, 1, 7), "the finished loan is not ticked")
                    Hgh.ClickRow(f, "grd", 1)
                    Hgh.Click(f, "btnDelete")
                    f.Close()
