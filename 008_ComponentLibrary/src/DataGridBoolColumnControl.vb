@@ -15,7 +15,7 @@ Public Class DataGridBoolColumnControl
     ''' Mono's DataGridBoolColumn paints the row in this field from its edit state, not from the
     ''' row; the field starts at row 0, not at -1 as its Commit and Abort leave it.
     ''' </summary>
-    Friend Shared ReadOnly EditingRow As System.Reflection.FieldInfo = GetType(DataGridBoolColumn).GetField("editing_row", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)
+    Private Shared ReadOnly EditingRow As System.Reflection.FieldInfo = GetType(DataGridBoolColumn).GetField("editing_row", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)
 
     Public Sub New()
         MyBase.New()
