@@ -68,6 +68,14 @@ Friend NotInheritable Class PartUI
         UI.Pump()
     End Sub
 
+    ''' <summary>The dark pixels of a grid cell as the grid draws it: a ticked box has more than an empty one.</summary>
+    Public Shared Function Dark(ByVal g As DataGrid, ByVal row As Integer, ByVal col As Integer) As Integer
+        Dim bmp As New Bitmap(g.Width, g.Height)
+        g.DrawToBitmap(bmp, New Rectangle(0, 0, g.Width, g.Height))
+        Dim r As Rectangle = g.GetCellBounds(row, col)
+        Return Enumerable.Range(0, r.Width * r.Height).Count(Function(p) bmp.GetPixel(r.X + p Mod r.Width, r.Y + p \ r.Width).GetBrightness < 0.3)
+    End Function
+
     ''' <summary>
     ''' Fills the next modal form with fill, posted to its own message loop so that the message boxes
     ''' it raises are answered too; the form is closed afterwards if fill left it open.

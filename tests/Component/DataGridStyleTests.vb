@@ -56,11 +56,8 @@ Public Class DataGridStyleTests
                    grd.DataSource = dt
                    frm.Show()
                    UI.Pump()
-                   Dim bmp As New Bitmap(grd.Width, grd.Height)
-                   grd.DrawToBitmap(bmp, New Rectangle(0, 0, grd.Width, grd.Height))
-                   Dim dark As Func(Of Rectangle, Integer) = Function(r) Enumerable.Range(0, r.Width * r.Height).Count(Function(p) bmp.GetPixel(r.X + p Mod r.Width, r.Y + p \ r.Width).GetBrightness < 0.3)
                    For col As Integer = 1 To 3
-                       Assert.Equal(dark(grd.GetCellBounds(1, col)), dark(grd.GetCellBounds(0, col)))
+                       Assert.Equal(PartUI.Dark(grd, 1, col), PartUI.Dark(grd, 0, col))
                    Next
                    frm.Close()
                End Sub)

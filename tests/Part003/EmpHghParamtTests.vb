@@ -70,8 +70,8 @@ Public Class EmpHghParamtTests
                    UI.Pump()
                    Dim grd As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grd")
                    ' «اضافه» (column 3) ticked in both rows, «بیمه» (column 4) in neither
-                   Assert.True(Hgh.Dark(grd, 1, 3) > Hgh.Dark(grd, 1, 4), "the second field is not ticked")
-                   Assert.Equal(Hgh.Dark(grd, 1, 3), Hgh.Dark(grd, 0, 3))
+                   Assert.True(PartUI.Dark(grd, 1, 3) > PartUI.Dark(grd, 1, 4), "the second field is not ticked")
+                   Assert.Equal(PartUI.Dark(grd, 1, 3), PartUI.Dark(grd, 0, 3))
                    f.Close()
                End Sub)
     End Sub

@@ -39,14 +39,6 @@ Public NotInheritable Class Hgh
         GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {EventArgs.Empty})
     End Sub
 
-    ''' <summary>The dark pixels of a grid cell as the grid draws it: a ticked box has more than an empty one.</summary>
-    Public Shared Function Dark(ByVal g As DataGrid, ByVal row As Integer, ByVal col As Integer) As Integer
-        Dim bmp As New Bitmap(g.Width, g.Height)
-        g.DrawToBitmap(bmp, New Rectangle(0, 0, g.Width, g.Height))
-        Dim r As Rectangle = g.GetCellBounds(row, col)
-        Return Enumerable.Range(0, r.Width * r.Height).Count(Function(p) bmp.GetPixel(r.X + p Mod r.Width, r.Y + p \ r.Width).GetBrightness < 0.3)
-    End Function
-
     ''' <summary>Calls a form's own (private) member with the given arguments.</summary>
     Public Shared Function Invoke(ByVal f As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, args)

@@ -67,7 +67,7 @@ Public Class PayrollTests
                    f.btnRefresh_Click()
                    UI.Pump()
                    Dim grd As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grd")
-                   Assert.True(Hgh.Dark(grd, 0, 7) > Hgh.Dark(grd, 1, 7), "the finished loan is not ticked")
+                   Assert.True(PartUI.Dark(grd, 0, 7) > PartUI.Dark(grd, 1, 7), "the finished loan is not ticked")
                    Hgh.ClickRow(f, "grd", 1)
                    Hgh.Click(f, "btnDelete")
                    f.Close()
