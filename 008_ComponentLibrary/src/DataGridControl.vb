@@ -160,7 +160,7 @@ Public Class DataGridControl
             Dim c As Color = StyleColor.FromName(Value.ToString)
             If c.IsEmpty Then Exit Property
             Me.CaptionBackColor = c
-            Me.CaptionForeColor = Color.White
+            Me.CaptionForeColor = StyleColor.Text(c)
             Me.HeaderBackColor = StyleColor.Light(Value.ToString, 0.6)
             Me.SelectionBackColor = StyleColor.Light(Value.ToString, 0.3)
             Me.SelectionForeColor = Color.Black

@@ -103,7 +103,7 @@ Public Class DataGridTableStyleControl
             Dim c As Color = StyleColor.FromName(Value.ToString)
             If c.IsEmpty Then Exit Property
             Me.HeaderBackColor = c
-            Me.HeaderForeColor = Color.White
+            Me.HeaderForeColor = StyleColor.Text(c)
             Me.SelectionBackColor = StyleColor.Light(Value.ToString, 0.3)
             Me.SelectionForeColor = Color.Black
             Me.AlternatingBackColor = StyleColor.Light(Value.ToString, 0.9)

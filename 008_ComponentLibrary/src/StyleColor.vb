@@ -43,4 +43,12 @@ Friend Module StyleColor
         Return Color.FromArgb(c.R + (255 - c.R) * amount, c.G + (255 - c.G) * amount, c.B + (255 - c.B) * amount)
     End Function
 
+    ''' <summary>
+    ''' The text colour that reads on a background: black on light colours, white on dark ones.
+    ''' </summary>
+    Public Function Text(ByVal back As Color) As Color
+        If back.R * 0.299 + back.G * 0.587 + back.B * 0.114 > 180 Then Return Color.Black
+        Return Color.White
+    End Function
+
 End Module

@@ -63,4 +63,17 @@ Public Class DataGridStyleTests
                End Sub)
     End Sub
 
+    ''' <summary>J1209, J109, J118: header and caption text reads on the scheme's colour, dark on light ones.</summary>
+    <Fact>
+    Public Sub SchemeTextReadsOnItsColour()
+        UI.Run(Sub()
+                   Dim light As New DataGridTableStyleControl With {.SchemeColor = DataGridTableStyleControl.Scheme.LightYellow}
+                   Dim dark As New DataGridTableStyleControl With {.SchemeColor = DataGridTableStyleControl.Scheme.Blue}
+                   Dim grd As New DataGridControl With {.SchemeColor = DataGridControl.Scheme.Honeydew}
+                   Assert.Equal(Color.Black, light.HeaderForeColor)
+                   Assert.Equal(Color.White, dark.HeaderForeColor)
+                   Assert.Equal(Color.Black, grd.CaptionForeColor)
+               End Sub)
+    End Sub
+
 End Class
