@@ -70,6 +70,55 @@ Public Class EmpPersonlyTests
     End Sub
 
     <Fact>
+    Public Sub J301_FirstPersonsEducationAndDependantAreAddedBeforeItsSave()
+        Hgh.Exec("Delete From Personly")
+        UI.Run(Sub()
+                   Dim f As empPersonly = Hgh.Open(New empPersonly(empPersonly.tpName.Personl))
+                   Hgh.Click(f, "btnAdd")
+                   FillPerson(f, "کریمی", "حسن", "1234")
+                   Hgh.Ctl(Of TabControl)(f, "TabControl1").SelectedTab = Hgh.Ctl(Of TabPage)(f, "tpTahsil")
+                   Hgh.Click(f, "btnAddRow")
+                   Hgh.SetText(f, "txtTa_Kind", "90")
+                   Hgh.Leave(f, "txtTa_Kind")
+                   Hgh.SetText(f, "txtTa_DateE", "1400/06/01")
+                   Hgh.SetText(f, "txtTa_Moadel", "18")
+                   Hgh.Click(f, "btnOKTahsil")
+                   Hgh.Ctl(Of TabControl)(f, "TabControl1").SelectedTab = Hgh.Ctl(Of TabPage)(f, "tpTakfol")
+                   Hgh.Click(f, "btnAddRow")
+                   Hgh.SetText(f, "txtT_NameT", "زهرا کریمی")
+                   Hgh.Click(f, "btnOKTakfol")
+                   Hgh.Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Assert.Contains(".اطلاعات پرسنل با شماره 1 ثبت شد", Dialogs.Messages)
+        Assert.Equal(18.0, CDbl(Hgh.Value("Select Ta_Moadel From Tahsil Where Ta_Code = 1 and Ta_DateE = '1400/06/01'")))
+        Assert.Equal("زهرا کریمی", Hgh.Value("Select T_NameT From Takfol Where T_Code = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub J301_NewPersonAfterAStoredOneStoresOnlyItsOwnEducation()
+        Hgh.Exec("Insert Into Tahsil (Ta_Code, Ta_Kind, Ta_Year, Ta_DateE, Ta_Moadel) Values (901, 90, 1395, '1395/04/01', 16); " & _
+                 "Insert Into Tahsil (Ta_Code, Ta_Kind, Ta_Year, Ta_DateE, Ta_Moadel) Values (901, 90, 1398, '1398/04/01', 17)")
+        UI.Run(Sub()
+                   Dim f As empPersonly = Hgh.Open(New empPersonly(empPersonly.tpName.Personl))
+                   Hgh.Click(f, "btnAdd")
+                   FillPerson(f, "نوری", "سارا", "5678")
+                   Hgh.Ctl(Of TabControl)(f, "TabControl1").SelectedTab = Hgh.Ctl(Of TabPage)(f, "tpTahsil")
+                   Assert.Equal(0, CType(Hgh.Ctl(Of DataGrid)(f, "grdTahsil").DataSource, DataView).Count)
+                   Hgh.Click(f, "btnAddRow")
+                   Hgh.SetText(f, "txtTa_Kind", "90")
+                   Hgh.Leave(f, "txtTa_Kind")
+                   Hgh.SetText(f, "txtTa_DateE", "1400/06/01")
+                   Hgh.SetText(f, "txtTa_Moadel", "18")
+                   Hgh.Click(f, "btnOKTahsil")
+                   Hgh.Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Assert.Equal("1400/06/01", String.Join(" ", Hgh.Rows("Select Ta_DateE From Tahsil Where Ta_Code = 903").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+        Assert.Equal(2, CInt(Hgh.Value("Select Count(*) From Tahsil Where Ta_Code = 901")))
+    End Sub
+
+    <Fact>
     Public Sub J302_DependentIsKeptWithItsGender()
         Dim code As Long = AddRow(empPersonly.tpName.Takfol, Sub(f)
                                               Hgh.SetText(f, "txtT_NameT", "زهرا رضایی")
