@@ -42,6 +42,14 @@ Public Class EmpPersonlyTests
         Next
     End Sub
 
+    ''' <summary>An education row's degree, left as the user leaves it, its date and average.</summary>
+    Private Shared Sub FillTahsil(ByVal f As Form, ByVal kind As String, ByVal dateE As String, ByVal moadel As String)
+        Hgh.SetText(f, "txtTa_Kind", kind)
+        Hgh.Leave(f, "txtTa_Kind")
+        Hgh.SetText(f, "txtTa_DateE", dateE)
+        Hgh.SetText(f, "txtTa_Moadel", moadel)
+    End Sub
+
     <Fact>
     Public Sub J301_PersonIsAddedWithTheNextCode()
         UI.Run(Sub()
@@ -78,10 +86,7 @@ Public Class EmpPersonlyTests
                    FillPerson(f, "کریمی", "حسن", "1234")
                    Hgh.Ctl(Of TabControl)(f, "TabControl1").SelectedTab = Hgh.Ctl(Of TabPage)(f, "tpTahsil")
                    Hgh.Click(f, "btnAddRow")
-                   Hgh.SetText(f, "txtTa_Kind", "90")
-                   Hgh.Leave(f, "txtTa_Kind")
-                   Hgh.SetText(f, "txtTa_DateE", "1400/06/01")
-                   Hgh.SetText(f, "txtTa_Moadel", "18")
+                   FillTahsil(f, "90", "1400/06/01", "18")
                    Hgh.Click(f, "btnOKTahsil")
                    Hgh.Ctl(Of TabControl)(f, "TabControl1").SelectedTab = Hgh.Ctl(Of TabPage)(f, "tpTakfol")
                    Hgh.Click(f, "btnAddRow")
@@ -106,10 +111,7 @@ Public Class EmpPersonlyTests
                    Hgh.Ctl(Of TabControl)(f, "TabControl1").SelectedTab = Hgh.Ctl(Of TabPage)(f, "tpTahsil")
                    Assert.Equal(0, CType(Hgh.Ctl(Of DataGrid)(f, "grdTahsil").DataSource, DataView).Count)
                    Hgh.Click(f, "btnAddRow")
-                   Hgh.SetText(f, "txtTa_Kind", "90")
-                   Hgh.Leave(f, "txtTa_Kind")
-                   Hgh.SetText(f, "txtTa_DateE", "1400/06/01")
-                   Hgh.SetText(f, "txtTa_Moadel", "18")
+                   FillTahsil(f, "90", "1400/06/01", "18")
                    Hgh.Click(f, "btnOKTahsil")
                    Hgh.Click(f, "btnOK")
                    f.Close()
@@ -203,21 +205,13 @@ Public Class EmpPersonlyTests
     <Fact>
     Public Sub J305_EducationKeepsItsDegreeWhenSavedAgain()
         Dim code As Long = AddRow(empPersonly.tpName.Tahsil, Sub(f)
-                                              Hgh.SetText(f, "txtTa_Kind", "90")
-                                              Hgh.Leave(f, "txtTa_Kind")
-                                              Hgh.SetText(f, "txtTa_DateE", "1380/04/01")
-                                              Hgh.SetText(f, "txtTa_Moadel", "17")
+                                              FillTahsil(f, "90", "1380/04/01", "17")
                                               Hgh.SetText(f, "txtTa_Mahal", "تهران")
                                           End Sub, "btnOKTahsil")
         Assert.Equal(90, CInt(Hgh.Value("Select Ta_Kind From Tahsil Where Ta_Code = @p0", code)))
         ' a second row added later rewrites the first one, which keeps its degree
         Hgh.Exec("Delete From Madrak Where Mad_Code = 91; Insert Into Madrak Values (91, N'ارشد آزمون')")
-        AddRow(empPersonly.tpName.Tahsil, Sub(f)
-                                              Hgh.SetText(f, "txtTa_Kind", "91")
-                                              Hgh.Leave(f, "txtTa_Kind")
-                                              Hgh.SetText(f, "txtTa_DateE", "1384/04/01")
-                                              Hgh.SetText(f, "txtTa_Moadel", "18")
-                                          End Sub, "btnOKTahsil")
+        AddRow(empPersonly.tpName.Tahsil, Sub(f) FillTahsil(f, "91", "1384/04/01", "18"), "btnOKTahsil")
         Dim dt As DataTable = Hgh.Rows("Select Ta_Kind From Tahsil Where Ta_Code = @p0 Order By Ta_DateE", code)
         Assert.Equal(2, dt.Rows.Count)
         Assert.Equal(90, CInt(dt.Rows(0)("Ta_Kind")))
