@@ -169,6 +169,17 @@ Partial Public Class empPersonly
             txtFullName.Text = drr("P_Name") + " " + drr("P_Family")
         End If
 
+        ShowCurrentRecordPersonly(drr)
+        ShowCurrentRecordDetail()
+        ' Tag keeps the code whose data is now on screen.
+        txtPCode.Tag = txtPCode.Text
+    End Sub
+
+    ''' <summary>
+    ''' The six detail tabs read for the code in txtPCode, as the employee shown or a new one has
+    ''' them.
+    ''' </summary>
+    Private Sub ShowCurrentRecordDetail()
         ' Clearing first keeps an employee with no detail rows from showing the previous
         ' employee's data.
         ClearTakfol()
@@ -177,15 +188,12 @@ Partial Public Class empPersonly
         ClearTahsil()
         ClearAmozesh()
         ClearLbaskar()
-        ShowCurrentRecordPersonly(drr)
         ShowCurrentRecordPersonlyTakfol()
         ShowCurrentRecordPersonlyMorkhsi()
         ShowCurrentRecordPersonlyMamoriat()
         ShowCurrentRecordPersonlyTahsil()
         ShowCurrentRecordPersonlyAmozesh()
         ShowCurrentRecordPersonlyLbaskar()
-        ' Tag keeps the code whose data is now on screen.
-        txtPCode.Tag = txtPCode.Text
     End Sub
 
     Private Sub ShowCurrentRecordPersonly(ByVal dr As DataRow)

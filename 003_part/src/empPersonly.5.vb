@@ -479,11 +479,9 @@ Partial Public Class empPersonly
         ' 1. Tag is set to the same value, so the code counts as the current one.
         Me.txtPCode.Text = Max("P_Code", "P_Active", "1", "Personly", DBEMP)
         txtPCode.Tag = txtPCode.Text
-        ' The detail tabs are read for the new code as ShowCurrentRecord reads them, so they start
-        ' empty and their tables have their columns even while no employee is stored.
-        ClearTakfol() : ClearMorkhsi() : ClearMamoriat() : ClearTahsil() : ClearAmozesh() : ClearLbaskar()
-        ShowCurrentRecordPersonlyTakfol() : ShowCurrentRecordPersonlyMorkhsi() : ShowCurrentRecordPersonlyMamoriat()
-        ShowCurrentRecordPersonlyTahsil() : ShowCurrentRecordPersonlyAmozesh() : ShowCurrentRecordPersonlyLbaskar()
+        ' The detail tabs are read for the new code, so they start empty and their tables have their
+        ' columns even while no employee is stored.
+        ShowCurrentRecordDetail()
 
         Me.txtFullName.Text = ""
         ClearPersonly()
