@@ -107,6 +107,7 @@ Public Class DataGridTextBoxColumnControl
         End Get
         Set(ByVal Value As Type)
             mMaskType = Value
+            If Value = Type.HMTime Then TimeBox.Make()
         End Set
     End Property
 
@@ -267,6 +268,7 @@ Public Class DataGridTextBoxColumnControl
     End Sub
 
     Private Sub TextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If mMaskType = Type.HMTime And e.KeyCode = Keys.Delete Then TimeBox.Press(Me.TextBox, e)
         RaiseEvent txtKeyDown(Me, e)
     End Sub
 
@@ -283,14 +285,18 @@ Public Class DataGridTextBoxColumnControl
     End Sub
 
     Private Sub TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not KeyAllowed(e.KeyChar) Then e.Handled = True
+        If mMaskType = Type.HMTime And (Asc(e.KeyChar) >= 32 Or Asc(e.KeyChar) = 8) Then
+            TimeBox.Press(Me.TextBox, e)
+        ElseIf Not KeyAllowed(e.KeyChar) Then
+            e.Handled = True
+        End If
         RaiseEvent txtKeyPress(Me, e)
     End Sub
 
     ''' <summary>
     ''' The key filter of the column's kind: control keys always pass; Numeric kinds take digits,
     ''' one dot and a leading minus within MaxFixLength / MaxFloatLength (0 = no limit), Digit and
-    ''' Money kinds digits only, dates digits and '/', times digits and ':'.
+    ''' Money kinds digits only, dates digits and '/' (times are typed through TimeBox).
     ''' </summary>
     Private Function KeyAllowed(ByVal key As Char) As Boolean
         If Asc(key) < 32 Then Return True
@@ -310,11 +316,39 @@ Public Class DataGridTextBoxColumnControl
                 Return Char.IsDigit(key)
             Case MaskTextBox.Type.LongDate, MaskTextBox.Type.SmallDate
                 Return Char.IsDigit(key) Or key = "/"c
-            Case MaskTextBox.Type.HMTime
-                Return Char.IsDigit(key) Or key = ":"c
         End Select
         Return True
     End Function
+
+    ''' <summary>
+    ''' A time box that is never shown. A time cell's digits, Backspace and Delete go through it as
+    ''' through the form's time boxes: the "__:__" mask is filled position by position with the
+    ''' colon kept, and an out-of-range time is refused. A cell not in the mask's shape starts
+    ''' from the blank mask.
+    ''' </summary>
+    Private Class TimeBox
+        Inherits MaskTextBox
+        Private Shared box As TimeBox
+
+        ''' <summary>
+        ''' Made with the first time column, as the form is made: a MaskTextBox asks the access check
+        ''' as it is made, and typing should not.
+        ''' </summary>
+        Shared Sub Make()
+            If box IsNot Nothing Then Exit Sub
+            box = New TimeBox With {.MaskType = MaskTextBox.Type.HMTime}
+            box.Timer.Enabled = False
+        End Sub
+
+        Shared Sub Press(ByVal cell As TextBox, ByVal e As EventArgs)
+            If cell.Text.Length <> 5 Then cell.Text = "__:__" : cell.SelectAll()
+            box.Text = cell.Text
+            box.Select(cell.SelectionStart, cell.SelectionLength)
+            If TypeOf e Is KeyEventArgs Then box.OnKeyDown(CType(e, KeyEventArgs)) Else box.OnKeyPress(CType(e, KeyPressEventArgs))
+            cell.Text = box.Text
+            cell.Select(box.SelectionStart, 0)
+        End Sub
+    End Class
 #End Region
 
 End Class

@@ -16,7 +16,7 @@ Public Class EmpHokmTests
     End Sub
 
     ''' <summary>Enters the line's cell as a click does and types keys into its edit box, each through KeyDown and KeyPress.</summary>
-    Private Shared Sub TypeInCell(ByVal grid As DataGrid, ByVal column As Integer, ByVal keys As String)
+    Friend Shared Sub TypeInCell(ByVal grid As DataGrid, ByVal column As Integer, ByVal keys As String)
         grid.CurrentCell = New DataGridCell(grid.CurrentRowIndex, column)
         UI.Pump()
         Dim box As TextBox = CType(grid.TableStyles(0).GridColumnStyles(column), DataGridTextBoxColumn).TextBox

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports حقوق_و_دستمزد
 
 ''' <summary>
@@ -47,6 +48,40 @@ Public Class EmpKarkrd2Tests
         Assert.Equal(3, CInt(k1("K_Karkrd")))
         Assert.Equal(CInt(k2.Rows(0)("K_EzafKar")), CInt(k1("K_EzafKar")))
         Assert.True(CInt(k1("K_EzafKar")) >= 2)
+    End Sub
+
+    ''' <summary>
+    ''' J323 as the user types it: a day's cells entered, digits alone typed into each as the keyboard
+    ''' does (KeyDown, then KeyPress), each cell left with Tab. A half-typed cell left ends nothing,
+    ''' and a digit out of range (the 9 of 29) is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub J323_TimesTypedAsDigitsTakeTheMaskAndAreSaved()
+        UI.Run(Sub()
+                   Dim f As empKarkrd2 = Hgh.Open(New empKarkrd2)
+                   Hgh.Ctl(Of NumericUpDown)(f, "txtYear").Value = 1403
+                   Hgh.Ctl(Of ComboBox)(f, "cmbMonth").SelectedIndex = 0
+                   Hgh.SetText(f, "cmbPrson", "901")
+                   Hgh.Leave(f, "cmbPrson")
+                   Hgh.Click(f, "btnEdit")
+                   Dim grid As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grd1")
+                   Dim typed As String()() = {New String() {"0800", "1600"}, New String() {"0930", "1700"}, New String() {"08", "29"}}
+                   For d As Integer = 0 To 2
+                       grid.CurrentCell = New DataGridCell(d, 2)
+                       For c As Integer = 0 To 1
+                           EmpHokmTests.TypeInCell(grid, 2 + c, typed(d)(c))
+                           Dim box As TextBox = CType(grid.TableStyles(0).GridColumnStyles(2 + c), DataGridTextBoxColumn).TextBox
+                           GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {Message.Create(box.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)})
+                           UI.Pump()
+                       Next
+                   Next
+                   Hgh.Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Dim k2 As DataRow = Hgh.Rows("Select * From Karkrd2 Where K2_Code = 901 and K2_Year = 1403 and K2_Mon = 0").Rows(0)
+        Assert.Equal("08:00|16:00|08:00", String.Join("|", k2(3), k2(4), k2(5)))
+        Assert.Equal("09:30|17:00|07:30", String.Join("|", k2(9), k2(10), k2(11)))
+        Assert.Equal("08:__|2_:__|__:__", String.Join("|", k2(15), k2(16), k2(17)))
     End Sub
 
 End Class
