@@ -34,8 +34,9 @@ Public Module UI
             Dim t As New Thread(Sub()
                                     Application.EnableVisualStyles()
                                     ' An event that throws (a form's Load) fails the running test; without a handler
-                                    ' Mono closes every window (Application.Exit) and the loop with them.
-                                    AddHandler Application.ThreadException, Sub(sender, e) unhandled = e.Exception
+                                    ' Mono closes every window (Application.Exit) and the loop with them. Only what
+                                    ' went through the program's own code counts (OwnCode).
+                                    AddHandler Application.ThreadException, Sub(sender, e) If OwnCode(e.Exception) Then unhandled = e.Exception
                                     Dim w As New Control
                                     w.CreateControl()
                                     waker = w
@@ -54,6 +55,23 @@ Public Module UI
             ready.WaitOne()
         End SyncLock
     End Sub
+
+    ''' <summary>
+    ''' Whether a frame of the program's own code (not of mscorlib or the GAC's framework) is on the
+    ''' exception's stack or an inner one's. A form that shows its report from a thread of its own
+    ''' (J139, J140) has Mono's X11 driver handle windows of two threads at once, and its own lists
+    ''' then race and throw with only the framework's frames: no fault of a job.
+    ''' </summary>
+    Private Function OwnCode(ByVal ex As Exception) As Boolean
+        While ex IsNot Nothing
+            For Each f As StackFrame In If(New StackTrace(ex).GetFrames(), New StackFrame() {})
+                Dim a As Reflection.Assembly = If(f.GetMethod Is Nothing, GetType(Object).Assembly, f.GetMethod.Module.Assembly)
+                If Not a.GlobalAssemblyCache And a IsNot GetType(Object).Assembly Then Return True
+            Next
+            ex = ex.InnerException
+        End While
+        Return False
+    End Function
 
     ''' <summary>
     ''' Runs the action on the UI thread and rethrows what it throws. An action still running after
