@@ -13,16 +13,22 @@ Public Class EmpKarkrd2Tests
         Hgh.SeedBase()
     End Sub
 
+    ''' <summary>empKarkrd2 as the menu opens it: person 901's month 1403/1 chosen, its 31 days listed, «ویرایش».</summary>
+    Private Shared Function EditMonth() As empKarkrd2
+        Dim f As empKarkrd2 = Hgh.Open(New empKarkrd2)
+        Hgh.Ctl(Of NumericUpDown)(f, "txtYear").Value = 1403
+        Hgh.Ctl(Of ComboBox)(f, "cmbMonth").SelectedIndex = 0
+        Hgh.SetText(f, "cmbPrson", "901")
+        Hgh.Leave(f, "cmbPrson")
+        Assert.Equal(31, f.dt.Rows.Count)
+        Hgh.Click(f, "btnEdit")
+        Return f
+    End Function
+
     <Fact>
     Public Sub J323_DailyTimesAreSavedAndTheMonthIsPosted()
         UI.Run(Sub()
-                   Dim f As empKarkrd2 = Hgh.Open(New empKarkrd2)
-                   Hgh.Ctl(Of NumericUpDown)(f, "txtYear").Value = 1403
-                   Hgh.Ctl(Of ComboBox)(f, "cmbMonth").SelectedIndex = 0
-                   Hgh.SetText(f, "cmbPrson", "901")
-                   Hgh.Leave(f, "cmbPrson")
-                   Assert.Equal(31, f.dt.Rows.Count)
-                   Hgh.Click(f, "btnEdit")
+                   Dim f As empKarkrd2 = EditMonth()
                    ' three days of 8 hours, and 2:30 of overtime on the third
                    For d As Integer = 0 To 2
                        f.dt.Rows(d)("Start1") = "08:00"
@@ -58,12 +64,7 @@ Public Class EmpKarkrd2Tests
     <Fact>
     Public Sub J323_TimesTypedAsDigitsTakeTheMaskAndAreSaved()
         UI.Run(Sub()
-                   Dim f As empKarkrd2 = Hgh.Open(New empKarkrd2)
-                   Hgh.Ctl(Of NumericUpDown)(f, "txtYear").Value = 1403
-                   Hgh.Ctl(Of ComboBox)(f, "cmbMonth").SelectedIndex = 0
-                   Hgh.SetText(f, "cmbPrson", "901")
-                   Hgh.Leave(f, "cmbPrson")
-                   Hgh.Click(f, "btnEdit")
+                   Dim f As empKarkrd2 = EditMonth()
                    Dim grid As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grd1")
                    Dim typed As String()() = {New String() {"0800", "1600"}, New String() {"0930", "1700"}, New String() {"08", "29"}}
                    For d As Integer = 0 To 2
