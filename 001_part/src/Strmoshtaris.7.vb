@@ -35,7 +35,7 @@ Partial Public Class strMoshtaris
                 Dim setLang As String = "00000429"
                 LoadKeyboardLayout(setLang, 1)
             Case 1
-                Dim setLang As String = "00000430"
+                Dim setLang As String = "00000409"
                 LoadKeyboardLayout(setLang, 1)
         End Select
     End Sub
@@ -77,15 +77,15 @@ Partial Public Class strMoshtaris
                 If cmbtp1GrpMoshtari.Text = "" Then
                     ' The column is converted to a string so that Like also works on the numeric
                     ' M_Code.
-                    ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '*" + txtSearch.Text + "*'")
+                    ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '*" + txtSearch.Text.Replace("'", "''") + "*'")
                 Else
-                    ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '*" + txtSearch.Text + "*' and M_Goroh = " + cmbtp1GrpMoshtari.Text)
+                    ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '*" + txtSearch.Text.Replace("'", "''") + "*' and M_Goroh = " + cmbtp1GrpMoshtari.Text)
                 End If
             Else
                 If cmbtp1GrpMoshtari.Text = "" Then
-                    ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '" + txtSearch.Text + "%'")
+                    ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '" + txtSearch.Text.Replace("'", "''") + "%'")
                 Else
-                    ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '" + txtSearch.Text + "%' and M_Goroh = " + cmbtp1GrpMoshtari.Text)
+                    ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '" + txtSearch.Text.Replace("'", "''") + "%' and M_Goroh = " + cmbtp1GrpMoshtari.Text)
                 End If
             End If
 
@@ -226,15 +226,15 @@ Partial Public Class strMoshtaris
         Dim tbl As DataTable = dvMoshtari.Table
         If chkInText.Checked Then
             If cmbtp1GrpMoshtari.Text = "" Then
-                ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '*" + txtSearch.Text + "*'")
+                ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '*" + txtSearch.Text.Replace("'", "''") + "*'")
             Else
-                ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '*" + txtSearch.Text + "*' and M_Goroh = " + cmbtp1GrpMoshtari.Text)
+                ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '*" + txtSearch.Text.Replace("'", "''") + "*' and M_Goroh = " + cmbtp1GrpMoshtari.Text)
             End If
         Else
             If cmbtp1GrpMoshtari.Text = "" Then
-                ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '" + txtSearch.Text + "%'")
+                ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '" + txtSearch.Text.Replace("'", "''") + "%'")
             Else
-                ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '" + txtSearch.Text + "%' and M_Goroh = " + cmbtp1GrpMoshtari.Text)
+                ir = dvMoshtari.Table.Select("Convert(" & nameSort + ", 'System.String') Like '" + txtSearch.Text.Replace("'", "''") + "%' and M_Goroh = " + cmbtp1GrpMoshtari.Text)
             End If
         End If
         ' i is a form-level index into the matches and survives between presses. With three
@@ -338,7 +338,7 @@ Partial Public Class strMoshtaris
             txtCodeK_Leave(Nothing, Nothing)
             txtCodeM.Text = zlDr("M_Moein").ToString
             txtCodeM_Leave(Nothing, Nothing)
-            txtCodeT.Text = zlDr("M_TFzili")
+            txtCodeT.Text = zlDr("M_TFzili").ToString
             txtCodeT_Leave(Nothing, Nothing)
             txtCodeK.Tag = txtCodeK.Text
             txtCodeM.Tag = txtCodeM.Text
@@ -393,7 +393,7 @@ Partial Public Class strMoshtaris
             ' A record opened from the tree is shown read-only.
             EnabledForm(False)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
 
@@ -430,7 +430,7 @@ Partial Public Class strMoshtaris
         End If
     End Sub
     Private Sub txtEmail_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEmail.Enter
-        Dim setLang As String = "00000430"
+        Dim setLang As String = "00000409"
         LoadKeyboardLayout(setLang, 1)
     End Sub
     Private Sub txtEmail_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEmail.Leave
