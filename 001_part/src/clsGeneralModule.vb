@@ -27,6 +27,8 @@ Public Module clsGeneralModule
             CType(GetSetting(ProgramRegEdit, "2", "2", "1"), FontStyle))
         Catch ex As SqlException
             MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Information)
+        Catch ex As Exception
+            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Information)
         End Try
     End Sub
 End Module
