@@ -45,6 +45,7 @@ Public Class dlgMojodiKala
             txtMojKoli.Text = ""
             txtMoj.Text = ""
             txtSefaresh.Text = ""
+            txtAdress.Text = ""
             dataread.Read()
             ' A NULL column gives "" from ToString and is shown as 0. When no row exists, Read
             ' returns False and reading a column throws, so the Catch leaves the fields empty for
@@ -180,12 +181,12 @@ Public Class dlgMojodiKala
         cmd.Parameters.AddWithValue("@Anbar", cmbtp2Anbar.Text)
         cmd.Parameters.AddWithValue("@Arzesh", txtArzesh.ValueOfMoney)
         cmd.Parameters.AddWithValue("@Sefaresh", txtSefaresh.ValueOfMoney)
-        cmd.Parameters.AddWithValue("@MojKol", txtMojKoli.Text)
+        cmd.Parameters.AddWithValue("@MojKol", txtMojKoli.ValueOfMoney)
         cmd.Parameters.AddWithValue("@Moj", txtMoj.ValueOfMoney)
         cmd.Parameters.AddWithValue("@Radif", txtAdress.Text)
         ' The insert is tried first, and any exception from it leads to an update of the row with
-        ' the same code and warehouse. The dialog closes whether or not either statement
-        ' succeeded.
+        ' the same code and warehouse. If the update also fails, the error is shown and the
+        ' dialog stays open.
         Try
             ' Only when K_Vahed is 2 is KM_MojKol written. Otherwise that column is left out of
             ' both the insert and the update.
@@ -215,6 +216,8 @@ Public Class dlgMojodiKala
                 End If
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
+                Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Warning)
+                Exit Sub
             End Try
         End Try
         Me.Close()
@@ -227,7 +230,7 @@ Public Class dlgMojodiKala
             If CDbl(txtMoj.ValueOfMoney) = 0 Then
                 If txtZarib.Text = "" Then txtZarib.Text = 0
                 If txtMojKoli.Text = "" Then txtMojKoli.Text = 0
-                txtMoj.Text = Int2Money(txtZarib.Text * txtMojKoli.Text)
+                txtMoj.Text = Float2Money(txtZarib.Text * txtMojKoli.Text)
             End If
         End If
     End Sub
