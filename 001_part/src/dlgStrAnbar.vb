@@ -81,6 +81,8 @@ Public Class dlgStrAnbar
             trAdd.Commit()
         Catch exp As SqlException
             trAdd.Rollback()
+            MsgBox(exp.Message)
+            Exit Sub
         End Try
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
