@@ -231,9 +231,9 @@ Public Class dlgStrCalcMojEnd
 
     Private Sub dlgStrCalcMojEnd_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
-            If sender Is Me.txtShrh Then
+            If Me.ActiveControl Is Me.txtShrh Then
                 Me.btnOK.Focus()
-            ElseIf sender Is Me.rdbKharid Or sender Is Me.rdbVazni Then
+            ElseIf Me.ActiveControl Is Me.rdbKharid Or Me.ActiveControl Is Me.rdbVazni Then
                 Me.txtAnbar.Focus()
             End If
         ElseIf e.KeyCode = Keys.F1 Then
