@@ -49,11 +49,13 @@ Public Class dlgStrGrpTashaboh
             Return True
         Catch sqlErr As SqlClient.SqlException
             ' SQL Server error 2627 is a primary key or unique constraint violation, so the code
-            ' already exists. Any other SQL error returns False with no message, and the dialog
+            ' already exists. Any other SQL error shows its message and returns False, and the dialog
             ' stays open.
             If sqlErr.Number = 2627 Then
                 MessageBox.ShowMessage("!کد وارد شده، تکراری می باشد", MessageBox.MessageDlgType.Information)
                 txtCode.Focus()
+            Else
+                MessageBox.ShowMessage(sqlErr.Message, MessageBox.MessageDlgType.Information)
             End If
             Return False
         End Try
@@ -73,6 +75,8 @@ Public Class dlgStrGrpTashaboh
             If sqlErr.Number = 2627 Then
                 MessageBox.ShowMessage("!کد وارد شده، تکراری می باشد", MessageBox.MessageDlgType.Information)
 
+            Else
+                MessageBox.ShowMessage(sqlErr.Message, MessageBox.MessageDlgType.Information)
             End If
             Return False
         End Try
