@@ -48,11 +48,13 @@ Public Class dlgStrKalaTsh
         Catch myother As SqlException
 
             ' 2627 is SQL Server's unique key violation, meaning this group and item are already
-            ' linked. Other SQL errors return False without a message.
+            ' linked. Other SQL errors show their own message and return False.
             If myother.Number = 2627 Then
                 MessageBox.ShowMessage("!کد وارد شده، تکراری می باشد", MessageBox.MessageDlgType.Information)
 
                 cmbKala.Focus()
+            Else
+                MessageBox.ShowMessage(myother.Message, MessageBox.MessageDlgType.Information)
             End If
 
             Return False
