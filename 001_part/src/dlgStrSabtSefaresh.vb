@@ -31,6 +31,7 @@ Public Class dlgStrSabtSefaresh
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
                 Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Error)
+                Exit Sub
             End Try
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If
