@@ -50,6 +50,7 @@ Public Class rptfrmAccSQR
             daC.Fill(dtrptSQR)
             grdCbtPrsn.DataSource = dvrptSQR
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
     Private Sub PopupMenu_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenu.Closed
@@ -300,10 +301,11 @@ Public Class rptfrmAccSQR
         Dim drSearch() As DataRow
         Dim strSearch, strSearch_2 As String
         '----------  inj Text  ---------------------------------------
-        strSearch = idxSearch & " Like '*" & txtValue.Text.Replace("'", "''") & "*'"
+        strSearch = serchTitleSplit(idxSearch, txtValue.Text.Replace("'", "''"))
         strSearch_2 = idxSearch & " Like '" & txtValue.Text.Replace("'", "''") & "%'"
         '----------  search  ---------------------------------------
         Try
+            dvrptSQR.Sort = idxSearch
             Dim TableSrarch As DataTable = dtrptSQR.DefaultView.Table
             If chkInText.Checked AndAlso rdbTitle.Checked Then
                 drSearch = TableSrarch.Select(strSearch)
@@ -314,8 +316,7 @@ Public Class rptfrmAccSQR
             If (drSearch.Length > 0) And (i + 1) < drSearch.Length Then
                 i = i + 1
                 grdCbtPrsn.UnSelect(grdCbtPrsn.CurrentRowIndex)
-                ' Find looks up the value in the view's Sort key. Sort is set to "Code" only in
-                ' RadioBox_CheckedChanged.
+                ' Find looks up the value in the view's Sort key, set to idxSearch above.
                 cm.Position = dvrptSQR.Find(drSearch(i).Item(idxSearch))
                 grdCbtPrsn.Select(cm.Position)
             ElseIf (drSearch.Length > 0) Then
@@ -342,13 +343,17 @@ Public Class rptfrmAccSQR
         serchTitleSplit = serchTitleSplit.Substring(0, serchTitleSplit.Length - 4)
     End Function
     Private Sub txtValue_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtValue.TextChanged
-        If txtValue.Text = "" Then Exit Sub
+        If txtValue.Text = "" Then
+            dvrptSQR.RowFilter = ""
+            Exit Sub
+        End If
         '-------------------------------------
         Dim idxSearch As String = IIf(rdbCode.Checked, "Code", "Name")
         Dim drSearch() As DataRow
         Dim strSearch, strSearch_2 As String
         Dim searchText As String = txtValue.Text.Replace("'", "''")
         Try
+            dvrptSQR.Sort = idxSearch
             Dim TableSrarch As DataTable = dvrptSQR.Table
             '----------  inj Text  ---------------------------------------
             strSearch_2 = idxSearch & " Like '" & searchText & "%'"
