@@ -38,7 +38,13 @@ Public Class rptfrmStrAmarForoosh
         End If
         indxRpt = الماس.clsGeneralModule.frmMain.StartLoadReport("آمار فروش")
 
-        OpenReport()
+        Try
+            OpenReport()
+        Catch ex As Exception
+            الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+            indxRpt = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        End Try
 
         ' Both split choices are saved after the run, whether or not it found data, and are read
         ' back in Load.
@@ -57,8 +63,8 @@ Public Class rptfrmStrAmarForoosh
                                        IIf(txtToPrsn.Text <> "", " M_Goroh <= @ToPrsn and ", "") & _
                                        IIf(cmbMarkaz.Text <> "", " F_Mrkaz = @Markaz and ", "") & _
                                        IIf(cmbAnbar.Text <> "", " F_Anbar = @Anbar and ", "") & _
-                                       IIf(InStr(txtDateFrom.Text, "_") <> 1, " F_Date >= @DateFrom and ", "") & _
-                                       IIf(InStr(txtDateTo.Text, "_") <> 1, " F_Date <= @DateTo and ", "")
+                                       IIf(InStr(txtDateFrom.Text, "_") = 0, " F_Date >= @DateFrom and ", "") & _
+                                       IIf(InStr(txtDateTo.Text, "_") = 0, " F_Date <= @DateTo and ", "")
             ' Every fragment ends in "and ", so cutting the last 4 characters removes the trailing
             ' "and ". With only a customer-group start set, " and  M_Goroh >= @FromPrsn and "
             ' becomes " and  M_Goroh >= @FromPrsn ". With no filter at all, " and " shrinks to a
@@ -121,8 +127,8 @@ Public Class rptfrmStrAmarForoosh
                                                 IIf(txtToPrsn.Text <> "", " M_Goroh <= @ToPrsn and ", "") & _
                                                 IIf(cmbMarkaz.Text <> "", " F_Mrkaz = @Markaz and ", "") & _
                                                 IIf(cmbAnbar.Text <> "", " F_Anbar = @Anbar and ", "") & _
-                                                IIf(InStr(txtDateFrom.Text, "_") <> 1, " F_Date >= @DateFrom and ", "") & _
-                                                IIf(InStr(txtDateTo.Text, "_") <> 1, " F_Date <= @DateTo and", "")
+                                                IIf(InStr(txtDateFrom.Text, "_") = 0, " F_Date >= @DateFrom and ", "") & _
+                                                IIf(InStr(txtDateTo.Text, "_") = 0, " F_Date <= @DateTo and", "")
             ' This is the same 4-character trim as the month query. The last fragment has no
             ' trailing space, but " and" is still 4 characters, so whichever fragment comes last
             ' loses exactly its "and". With no filter, " and " leaves one space after "F_Kind
@@ -142,10 +148,10 @@ Public Class rptfrmStrAmarForoosh
         If txtToPrsn.Text <> "" Then AmarForooshDA.SelectCommand.Parameters.AddWithValue("@ToPrsn", CInt(txtToPrsn.Text))
         If cmbMarkaz.Text <> "" Then AmarForooshDA.SelectCommand.Parameters.AddWithValue("@Markaz", CInt(cmbMarkaz.Text))
         If cmbAnbar.Text <> "" Then AmarForooshDA.SelectCommand.Parameters.AddWithValue("@Anbar", CInt(cmbAnbar.Text))
-        ' A date counts as blank only when its masked text starts with "_". InStr returns 1 in
-        ' that case and 0 when there is no underscore at all.
-        If InStr(txtDateFrom.Text, "_") <> 1 Then AmarForooshDA.SelectCommand.Parameters.AddWithValue("@DateFrom", txtDateFrom.Text)
-        If InStr(txtDateTo.Text, "_") <> 1 Then AmarForooshDA.SelectCommand.Parameters.AddWithValue("@DateTo", txtDateTo.Text)
+        ' A date counts as blank unless fully typed: InStr returns 0 only when there is no
+        ' underscore at all, so a partly typed date ("1403/__/__") adds no condition.
+        If InStr(txtDateFrom.Text, "_") = 0 Then AmarForooshDA.SelectCommand.Parameters.AddWithValue("@DateFrom", txtDateFrom.Text)
+        If InStr(txtDateTo.Text, "_") = 0 Then AmarForooshDA.SelectCommand.Parameters.AddWithValue("@DateTo", txtDateTo.Text)
         ' 200 seconds, because the monthly query runs twelve correlated subqueries per product.
         AmarForooshDA.SelectCommand.CommandTimeout = 200
         AmarForooshDA.Fill(ds)
@@ -164,9 +170,9 @@ Public Class rptfrmStrAmarForoosh
         ' right after its value is set, so keep that set-then-apply order when adding a field.
         Dim ParameterValues As New ParameterValues
         Dim paramValue As New ParameterDiscreteValue
-        ' The month layout wins over the branch layout, matching the query branch above. IIf
-        ' evaluates all its arguments, so all three report objects are constructed on every run.
-        Dim rptdoc As ReportDocument = IIf(chkMonth.Checked, New rptStrAmarForooshMonth, IIf(chkMarkaz.Checked, New rptStrAmarForooshMrkz, New rptStrAmarForoosh))
+        ' The month layout wins over the branch layout, matching the query branch above. Only the
+        ' chosen report object is constructed.
+        Dim rptdoc As ReportDocument = If(chkMonth.Checked, New rptStrAmarForooshMonth, If(chkMarkaz.Checked, New rptStrAmarForooshMrkz, New rptStrAmarForoosh))
 
         Try
             rptdoc.Database.Tables(0).SetDataSource(ds.Tables(0))
@@ -176,11 +182,11 @@ Public Class rptfrmStrAmarForoosh
                 ParameterValues.Add(paramValue)
                 rptdoc.DataDefinition.ParameterFields("K_Float").ApplyCurrentValues(ParameterValues)
             End If
-            paramValue.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text)
+            paramValue.Value = IIf(InStr(txtDateFrom.Text, "_") <> 0, "", txtDateFrom.Text)
             ParameterValues.Add(paramValue)
             rptdoc.DataDefinition.ParameterFields("DateFrom").ApplyCurrentValues(ParameterValues)
 
-            paramValue.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+            paramValue.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
             ParameterValues.Add(paramValue)
             rptdoc.DataDefinition.ParameterFields("DateTo").ApplyCurrentValues(ParameterValues)
 
