@@ -42,7 +42,17 @@ Public Class rptfrmStrAmarSanads
         sqlCmd.SelectCommand.Parameters.AddWithValue("@DateFrom", Me.txtDateFrom.Text)
         sqlCmd.SelectCommand.Parameters.AddWithValue("@DateTo", Me.txtDateTo.Text)
         Dim dsRpt As New DataSet()
-        sqlCmd.Fill(dsRpt)
+        Try
+            sqlCmd.Fill(dsRpt)
+        Catch ex As System.Exception
+            Me.UseWaitCursor = False
+            frmMain.EndLoadReport(indxRpt)
+            newThread = Nothing
+            indxRpt = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical Or _
+                   MsgBoxStyle.OkOnly, "General Error")
+            Exit Sub
+        End Try
         ' No rows found: release the load indicator and clear indxRpt so the next click is
         ' accepted again.
         If dsRpt.Tables(0).Rows.Count = 0 Then
