@@ -66,19 +66,20 @@ Public Class rptfrmStrAnbarGardani
 
             sda.SelectCommand.Parameters.Clear()
             sda.SelectCommand.Parameters.AddWithValue("@Anbar", cmbAnbar.Text)
+            sda.SelectCommand.Parameters.AddWithValue("@Date", txtDate.Text)
             ' A Zarib of 0 gives MojKol 0 instead of a division by zero. For example, 25 / 12
             ' rounds to MojKol 2.
             sda.SelectCommand.CommandText = " Create Table #tmpAnbarGardani(Code int, Name nvarchar(100), Vahed nvarchar(20), VahedKoli nvarchar(10), Mojodi float, " &
                 " MOGH float, Zarib float, Fani nvarchar(60), Anbar int) " &
                 " Insert Into #tmpAnbarGardani " &
-                "    Select Distinct K_Code, K_Name, K_Vahed, K_VahedKoli, dbo.getMojodi( K_Code,KM_Anbar ,'____/__/__'), KM_Shomaresh, K_Zarib, K_Fani, KM_Anbar " &
+                "    Select Distinct K_Code, K_Name, K_Vahed, K_VahedKoli, dbo.getMojodi( K_Code,KM_Anbar ,@Date), KM_Shomaresh, K_Zarib, K_Fani, KM_Anbar " &
                 "    From Kala Join KalaM On K_Code = KM_Code Left Outer Join Factor2 On FK_Kala  = KM_Code " &
                 "    Where  KM_Anbar = @Anbar" &
                 "   Group by K_Code, K_Name, K_Vahed, KM_MojKol, K_VahedKoli, K_Zarib, K_Fani, KM_Anbar, KM_Shomaresh  ,KM_Anbar,KM_Code " &
                 " Select * , Case Zarib When 0 Then 0 else Round( " &
                 IIf(rbEndPrice.Checked, " MOGH", "Mojodi") & " / Zarib , 0 ) End As MojKol, " &
                 " dbo." &
-                IIf(rbAvgVzn.Checked, "AvgVazni", "GetLastKharid") & "(Code, Anbar, '____/__/__')As Fee " &
+                IIf(rbAvgVzn.Checked, "AvgVazni", "GetLastKharid") & "(Code, Anbar, @Date)As Fee " &
                 " From #tmpAnbarGardani " &
                 SearchTxt.Substring(0, SearchTxt.Length - 3) &
                 " Order By Code"
@@ -101,9 +102,9 @@ Public Class rptfrmStrAnbarGardani
 
             Dim report As CrystalDecisions.CrystalReports.Engine.ReportDocument
 
-            ' IIf evaluates both arguments, so both report objects are constructed. K_Vahed = 2
+            ' Only the chosen report object is constructed. K_Vahed = 2
             ' selects rptStrAnbarGardani, and any other value selects the _1Vahed layout.
-            report = IIf(KindVahed.K_Vahed = 2, New rptStrAnbarGardani, New rptStrAnbarGardani_1Vahed)
+            report = If(KindVahed.K_Vahed = 2, New rptStrAnbarGardani, New rptStrAnbarGardani_1Vahed)
             report.Database.Tables(0).SetDataSource(da.Tables(0))
 
             discreteValue.Value = KindVahed.K_RGHM
@@ -187,7 +188,7 @@ Public Class rptfrmStrAnbarGardani
 
         Try
             Dim da As New DataSet
-            sda.SelectCommand.CommandText = " drop table #tmpSanad "
+            sda.SelectCommand.CommandText = " drop table #tmpAnbarGardani "
             sda.Fill(da)
         Catch ex As Exception
         End Try
