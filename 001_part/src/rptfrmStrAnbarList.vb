@@ -39,21 +39,22 @@ Public Class rptfrmStrAnbarList
         Dim sWhere As String = " WHERE " + IIf(cmbAnbar.Text = "", "", " KM_Anbar = @Anbar")
         Dim vv As SqlDataAdapter
         If rbAvgVzn.Checked Then
-            ' The date argument is the blank mask text, not txtDate; the entered date only reaches
-            ' the pvDate caption.
+            ' The date argument is txtDate, passed as @Date; it is also shown in the pvDate
+            ' caption.
             vv = New SqlDataAdapter(" Select distinct K_Code as Code ,K_Name as Name, K_Vahed as Vahed,K_Fani as Fani, K_VahedKoli as VahedKoli, KM_MojKol as MojKol ,K_Zarib as Zarib, K_Fani as Fani, " & _
-                    " dbo.getMojodi( K_Code," & IIf(cmbAnbar.Text <> "", " KM_Anbar ", " -1 ") & " , '____/__/__') as Mojodi " & _
-                    ",dbo.AvgVazni(K_Code,KM_Anbar,'____/__/__')as Fee, KM_Radif as Radif " & _
+                    " dbo.getMojodi( K_Code," & IIf(cmbAnbar.Text <> "", " KM_Anbar ", " -1 ") & " , @Date) as Mojodi " & _
+                    ",dbo.AvgVazni(K_Code,KM_Anbar,@Date)as Fee, KM_Radif as Radif " & _
                     " From kala inner join kalam on k_code = KM_Code left outer Join Factor2 On FK_Kala  = KM_Code " & _
                     " left outer join Factor1 On FK_Factor = F_Factor ", DBYear)
         Else
             vv = New SqlDataAdapter(" Select distinct K_Code as Code, K_Name as Name, K_Vahed as Vahed,K_Fani as Fani, K_VahedKoli as VahedKoli, KM_MojKol as MojKol, K_Zarib as Zarib, K_Fani as Fani, " & _
-                    " dbo.getMojodi( K_Code," & IIf(cmbAnbar.Text <> "", " KM_Anbar ", " -1 ") & ", '____/__/__') as Mojodi " & _
-                    ",dbo.GetLastKharid(K_Code,KM_Anbar,'____/__/__')as Fee, KM_Radif as Radif " & _
+                    " dbo.getMojodi( K_Code," & IIf(cmbAnbar.Text <> "", " KM_Anbar ", " -1 ") & ", @Date) as Mojodi " & _
+                    ",dbo.GetLastKharid(K_Code,KM_Anbar,@Date)as Fee, KM_Radif as Radif " & _
                     " From kala inner join kalam on k_code = KM_Code  left outer Join Factor2 On FK_Kala  = KM_Code " & _
                     " left outer join Factor1 On FK_Factor = F_Factor  ", DBYear)
 
         End If
+        vv.SelectCommand.Parameters.AddWithValue("@Date", txtDate.Text)
         If sWhere <> " WHERE " Then
             ' Trims a trailing " and" so more conditions can be chained; with the single condition
             ' here it never matches.
@@ -67,6 +68,7 @@ Public Class rptfrmStrAnbarList
         vv.SelectCommand.CommandText = vv.SelectCommand.CommandText & " Group by K_Code, K_Name, K_Vahed,KM_MojKol,K_VahedKoli," & _
                                     "K_Zarib,K_Fani, KM_Anbar ,KM_Radif Order by K_Code"
 
+        Try
         Dim ds As New DataSet
         vv.Fill(ds)
         ' On no rows, release the loading entry and clear indxRpt, or the button stays blocked.
@@ -84,12 +86,10 @@ Public Class rptfrmStrAnbarList
         ' K_Vahed = 2 picks the layouts without the _1Vahed suffix; any other value picks the
         ' _1Vahed ones.
         If KindVahed.K_Vahed = 2 Then
-            RPT = IIf(rbWPrice.Checked, New rptStrAnbarListWithPricei, New rptStrAnbarListWithOutPricei)
+            RPT = If(rbWPrice.Checked, CType(New rptStrAnbarListWithPricei, ReportDocument), New rptStrAnbarListWithOutPricei)
         Else
-            RPT = IIf(rbWPrice.Checked, New rptStrAnbarListWithPrice_1Vahed, New rptStrAnbarListWithOutPricei_1Vahed)
+            RPT = If(rbWPrice.Checked, CType(New rptStrAnbarListWithPrice_1Vahed, ReportDocument), New rptStrAnbarListWithOutPricei_1Vahed)
         End If
-
-        Try
 
 
             ' The data source is set before the parameters are applied.
