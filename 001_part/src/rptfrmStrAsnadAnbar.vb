@@ -196,11 +196,11 @@ Public Class rptfrmStrAsnadAnbar
                                                                         " Left Outer Join Moshtari ON Factor1.F_Moshtari = Moshtari.M_Code " & _
                                                                         " "
 
-                ' A date whose first character is "_" is an unfilled mask and adds no bound.
+                ' A date with a "_" left in its mask is not fully typed and adds no bound.
                 .CommandText += " WHERE " & FactorKind() & _
                          IIf(txtPrsn.Text = "", "", " F_Moshtari = @F_Moshtari and   ") & _
-                         IIf(InStr(txtDateFrom.Text, "_") = 1, "", " F_Date >= @DateFrom and   ") & _
-                         IIf(InStr(txtDateTo.Text, "_") = 1, "", " F_Date <= @DateTo and   ")
+                         IIf(InStr(txtDateFrom.Text, "_") <> 0, "", " F_Date >= @DateFrom and   ") & _
+                         IIf(InStr(txtDateTo.Text, "_") <> 0, "", " F_Date <= @DateTo and   ")
                 ' All three parameters are always added, so the text can reference any subset of
                 ' them.
                 .Parameters.AddWithValue("@F_Moshtari", cmbPrsn.Text)
@@ -215,7 +215,7 @@ Public Class rptfrmStrAsnadAnbar
             End With
 
             ' chkGhymt picks the report layout without prices.
-            proj = IIf(chkGhymt.Checked = True, New rptStrAsnadAnbarBiGhymt, New rptStrAsnadAnbar)
+            proj = If(chkGhymt.Checked = True, CType(New rptStrAsnadAnbarBiGhymt, ReportDocument), New rptStrAsnadAnbar)
             myAdapter.Fill(myDataSet)
             proj.Database.Tables(0).SetDataSource(myDataSet.Tables(0))
 
@@ -278,12 +278,12 @@ Public Class rptfrmStrAsnadAnbar
             proj.DataDefinition.ParameterFields(pvName).ApplyCurrentValues(pvCol)
 
             pvName = "pvDateFrom"
-            pvValue.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text)
+            pvValue.Value = IIf(InStr(txtDateFrom.Text, "_") <> 0, "", txtDateFrom.Text)
             pvCol.Add(pvValue)
             proj.DataDefinition.ParameterFields(pvName).ApplyCurrentValues(pvCol)
 
             pvName = "pvDateTo"
-            pvValue.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+            pvValue.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
             pvCol.Add(pvValue)
             proj.DataDefinition.ParameterFields(pvName).ApplyCurrentValues(pvCol)
 
@@ -326,6 +326,7 @@ Public Class rptfrmStrAsnadAnbar
         Catch ex As Exception
             frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
+            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Warning)
         End Try
         ' Cleared on every path, including after an error.
         newThread = Nothing
