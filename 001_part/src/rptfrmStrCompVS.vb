@@ -134,7 +134,7 @@ Public Class rptfrmStrCompVS
         ' with Kind 0.
         adp.SelectCommand.CommandText = _
                     " Create table #tmpCompVS(Anbar int, Goroh int, Kind int,Kala int,NameK nvarchar(60),Vahed nvarchar(10),Fani nvarchar(30),MojV bigint, MojS bigint, MabV Float, MabS Float) " & _
-                    IIf(chVarede.Nodes(0).Nodes(0).Checked, " Insert Into #tmpCompVS  Select Km_Anbar, K_Goroh, 0, KalaM.KM_Code, Kala.K_Name, Kala.K_Vahed, K_Fani, Sum(KalaM.KM_Moj) AS MojV,0, Sum(KM_Moj * KM_Arzesh) as MabV,0  From Kala Join KalaM On K_Code = KM_Code  GROUP BY KM_Code, K_Name, K_Vahed, KM_Anbar, K_Goroh, K_Fani ", "") & _
+                    IIf(chVarede.Nodes(0).Nodes(0).Checked, " Insert Into #tmpCompVS  Select Km_Anbar, K_Goroh, 0, KalaM.KM_Code, Kala.K_Name, Kala.K_Vahed, K_Fani, Sum(KalaM.KM_Moj) AS MojV,0, Sum(KM_Moj * KM_Arzesh) as MabV,0  From Kala Join KalaM On K_Code = KM_Code  Where KM_Anbar = @Anbar  GROUP BY KM_Code, K_Name, K_Vahed, KM_Anbar, K_Goroh, K_Fani ", "") & _
                     " Insert Into #tmpCompVS" & _
                     " SELECT    F_Anbar,K_Goroh ,F_Kind, Factor2.FK_Kala as Code, Kala.K_Name as Name, Kala.K_Vahed as Vahed, K_Fani as Fani, " & _
                     vbTab & "Case When (F_Kind In (" & KindVarede & ")" & " and F_Anbar =" & "@Anbar" & " )" & IIf(chVarede.Nodes(0).Nodes(2).Checked, " or ( F_Kind = 2 and F_Anbar2 = " & "@Anbar" & ")", "") & _
@@ -178,7 +178,15 @@ Public Class rptfrmStrCompVS
 
         Dim DSet As New DataSet
 
-        adp.Fill(DSet)
+        Try
+            adp.Fill(DSet)
+        Catch ex As Exception
+            الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+            indxRpt = Nothing
+            newThread = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+            Exit Sub
+        End Try
         ' On an empty result the loading marker is closed here, because the Catch below is not
         ' reached.
         If DSet.Tables(0).Rows.Count = 0 Then
