@@ -389,8 +389,13 @@ Public Class rptfrmStrFMonth
             Dim pv As New ParameterValues
             Dim pdv As New ParameterDiscreteValue
 
-            ' IIf evaluates both arguments, so both report classes are constructed.
-            Dim rptDocument As ReportDocument = IIf(cName = RptName.RptFmonth, New rptStrFMonth(), New rptStrKhSMonth())
+            ' Only the report class for the current kind is constructed.
+            Dim rptDocument As ReportDocument
+            If cName = RptName.RptFmonth Then
+                rptDocument = New rptStrFMonth()
+            Else
+                rptDocument = New rptStrKhSMonth()
+            End If
             ' The column names produced by the query (Num1..Num12, NumS1..NumS12, FMonth,
             ' K_FMonth2..K_FMonth4) are what the report's fields bind to. Renaming an alias breaks
             ' the report.
@@ -541,6 +546,10 @@ Public Class rptfrmStrFMonth
     ''' </summary>
     Private Sub txtCode_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbMoshtari.Leave
         If cmbMoshtari.Text = "" Then
+            txtMoshtari.Text = ""
+            Exit Sub
+        End If
+        If Not IsNumeric(Me.cmbMoshtari.Text) Then
             txtMoshtari.Text = ""
             Exit Sub
         End If
