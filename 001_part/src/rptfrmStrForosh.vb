@@ -481,10 +481,10 @@ Public Class rptfrmStrForosh
                            IIf(txtKalaName2.Text <> "", " and FK_Kala <= @Kala2", "")
         End If
 
-        ' The subqueries join only Factor1 and Factor2. Product mode needs Moshtari for M_Goroh,
-        ' and person mode needs Kala for K_Goroh, so the join is added only when those group
-        ' bounds are set.
-        If rdbKala.Checked And (txtGrpMoshtariName1.Text <> "" Or txtGrpMoshtariName2.Text <> "") Then
+        ' The subqueries join only Factor1 and Factor2. Product-group and product modes need
+        ' Moshtari for M_Goroh, and person mode needs Kala for K_Goroh, so the join is added only
+        ' when those group bounds are set.
+        If (rdbgroup.Checked Or rdbKala.Checked) And (txtGrpMoshtariName1.Text <> "" Or txtGrpMoshtariName2.Text <> "") Then
             JoinString = "Join Moshtari On F_Moshtari = M_Code "
         ElseIf rdbAshkhas.Checked And (txtGrpKalaName1.Text <> "" Or txtGrpKalaName2.Text <> "") Then
             JoinString = "Join Kala On FK_Kala = K_Code "
@@ -667,9 +667,8 @@ Public Class rptfrmStrForosh
 
             Dim vurparams As New CrystalDecisions.Shared.ParameterValues
             Dim vDiscreteParam As New CrystalDecisions.Shared.ParameterDiscreteValue
-            ' IIf evaluates every argument, so all three report classes are constructed; only the
-            ' selected one is used.
-            Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = IIf(rdbgroup.Checked, New rptStrForoshGroupKala(), IIf(rdbKala.Checked, New rptStrForoshKala(), New rptStrForoshMoshtari()))
+            ' Only the selected report class is constructed.
+            Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = If(rdbgroup.Checked, New rptStrForoshGroupKala(), If(rdbKala.Checked, New rptStrForoshKala(), New rptStrForoshMoshtari()))
             'Set ‌Report DataSource
             rpt.Database.Tables(0).SetDataSource(ds.Tables(0))
 
