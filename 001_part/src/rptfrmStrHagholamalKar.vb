@@ -124,9 +124,9 @@ Public Class rptfrmStrHagholamalKar
             ' quantity and amount, and SumB is the kind 6 amount. Mande calls GetMojodi with -1
             ' when no warehouse is chosen.
             Dim da As New SqlClient.SqlDataAdapter("Select K_Code, K_Name, K_Vahed, " & _
-                    " ( Select Sum(FK_Num) From Factor1 Join Factor2 On F_Factor = FK_Factor Where FK_Kala = K_Code and (( F_Kind = 1 " & _
-                    IIf(cmbPrsn.Text <> "", " and F_Moshtari = @Prsn", "") & " ) Or (F_Kind In (4, 5))) " & strCompare & " ) " & _
-                    " + ( " & IIf(InStr(txtDateFrom.Text, "_") <> 0, " SELECT Sum(Case When KM_Moj is Null Then 0 Else KM_Moj end) FROM KalaM WHERE KM_Code = K_Code " & IIf(cmbAnbar.Text = "", "", " and KM_Anbar = @Anbar"), " 0 ") & " ) As NumV, " & _
+                    " IsNull(( Select Sum(FK_Num) From Factor1 Join Factor2 On F_Factor = FK_Factor Where FK_Kala = K_Code and (( F_Kind = 1 " & _
+                    IIf(cmbPrsn.Text <> "", " and F_Moshtari = @Prsn", "") & " ) Or (F_Kind In (4, 5))) " & strCompare & " ), 0) " & _
+                    " + IsNull(( " & IIf(InStr(txtDateFrom.Text, "_") <> 0, " SELECT Sum(Case When KM_Moj is Null Then 0 Else KM_Moj end) FROM KalaM WHERE KM_Code = K_Code " & IIf(cmbAnbar.Text = "", "", " and KM_Anbar = @Anbar"), " 0 ") & " ), 0) As NumV, " & _
                     " ( Select Sum(FK_Num) From Factor1 Join Factor2 On F_Factor = FK_Factor Where FK_Kala = K_Code and ( F_Kind In (13, 6 ) Or ( F_Kind = 14 " & IIf(cmbPrsn.Text <> "", " and F_Moshtari = @Prsn", "") & "))" & strCompare & " ) As NumB, " & _
                     " ( Select Sum(FK_Num) From Factor1 Join Factor2 On F_Factor = FK_Factor Where FK_Kala = K_Code and F_Kind = 10 " & strCompare & " ) As NumS, " & _
                     " ( Select Sum(FK_Num*FK_Mab) From Factor1 Join Factor2 On F_Factor = FK_Factor Where FK_Kala = K_Code and F_Kind = 10 " & strCompare & " ) As SumS, " & _
@@ -268,14 +268,14 @@ Public Class rptfrmStrHagholamalKar
         cmdCustomer.Parameters.AddWithValue("@Code", cmbPrsn.Text)
         ' A reader is opened on the shared connection, so it must be closed before any other
         ' command uses it. When no row matches, Read returns False, indexing throws, and the code
-        ' is set to 0.
+        ' is cleared.
         Dim drCustomer As SqlDataReader = cmdCustomer.ExecuteReader()
         Try
             drCustomer.Read()
             cmbPrsn.Text = drCustomer(0)
             txtPrsnName.Text = drCustomer(1)
         Catch
-            cmbPrsn.Text = 0
+            cmbPrsn.Text = ""
             txtPrsnName.Text = ""
         End Try
         drCustomer.Close()
@@ -394,13 +394,27 @@ Public Class rptfrmStrHagholamalKar
         rect = New Rectangle(rect.Right, rect.Top, grdKala.Width, rect.Height)
         grdKala.Invalidate(rect)
     End Sub
+    Private Function EscapeLike(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
     Private Sub btnSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         If txtValue.Text = "" Then Exit Sub
         Dim s As String = IIf(rdbCode.Checked = True, "K_Code", "K_Name")
         ' In DataTable filters "*" and "%" are both wildcards, and they are allowed only at the
         ' start or end of the pattern.
-        Dim strContain As String = s & " Like '*" & txtValue.Text & "*'"
-        Dim strBegin As String = s & " Like '" & txtValue.Text & "%'"
+        Dim strContain As String = s & " Like '*" & EscapeLike(txtValue.Text) & "*'"
+        Dim strBegin As String = s & " Like '" & EscapeLike(txtValue.Text) & "%'"
         Try
             Dim dtFind As DataTable = dt.DefaultView.Table
             Dim dr As DataRow()
@@ -433,8 +447,8 @@ Public Class rptfrmStrHagholamalKar
         Dim s As String = IIf(rdbCode.Checked = True, "K_Code", "K_Name")
         Try
             Dim dt As DataTable = dv.Table
-            Dim strContain As String = s & " Like '*" & txtValue.Text & "*'"
-            Dim strBegin As String = s & " Like '" & txtValue.Text & "%'"
+            Dim strContain As String = s & " Like '*" & EscapeLike(txtValue.Text) & "*'"
+            Dim strBegin As String = s & " Like '" & EscapeLike(txtValue.Text) & "%'"
             Dim dr As DataRow()
             If chkInText.Checked = True AndAlso rdbTitle.Checked = True Then
                 dr = dt.Select(strContain)
