@@ -116,8 +116,8 @@ Public Class rptfrmStrKardeXprsn
                 boValues.Add(pdValue)
                 Rpt.DataDefinition.ParameterFields("pvDateTo").ApplyCurrentValues(boValues)
 
-                ' An empty store code prints the all-stores caption instead of "code / name".
-                pdValue.Value = IIf(cmbAnbar.Text = "", "همه انبارها", cmbAnbar.Text & " / " & txtAnbar.Text)
+                ' An empty store name label prints the all-stores caption instead of "code / name".
+                pdValue.Value = IIf(txtAnbar.Text = "", "همه انبارها", cmbAnbar.Text & " / " & txtAnbar.Text)
                 boValues.Add(pdValue)
                 Rpt.DataDefinition.ParameterFields("pvAnbar").ApplyCurrentValues(boValues)
 
@@ -375,8 +375,8 @@ Public Class rptfrmStrKardeXprsn
             cmbPrsn.Text = dr(0)
             txtPrsnName.Text = dr(1)
         Catch
-            ' An unknown person code is replaced with 0 and an empty name.
-            cmbPrsn.Text = 0
+            ' An unknown person code is cleared with its name.
+            cmbPrsn.Text = ""
             txtPrsnName.Text = ""
         End Try
         dr.Close()
