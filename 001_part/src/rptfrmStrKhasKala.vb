@@ -70,15 +70,15 @@ Public Class rptfrmStrKhasKala
                 ' to 7 map to 10, 2, 13, 12, 14, 15, 20, 16, matching the CASE labels in the
                 ' select. When the incoming transfer type is checked, the warehouse filter also
                 ' accepts rows whose F_Anbar2 is the chosen warehouse. A date filter is added
-                ' unless its masked text starts with "_".
+                ' only when its masked text has no "_".
                 SQL_STR = " Where " + _
                          IIf(cmbAnbar.Text <> "", " ( F_Anbar = @Anbar" + IIf(chVarede.Nodes(0).Nodes(1).Checked = True, " Or F_Anbar2 = @Anbar", "") + ") and ", "") +
                          IIf(cmbKala.Text <> "", " K_Code = @Kala and ", "") +
                          IIf(cmbMarkaz.Text <> "", " F_Mrkaz = @Markaz and ", "") +
                          IIf(cmbPrsn.Text <> "", " F_Moshtari = @Prsn and ", "") +
                          IIf(cmbPorsant.Text <> "", " F_Porsant = @Porsant and ", "") +
-                         IIf(InStr(txtDateFrom.Text, "_") <> 1, " F_Date >= @DateFrom and ", "") +
-                         IIf(InStr(txtDateTo.Text, "_") <> 1, " F_Date <= @DateTo and ", "") +
+                         IIf(InStr(txtDateFrom.Text, "_") = 0, " F_Date >= @DateFrom and ", "") +
+                         IIf(InStr(txtDateTo.Text, "_") = 0, " F_Date <= @DateTo and ", "") +
                          " ( " + IIf(chVarede.Nodes(0).Nodes(0).Checked = True, " F_Kind = 1    Or ", "") +
                          IIf(chVarede.Nodes(0).Nodes(1).Checked = True, " ( F_Kind = 2 and F_Anbar2 = @Anbar )   Or ", "") +
                          IIf(chVarede.Nodes(0).Nodes(2).Checked = True, " F_Kind = 3   Or ", "") +
@@ -169,8 +169,8 @@ Public Class rptfrmStrKhasKala
                 crParameterDiscreteValue.Value = KindVahed.K_RGHM
                 crParameterValues.Add(crParameterDiscreteValue)
                 rpt.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(crParameterValues)
-                ' Here a date prints only when its text has no "_" anywhere, which is stricter
-                ' than the test used for filtering.
+                ' Here a date prints only when its text has no "_" anywhere, the same test used
+                ' for filtering.
                 crParameterDiscreteValue.Value = IIf(InStr(txtDateFrom.Text, "_") = 0, txtDateFrom.Text, "")
                 crParameterValues.Add(crParameterDiscreteValue)
                 rpt.DataDefinition.ParameterFields("pvDate").ApplyCurrentValues(crParameterValues)
@@ -333,7 +333,7 @@ Public Class rptfrmStrKhasKala
             Me.cmbPrsn.Text = dr.Item(0)
             Me.txtPrsn.Text = dr.Item(1)
         Catch
-            Me.cmbPrsn.Text = 0
+            Me.cmbPrsn.Text = ""
             Me.txtPrsn.Text = ""
         End Try
         dr.Close()
