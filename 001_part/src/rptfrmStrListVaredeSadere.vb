@@ -216,7 +216,7 @@ Public Class rptfrmStrListVaredeSadere
                 dtAda.SelectCommand.CommandText = (" Select GM_Name As Fani, M_Acc As Vahed, M_Code As Code, M_Name As Name, Sum(FK_Mab*FK_Num) as MabR " + _
                 " From Factor1 Join Factor2 On F_Factor = FK_Factor Join Kala ON Factor2.FK_Kala = Kala.K_Code Join Moshtari On F_Moshtari = M_Code Join GorohM On GM_Code = M_Goroh" + _
                 " WHERE (((F_Kind In (" + GetKind() + ")" + Microsoft.VisualBasic.IIf(txtAnbar.Text = "", "", " and F_Anbar = CAST(@Anbar AS int)") + " )" + _
-                Microsoft.VisualBasic.IIf(chKindSanadVarede.Nodes.Item(0).Nodes.Item(2).Checked = True, " or ( F_Kind = 2 " + Microsoft.VisualBasic.IIf(txtAnbar.Text = "", "", " and F_Anbar2 = CAST(@Anbar AS int)") + ")", "") + ")" + _
+                Microsoft.VisualBasic.IIf(Microsoft.VisualBasic.IIf(cName = RptName.RptListVarede, chKindSanadVarede.Nodes.Item(0).Nodes.Item(2).Checked, chKindSanadSadere.Nodes.Item(0).Nodes.Item(1).Checked) = True, " or ( F_Kind = 2 " + Microsoft.VisualBasic.IIf(txtAnbar.Text = "", "", Microsoft.VisualBasic.IIf(cName = RptName.RptListVarede, " and F_Anbar2 = CAST(@Anbar AS int)", " and F_Anbar = CAST(@Anbar AS int)")) + ")", "") + ")" + _
                       Microsoft.VisualBasic.IIf(InStr(txtDateFrom.Text, "_") >= 1, "", " and  F_Date >= @DateFrom") + _
                                     Microsoft.VisualBasic.IIf(InStr(txtDateTo.Text, "_") >= 1, "", "  and F_Date <= @DateTo") + ")" + _
                     " GROUP BY GM_Name, M_Acc, M_Code, M_Name ") + _
@@ -238,7 +238,12 @@ Public Class rptfrmStrListVaredeSadere
             Dim pValue As New ParameterDiscreteValue
             ' Both report directions share one report class per grouping. The title differs only
             ' through the NameR parameter.
-            Dim rptReport As ReportDocument = Microsoft.VisualBasic.IIf(rbKala.Checked = True, New rptStrSadere, New rptStrSaderePrsn)
+            Dim rptReport As ReportDocument
+            If rbKala.Checked = True Then
+                rptReport = New rptStrSadere
+            Else
+                rptReport = New rptStrSaderePrsn
+            End If
             rptReport.Database.Tables(0).SetDataSource(dtSource.Tables(0))
             pValue.Value = KindVahed.K_Float
             crParams.Add(pValue)
