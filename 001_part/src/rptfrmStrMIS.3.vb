@@ -35,8 +35,11 @@ Partial Public Class rptfrmStrMIS
     Private Sub rptfrmStr_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' Stored as 1 for Shamsi, 2 for Miladi and 3 for Ghamari. The key is "0" only for
         ' RptMISForosh and "1" otherwise, matching the lookup in Load. The setting is saved on
-        ' every close, whatever the report.
-        SaveSetting(الماس.clsGeneralModule.ProgramRegEdit, "FMnth", IIf(cName = RptName.RptMISForosh, "0", "1"), IIf(rdbShamsi.Checked, 1, IIf(rdbMiladi.Checked, 2, 3)))
+        ' close only for the reports that restore it in Load.
+        Select Case cName
+            Case RptName.RptMISForosh, RptName.RptSefareshMonth, RptName.RptFMonth, RptName.RptKhMonth, RptName.RptDiffKhridFrshPishbini
+                SaveSetting(الماس.clsGeneralModule.ProgramRegEdit, "FMnth", IIf(cName = RptName.RptMISForosh, "0", "1"), IIf(rdbShamsi.Checked, 1, IIf(rdbMiladi.Checked, 2, 3)))
+        End Select
     End Sub
     Private Sub rptfrmStr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
