@@ -16,14 +16,14 @@ Partial Public Class rptfrmStrMIS
             Case RptName.RptMizanForosh
                 Dim s As String, sWhere As String
                 sWhere = " and " & _
-                          IIf(cmbAnbar.Text <> "", " F_Anbar = " & cmbAnbar.Text & " and ", "") & _
-                          IIf(txtMoshtari.Text <> "", " F_Moshtari = " & cmbMoshtari.Text & " and ", "") & _
-                          IIf(InStr(txtDateFrom.Text, "_") <> 1, " F_Date >= '" & txtDateFrom.Text & "' and ", "") & _
-                          IIf(InStr(txtDateTo.Text, "_") <> 1, " F_Date <= '" & txtDateTo.Text & "' and ", "") & _
-                          IIf(txtFromGrp.Text <> "", " K_Goroh >= " & txtFromGrp.Text & " and ", "") & _
-                          IIf(txtToGrp.Text <> "", " K_Goroh <= " & txtToGrp.Text & " and ", "") & _
-                          IIf(txtFromKala.Text <> "", " K_Code >= " & txtFromKala.Text & " and ", "") & _
-                          IIf(txtToKala.Text <> "", " K_Code <= " & txtToKala.Text & " and ", "")
+                          IIf(cmbAnbar.Text <> "", " F_Anbar = " & SqlNum(cmbAnbar.Text) & " and ", "") & _
+                          IIf(txtMoshtari.Text <> "", " F_Moshtari = " & SqlNum(cmbMoshtari.Text) & " and ", "") & _
+                          IIf(InStr(txtDateFrom.Text, "_") = 0, " F_Date >= '" & txtDateFrom.Text.Replace("'", "''") & "' and ", "") & _
+                          IIf(InStr(txtDateTo.Text, "_") = 0, " F_Date <= '" & txtDateTo.Text.Replace("'", "''") & "' and ", "") & _
+                          IIf(txtFromGrp.Text <> "", " K_Goroh >= " & SqlNum(txtFromGrp.Text) & " and ", "") & _
+                          IIf(txtToGrp.Text <> "", " K_Goroh <= " & SqlNum(txtToGrp.Text) & " and ", "") & _
+                          IIf(txtFromKala.Text <> "", " K_Code >= " & SqlNum(txtFromKala.Text) & " and ", "") & _
+                          IIf(txtToKala.Text <> "", " K_Code <= " & SqlNum(txtToKala.Text) & " and ", "")
 
                 s = " Select Distinct K_Code as Code, K_Name as Name, K_Vahed, 0 AS SumAvg " & _
                 " ,Sum((Case F_Kind When 10 Then (FK_Num * FK_Mab) Else 0 End) - (Case F_Kind When 6 Then (FK_Num * FK_Mab) Else 0 End)) as SumRial, " & _
@@ -40,8 +40,8 @@ Partial Public Class rptfrmStrMIS
                     s += "(Select SUM(FK_Num) AS Num From Factor2 Join Factor1 ON FK_Factor = F_Factor Where F_Kind = 10" & _
                         " and K_Code = FK_Kala and SubString(F_Date, 6, 2) = '" & SetCode(i, 2) & "' " & _
                         IIf(cmbAnbar.Text <> "", "and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, "and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, "and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, "and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, "and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") AS 'Num" & i & "', "
                 Next i
                 If cName = RptName.RptDiffKhridFrshPishbini Then
@@ -49,8 +49,8 @@ Partial Public Class rptfrmStrMIS
                         s += "(Select SUM(FK_Num) AS Num From Factor2 Join Factor1 ON FK_Factor = F_Factor Where F_Kind = 1" & _
                         " and K_Code = FK_Kala and SubString(F_Date, 6, 2) = '" & SetCode(i, 2) & "' " & _
                         IIf(cmbAnbar.Text <> "", "and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, "and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, "and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, "and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, "and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") AS 'NumKh" & i & "', "
                     Next i
                 End If
@@ -72,16 +72,16 @@ Partial Public Class rptfrmStrMIS
                     s += "(Select SUM(FK_Num) AS Num From Factor2 Join Factor1 ON FK_Factor = F_Factor Where F_Kind = " & IIf(cName = RptName.RptFMonth, 10, 1) & _
                         " and K_Code = FK_Kala and SubString(F_Date, 6, 2) = '" & SetCode(i, 2) & "' " & _
                         IIf(cmbAnbar.Text <> "", "and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, "and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, "and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, "and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, "and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") AS 'Num" & i & "', "
                 Next i
                 For i = 1 To 12
                     s += "(Select SUM(FK_Mab*FK_Num) AS Num From Factor2 Join Factor1 ON FK_Factor = F_Factor Where F_Kind = " & IIf(cName = RptName.RptFMonth, 10, 1) & _
                         " and K_Code = FK_Kala and SubString(F_Date, 6, 2) = '" & SetCode(i, 2) & "' " & _
                         IIf(cmbAnbar.Text <> "", "and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, "and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, "and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, "and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, "and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") AS 'Mab" & i & "', "
                 Next i
                 s += " K_Vahed FROM Kala " & _
@@ -98,11 +98,11 @@ Partial Public Class rptfrmStrMIS
                 Return "Select M_Code, M_Name, M_Atbar, Sum( " & _
                     "(Case F_Kind When 10 Then (FK_Num * FK_Mab) Else 0 End) - " & _
                     "(Case F_Kind When 6 Then (FK_Num * FK_Mab) Else 0 End)) As SumForosh, " & _
-                    IIf(txtMande.Text = "", 1, txtMande.Text) & _
+                    IIf(txtMande.Text = "", 1, SqlNum(txtMande.Text)) & _
                     " AS MaxMandeHsb, " & _
                     "(SELECT Sum(Bed-Bes) From Sanad Join SanadITM On Sanad.S_Sanad = SanadITM.S_Sanad Where Acc = M_Acc " & _
-                    IIf(InStr(txtDateFrom.Text, "_") <> 1, "and S_Date >= '" & txtDateFrom.Text & "'", "") & _
-                    IIf(InStr(txtDateTo.Text, "_") <> 1, "and S_Date <= '" & txtDateTo.Text & "'", "") & _
+                    IIf(InStr(txtDateFrom.Text, "_") = 0, "and S_Date >= '" & txtDateFrom.Text & "'", "") & _
+                    IIf(InStr(txtDateTo.Text, "_") = 0, "and S_Date <= '" & txtDateTo.Text & "'", "") & _
                     " ) As MandeHsb, " & _
                     "0 AS SumHazine, " & _
                     "(Select Sum(P2_Mab) From Payment1 Join Payment2 On P2_Kind = P1_Kind and P1_No = P2_No Where P1_Kind = 6 and P2_Acc = M_Acc) As SumHazine1, " & _
@@ -111,7 +111,8 @@ Partial Public Class rptfrmStrMIS
                     "From Factor1 Join Factor2 On F_Factor = FK_Factor Join Moshtari On M_Code = F_Moshtari Join GorohM On M_Goroh= GM_Code " & _
                     " Where F_Kind In (10, 6) " & _
                     IIf(txtMoshtari.Text <> "", " and F_porsant = " & cmbMoshtari.Text, "") & _
-                    IIf(InStr(txtDateFrom.Text, "_") <> 1, "and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                    IIf(InStr(txtDateFrom.Text, "_") = 0, "and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                    IIf(InStr(txtDateTo.Text, "_") = 0, "and F_Date <= '" & txtDateTo.Text.Replace("'", "''") & "'", "") & _
                     IIf(txtFromGrp.Text <> "", "and M_Goroh >= " & txtFromGrp.Text, "") & _
                     IIf(txtToGrp.Text <> "", "and M_Goroh <= " & txtToGrp.Text, "") & _
                     IIf(txtFromKala.Text <> "", "and M_Code >= " & txtFromKala.Text, "") & _
@@ -132,45 +133,45 @@ Partial Public Class rptfrmStrMIS
                 Return "Select Distinct K_Code, K_Name, K_Vahed, 0 As NumP, " & _
                 "(Select Sum(FK_Num) From Factor1 Join Factor2 ON F_Factor = FK_Factor Where F_Kind = 1 and FK_Kala = K_Code " & _
                         IIf(cmbAnbar.Text <> "", " and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") As NumKharid, " & _
                  "(Select Sum(FK_Num) From Factor1 Join Factor2 ON F_Factor = FK_Factor Where F_Kind = 10 and FK_Kala = K_Code " & _
                         IIf(cmbAnbar.Text <> "", " and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") As NumForoshd, " & _
                 "(Select Sum(FK_Num * FK_Mab) From Factor1 Join Factor2 ON F_Factor = FK_Factor Where F_Kind = 1 and FK_Kala = K_Code " & _
                         IIf(cmbAnbar.Text <> "", " and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") As SumKharid, " & _
                 "(Select Sum(FK_Num * FK_Mab) From Factor1 Join Factor2 ON F_Factor = FK_Factor Where F_Kind = 10 and FK_Kala = K_Code " & _
                         IIf(cmbAnbar.Text <> "", " and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") As SumForosh " & _
                 "From Kala Join KalaM On K_Code = KM_Code " & sWhere.Substring(0, sWhere.Length - 5) & _
                 "Group By K_Code, K_Name, K_Vahed Having " & _
                 "(Select Sum(FK_Num) From Factor1 Join Factor2 ON F_Factor = FK_Factor Where F_Kind = 1 and FK_Kala = K_Code " & _
                         IIf(cmbAnbar.Text <> "", " and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") > 0 or " & _
                 "(Select Sum(FK_Num) From Factor1 Join Factor2 ON F_Factor = FK_Factor Where F_Kind = 10 and FK_Kala = K_Code " & _
                         IIf(cmbAnbar.Text <> "", " and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") > 0 or " & _
                 "(Select Sum(FK_Num * FK_Mab) From Factor1 Join Factor2 ON F_Factor = FK_Factor Where F_Kind = 1 and FK_Kala = K_Code " & _
                         IIf(cmbAnbar.Text <> "", " and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") > 0 or " & _
                 "(Select Sum(FK_Num * FK_Mab) From Factor1 Join Factor2 ON F_Factor = FK_Factor Where F_Kind = 10 and FK_Kala = K_Code " & _
                         IIf(cmbAnbar.Text <> "", " and F_Anbar = " & cmbAnbar.Text, "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, " and F_Date >= '" & txtDateFrom.Text & "'", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, " and F_Date <= '" & txtDateTo.Text & "'", "") & _
                         ") > 0 " & _
                 " Order By K_Code "
 
@@ -180,8 +181,8 @@ Partial Public Class rptfrmStrMIS
                       IIf(cmbAnbar.Text <> "", " F_Anbar = " & cmbAnbar.Text & " and ", "") & _
                       IIf(txtFromGrp.Text <> "", " K_Goroh >= " & txtFromGrp.Text & " and ", "") & _
                       IIf(txtToGrp.Text <> "", " K_Goroh <= " & txtToGrp.Text & " and ", "") & _
-                      IIf(InStr(txtDateFrom.Text, "_") <> 1, " F_Date >= '" & txtDateFrom.Text & "' and ", "") & _
-                      IIf(InStr(txtDateTo.Text, "_") <> 1, " F_Date <= '" & txtDateTo.Text & "' and ", "") & _
+                      IIf(InStr(txtDateFrom.Text, "_") = 0, " F_Date >= '" & txtDateFrom.Text & "' and ", "") & _
+                      IIf(InStr(txtDateTo.Text, "_") = 0, " F_Date <= '" & txtDateTo.Text & "' and ", "") & _
                       IIf(txtFromKala.Text <> "", " FK_Kala >= " & txtFromKala.Text & " and ", "") & _
                       IIf(txtToKala.Text <> "", " FK_Kala <= " & txtToKala.Text & " and ", "")
 
@@ -197,8 +198,8 @@ Partial Public Class rptfrmStrMIS
             Case RptName.RptSefareshKala
                 Dim s As String, sWhere As String
                 sWhere = " and " & _
-                      IIf(InStr(txtDateFrom.Text, "_") <> 1, " S1_Date >= '" & txtDateFrom.Text & "' and ", "") & _
-                      IIf(InStr(txtDateTo.Text, "_") <> 1, " S1_Date <= '" & txtDateTo.Text & "' and ", "") & _
+                      IIf(InStr(txtDateFrom.Text, "_") = 0, " S1_Date >= '" & txtDateFrom.Text & "' and ", "") & _
+                      IIf(InStr(txtDateTo.Text, "_") = 0, " S1_Date <= '" & txtDateTo.Text & "' and ", "") & _
                       IIf(txtForoshande.Text <> "", " S1_Foroshande Like '%" & txtForoshande.Text.Replace("'", "''") & "%' and ", "") & _
                       IIf(txtFromGrp.Text <> "", " K_Goroh >= " & txtFromGrp.Text & " and ", "") & _
                       IIf(txtToGrp.Text <> "", " K_Goroh <= " & txtToGrp.Text & " and ", "") & _
@@ -215,8 +216,8 @@ Partial Public Class rptfrmStrMIS
             Case RptName.RptSefareshMonth
                 Dim s As String, sWhere As String
                 sWhere = "Where" & _
-                      IIf(InStr(txtDateFrom.Text, "_") <> 1, " S1_Date >= '" & txtDateFrom.Text & "' and ", "") & _
-                      IIf(InStr(txtDateTo.Text, "_") <> 1, " S1_Date <= '" & txtDateTo.Text & "' and ", "") & _
+                      IIf(InStr(txtDateFrom.Text, "_") = 0, " S1_Date >= '" & txtDateFrom.Text & "' and ", "") & _
+                      IIf(InStr(txtDateTo.Text, "_") = 0, " S1_Date <= '" & txtDateTo.Text & "' and ", "") & _
                       IIf(txtForoshande.Text <> "", " S1_Foroshande Like '%" & txtForoshande.Text.Replace("'", "''") & "%' and ", "") & _
                       IIf(txtFromGrp.Text <> "", " K_Goroh >= " & txtFromGrp.Text & " and ", "") & _
                       IIf(txtToGrp.Text <> "", " K_Goroh <= " & txtToGrp.Text & " and ", "") & _
@@ -228,28 +229,28 @@ Partial Public Class rptfrmStrMIS
                 For i = 1 To 12
                     s += "(Select Sum(S2_Num) From Sefaresh1 Join Sefaresh2 On S1_No = S2_No Where S2_Kala = K_Code" & _
                            " and SubString(S1_Date, 6, 2) = '" & SetCode(i, 2) & "' " & _
-                           IIf(InStr(txtDateFrom.Text, "_") <> 1, " and S1_Date >= '" & txtDateFrom.Text & "'", "") & _
-                           IIf(InStr(txtDateTo.Text, "_") <> 1, " and S1_Date <= '" & txtDateTo.Text & "'", "") & _
+                           IIf(InStr(txtDateFrom.Text, "_") = 0, " and S1_Date >= '" & txtDateFrom.Text & "'", "") & _
+                           IIf(InStr(txtDateTo.Text, "_") = 0, " and S1_Date <= '" & txtDateTo.Text & "'", "") & _
                            IIf(txtForoshande.Text <> "", " and S1_Foroshande Like '%" & txtForoshande.Text.Replace("'", "''") & "%' ", "") & ") AS 'Cnt" & i & "', " & _
                            "(Select Case When Sum(S2_Num) is Null Then 0 Else Sum(S2_Num) End From Sefaresh1 Join Sefaresh2 On S1_No = S2_No " & _
                            "Where S2_Kind = 0 and S2_Kala = K_Code and SubString(S1_Date, 6, 2) = '" & SetCode(i, 2) & "' " & _
-                           IIf(InStr(txtDateFrom.Text, "_") <> 1, " and S1_Date >= '" & txtDateFrom.Text & "'", "") & _
-                           IIf(InStr(txtDateTo.Text, "_") <> 1, " and S1_Date <= '" & txtDateTo.Text & "'", "") & _
+                           IIf(InStr(txtDateFrom.Text, "_") = 0, " and S1_Date >= '" & txtDateFrom.Text & "'", "") & _
+                           IIf(InStr(txtDateTo.Text, "_") = 0, " and S1_Date <= '" & txtDateTo.Text & "'", "") & _
                            IIf(txtForoshande.Text <> "", " and S1_Foroshande Like '%" & txtForoshande.Text.Replace("'", "''") & "%'", "") & ") + " & _
                            "(Select Case When Sum(S2_Num-S2_Num2) is Null Then 0 Else Sum(S2_Num-S2_Num2) End From Sefaresh1 Join Sefaresh2 On S1_No = S2_No " & _
                            "Where S2_Kind = 2 and S2_Kala = K_Code and SubString(S1_Date, 6, 2) = '" & SetCode(i, 2) & "' " & _
-                           IIf(InStr(txtDateFrom.Text, "_") <> 1, " and S1_Date >= '" & txtDateFrom.Text & "'", "") & _
-                           IIf(InStr(txtDateTo.Text, "_") <> 1, " and S1_Date <= '" & txtDateTo.Text & "'", "") & _
+                           IIf(InStr(txtDateFrom.Text, "_") = 0, " and S1_Date >= '" & txtDateFrom.Text & "'", "") & _
+                           IIf(InStr(txtDateTo.Text, "_") = 0, " and S1_Date <= '" & txtDateTo.Text & "'", "") & _
                            IIf(txtForoshande.Text <> "", " and S1_Foroshande Like '%" & txtForoshande.Text.Replace("'", "''") & "%'", "") & ") AS 'CntAnjamnashode" & i & "', " & _
                             "(Select Sum(S2_Num) From Sefaresh1 Join Sefaresh2 On S1_No = S2_No " & _
                            "Where S2_Kind = 1 and S2_Kala = K_Code and SubString(S1_Date, 6, 2) = '" & SetCode(i, 2) & "' " & _
-                           IIf(InStr(txtDateFrom.Text, "_") <> 1, " and S1_Date >= '" & txtDateFrom.Text & "'", "") & _
-                           IIf(InStr(txtDateTo.Text, "_") <> 1, " and S1_Date <= '" & txtDateTo.Text & "'", "") & _
+                           IIf(InStr(txtDateFrom.Text, "_") = 0, " and S1_Date >= '" & txtDateFrom.Text & "'", "") & _
+                           IIf(InStr(txtDateTo.Text, "_") = 0, " and S1_Date <= '" & txtDateTo.Text & "'", "") & _
                            IIf(txtForoshande.Text <> "", " and S1_Foroshande Like '%" & txtForoshande.Text.Replace("'", "''") & "%'", "") & ") AS 'CntInAnjam" & i & "', " & _
                             "(Select Sum(S2_Num2) From Sefaresh1 Join Sefaresh2 On S1_No = S2_No " & _
                            "Where S2_Kind = 2 and S2_Kala = K_Code and SubString(S1_Date, 6, 2) = '" & SetCode(i, 2) & "' " & _
-                           IIf(InStr(txtDateFrom.Text, "_") <> 1, " and S1_Date >= '" & txtDateFrom.Text & "'", "") & _
-                           IIf(InStr(txtDateTo.Text, "_") <> 1, " and S1_Date <= '" & txtDateTo.Text & "'", "") & _
+                           IIf(InStr(txtDateFrom.Text, "_") = 0, " and S1_Date >= '" & txtDateFrom.Text & "'", "") & _
+                           IIf(InStr(txtDateTo.Text, "_") = 0, " and S1_Date <= '" & txtDateTo.Text & "'", "") & _
                            IIf(txtForoshande.Text <> "", " and S1_Foroshande Like '%" & txtForoshande.Text.Replace("'", "''") & "%'", "") & ") AS 'CntAnjam" & i & "', "
                 Next
                 s += "K_Goroh " & _
@@ -291,6 +292,10 @@ Partial Public Class rptfrmStrMIS
 
         End Select
 
+    End Function
+
+    Private Function SqlNum(ByVal s As String) As String
+        Return Val(s).ToString(System.Globalization.CultureInfo.InvariantCulture)
     End Function
 
 End Class
