@@ -308,18 +308,22 @@ Public Class rptfrmStrMantagh
                 If txtvizitorTo.Text.Trim <> "" Then WhereCluse += " dbo.Factor1.F_Porsant <= @VizitorTo and "
             End If
             If RaBaGroup.Checked Then
-                If txtFromGrp.Text.Trim <> "" Then WhereCluse += "  dbo.Kala.K_Code  >= @KalaFrom and "
-                If txtToGrp.Text.Trim <> "" Then WhereCluse += " dbo.Kala.K_Code  <= @KalaTo and "
+                If RaBaShowFard.Checked Or RaBaShowMantagh.Checked Or RaBaShowVizitor.Checked Then
+                    If txtFromGrp.Text.Trim <> "" Or txtToGrp.Text.Trim <> "" Then WhereCluse += " EXISTS (SELECT * FROM dbo.Factor2 AS FK WHERE FK.FK_Factor = dbo.Factor1.F_Factor" & IIf(txtFromGrp.Text.Trim <> "", " AND FK.FK_Kala >= @KalaFrom", "") & IIf(txtToGrp.Text.Trim <> "", " AND FK.FK_Kala <= @KalaTo", "") & ") and "
+                Else
+                    If txtFromGrp.Text.Trim <> "" Then WhereCluse += "  dbo.Kala.K_Code  >= @KalaFrom and "
+                    If txtToGrp.Text.Trim <> "" Then WhereCluse += " dbo.Kala.K_Code  <= @KalaTo and "
+                End If
             End If
             If RaBaFard.Checked Then
                 If txtMoshtari1.Text.Trim <> "" Then WhereCluse += " dbo.Moshtari.M_Code  >= @MoshtariFrom and "
                 If txtMoshtari2.Text.Trim <> "" Then WhereCluse += " dbo.Moshtari.M_Code  <= @MoshtariTo and "
             End If
-            ' A date bound is used only when the masked text does not start with "_", the mask
-            ' placeholder. A date filled in only partly still becomes a filter. Both dates are
+            ' A date bound is used only when the masked text has no "_", the mask placeholder,
+            ' left. A date filled in only partly adds no filter. Both dates are
             ' sent as text, so F_Date is compared as a string.
-            WhereCluse += IIf(InStr(txtDateFrom.Text, "_") = 1, "", "  F_Date >= @DateFrom and") + _
-                    IIf(InStr(txtDateTo.Text, "_") = 1, "", "  F_Date <= @DateTo and")
+            WhereCluse += IIf(InStr(txtDateFrom.Text, "_") <> 0, "", "  F_Date >= @DateFrom and") + _
+                    IIf(InStr(txtDateTo.Text, "_") <> 0, "", "  F_Date <= @DateTo and")
             WhereCluse += IIf(cmbAnbar.Text <> "", "  F_Anbar = @Anbar and", "")
             ' The kind value is concatenated into the SQL rather than passed as a parameter. It
             ' comes only from GetKind, which returns numbers derived from the combo index.
@@ -393,13 +397,13 @@ Public Class rptfrmStrMantagh
             myDv.Value = IIf(Prn_Msg.rowStr("PM_Title"), sysLogin.CompanyName, "")
             myp.Add(myDv)
             MyRpt.DataDefinition.ParameterFields("SystemName").ApplyCurrentValues(myp)
-            myDv.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text)
+            myDv.Value = IIf(InStr(txtDateFrom.Text, "_") <> 0, "", txtDateFrom.Text)
             myp.Add(myDv)
             MyRpt.DataDefinition.ParameterFields("pvDateFrom").ApplyCurrentValues(myp)
-            myDv.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+            myDv.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
             myp.Add(myDv)
             MyRpt.DataDefinition.ParameterFields("pvDateTo").ApplyCurrentValues(myp)
-            myDv.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+            myDv.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
             myp.Add(myDv)
             myDv.Value = KindVahed.K_Float
             myp.Add(myDv)
@@ -432,12 +436,14 @@ Public Class rptfrmStrMantagh
                             "  FROM         dbo.Mantagh INNER JOIN dbo.Moshtari ON dbo.Mantagh.Code_Mantagh = dbo.Moshtari.M_CodeMantagh INNER JOIN " & _
                             " dbo.Factor1 ON dbo.Moshtari.M_Code = dbo.Factor1.f_porsant " & _
                             " INNER JOIN  dbo.Factor2 ON dbo.Factor1.F_Factor = dbo.Factor2.FK_Factor " & _
+                            " INNER JOIN  dbo.Kala ON dbo.Factor2.FK_Kala = dbo.Kala.K_Code " & _
                             IIf(Trim(str) <> "", "where " & str, ""))
                 Else
                     report2("SELECT DISTINCT                       dbo.RevNameporasant(dbo.Factor1.F_Porsant) AS vizitor, dbo.RevNameporasant(dbo.Factor1.F_Moshtari) AS fard, dbo.Factor1.F_Date, dbo.Factor1.F_No  as f_faktor,dbo.Factor1.F_MabKol " & _
                             "  FROM         dbo.Mantagh INNER JOIN dbo.Moshtari ON dbo.Mantagh.Code_Mantagh = dbo.Moshtari.M_CodeMantagh INNER JOIN " & _
                             " dbo.Factor1 ON dbo.Moshtari.M_Code = dbo.Factor1.f_Moshtari " & _
                             " INNER JOIN  dbo.Factor2 ON dbo.Factor1.F_Factor = dbo.Factor2.FK_Factor " & _
+                            " INNER JOIN  dbo.Kala ON dbo.Factor2.FK_Kala = dbo.Kala.K_Code " & _
                             IIf(Trim(str) <> "", "where " & str, ""))
                 End If
 
@@ -496,13 +502,13 @@ Public Class rptfrmStrMantagh
         myDv.Value = IIf(Prn_Msg.rowStr("PM_Title"), sysLogin.CompanyName, "")
         myp.Add(myDv)
         MyRpt.DataDefinition.ParameterFields("SystemName").ApplyCurrentValues(myp)
-        myDv.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text)
+        myDv.Value = IIf(InStr(txtDateFrom.Text, "_") <> 0, "", txtDateFrom.Text)
         myp.Add(myDv)
         MyRpt.DataDefinition.ParameterFields("pvDateFrom").ApplyCurrentValues(myp)
-        myDv.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+        myDv.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
         myp.Add(myDv)
         MyRpt.DataDefinition.ParameterFields("pvDateTo").ApplyCurrentValues(myp)
-        myDv.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+        myDv.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
         myp.Add(myDv)
         myDv.Value = KindVahed.K_Float
         myp.Add(myDv)
