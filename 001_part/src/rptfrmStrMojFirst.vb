@@ -38,7 +38,7 @@ Public Class rptfrmStrMojFirst
             str = " SELECT KM_Anbar as CodeAnbar, KM_Code as Code, K_Name as Name, K_Vahed as Vahed, KM_Moj as Moj, KM_Arzesh as Arzesh " & _
                   ", KM_MojKol as MojKol, K_Zarib as Zarib  FROM KalaM JOIN Kala ON KM_Code = K_Code "
         Else
-            str = " SELECT KM_Anbar as MojKol, KM_Code as Code, K_Name as Name, K_Vahed as Vahed, KM_Moj as Moj, KM_Arzesh as Arzesh" & _
+            str = " SELECT KM_Anbar as CodeAnbar, KM_Code as Code, K_Name as Name, K_Vahed as Vahed, KM_Moj as Moj, KM_Arzesh as Arzesh" & _
                 " FROM KalaM JOIN Kala ON KM_Code = K_Code "
         End If
 
@@ -67,7 +67,15 @@ Public Class rptfrmStrMojFirst
         If txtToGrp.Text <> "" Then DA.SelectCommand.Parameters.AddWithValue("@ToGrp", txtToGrp.Text)
         If cmbAnbar.Text <> "" Then DA.SelectCommand.Parameters.AddWithValue("@Anbar", cmbAnbar.Text)
         Dim mydataset As New DataSet
-        DA.Fill(mydataset)
+        Try
+            DA.Fill(mydataset)
+        Catch ex As Exception
+            الماس.clsGeneralModule.frmMain.EndLoadReport(indxRpt)
+            newThread = Nothing
+            indxRpt = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+            Exit Sub
+        End Try
 
         ' With no rows, the loading entry is ended and indxRpt cleared, so the button works again.
         If mydataset.Tables(0).Rows.Count = 0 Then
@@ -77,9 +85,8 @@ Public Class rptfrmStrMojFirst
             indxRpt = Nothing
         Else
             Dim pv As New CrystalDecisions.Shared.ParameterValues, p As New CrystalDecisions.Shared.ParameterDiscreteValue
-            ' IIf evaluates both arguments, so both report classes are created. Only the one
-            ' matching K_Vahed is used.
-            Dim myreport As ReportDocument = IIf(الماس.clsGeneralModule.KindVahed.K_Vahed = 2, New rptStrMojFirst, New rptStrMojFirst_1Vahed)
+            ' Only the report class matching K_Vahed is created.
+            Dim myreport As ReportDocument = If(الماس.clsGeneralModule.KindVahed.K_Vahed = 2, New rptStrMojFirst, New rptStrMojFirst_1Vahed)
             Try
                 myreport.Database.Tables(0).SetDataSource(mydataset.Tables(0))
 
