@@ -36,8 +36,18 @@ Public Class rptfrmStrPeriod
 
         ' An empty box becomes 0. For the warehouse, 0 leaves out the KM_Anbar filters; both
         ' values go to the functions below as they are.
-        Dim intMarkaz As Integer = IIf(cmbMarkaz.Text = "", 0, cmbMarkaz.Text)
-        Dim intAnbar As Integer = IIf(cmbAnbar.Text = "", 0, cmbAnbar.Text)
+        Dim intMarkaz As Integer = 0
+        If cmbMarkaz.Text <> "" AndAlso Not Integer.TryParse(cmbMarkaz.Text, intMarkaz) Then
+            Class_Library.MessageBox.ShowMessage(".کد مرکز معتبر نمی باشد")
+            cmbMarkaz.Focus()
+            Exit Sub
+        End If
+        Dim intAnbar As Integer = 0
+        If Not Integer.TryParse(cmbAnbar.Text, intAnbar) Then
+            Class_Library.MessageBox.ShowMessage(".کد انبار معتبر نمی باشد")
+            cmbAnbar.Focus()
+            Exit Sub
+        End If
 
         command = " Create table #tmpPeriod (Code int, Anbar int, Name nvarchar(60),NumMoj Float, MabMoj Float,NumV Float,MabV Float,NumS Float,MabS Float,NumAvg Float,MabAvg Float)"
         command += " Insert Into #tmpPeriod Select K_Code As Code, " & intAnbar & " AS Anbar, K_Name As Name, "
