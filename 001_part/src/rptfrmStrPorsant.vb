@@ -43,8 +43,8 @@ Public Class rptfrmStrPorsant
                 IIf(Not .cmbMarkaz.Text = "", " F_Mrkaz = @Markaz and ", "") + _
                 IIf(Not .cmbPrsn.Text = "", " F_Moshtari = @Prsn and ", "") + _
                 IIf(Not .cmbPPrsn.Text = "", " F_Porsant = @PPrsn and ", "") + _
-                IIf(InStr(.txtDateFrom.Text, "_") <> 1, " F_Date >= @DateFrom and ", "") & _
-                IIf(InStr(.txtDateTo.Text, "_") <> 1, " F_Date <= @DateTo and ", "") & _
+                IIf(InStr(.txtDateFrom.Text, "_") = 0, " F_Date >= @DateFrom and ", "") & _
+                IIf(InStr(.txtDateTo.Text, "_") = 0, " F_Date <= @DateTo and ", "") & _
                 " ( " & IIf(.chSadere.GetItemChecked(0), " F_Kind = 10  " + " Or ", "") & _
                 IIf(.chSadere.GetItemChecked(1), " F_Kind = 6 ", "")
             End With
