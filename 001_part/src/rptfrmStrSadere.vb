@@ -42,8 +42,8 @@ Public Class rptfrmStrSadere
         End If
         If CheckInformation() = False Then Return
         indxRpt = frmMain.StartLoadReport("صادره كالا") 'شروع عملیات بارگزاری
-        ' Building and showing the report runs on a separate thread, and indxRpt and newThread are
-        ' reset on each of its exit paths.
+        ' Building and showing the report is started from a separate thread and carried out on the
+        ' UI thread, and indxRpt and newThread are reset on each of its exit paths.
         newThread = New System.Threading.Thread(AddressOf OpenReport)
         newThread.Start()
     End Sub
@@ -52,6 +52,12 @@ Public Class rptfrmStrSadere
         Dim strBuf As String
         Dim strCode As String
         Dim node As TreeNode
+        Dim cryRpt As ReportDocument = Nothing
+
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New MethodInvoker(AddressOf OpenReport))
+            Return
+        End If
 
         '=================CheckInformation========================================
 
@@ -140,7 +146,7 @@ Public Class rptfrmStrSadere
 
             ' rbKala selects the per-item layout, otherwise the per-person layout, and both use
             ' the same query columns.
-            Dim cryRpt As ReportDocument = IIf(rbKala.Checked, New انبار.rptStrSadere(), New انبار.rptStrSaderePrsn)
+            cryRpt = If(rbKala.Checked, CType(New انبار.rptStrSadere(), ReportDocument), New انبار.rptStrSaderePrsn)
 
             cryRpt.Database.Tables(0).SetDataSource(ds.Tables(0))
 
@@ -211,20 +217,31 @@ Public Class rptfrmStrSadere
             '======================================================================================
             rptView = New sysViewReport("")
             rptView.CrView.ReportSource = cryRpt
+            AddHandler rptView.FormClosed, AddressOf CloseReport
             ' The loading indicator ends before the viewer opens, so another report can be
             ' requested while this one is on screen.
             frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
-            rptView.ShowDialog()
-            rptView.Dispose()
+            rptView.Show()
             rptView = Nothing
         Catch ex As Exception
+            If cryRpt IsNot Nothing Then
+                cryRpt.Close()
+                cryRpt.Dispose()
+            End If
             frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
-        Finally
         End Try
         newThread = Nothing
+    End Sub
+
+    Private Sub CloseReport(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        Dim rpt As ReportDocument = TryCast(CType(sender, sysViewReport).CrView.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            rpt.Close()
+            rpt.Dispose()
+        End If
     End Sub
 #End Region
 

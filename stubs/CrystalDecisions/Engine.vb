@@ -93,6 +93,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Using
         End Sub
 
+        ''' <summary>
+        ''' گزارش را می بندد. جانشین موتور و فایل موقتی ندارد که رها شود؛ جدول هایی که برنامه داده
+        ''' از آن برنامه است و می ماند.
+        ''' </summary>
+        Public Sub Close()
+        End Sub
+
 #Region " What the stand-in shows "
 
         ''' <summary>
