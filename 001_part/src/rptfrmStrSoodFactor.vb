@@ -31,14 +31,14 @@ Public Class rptfrmStrSoodFactor
             Dim adp As SqlClient.SqlDataAdapter
             Dim WhereIsRePo As String
 
-            ' A date filter is skipped only when the masked text starts with "_". A partly typed
-            ' date is still sent as a filter.
+            ' A date filter is skipped when a "_" is left in the masked text. A partly typed
+            ' date adds no filter.
             WhereIsRePo = " Where F_Kind = 10 and " & _
             IIf(Not cmbPrsnPor.Text = "", " F_Porsant = @Porsant and ", "") & _
             IIf(Not cmbPrsn.Text = "", " F_Moshtari = @Moshtari and ", "") & _
             IIf(Not cmbAnbar.Text = "", " F_anbar = @Anbar and ", "") & _
-            IIf(Not InStr(txtDateFrom.Text, "_") = 1, " F_Date >= @DateFrom and ", "") & _
-            IIf(Not InStr(txtDateTo.Text, "_") = 1, " F_Date <= @DateTo and ", "")
+            IIf(InStr(txtDateFrom.Text, "_") = 0, " F_Date >= @DateFrom and ", "") & _
+            IIf(InStr(txtDateTo.Text, "_") = 0, " F_Date <= @DateTo and ", "")
 
             ' The base clause always ends in "and ", so dropping the last 4 characters removes the
             ' final connector whatever filters were added. For example, " Where F_Kind = 10 and "
@@ -88,8 +88,8 @@ Public Class rptfrmStrSoodFactor
             pVal.Add(dpvStart)
             rptDoc.DataDefinition.ParameterFields("K_Float").ApplyCurrentValues(pVal)
 
-            ' The date is printed only when no "_" is left anywhere. This test is stricter than
-            ' the one the query filter uses.
+            ' The date is printed only when no "_" is left anywhere, the test the query filter
+            ' uses.
             dpvStart.Value = IIf(InStr(txtDateFrom.Text, "_") = 0, txtDateFrom.Text, "")
             pVal.Add(dpvStart)
             rptDoc.DataDefinition.ParameterFields("pvDate").ApplyCurrentValues(pVal)
@@ -280,7 +280,9 @@ Public Class rptfrmStrSoodFactor
             End Try
             DrCode.Close()
         Catch ex As Exception
-
+            txtAnbar.Text = ""
+            cmbAnbar.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
 
