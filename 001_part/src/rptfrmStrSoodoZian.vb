@@ -41,8 +41,8 @@ Public Class rptfrmStrSoodoZian
                         IIf(cmbAnbar.Text <> "", " F_Anbar = @Anbar and ", "") + _
                         IIf(txtFromGrp.Text <> "", " K_Goroh >= @FromGrp and ", "") + _
                         IIf(txtToGrp.Text <> "", " K_Goroh <= @ToGrp and ", "") & _
-                        IIf(InStr(txtDateFrom.Text, "_") <> 1, " F_Date >= @DateFrom and ", "") & _
-                        IIf(InStr(txtDateTo.Text, "_") <> 1, " F_Date <= @DateTo and ", "")
+                        IIf(InStr(txtDateFrom.Text, "_") = 0, " F_Date >= @DateFrom and ", "") & _
+                        IIf(InStr(txtDateTo.Text, "_") = 0, " F_Date <= @DateTo and ", "")
 
             ' Rows of kind 10 add to the totals and rows of kind 6 subtract. For example, 5 units
             ' at 100 of kind 10 and 1 unit at 100 of kind 6 give SumRial 400 and NumForoosh 4.
@@ -131,10 +131,10 @@ Public Class rptfrmStrSoodoZian
             rptDocinAqsatPardakhtSanavati.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(crvinAqsatPardakhtSanavati)
 
             ' An unfilled date mask is shown as blank in the report heading.
-            crpvinAqsatPardakhtSanavati.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text) : crvinAqsatPardakhtSanavati.Add(crpvinAqsatPardakhtSanavati)
+            crpvinAqsatPardakhtSanavati.Value = IIf(InStr(txtDateFrom.Text, "_") <> 0, "", txtDateFrom.Text) : crvinAqsatPardakhtSanavati.Add(crpvinAqsatPardakhtSanavati)
             rptDocinAqsatPardakhtSanavati.DataDefinition.ParameterFields("pvDateFrom").ApplyCurrentValues(crvinAqsatPardakhtSanavati)
 
-            crpvinAqsatPardakhtSanavati.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text) : crvinAqsatPardakhtSanavati.Add(crpvinAqsatPardakhtSanavati)
+            crpvinAqsatPardakhtSanavati.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text) : crvinAqsatPardakhtSanavati.Add(crpvinAqsatPardakhtSanavati)
             rptDocinAqsatPardakhtSanavati.DataDefinition.ParameterFields("pvDate").ApplyCurrentValues(crvinAqsatPardakhtSanavati)
 
             crpvinAqsatPardakhtSanavati.Value = IIf(cmbAnbar.Text = "", "همه انبارها", cmbAnbar.Text & " / " & txtAnbar.Text) : crvinAqsatPardakhtSanavati.Add(crpvinAqsatPardakhtSanavati)
@@ -252,7 +252,7 @@ Public Class rptfrmStrSoodoZian
     ''' code.
     ''' </summary>
     Private Sub cmbAnbar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAnbar.Leave
-        If cmbAnbar.Text = "" Then
+        If cmbAnbar.Text = "" OrElse Not IsNumeric(cmbAnbar.Text) Then
             txtAnbar.Text = ""
         Else
             ' This lookup uses DBYear, while the center lookup uses DBBase.
