@@ -218,8 +218,9 @@ Public Class rptfrmStrUnderSefaresh
                                IIf(cmbAnbar.Text = "", "", " KM_Anbar = @Anbar and") & _
                                IIf(txtFromGrp.Text = "", "", " K_Goroh >= @FromGrp and") & _
                                 IIf(txtToGrp.Text = "", "", " K_Goroh <= @ToGrp and") & _
-                               " dbo.GetMojodi(KM_Code, KM_Anbar, '____/__/__' ) <  KM_MinMoj "
-        Dim da As New SqlDataAdapter(" Select KM_Code as Code, K_Name as Name, K_Vahed as Vahed, K_Fani as Fani,  sum(dbo.GetMojodi(KM_Code, KM_Anbar, '____/__/__' )) as Moj, sum(KM_MinMoj) as MojKol,  sum(KM_Sefaresh) as Sefaresh  From Kala Inner Join KalaM On Kala.K_Code = KalaM.KM_Code ", DBYear)
+                               " dbo.GetMojodi(KM_Code, KM_Anbar, @Date ) <  KM_MinMoj "
+        Dim da As New SqlDataAdapter(" Select KM_Code as Code, K_Name as Name, K_Vahed as Vahed, K_Fani as Fani,  sum(dbo.GetMojodi(KM_Code, KM_Anbar, @Date )) as Moj, sum(KM_MinMoj) as MojKol,  sum(KM_Sefaresh) as Sefaresh  From Kala Inner Join KalaM On Kala.K_Code = KalaM.KM_Code ", DBYear)
+        da.SelectCommand.Parameters.AddWithValue("@Date", CStr(IIf(InStr(txtDateFrom.Text, "_") = 0, txtDateFrom.Text, "____/__/__")))
         ' A parameter is added only when its condition is in the WHERE text, so each placeholder
         ' in the query has a value. CLng relies on the numeric mask of these boxes.
         If cmbAnbar.Text <> "" Then da.SelectCommand.Parameters.AddWithValue("@Anbar", CLng(cmbAnbar.Text))
