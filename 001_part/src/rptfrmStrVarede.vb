@@ -38,10 +38,14 @@ Public Class rptfrmStrVarede
         newThread.Start()
     End Sub
     ''' <summary>
-    ''' Runs on a background thread. It builds the report data in the temp table #tmpVarede, then
-    ''' shows the viewer.
+    ''' Started from a background thread and carried out on the UI thread. It builds the report
+    ''' data in the temp table #tmpVarede, then shows the viewer.
     ''' </summary>
     Private Sub OpenReport()
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New MethodInvoker(AddressOf OpenReport))
+            Return
+        End If
 
         Try
             ' Drops any #tmpVarede left on the shared DBYear connection by an earlier run. The
@@ -103,10 +107,10 @@ Public Class rptfrmStrVarede
             "                      Factor2 ON Factor1.F_Factor = Factor2.FK_Factor INNER JOIN " & _
             "                      Kala ON Factor2.FK_Kala = Kala.K_Code " & _
             " WHERE ((F_Kind In (" & str & ")" & IIf(txtAnbar.Text = "", "", " and F_Anbar = @Anbar") & " )" & _
-            IIf(chKindSanad.Nodes(0).Nodes(2).Checked, " or ( F_Kind = 2 " & IIf(txtAnbar.Text = "", "", " and F_Anbar2 = @Anbar") & ")", "") & _
+            IIf(chKindSanad.Nodes(0).Nodes(2).Checked, " or ( F_Kind = 2 " & IIf(txtAnbar.Text = "", "", " and F_Anbar2 = @Anbar") & ")", "") & " )" & _
                 IIf(InStr(txtDateFrom.Text, "_") >= 1, "", " and  F_Date >= @DateFrom") + _
                 IIf(InStr(txtDateTo.Text, "_") >= 1, "", "  and F_Date <= @DateTo") + _
-            " ) GROUP BY Factor2.FK_Kala, Kala.K_Name, Kala.K_Vahed, F_Anbar,K_Goroh ,F_Kind ,F_Anbar2 " & _
+            " GROUP BY Factor2.FK_Kala, Kala.K_Name, Kala.K_Vahed, F_Anbar,K_Goroh ,F_Kind ,F_Anbar2 " & _
             " Select  #tmpVarede.Code, #tmpVarede.[Name], #tmpVarede.[Vahed]," & _
             "Sum(SumNum) as Moj, sum(MabR) as MabR " & _
             " From #tmpVarede "
@@ -201,7 +205,7 @@ Public Class rptfrmStrVarede
             frmMain.EndLoadReport(Me.indxRpt)
             Me.indxRpt = Nothing
 
-            rpview.ShowDialog()
+            rpview.Show()
             rpview = Nothing
 
         Catch ex As Exception
