@@ -188,11 +188,14 @@ Public Class rptfrmStrVaredeSadere
     '-------------------------------------------------------------------------------
     Private Function AllNodesChecked() As Boolean
         ' Besides its result, this sets chvar, which OpenReport uses to pick the report title. It
-        ' becomes True when an outgoing node is unchecked and False when an incoming one is. When
-        ' every node is checked, chvar keeps its previous value.
+        ' becomes True when an outgoing node is unchecked and no outgoing node is checked, and
+        ' False otherwise. When every node is checked, chvar keeps its previous value.
         For Each ch As TreeNode In lstSadere.Nodes(0).Nodes
             If Not ch.Checked Then
                 chvar = True
+                For Each s As TreeNode In lstSadere.Nodes(0).Nodes
+                    If s.Checked Then chvar = False
+                Next
                 Return False
             End If
         Next
@@ -356,7 +359,12 @@ Public Class rptfrmStrVaredeSadere
 
             ' The report class must match the query chosen above, since the detailed and summary
             ' queries return different columns.
-            Dim rptAcc As ReportDocument = IIf(rdbRiz.Checked, New rptStrVaredeSadereRiz(), New rptStrVaredeSadereKoli())
+            Dim rptAcc As ReportDocument
+            If rdbRiz.Checked Then
+                rptAcc = New rptStrVaredeSadereRiz()
+            Else
+                rptAcc = New rptStrVaredeSadereKoli()
+            End If
             rptAcc.Database.Tables(0).SetDataSource(SQLTable.Tables(0))
 
             PD.Value = txtAnbarName1.Text
@@ -417,7 +425,10 @@ Public Class rptfrmStrVaredeSadere
             frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             frmopen.ShowDialog()
+            frmopen.Dispose()
             frmopen = Nothing
+            rptAcc.Close()
+            rptAcc.Dispose()
 
         Catch ex As Exception
             ' The error path clears indxRpt as well, otherwise every later click would exit at the
