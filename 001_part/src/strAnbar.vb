@@ -134,7 +134,8 @@ Public Class strAnbar
 
         Dim strCode As Integer
 
-        strCode = dsAnbar.Tables(0).Rows(grdAnbar.CurrentRowIndex).Item("A_Code")
+        If dvAnbar.Count = 0 Then Exit Sub
+        strCode = dvAnbar(grdAnbar.CurrentCell.RowNumber).Item("A_Code")
 
         If MessageBox.ShowMessage(clsMessages.Question_DelAnbar(strCode), _
                                     MessageBox.MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
@@ -388,6 +389,7 @@ Public Class strAnbar
         Dim drSource As SqlDataReader = sqlCmd.ExecuteReader()
 
         Try
+            sender.text = ""
             drSource.Read()
             sender.text = drSource.Item(0)
         Catch
@@ -588,6 +590,7 @@ Public Class strAnbar
     ''' </summary>
     Private Sub btnCodeAnbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCodeAnbar.Click
 
+        If dvAnbar.Count = 0 Then Exit Sub
         dlgStrAnbar = New dlgStrAnbar(Me)
         With dlgStrAnbar
             .Text = "تعیین کدینگ انبار"
