@@ -81,7 +81,7 @@ Public Class strCalcMojEnd
             Dim radif As Integer = 1, sum As Double, sumMoj As Double
             For Each dr As DataRow In dt.Rows
                 ' For example, 12 units at 1,500 gives 18,000.
-                Dim mab As Double = (dr.Item("KM_EndArzesh") * dr.Item("KM_EndMoj"))
+                Dim mab As Double = (IIf(dr.Item("KM_EndArzesh") Is DBNull.Value, 0, dr.Item("KM_EndArzesh")) * dr.Item("KM_EndMoj"))
                 dr.Item("KM_EndArzeshKol") = mab
                 dr.Item("Radif") = radif
                 radif += 1
@@ -216,7 +216,7 @@ Public Class strCalcMojEnd
                 Next
                 ' All voucher lines run as one batch inside the same transaction as the header and
                 ' stock updates.
-                cmd.ExecuteNonQuery()
+                If cmd.CommandText <> "" Then cmd.ExecuteNonQuery()
                 tr.Commit()
                 MessageBox.ShowMessage(".موجودی پایان دوره ذخیره شد", MessageBox.MessageDlgType.Information)
                 MessageBox.ShowMessage("!سند حسابداری با شماره سند " & s_sanad & " زده شد", MessageBox.MessageDlgType.Information)
