@@ -240,9 +240,13 @@ Partial Public Class strKala
                     cmd.ExecuteNonQuery()
                     ' Reload the data, the detail fields and the tree so the deleted goods
                     ' disappear everywhere.
-                    SetData()
-                    SetInf()
-                    CreateTree()
+                    Try
+                        SetData()
+                        SetInf()
+                        CreateTree()
+                    Catch exReload As Exception
+                        Class_Library.MessageBox.ShowMessage(exReload.Message, Class_Library.MessageBox.MessageDlgType.Information)
+                    End Try
                 Else
                     Class_Library.MessageBox.ShowMessage("!کالا دارای گردش می باشد، نمی توان آن را حذف نمود", Class_Library.MessageBox.MessageDlgType.Information)
                 End If
