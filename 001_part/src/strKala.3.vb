@@ -116,7 +116,7 @@ Partial Public Class strKala
             ' Saves in the image's own format, not a re-encoded one.
             txtPic.Image.Save(ms, txtPic.Image.RawFormat)
         End If
-        arrImage = ms.GetBuffer
+        arrImage = ms.ToArray
         ms.Close()
         ' Checked (active) is stored as 0 and unchecked as 1, matching how SetInf reads K_Log.
         log = IIf(chAct.Checked, 0, 1)
