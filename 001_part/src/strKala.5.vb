@@ -39,7 +39,9 @@ Partial Public Class strKala
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             With txtPic
                 ' Image.FromFile keeps the file locked until the image is released.
+                Dim oldPic As System.Drawing.Image = .Image
                 .Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                If oldPic IsNot Nothing Then oldPic.Dispose()
                 .SizeMode = PictureBoxSizeMode.StretchImage
                 .BorderStyle = BorderStyle.Fixed3D
             End With
@@ -48,7 +50,9 @@ Partial Public Class strKala
     End Sub
 
     Private Sub btnDelPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelPic.Click
+        Dim oldPic As System.Drawing.Image = txtPic.Image
         txtPic.Image = Nothing
+        If oldPic IsNot Nothing Then oldPic.Dispose()
     End Sub
 
 #Region "SetPic"
@@ -115,6 +119,7 @@ Partial Public Class strKala
     End Sub
 
     Sub OpenReport()
+        Dim r As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         Try
 
             Dim ada As New SqlClient.SqlDataAdapter("", DBYear)
@@ -140,33 +145,41 @@ Partial Public Class strKala
             Dim CrParamVals As New CrystalDecisions.Shared.ParameterValues()
             Dim CrParamVal As New CrystalDecisions.Shared.ParameterDiscreteValue()
 
-            ' IIf evaluates both arguments, so both report documents are constructed and only the
-            ' one matching the unit kind is used. K_Vahed = 2 selects the two-unit layout.
-            Dim r As CrystalDecisions.CrystalReports.Engine.ReportDocument = _
-                IIf(KindVahed.K_Vahed = 2, New rptStrKala, New rptStrKala_1Vahed)
+            ' Only the report document matching the unit kind is constructed. K_Vahed = 2 selects
+            ' the two-unit layout.
+            If KindVahed.K_Vahed = 2 Then
+                r = New rptStrKala
+            Else
+                r = New rptStrKala_1Vahed
+            End If
 
             r.Database.Tables(0).SetDataSource(dsR.Tables(0))
 
             ' The same ParameterDiscreteValue and ParameterValues objects are reused for every
-            ' field below, so each Add appends to the collection applied to the next parameter.
+            ' field below, and the collection is cleared before each Add so each parameter gets one value.
             CrParamVal.Value = KindVahed.K_Float
+            CrParamVals.Clear()
             CrParamVals.Add(CrParamVal)
             r.DataDefinition.ParameterFields("K_Float").ApplyCurrentValues(CrParamVals)
 
             CrParamVal.Value = sysInfo.today
+            CrParamVals.Clear()
             CrParamVals.Add(CrParamVal)
             r.DataDefinition.ParameterFields("pvDate").ApplyCurrentValues(CrParamVals)
 
             ' pvTo is always blank, and pvFrom carries the group name (blank when ungrouped).
             CrParamVal.Value = ""
+            CrParamVals.Clear()
             CrParamVals.Add(CrParamVal)
             r.DataDefinition.ParameterFields("pvTo").ApplyCurrentValues(CrParamVals)
 
             CrParamVal.Value = txtNameGrp.Text
+            CrParamVals.Clear()
             CrParamVals.Add(CrParamVal)
             r.DataDefinition.ParameterFields("pvFrom").ApplyCurrentValues(CrParamVals)
 
             CrParamVal.Value = IIf(Prn_Msg.rowStr("PM_Title"), sysLogin.CompanyName, "")
+            CrParamVals.Clear()
             CrParamVals.Add(CrParamVal)
             r.DataDefinition.ParameterFields("SystemName").ApplyCurrentValues(CrParamVals)
 
@@ -176,6 +189,7 @@ Partial Public Class strKala
                 ' A single space is passed when the header or footer is turned off.
                 CrParamVal.Value = " "
             End If
+            CrParamVals.Clear()
             CrParamVals.Add(CrParamVal)
             r.DataDefinition.ParameterFields("pvBalanevis").ApplyCurrentValues(CrParamVals)
 
@@ -184,6 +198,7 @@ Partial Public Class strKala
             Else
                 CrParamVal.Value = " "
             End If
+            CrParamVals.Clear()
             CrParamVals.Add(CrParamVal)
             r.DataDefinition.ParameterFields("pvZirnevis").ApplyCurrentValues(CrParamVals)
 
@@ -192,23 +207,38 @@ Partial Public Class strKala
             Else
                 CrParamVal.Value = 0
             End If
+            CrParamVals.Clear()
             CrParamVals.Add(CrParamVal)
             r.DataDefinition.ParameterFields("Bold").ApplyCurrentValues(CrParamVals)
 
 
             Dim frm As New sysViewReport("")
             frm.CrView.ReportSource = r
+            AddHandler frm.FormClosed, AddressOf CloseReport
             frm.Text = "گزارش کالا"
 
             frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             frm.Show()
         Catch ex As Exception
+            If r IsNot Nothing Then
+                r.Close()
+                r.Dispose()
+            End If
             frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
         newThread = Nothing
+    End Sub
+
+    Private Sub CloseReport(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = _
+            TryCast(CType(sender, sysViewReport).CrView.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then
+            rpt.Close()
+            rpt.Dispose()
+        End If
     End Sub
 
     Private Sub strKala_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -263,7 +293,7 @@ Partial Public Class strKala
     ''' These two fields use a different keyboard layout from the rest, and Leave switches it back.
     ''' </summary>
     Private Sub txtFani_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFani.Enter, txtFani2.Enter
-        LoadKeyboardLayout("00000430", 1)
+        LoadKeyboardLayout("00000409", 1)
     End Sub
 
     Private Sub txtFani_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFani.Leave, txtFani2.Leave
@@ -360,16 +390,16 @@ Partial Public Class strKala
         dvKala.Sort = fildSort
         If chkInText.Checked AndAlso chkInText.Enabled Then
             If cmbtp1GrpKala.Text = "" Then
-                rowfind = fildSort & " Like '*" & txtSearch.Text & "*'"
+                rowfind = fildSort & " Like '*" & txtSearch.Text.Replace("'", "''") & "*'"
             Else
-                rowfind = fildSort & " Like '*" & txtSearch.Text & "*' and K_Goroh = " + cmbtp1GrpKala.Text
+                rowfind = fildSort & " Like '*" & txtSearch.Text.Replace("'", "''") & "*' and K_Goroh = " + cmbtp1GrpKala.Text
             End If
         Else
             If cmbtp1GrpKala.Text = "" Then
                 ' Converting to string lets the numeric K_Code be prefix-matched with Like.
-                rowfind = "Convert(" & fildSort & ", 'System.String') Like '" & txtSearch.Text & "%'"
+                rowfind = "Convert(" & fildSort & ", 'System.String') Like '" & txtSearch.Text.Replace("'", "''") & "%'"
             Else
-                rowfind = "Convert(" & fildSort & ", 'System.String') Like '" & txtSearch.Text & "%' and K_Goroh = " + cmbtp1GrpKala.Text
+                rowfind = "Convert(" & fildSort & ", 'System.String') Like '" & txtSearch.Text.Replace("'", "''") & "%' and K_Goroh = " + cmbtp1GrpKala.Text
             End If
         End If
 
@@ -378,14 +408,14 @@ Partial Public Class strKala
             Dim sdr As DataRow()
             Try
                 sdr = dvKala.Table.Select(rowfind)
-                ' i remembers which match is current, so repeated searches (F3) step to the next
+                ' i remembers which match comes next, so repeated searches (F3) step to the next
                 ' match. Past the last match it resets to 0 without moving, and the next search
                 ' starts from the first again.
-                If sdr.Length > 0 And i + 1 < sdr.Length Then
-                    i += 1
+                If sdr.Length > 0 And i < sdr.Length Then
                     grdKala.UnSelect(grdKala.CurrentRowIndex)
                     cm.Position = dvKala.Find(sdr(i)(fildSort))
                     grdKala.Select(cm.Position)
+                    i += 1
 
                 ElseIf sdr.Length > 0 Then
                     i = 0
@@ -403,7 +433,7 @@ Partial Public Class strKala
 
     Private Sub txtSearch_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSearch.Enter
         If cmbSearch.SelectedIndex = 2 Then
-            LoadKeyboardLayout("00000430", 1)
+            LoadKeyboardLayout("00000409", 1)
         Else
             LoadKeyboardLayout("00000429", 1)
         End If
@@ -420,16 +450,16 @@ Partial Public Class strKala
         dvKala.Sort = fildSort
         If chkInText.Checked AndAlso chkInText.Enabled Then
             If chkInText.Checked AndAlso chkInText.Enabled Then
-                rowfind = serchTitleSplit(fildSort, txtSearch.Text)
+                rowfind = serchTitleSplit(fildSort, txtSearch.Text.Replace("'", "''"))
             Else
                 rowfind = "Convert(" & fildSort & ", 'System.String') Like '" & txtSearch.Text & "%'"
             End If
         Else
             If cmbtp1GrpKala.Text = "" Then
                 rowfind = serchTitleSplit(fildSort, txtSearch.Text)
-                rowfind = "Convert(" & fildSort & ", 'System.String') Like '" & txtSearch.Text & "%'"
+                rowfind = "Convert(" & fildSort & ", 'System.String') Like '" & txtSearch.Text.Replace("'", "''") & "%'"
             Else
-                rowfind = "Convert(" & fildSort & ", 'System.String') Like '" & txtSearch.Text & "%' and K_Goroh = " + cmbtp1GrpKala.Text
+                rowfind = "Convert(" & fildSort & ", 'System.String') Like '" & txtSearch.Text.Replace("'", "''") & "%' and K_Goroh = " + cmbtp1GrpKala.Text
             End If
         End If
 
@@ -440,7 +470,7 @@ Partial Public Class strKala
                 sdr = dvKala.Table.Select(rowfind)
                 If sdr.Length > 0 Then
                     grdKala.UnSelect(grdKala.CurrentRowIndex)
-                    cm.Position = dvKala.Find(sdr(i)(fildSort))
+                    cm.Position = dvKala.Find(sdr(0)(fildSort))
                     grdKala.Select(cm.Position)
                     i = 0
                 End If
