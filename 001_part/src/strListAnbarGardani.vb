@@ -13,6 +13,7 @@ Public Class strListAnbarGardani
     Dim i As Integer = 0 ' For Search Cointer
     Public GrpFrom As String
     Public GrpTo As String
+    Dim AnbarLoaded As String = ""
     Dim styleIndx As Int16
     Dim nEndNum As Integer
     Dim FName As frmName
@@ -108,6 +109,7 @@ Public Class strListAnbarGardani
         Dim sbText As String
         Dim drwSelect() As DataRow
 
+        i = 0
         If txtSearch.Text = "" Then Exit Sub
 
         If cmbSearch.SelectedIndex = 0 Then
@@ -123,14 +125,14 @@ Public Class strListAnbarGardani
             ' before Find is called.
             dvCbtAnbar.Sort = sbText
             ' "In text" matches anywhere in the value; otherwise only the start is matched.
-            sbSearch = sbText & " Like '*" & txtSearch.Text & "*'"
-            sbSearchIn = sbText & " Like '" & txtSearch.Text & "%'"
+            sbSearch = sbText & " Like '*" & txtSearch.Text.Replace("'", "''") & "*'"
+            sbSearchIn = sbText & " Like '" & txtSearch.Text.Replace("'", "''") & "%'"
 
-            sbSearch += IIf(txtAnbar.Text = "", "", " and KM_Anbar = " & txtAnbar.Text)
+            sbSearch += IIf(AnbarLoaded = "", "", " and KM_Anbar = " & AnbarLoaded)
             sbSearch += IIf(txtFromGrp.Text = "", "", " and k_GOROH >= " & txtFromGrp.Text)
             sbSearch += IIf(txtToGrp.Text = "", "", " and k_GOROH <= " & txtToGrp.Text)
 
-            sbSearchIn += IIf(txtAnbar.Text = "", "", " and KM_Anbar = " & txtAnbar.Text)
+            sbSearchIn += IIf(AnbarLoaded = "", "", " and KM_Anbar = " & AnbarLoaded)
             sbSearchIn += IIf(txtFromGrp.Text = "", "", " and k_GOROH >= " & txtFromGrp.Text)
             sbSearchIn += IIf(txtToGrp.Text = "", "", " and k_GOROH <= " & txtToGrp.Text)
 
@@ -172,14 +174,14 @@ Public Class strListAnbarGardani
 
             Dim sbSearch As String
             Dim sbSearchIn As String
-            sbSearch = sbText & " Like '*" & txtSearch.Text & "*'"
-            sbSearchIn = sbText & " Like '" & txtSearch.Text & "%'"
+            sbSearch = sbText & " Like '*" & txtSearch.Text.Replace("'", "''") & "*'"
+            sbSearchIn = sbText & " Like '" & txtSearch.Text.Replace("'", "''") & "%'"
 
-            sbSearch += IIf(txtAnbar.Text = "", "", " and KM_Anbar = " & txtAnbar.Text)
+            sbSearch += IIf(AnbarLoaded = "", "", " and KM_Anbar = " & AnbarLoaded)
             sbSearch += IIf(txtFromGrp.Text = "", "", " and k_GOROH >= " & txtFromGrp.Text)
             sbSearch += IIf(txtToGrp.Text = "", "", " and k_GOROH <= " & txtToGrp.Text)
 
-            sbSearchIn += IIf(txtAnbar.Text = "", "", " and KM_Anbar = " & txtAnbar.Text)
+            sbSearchIn += IIf(AnbarLoaded = "", "", " and KM_Anbar = " & AnbarLoaded)
             sbSearchIn += IIf(txtFromGrp.Text = "", "", " and k_GOROH >= " & txtFromGrp.Text)
             sbSearchIn += IIf(txtToGrp.Text = "", "", " and k_GOROH <= " & txtToGrp.Text)
 
@@ -193,8 +195,8 @@ Public Class strListAnbarGardani
                 End If
 
                 ' i starts at 0, which text-change already shows, so the first click moves to the
-                ' second match. It stops at the last match and does not wrap. LoadDataTable and
-                ' chkInText reset it.
+                ' second match. It stops at the last match and does not wrap. LoadDataTable,
+                ' chkInText and a change of the search text reset it.
                 If drwSelect.Length > 0 And i + 1 < drwSelect.Length Then
                     i = i + 1
                     grdCbtAnbar.UnSelect(grdCbtAnbar.CurrentRowIndex)
@@ -321,10 +323,10 @@ Public Class strListAnbarGardani
                 IIf(txtToGrp.Text = "", "", "  LTRIM(SUBSTRING(STR(K_Code), 1, LEN(STR(K_Code)) - 3)) <= CONVERT(int, @ToGrp)")
 
                 ' With no warehouse chosen, -1 goes to the server functions, KM_Radif is an empty
-                ' string and no KM_Anbar column is returned. The search filters test txtAnbar the
-                ' same way, so they only use KM_Anbar when this query returned it.
+                ' string and no KM_Anbar column is returned. The search filters test the warehouse
+                ' this query used, so they only use KM_Anbar when this query returned it.
                 sdaSelectITM.SelectCommand.CommandText = " Select K_goroh," & IIf(txtAnbar.Text = "", "", "CONVERT(int, @Anbar) as KM_Anbar , ") & " 0 As Radif," & _
-                                                    IIf(txtAnbar.Text = "", " '' ", " ( select KM_Radif from KalaM  Where KM_Code = K_Code and KM_Anbar = @Anbar )as KM_Radif ") & _
+                                                    IIf(txtAnbar.Text = "", " '' as KM_Radif ", " ( select KM_Radif from KalaM  Where KM_Code = K_Code and KM_Anbar = @Anbar )as KM_Radif ") & _
                                                     ", K_Code, K_Name, K_Fani, K_ForoshM, K_ForoshH , " & _
                                                     " dbo.GetMojodi ( K_Code, " & IIf(txtAnbar.Text = "", "-1", "@Anbar") & ", '____/__/__') as KM_EndMoj,  " & _
                                                     " round(  dbo." & IIf(rbEnd.Checked, "AvgVazni", "GetLastKharid") & _
@@ -353,6 +355,7 @@ Public Class strListAnbarGardani
             sdaSelectITM.SelectCommand.CommandTimeout = 3600
             ' Clear keeps the columns. Fill adds any returned column the table lacks, such as
             ' KM_Anbar or K_goroh.
+            AnbarLoaded = txtAnbar.Text
             dtCbtAnbar.Clear()
             sdaSelectITM.Fill(dtCbtAnbar)
             Dim iNumber As Integer = 1
@@ -412,7 +415,7 @@ Public Class strListAnbarGardani
                     ' A blank cell is saved as 0.
                     Cmd.Parameters.AddWithValue("@Shomaresh", IIf(dr(StrField).ToString = "", 0, dr(StrField)))
                     Cmd.Parameters.AddWithValue("@Code", dr(StrNoKala))
-                    Cmd.Parameters.AddWithValue("@Anbar", txtAnbar.Text)
+                    Cmd.Parameters.AddWithValue("@Anbar", AnbarLoaded)
                     Cmd.ExecuteNonQuery()
                 Catch ex As SqlException
                     MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Warning)
@@ -507,18 +510,20 @@ Public Class strListAnbarGardani
             Dim currentCulture As Globalization.CultureInfo
 
             currentCulture = System.Threading.Thread.CurrentThread.CurrentCulture
-            ' Excel calls are made under en-US and the previous culture is set back once the sheet
-            ' is filled.
+            ' Excel calls are made under en-US and the previous culture is set back when those
+            ' calls end.
             System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-            excelApp.Visible = True
+            Try
+                excelApp.Visible = True
 
-            excelBook = excelApp.Workbooks.Add()
-            excelSheet = excelBook.Worksheets.Add()
-            ' Row 1 holds the headers, so data starts at row 2. Start column 0 puts the six values
-            ' in columns 1 to 6 under those headers.
-            DataTableToExcelSheet(dvCbtAnbar, excelSheet, 2, 0)
-
-            System.Threading.Thread.CurrentThread.CurrentCulture = currentCulture
+                excelBook = excelApp.Workbooks.Add()
+                excelSheet = excelBook.Worksheets.Add()
+                ' Row 1 holds the headers, so data starts at row 2. Start column 0 puts the six values
+                ' in columns 1 to 6 under those headers.
+                DataTableToExcelSheet(dvCbtAnbar, excelSheet, 2, 0)
+            Finally
+                System.Threading.Thread.CurrentThread.CurrentCulture = currentCulture
+            End Try
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Error populating workbook")
         End Try
