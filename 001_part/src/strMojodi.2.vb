@@ -233,7 +233,7 @@ Partial Public Class strMojodi
                 Me.txtMin.Text = Functions.Int2Money(IIf(.Item("KM_MinMoj").ToString = "", 0, .Item("KM_MinMoj").ToString))
                 Me.txtAdress.Text = .Item("KM_Radif").ToString
                 Me.txtMax.Text = Functions.Int2Money(IIf(.Item("KM_MaxMoj").ToString = "", 0, .Item("KM_MaxMoj").ToString))
-                Me.txtArzArzesh.Text = Functions.Int2Money(IIf(.Item("KM_ArzArzesh").ToString = "", 0, .Item("KM_ArzArzesh").ToString))
+                Me.txtArzArzesh.Text = Functions.Float2Money(IIf(.Item("KM_ArzArzesh").ToString = "", 0, .Item("KM_ArzArzesh").ToString))
             End With
             ' These run the same handlers as leaving those boxes, using the codes just filled.
             Me.cmbtp2Anbar_Leave(Nothing, Nothing)
