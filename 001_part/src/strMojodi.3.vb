@@ -240,6 +240,7 @@ Partial Public Class strMojodi
 
 
             Catch dbE As Exception
+                MessageBox.ShowMessage(dbE.Message, MessageBox.MessageDlgType.OK)
             End Try
 
         End If
@@ -270,7 +271,7 @@ Partial Public Class strMojodi
                                         ", KM_KindArz) Values (@Code, @Anbar, @Arzesh, @Sefaresh, @MojKol, @Moj, @MinMoj, @Radif, @ArzArzesh, @MaxMoj, @KindArz)")
                     ' @MojKol is added only when K_Vahed is 2, because only those commands name
                     ' the KM_MojKol column.
-                    cmd.Parameters.AddWithValue("@MojKol", txtMojKoli.Text)
+                    cmd.Parameters.AddWithValue("@MojKol", txtMojKoli.ValueOfMoney)
 
                 Else
 
