@@ -27,7 +27,7 @@ Partial Public Class strMojodi
             Dim PVs As New CrystalDecisions.Shared.ParameterValues
             Dim pv As New CrystalDecisions.Shared.ParameterDiscreteValue
             ' A K_Vahed of 2 selects rptStrMojodi; any other value selects rptStrMojodi_1Vahed.
-            Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = IIf(KindVahed.K_Vahed = 2, New rptStrMojodi, New rptStrMojodi_1Vahed)
+            Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = If(KindVahed.K_Vahed = 2, New rptStrMojodi, New rptStrMojodi_1Vahed)
             rpt.Database.Tables(0).SetDataSource(ds.Tables(0))
 
             pv.Value = KindVahed.K_RGHM
@@ -146,7 +146,7 @@ Partial Public Class strMojodi
         ' Searching by technical name switches to a different keyboard layout. Leaving the box
         ' restores the one used for the other searches.
         If cmbSearch.SelectedIndex = 2 Then
-            LoadKeyboardLayout("00000430", 1)
+            LoadKeyboardLayout("00000409", 1)
         Else
             LoadKeyboardLayout("00000429", 1)
         End If
@@ -280,7 +280,7 @@ Partial Public Class strMojodi
                 ' A zero foreign amount clears the currency type and symbol.
                 lblArzSymbol.Tag = IIf(txtArzArzesh.Text = 0, 0, .cmbArzType.IteamTag)
                 lblArzSymbol.Text = IIf(txtArzArzesh.Text = 0, "", .ArzSymbol)
-                txtArz.Text = ""
+                If txtArzArzesh.Text = 0 Then txtArz.Text = ""
             End If
         End With
     End Sub
