@@ -110,6 +110,7 @@ Partial Public Class strMoshtaris
 
         'Only if the party has no transactions
 
+        Dim Trans As SqlTransaction = Nothing
         Try
             Dim myds As New DataSet
             Dim my_da As New SqlDataAdapter("SELECT * FROM SanadITM  WHERE Acc = @Acc", DBYear)
@@ -122,7 +123,8 @@ Partial Public Class strMoshtaris
                 Exit Sub
             End If
 
-            Dim CMD As New SqlCommand("", DBYear)
+            Trans = DBYear.BeginTransaction()
+            Dim CMD As New SqlCommand("", DBYear, Trans)
             CMD.CommandText = " Delete From MOSHTARI" _
                             & " Where M_Code = " & M_Code
             CMD.ExecuteNonQuery()
@@ -133,6 +135,8 @@ Partial Public Class strMoshtaris
                             & " Where O_Acc = @Acc"
             CMD.Parameters.AddWithValue("@Acc", Acc)
             CMD.ExecuteNonQuery()
+            Trans.Commit()
+            Trans = Nothing
 
             ' This refresh runs only after both deletes have completed without an exception.
             Call SetData()
@@ -146,7 +150,8 @@ Partial Public Class strMoshtaris
                 .txtCodeT.Enabled = False
             End With
         Catch ex As Exception
-            MessageBox.ShowMessage("!شخص دارای گردش می باشد، نمی توان آن را حذف نمود")
+            If Trans IsNot Nothing AndAlso Trans.Connection IsNot Nothing Then Trans.Rollback()
+            MessageBox.ShowMessage(ex.Message)
         End Try
 
     End Sub
