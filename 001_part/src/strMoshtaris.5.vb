@@ -16,7 +16,7 @@ Partial Public Class strMoshtaris
     ''' Saves the customer or supplier on the form. A new record goes to MOSHTARI, MoshtariTkmili
     ''' and the ledger account, all inside one transaction on DBYear. An edit updates them, taking
     ''' one of two paths depending on whether the account codes changed. Afterwards the form is
-    ''' reloaded and locked either way.
+    ''' reloaded and locked once the save is committed.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Runs the Leave handler of txtCodeT first, so the checks below see whatever value that
@@ -62,7 +62,7 @@ Partial Public Class strMoshtaris
             ' The picture bytes are read once here and reused by every statement below.
             ms = New System.IO.MemoryStream()
             If txtPic.Image IsNot Nothing Then txtPic.Image.Save(ms, txtPic.Image.RawFormat)
-            arrImage = ms.GetBuffer()
+            arrImage = ms.ToArray()
             ms.Close()
 
             ' These values are inverted: a checked box is stored as 0 and an unchecked one as 1.
@@ -355,21 +355,24 @@ Partial Public Class strMoshtaris
             trans.Commit()
             SW = 1
             serch_MoshtatiTakmili(txtCode.Text)
-        Catch ex As System.Data.SqlClient.SqlException
+        Catch ex As Exception
             Try
                 trans.Rollback()
             Catch ex1 As Exception
                 SW = 0
             End Try
+            SW = 0
+            MessageBox.ShowMessage(" خطا :--> " & ex.Message, MessageBox.MessageDlgType.Error)
+            Return
         End Try
-        ' These steps run after both a commit and a rollback. They return the form to show mode,
+        ' These steps run after a commit. They return the form to show mode,
         ' reload it, rebuild the tree and lock the fields.
         status = Type.Show
         SetData()
         CreateTree()
 
         EnabledForm(False)
-        ' The Tags are reset to the current codes even after a rollback, so the next save compares
+        ' The Tags are reset to the current codes, so the next save compares
         ' against what the boxes now show.
         txtCodeK.Tag = txtCodeK.Text
         txtCodeM.Tag = txtCodeM.Text
