@@ -107,6 +107,10 @@ Public Class strMoveMojodi
 
     Private Sub txtAnbar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAnbar.Leave
         Dim GetData As SqlClient.SqlDataReader
+        dtCbtAnbar.Clear()
+        StatusStrip1.Items(1).Text = "0"
+        StatusStrip1.Items(3).Text = "0"
+        StatusStrip1.Items(5).Text = "0"
         If String.Compare(txtAnbar.Text, "") = 0 Then
             txtAnbarName.Text = ""
             Exit Sub
@@ -197,6 +201,10 @@ Public Class strMoveMojodi
         ' Empty when the chosen ledger has no other fiscal year to move into.
         If txtYear.Text = "" Then
             MessageBox.ShowMessage(".لطفا سال مالي جديد را، براي انتقال ايجاد نماييد", MessageBox.MessageDlgType.Warning)
+            Exit Sub
+        End If
+        If txtAnbarName.Text = "" Then
+            MessageBox.ShowMessage(".لطفا کد انبار را وارد نمایید", MessageBox.MessageDlgType.Warning)
             Exit Sub
         End If
         Me.Cursor = Cursors.WaitCursor
