@@ -114,7 +114,7 @@ Public Class strParamtrVorodi
             Case frmName.Vahed
                 Help.ShowHelp(Me, الماس.clsGeneralModule.HelpURL, "URL/پارامتر/معرفي%20واحد%20سنجش.htm")
             Case frmName.Mantagh
-                Help.ShowHelp(Me, الماس.clsGeneralModule.HelpURL, "URL/پارامتر/معرفي%20منطقه%.htm")
+                Help.ShowHelp(Me, الماس.clsGeneralModule.HelpURL, "URL/پارامتر/معرفي%20منطقه.htm")
 
         End Select
     End Sub
@@ -163,7 +163,7 @@ Public Class strParamtrVorodi
         If fName = frmName.Vahed Then
             frm = New dlgStrVahed(Me)
         Else
-            frm = IIf(fName = frmName.GrpKala Or fName = frmName.GrpMoshtari, New dlgStrParamtrGrp(Me), New dlgStrParamtr(Me))
+            frm = If(fName = frmName.GrpKala Or fName = frmName.GrpMoshtari, New dlgStrParamtrGrp(Me), New dlgStrParamtr(Me))
         End If
         frm.Text = grd.CaptionText & " جدید"
         frm.ShowDialog()
@@ -184,7 +184,7 @@ Public Class strParamtrVorodi
         If fName = frmName.Vahed Then
             frm = New dlgStrVahed(Me)
         Else
-            frm = IIf(fName = frmName.GrpKala Or fName = frmName.GrpMoshtari, New dlgStrParamtrGrp(Me), New dlgStrParamtr(Me))
+            frm = If(fName = frmName.GrpKala Or fName = frmName.GrpMoshtari, New dlgStrParamtrGrp(Me), New dlgStrParamtr(Me))
         End If
         frm.Text = "ویرایش " & grd.CaptionText
         frm.ShowDialog()
@@ -193,7 +193,7 @@ Public Class strParamtrVorodi
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        If dt.Rows.Count = 0 Or Not btnDelete.Visible Then Exit Sub
+        If dt.Rows.Count = 0 Or Not btnDelete.Visible Or Not btnDelete.Enabled Then Exit Sub
         If Not الماس.clsGeneralModule.sysAccess.U_Del Then
             Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.Information)
             Exit Sub
