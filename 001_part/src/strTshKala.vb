@@ -27,7 +27,7 @@ Public Class strTshKala
         DGrdTshKala.MappingName = dvTshKala.Table.TableName
         Me.Text = "معرفی تشابه كالا"
         grdTsh.CaptionText = "معرفی تشابه"
-        grdTsh.CaptionText = "معرفی تشابه كالا"
+        grdKalaTsh.CaptionText = "معرفی تشابه كالا"
         styleIndx = 0
         btnRefreshEnabled = True
         btnPrintEnabled = False
@@ -41,10 +41,11 @@ Public Class strTshKala
 
     Public Overrides Sub btnRefresh_Click()
         ' str() right-aligns the code in ten characters and right() keeps the last three, so 7
-        ' becomes "  7". Codes with more than three digits keep only their last three. Column 0 of
+        ' becomes "  7". Codes with more than three digits are kept whole, without padding. Column 0 of
         ' this grid is therefore text, and the edit, delete and filter code all receive this
         ' padded form.
-        adTsh = New SqlClient.SqlDataAdapter("SELECT right('   '+str(T_Code),3) as T_Code, T_Name " & _
+        adTsh = New SqlClient.SqlDataAdapter("SELECT CASE WHEN T_Code < 1000 THEN right('   '+str(T_Code),3) " & _
+                                             "ELSE ltrim(str(T_Code)) END as T_Code, T_Name " & _
                                              " FROM GorohT order by T_code", DBYear)
         ' Clear empties the rows but keeps the table, so dvTsh stays bound to the same object.
         ' Without it, Fill would append a second copy of every row.
@@ -183,6 +184,7 @@ Public Class strTshKala
     End Sub
 
     Private Sub btnInsTshK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsTshK.Click
+        If dsTsh.Tables(0).Rows.Count = 0 Then Exit Sub
         If Not sysAccess.U_ADD Then
             Class_Library.MessageBox.ShowMessage("!این کاربر اجازه افزودن ندارید", Class_Library.MessageBox.MessageDlgType.Error)
             Exit Sub
