@@ -203,6 +203,7 @@ Public Class cbnGhestShow
         MessageBox.ShowMessage(ex.Message)
       End Try
     End If
+    f.Dispose()
   End Sub
 
 #Region "Print Rpt"
@@ -279,43 +280,51 @@ Public Class cbnGhestShow
       rpt.DataDefinition.ParameterFields("Status").ApplyCurrentValues(Values)
 
       'DateFrom
+      Values = New CrystalDecisions.Shared.ParameterValues : discreteValue = New CrystalDecisions.Shared.ParameterDiscreteValue
       discreteValue.Value = IIf(InStr(txtDateFrom.Text, "_") = 0, txtDateFrom.Text, "")
       Values.Add(discreteValue)
       rpt.DataDefinition.ParameterFields("DateFrom").ApplyCurrentValues(Values)
 
       'K_Float
+      Values = New CrystalDecisions.Shared.ParameterValues : discreteValue = New CrystalDecisions.Shared.ParameterDiscreteValue
       discreteValue.Value = KindVahed.K_Float
       Values.Add(discreteValue)
       rpt.DataDefinition.ParameterFields("K_Float").ApplyCurrentValues(Values)
 
 
       'DateTo
+      Values = New CrystalDecisions.Shared.ParameterValues : discreteValue = New CrystalDecisions.Shared.ParameterDiscreteValue
       discreteValue.Value = IIf(InStr(txtDateTo.Text, "_") = 0, txtDateTo.Text, "")
       Values.Add(discreteValue)
       rpt.DataDefinition.ParameterFields("DateTo").ApplyCurrentValues(Values)
 
       'Accounte
+      Values = New CrystalDecisions.Shared.ParameterValues : discreteValue = New CrystalDecisions.Shared.ParameterDiscreteValue
       discreteValue.Value = IIf(txtMoshtari.Text = "", "", "نام شخص: " & txtMoshtariTitle.Text & "      " & "کد شخص:  " & txtMoshtari.Text)
       Values.Add(discreteValue)
       rpt.DataDefinition.ParameterFields("AccName").ApplyCurrentValues(Values)
 
       'DateTime ---- Don't Edit
+      Values = New CrystalDecisions.Shared.ParameterValues : discreteValue = New CrystalDecisions.Shared.ParameterDiscreteValue
       discreteValue.Value = ""
       Values.Add(discreteValue)
       rpt.DataDefinition.ParameterFields("DateTime").ApplyCurrentValues(Values)
 
 
       'Company
+      Values = New CrystalDecisions.Shared.ParameterValues : discreteValue = New CrystalDecisions.Shared.ParameterDiscreteValue
       discreteValue.Value = IIf(CBool(Prn_Msg.rowCbn("PM_Title")), sysLogin.CompanyName, "")
       Values.Add(discreteValue)
       rpt.DataDefinition.ParameterFields("SystemName").ApplyCurrentValues(Values)
 
       'pvBalanevis
+      Values = New CrystalDecisions.Shared.ParameterValues : discreteValue = New CrystalDecisions.Shared.ParameterDiscreteValue
       discreteValue.Value = If(CBool(Prn_Msg.rowCbn("PM_up_Yes")), Prn_Msg.rowCbn("PM_up_txt"), " ")
       Values.Add(discreteValue)
       rpt.DataDefinition.ParameterFields("pvBalanevis").ApplyCurrentValues(Values)
 
       'pvZirnevis
+      Values = New CrystalDecisions.Shared.ParameterValues : discreteValue = New CrystalDecisions.Shared.ParameterDiscreteValue
       discreteValue.Value = If(CBool(Prn_Msg.rowCbn("PM_dn_Yes")), Prn_Msg.rowCbn("PM_dn_txt"), " ")
       Values.Add(discreteValue)
       rpt.DataDefinition.ParameterFields("pvZirnevis").ApplyCurrentValues(Values)
