@@ -259,7 +259,7 @@ Public Class dlgEmpBnk
         PopupMenuT = New الماس.dlgAccMenuAcc(الماس.dlgAccMenuAcc.BankName.Accounting, txtCodeK.Text & txtCodeM.Text, 8, Me.txtCodeT)
     End Sub
     Private Sub PopupMenuK_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuK.Closed
-        If PopupMenuK.returnCode <> "" And txtCodeM.Text <> PopupMenuK.returnCode Then
+        If PopupMenuK.returnCode <> "" And txtCodeK.Text <> PopupMenuK.returnCode Then
             txtCodeK.Text = PopupMenuK.returnCode
             txtTitleK.Text = PopupMenuK.returnTitle
             ' A newly picked K clears the M level beneath it.
@@ -269,7 +269,7 @@ Public Class dlgEmpBnk
         PopupMenuK.Dispose()
     End Sub
     Private Sub PopupMenuM_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuM.Closed
-        If PopupMenuM.returnCode <> "" And txtCodeT.Text <> PopupMenuM.returnCode Then
+        If PopupMenuM.returnCode <> "" And txtCodeK.Text & txtCodeM.Text <> PopupMenuM.returnCode Then
             ' The popup returns K plus M, so characters 2 to 3 are the M part.
             txtCodeM.Text = PopupMenuM.returnCode.Substring(2, 2)
             txtTitleM.Text = PopupMenuM.returnTitle
