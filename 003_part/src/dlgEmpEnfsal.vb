@@ -55,7 +55,7 @@ Public Class dlgEmpEnfsal
                 Me.Close()
             Catch ex As SqlException
                 Transaction.Rollback()
-
+                Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.OK)
             Finally
                 Transaction.Dispose()
 
