@@ -57,9 +57,9 @@ Public Class dlgEmpFiled
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         If CheckInformation() = False Then Exit Sub
-        ' An empty code on the parent means a new item. The dialog closes with OK only after a
-        ' successful save.
-        If frmHghParamtr.code = "" Then
+        ' A parent not showing fields, or an empty code on the parent, means a new item. The
+        ' dialog closes with OK only after a successful save.
+        If frmHghParamtr.fName <> empHghParamt.frmName.Filed OrElse frmHghParamtr.code = "" Then
             If AddRecord() = False Then Exit Sub
         Else
             If EditRecord() = False Then Exit Sub
