@@ -358,6 +358,7 @@ Public Class dlgEmpKarkard1
 
         Catch exp As Exception
 
+            Class_Library.MessageBox.ShowMessage(exp.Message)
 
             Return False
 
