@@ -76,13 +76,13 @@ Public Class dlgEmpMazaya
     End Sub
 
     Private Function CheckInformation()
-        If txtFilCode.Text = "" Then
+        If txtFilCode.Text = "" OrElse txtTitleFil.Text = "" Then
             MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد " & frmHghParamtr.grd.CaptionText), MessageBox.MessageDlgType.Information)
             txtFilCode.Focus()
             Return False
         End If
 
-        If cmbPrson.Text = "" Then
+        If cmbPrson.Text = "" OrElse txtTitlePrson.Text = "" Then
             MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد " & frmHghParamtr.grd.CaptionText), MessageBox.MessageDlgType.Information)
             cmbPrson.Focus()
             Return False
