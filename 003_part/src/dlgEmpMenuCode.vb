@@ -260,7 +260,7 @@ Partial Public Class dlgEmpMenuCode
                 Me.grdCode.UnSelect(Me.grdCode.CurrentRowIndex)
                 ' Typing jumps to a match, then i is reset to 0 so F3 starts again from the start
                 ' of the match list. Any error here is ignored.
-                cm.Position = t2.DefaultView.Find(drow(i)(DataSet1.Tables(0).DefaultView.Sort))
+                cm.Position = t2.DefaultView.Find(drow(0)(DataSet1.Tables(0).DefaultView.Sort))
                 Me.grdCode.Select(cm.Position)
                 i = 0
             ElseIf drow.Length > 0 Then
