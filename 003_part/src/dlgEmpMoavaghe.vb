@@ -81,7 +81,7 @@ Public Class dlgEmpMoavaghe
             txtMon.Focus()
             Exit Function
         End If
-        If txtMon.Text < 1 Then
+        If txtMon.Text < 1 OrElse txtMon.Text > 12 Then
             MessageBox.ShowMessage(clsMessages.NotValidX("ماه"), MessageBox.MessageDlgType.Warning)
             txtMon.Focus()
             Exit Function
