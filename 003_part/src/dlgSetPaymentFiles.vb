@@ -32,7 +32,7 @@ Public Class dlgSetPaymentFiles
             da.Fill(dt)
             ' With the default Maximum of 100 and 40 employees, 100 / 40 = 2.5 rounds to a step of
             ' 2.
-            ProgressBar1.Step = ProgressBar1.Maximum / dt.Rows.Count
+            If dt.Rows.Count > 0 Then ProgressBar1.Step = ProgressBar1.Maximum / dt.Rows.Count
             With cmd
                 ' Payment2 rows are found through this month's Payment1 numbers, so they must be
                 ' deleted before Payment1.
