@@ -56,10 +56,10 @@ Partial Public Class empHokm
         ' An empty title means nothing was chosen, so the box and its name stay as they were. The
         ' dialog is disposed either way, and each DropDown creates a new one.
         If PopupPerson.returnTitle <> "" Then
-            ' Code, Tag and name are set together, so later Leave events see the code as already
-            ' resolved.
+            ' Code and name are set and Tag is cleared, so the Leave call below looks the code up,
+            ' loads the employee's codes and sets Tag itself.
             txtPCode.Text = PopupPerson.returnCode
-            txtPCode.Tag = PopupPerson.returnCode
+            txtPCode.Tag = ""
             txtPName.Text = PopupPerson.returnTitle
             txtPCode_Leave(Nothing, Nothing)
         End If
