@@ -203,12 +203,12 @@ Partial Public Class empHokm
         CalcSum_txtLeave(Nothing, Nothing)
         If txtNo.Text = "" Then
             MessageBox.ShowMessage(الماس.clsMessages.EnterX("شماره حکم")) : txtNo.Focus() : Return False
-        ElseIf (InStr(txtDate.Text, "_") > 0 Or InStr(txtDate.Text, "00") > 0) Then
+        ElseIf (InStr(txtDate.Text, "_") > 0 Or InStr(txtDate.Text, "/00") > 0) Then
             MessageBox.ShowMessage(الماس.clsMessages.EnterX("تاریخ")) : txtDate.Focus() : Return False
         ElseIf SetCode(txtYear1.Text, 2) & "/" & SetCode(txtMon1.Text, 2) > SetCode(txtYear2.Text, 2) & "/" & SetCode(txtMon2.Text, 2) Then
             MessageBox.ShowMessage(الماس.clsMessages.NotValidX("تاریخ اجراء حکم")) : txtYear2.Focus() : Return False
         ElseIf SetCode(txtYear2.Text, 2) & "/" & SetCode(txtMon2.Text, 2) < SetCode(YearEmpActive Mod 100, 2) & "/" & SetCode(MonthEmpActive + 1, 2) Then
-            MessageBox.ShowMessage(الماس.clsMessages.NotValidX("تاریخ اجراء حکم")) : txtYear1.Focus() : Return False
+            MessageBox.ShowMessage(الماس.clsMessages.NotValidX("تاریخ اجراء حکم")) : txtYear2.Focus() : Return False
         ElseIf txtPCode.Text = "" Then
             MessageBox.ShowMessage(الماس.clsMessages.EnterX("کد پرسنلی")) : txtPCode.Focus() : Return False
         ElseIf txtPName.Text = "" Then
