@@ -137,6 +137,12 @@ Partial Public Class empKarkrd2
                 dr("Date1") = GetYear() + "/" + SetCode(Me.cmbMonth.SelectedIndex + 1, 2) + "/" + SetCode(i, 2)
                 dt.Rows.Add(dr)
 
+                Me.txtDay.Text = ""
+                Me.txtEzafKar.Text = ""
+                Me.txtShabDay.Text = ""
+                Me.txtNobatDay1.Text = ""
+                Me.txtNobatDay2.Text = ""
+                Me.txtNobatDay3.Text = ""
                 Me.txtMab1.Text = ""
                 Me.txtMab2.Text = ""
                 Me.txtMab3.Text = ""
