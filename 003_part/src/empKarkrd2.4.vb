@@ -125,9 +125,9 @@ Partial Public Class empKarkrd2
                 m = m Mod 60
             End If
 
-            ' Minutes are added as hundredths of an hour. For example, 17:30 with a Tag of 8 gives
-            ' 17.30 / 8 = 2.16, shown as 2.
-            txtDay.Text = Math.Round((h + m * 0.01) / txtDay.Tag)
+            ' Minutes are added as sixtieths of an hour. For example, 17:30 with a Tag of 8 gives
+            ' 17.5 / 8 = 2.1875, shown as 2.
+            txtDay.Text = Math.Round((h + m / 60) / txtDay.Tag)
         Else
             txtDay.Text = ""
         End If
