@@ -254,7 +254,7 @@ Public Class empParamtr
         ' prompt shows month, year and name instead.
         Dim isCode As Boolean = fName <> frmName.Moavaghe
         Dim codeText As String = "کد " & code
-        If MessageBox.ShowMessage(clsMessages.Question_Del(CStr(IIf(isCode, codeText, "اطلاعات " & grd.Item(Me.cm.Position, 1).ToString & "\" & code & " '" & grd.Item(Me.cm.Position, 3).ToString)) & "'"), MessageBox.MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
+        If MessageBox.ShowMessage(clsMessages.Question_Del(CStr(If(isCode, codeText, "اطلاعات " & grd.Item(Me.cm.Position, 1).ToString & "\" & code & " '" & grd.Item(Me.cm.Position, 3).ToString)) & "'"), MessageBox.MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
             Dim sdc As New SqlClient.SqlCommand("", DBEMP)
             Select Case fName
                 Case frmName.Moavaghe
@@ -280,6 +280,11 @@ Public Class empParamtr
         End If
     End Sub
     Private Sub btnDelEnfsal_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelEnfsal.Click
+        If dt.Rows.Count = 0 Then Exit Sub
+        If Not sysAccess.U_Edit Then
+            MessageBox.ShowMessage("!این کاربر اجازه اصلاح ندارید", MessageBox.MessageDlgType.Information)
+            Exit Sub
+        End If
         If MessageBox.ShowMessage("آیا مایل به برگشت از انفصال '" & grd.Item(Me.cm.Position, 1).ToString & "'می باشید؟", MessageBox.MessageDlgType.Question) = Windows.Forms.DialogResult.OK Then
             ' dv is dt.DefaultView, so cm.Position indexes the same row the grid shows.
             Dim rowView As DataRowView = dv.Table.DefaultView(cm.Position)
