@@ -14,7 +14,7 @@ Partial Class empPersonly
     Private Sub grdAmozesh_CurrentRowChange(ByVal e As System.EventArgs) Handles grdAmozesh.CurrentRowChange
         'Display Detial Amozesh....
         If TabControl1.SelectedTab IsNot tpAmozesh Then Exit Sub
-        If (dtAmozesh.Rows.Count = 0) Or (grdAmozesh.CurrentItem(0).ToString = "") Then
+        If (dtAmozesh.Rows.Count = 0) OrElse (grdAmozesh.CurrentItem(0).ToString = "") Then
             ClearAmozesh()
         Else
             ' Radif is joined into the filter text unquoted, so it must be numeric for the Select
@@ -46,7 +46,7 @@ Partial Class empPersonly
     Private Sub grdLbaskar_CurrentRowChange(ByVal e As System.EventArgs) Handles grdLbaskar.CurrentRowChange
         'Display Detial Lbaskar....
         If TabControl1.SelectedTab IsNot tpLbaskar Then Exit Sub
-        If dtLbaskar.Rows.Count = 0 Or grdLbaskar.CurrentItem(0).ToString = "" Then
+        If dtLbaskar.Rows.Count = 0 OrElse grdLbaskar.CurrentItem(0).ToString = "" Then
             ClearLbaskar()
         Else
             Dim rowds() As DataRow = dtLbaskar.Select("Radif = " & grdLbaskar.CurrentItem(0))
