@@ -451,11 +451,13 @@ Partial Public Class empPersonly
 
     ''' <summary>
     ''' This handler acts only in Show mode and only when the typed code differs from the one shown.
-    ''' CInt throws if the text is empty or not numeric.
+    ''' Text that is empty or not numeric is ignored.
     ''' </summary>
     Private Sub txtPCode_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles txtPCode.Leave
         If (frmStatus = FormStatus.Show) AndAlso (txtPCode.Text <> txtPCode.Tag) Then
-            ShowCurrentRecord(CInt(txtPCode.Text))
+            Dim code As Integer
+            If Not Integer.TryParse(txtPCode.Text, code) Then Exit Sub
+            ShowCurrentRecord(code)
             EnableForm(False)
             Me.Text = "نمایش مشخصات پرسنل با شماره " & txtPCode.Text
         End If
