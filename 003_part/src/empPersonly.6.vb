@@ -32,6 +32,7 @@ Partial Public Class empPersonly
                 ' Only a SqlException undoes the update; other exception types are not caught
                 ' here.
                 SqlTransaction.Rollback()
+                Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Warning)
             Finally
                 ' Runs after either commit or rollback, so the transaction is always released.
                 SqlTransaction.Dispose()
