@@ -197,15 +197,15 @@ Partial Public Class empPersonly
             ' Only names support contains-search; codes always match by prefix. In a
             ' DataTable.Select LIKE, '*' and '%' are both wildcards.
             If chkInText.Checked AndAlso rdbName.Checked Then
-                vId = dt.Select(ColName & " like '*" & txtValue.Text & "*'")
+                vId = dt.Select(ColName & " like '*" & txtValue.Text.Replace("'", "''") & "*'")
             Else
-                vId = dt.Select(ColName & " Like '" & txtValue.Text & "%'")
+                vId = dt.Select(ColName & " Like '" & txtValue.Text.Replace("'", "''") & "%'")
             End If
 
             If vId.Length > 0 Then
                 grdPersonly.UnSelect(grdPersonly.CurrentRowIndex)
-                cmP.Position = dvPersonly.Find(vId(i)(ColName))
-                grdPersonly.Select(dvPersonly.Find(vId(i)(ColName)))
+                cmP.Position = dvPersonly.Find(vId(0)(ColName))
+                grdPersonly.Select(dvPersonly.Find(vId(0)(ColName)))
                 ' Restarts the cycle so the next btnSearch click moves to the second match.
                 i = 0
             End If
@@ -226,9 +226,9 @@ Partial Public Class empPersonly
         dt = dvPersonly.Table
 
         If chkInText.Checked AndAlso rdbName.Checked Then
-            vId = dt.Select(ColName & " like '*" & txtValue.Text & "*'")
+            vId = dt.Select(ColName & " like '*" & txtValue.Text.Replace("'", "''") & "*'")
         Else
-            vId = dt.Select(ColName & " Like '" & txtValue.Text & "%'")
+            vId = dt.Select(ColName & " Like '" & txtValue.Text.Replace("'", "''") & "%'")
         End If
         ' Steps to the next match. At the last match it only resets i. With 3 matches, clicks
         ' select matches 1 and 2 (zero-based), the third click stays put, and the fourth selects 1
@@ -258,7 +258,9 @@ Partial Public Class empPersonly
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             With imgPic
                 ' Image.FromFile keeps the file open for as long as the image is alive.
+                Dim oldImage As System.Drawing.Image = .Image
                 .Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 .SizeMode = PictureBoxSizeMode.StretchImage
                 .BorderStyle = BorderStyle.Fixed3D
             End With
@@ -267,7 +269,9 @@ Partial Public Class empPersonly
     End Sub
 
     Private Sub btnDelPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelPic.Click
+        Dim oldImage As System.Drawing.Image = imgPic.Image
         imgPic.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub txtCodeK_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodeK.Leave
@@ -363,7 +367,7 @@ Partial Public Class empPersonly
     End Sub
 
     Private Sub PopupMenuK_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuK.Closed
-        If PopupMenuK.returnCode <> "" And txtCodeM.Text <> PopupMenuK.returnCode Then
+        If PopupMenuK.returnCode <> "" And txtCodeK.Text <> PopupMenuK.returnCode Then
             txtCodeK.Text = PopupMenuK.returnCode
             txtTitleK.Text = PopupMenuK.returnTitle
             txtCodeM.Text = ""
@@ -373,7 +377,7 @@ Partial Public Class empPersonly
     End Sub
 
     Private Sub PopupMenuM_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuM.Closed
-        If PopupMenuM.returnCode <> "" And txtCodeT.Text <> PopupMenuM.returnCode Then
+        If PopupMenuM.returnCode <> "" And txtCodeK.Text & txtCodeM.Text <> PopupMenuM.returnCode Then
             ' returnCode holds the K part, then the M part, so characters 3-4 are the M code; for
             ' "0102" that is "02".
             txtCodeM.Text = PopupMenuM.returnCode.Substring(2, 2)
