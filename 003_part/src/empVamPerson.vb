@@ -115,6 +115,7 @@ Public Class empVamPerson
         End If
         ' Columns are added without a type, so they hold strings and the key is converted here. dv
         ' is the same view as dtVam1.DefaultView, so the position follows any active filter.
+        If Me.cm.Position < 0 Then Exit Sub
         Dim vam As Integer = CInt(dv.Table.DefaultView.Item(Me.cm.Position).Item("Vam1"))
         If PayedVam(vam) Then
             Class_Library.MessageBox.ShowMessage(".اقساط وام پرداخت شده و قابل ویرایش نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
@@ -131,6 +132,7 @@ Public Class empVamPerson
             Class_Library.MessageBox.ShowMessage("!این کاربر اجازه حذف ندارید", Class_Library.MessageBox.MessageDlgType.Information)
             Exit Sub
         End If
+        If Me.cm.Position < 0 Then Exit Sub
         Dim vam As Integer = CInt(dv.Table.DefaultView.Item(Me.cm.Position).Item("Vam1"))
         If PayedVam(vam) Then
             Class_Library.MessageBox.ShowMessage(".اقساط وام پرداخت شده و قابل ویرایش نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
