@@ -245,7 +245,7 @@ Public Class CurrencyPersonReportForm
         Try
             ' Cleared before Read. If no person has this code, rd(...) throws, the catch swallows
             ' it, and the title stays empty.
-            Me.txtTitleFrom.Text = "" : tel = ""
+            Me.txtTitleFrom.Text = "" : tel = "" : address = ""
             rd.Read()
             Me.txtCode.Text = rd("M_Code")
             Me.txtTitleFrom.Text = rd("M_Name")
