@@ -110,7 +110,7 @@ Public Class misCheck
             ' adding new ones, or "@Check" would be added twice.
             sdaSelectITM.SelectCommand.Parameters.Clear()
             Dim Where As String
-            Where = " WHERE " + IIf(Me.cmbCheck.Text = "", "", "  C_Check = @Check and ")
+            Where = " WHERE 1 = 1 and " + IIf(Me.cmbCheck.Text = "", "", "  C_Check = @Check and ")
             If Me.cmbCheck.Text <> "" Then
                 sdaSelectITM.SelectCommand.Parameters.AddWithValue("@Check", cmbCheck.Text)
             End If
@@ -131,8 +131,8 @@ Public Class misCheck
             End If
 
             ' Every condition added above ends in "and ", so cutting the last four characters
-            ' drops the final "and". For example " WHERE   C_Check = @Check and " becomes " WHERE
-            ' C_Check = @Check ".
+            ' drops the final "and". For example " WHERE 1 = 1 and   C_Check = @Check and " becomes
+            ' " WHERE 1 = 1 and   C_Check = @Check ".
             Where = Where.Substring(0, Where.Length() - 4)
             sdaSelectITM.SelectCommand.CommandText += Where + " Order By P1_DateU, P1_TimeU"
             Me.Cursor = Cursors.WaitCursor
