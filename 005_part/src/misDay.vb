@@ -133,6 +133,7 @@ Partial Public Class misDay
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
 
@@ -177,7 +178,15 @@ Partial Public Class misDay
         End If
         DA.SelectCommand.CommandText = DA.SelectCommand.CommandText + "  Group by Acc,O_Name  Order By Acc "
 
-        DA.Fill(DS)
+        Try
+            DA.Fill(DS)
+        Catch ex As Exception
+            frmMain.EndLoadReport(indxRpt)
+            newThread = Nothing
+            indxRpt = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+            Exit Sub
+        End Try
         ' On an empty result, close the load indicator and clear indxRpt, or later prints stay
         ' blocked.
         If DS.Tables(0).Rows.Count = 0 Then
