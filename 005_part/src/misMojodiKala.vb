@@ -30,7 +30,7 @@ Partial Class misMojodiKala
             .Add("Hamkar") '4
             .Add("Moj") '5
             .Add("Avg") '6
-            .Add("آخEnd") '7
+            .Add("End") '7
             .Add("DateEnd") '8
             .Add("Mab") '9
         End With
@@ -120,6 +120,7 @@ Partial Class misMojodiKala
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            MsgBox(ex.Message)
         End Try
     End Sub
 
