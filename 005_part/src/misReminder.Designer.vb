@@ -807,7 +807,7 @@ Partial Class misReminder
         Me.TableLayoutPanel1.ColumnCount = 2
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 62.83871!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 37.16129!))
-        Me.TableLayoutPanel1.Controls.Add(Me.Panel8, 2, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.Panel8, 1, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.Panel7, 1, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.Panel6, 0, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.Panel3, 0, 0)
