@@ -342,7 +342,7 @@ Public Class misRptSodZianOnTime
                 Rows = dtb.Tables(0).Select("ID = 4")
 
                 For Each drow In Rows
-                    If drow("Mande") > 0 Then
+                    If Not IsDBNull(drow("Mande")) AndAlso drow("Mande") > 0 Then
 
                         drow("Mande") *= -1
 
@@ -358,7 +358,7 @@ Public Class misRptSodZianOnTime
 
             ' The group-order option (RadioButton4) picks rptMisSodZianOnTime, and the code-order
             ' option picks rptMisSodZianOnTimeG. Both are bound to the same table.
-            Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = IIf(RadioButton4.Checked, New rptMisSodZianOnTime, New rptMisSodZianOnTimeG)
+            Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = If(RadioButton4.Checked, CType(New rptMisSodZianOnTime, CrystalDecisions.CrystalReports.Engine.ReportDocument), New rptMisSodZianOnTimeG)
             rpt.Database.Tables(0).SetDataSource(dtb.Tables(0))
 
             ' Each parameter name set here must exist in both report classes, or
