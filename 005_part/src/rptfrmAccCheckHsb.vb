@@ -128,14 +128,14 @@ Public Class rptfrmAccCheckHsb
             where &= IIf(IndxKindCheck() = "", "", "C_Kind in (" & IndxKindCheck() & " ) and ")
         End If
 
-        ' The filter depends on the name label, not the code box. A code with no matching Onvan
-        ' row leaves the name empty, so that code adds no filter.
-        If txtAccName1.Text <> "" Then
+        ' The filter depends on the code box. A code with no matching Onvan row still filters,
+        ' so the report finds no rows for it.
+        If txtAcc1.Text <> "" Then
             where &= "C_Hesab = @Hesab and "
             whereValues("@Hesab") = txtAcc1.Text
         End If
 
-        If txtAccName2.Text <> "" Then
+        If txtAcc2.Text <> "" Then
             where &= "C_Hesab2 = @Hesab2 and "
             whereValues("@Hesab2") = txtAcc2.Text
         End If
