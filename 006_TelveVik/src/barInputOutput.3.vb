@@ -313,6 +313,7 @@ Partial Public Class barInputOutput
             txtKsrBar.Text = DataR.Item("B_KsrBar").ToString & ""
             txtEzfBar.Text = DataR.Item("B_EzfBar").ToString & ""
             txtZNumKoli.Text = DataR.Item("B_ZNumKoli").ToString & ""
+            txtZVahed.Text = dr("Vahed").ToString
             txtZNum.Text = DataR.Item("B_ZNum").ToString & ""
             txtZNum2.Text = DataR.Item("B_ZNum2").ToString & ""
             txtKomiceon.Text = DataR.Item("B_MabPorsant").ToString & ""
