@@ -69,7 +69,7 @@ Partial Public Class barInputOutput
 
             ' The commission account is required only when a commission is entered.
             If txtKomiceon.ValueOfMoney <> 0 Then
-                Dim AccKomiceon As String = IIf(dtAcc.Rows.Count = 0, "", dtAcc.Rows(0)("A_Acc2").ToString)
+                Dim AccKomiceon As String = If(dtAcc.Rows.Count = 0, "", dtAcc.Rows(0)("A_Acc2").ToString)
                 If AccKomiceon = "" Then
                     Class_Library.MessageBox.ShowMessage(".لطفا کد حسابداری کمیسیون خرید را در فرم مشخصات انبار، مشخص نمایید", Class_Library.MessageBox.MessageDlgType.Information)
                     tran.Rollback()
@@ -79,8 +79,8 @@ Partial Public Class barInputOutput
 
             End If
 
-            Dim AccAnbar As String = dtAcc.Rows(0)("A_Acc1").ToString
-            Dim AccFrosh As String = IIf(dtAcc.Rows.Count = 0, "", dtAcc.Rows(0)("A_Acc10").ToString)
+            Dim AccAnbar As String = If(dtAcc.Rows.Count = 0, "", dtAcc.Rows(0)("A_Acc1").ToString)
+            Dim AccFrosh As String = If(dtAcc.Rows.Count = 0, "", dtAcc.Rows(0)("A_Acc10").ToString)
 
             ' Without a sales account the buyer rows could not be balanced, so the whole voucher
             ' is rolled back.
