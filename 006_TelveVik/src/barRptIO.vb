@@ -197,15 +197,15 @@ Public Class barRptIO
             Exit Sub
         End If
         If rptName = frmName.rptInput Then
-            ' Code bounds depend on the looked-up names, not on the code text. A date bound is
+            ' Code bounds depend on the code text, not on the looked-up names. A date bound is
             ' added unless its text starts with "_", which is the empty mask position (InStr
             ' returns 1).
             commandText = IIf(txtBarnameh.Text <> "", " and B_Barnameh = @Barnameh", "") & _
                             IIf(txtMashin.Text <> "", " and B_Mashin = @Mashin", "") & _
-                                IIf(txtNameMFrom.Text <> "", " and B_Prsn >= @CodeMFrom", "") & _
-                                    IIf(txtNameMTo.Text <> "", " and B_Prsn <= @CodeMTo", "") & _
-                                        IIf(txtNameKFrom.Text <> "", " and B_Kala >= @CodeKFrom", "") & _
-                                            IIf(txtNameKTo.Text <> "", " and B_Kala <= @CodeKTo", "") & _
+                                IIf(txtCodeMFrom.Text <> "", " and B_Prsn >= @CodeMFrom", "") & _
+                                    IIf(txtCodeMTo.Text <> "", " and B_Prsn <= @CodeMTo", "") & _
+                                        IIf(txtCodeKFrom.Text <> "", " and B_Kala >= @CodeKFrom", "") & _
+                                            IIf(txtCodeKTo.Text <> "", " and B_Kala <= @CodeKTo", "") & _
                                                 IIf(InStr(txtDateFrom.Text, "_") <> 1, " and B_Date >= @DateFrom", "") & _
                                                         IIf(InStr(txtDateTo.Text, "_") <> 1, " and B_Date <= @DateTo", "")
             ' Removes the leading " and" (4 characters). For example, " and B_Mashin = @Mashin"
@@ -220,10 +220,10 @@ Public Class barRptIO
         Else
             commandText = IIf(txtBarnameh.Text <> "", " and B_Barnameh = @Barnameh", "") & _
                             IIf(txtMashin.Text <> "", " and B_Mashin = @Mashin", "") & _
-                                IIf(txtNameMFrom.Text <> "", " and B2_Moshtari >= @CodeMFrom", "") & _
-                                    IIf(txtNameMTo.Text <> "", " and B2_Moshtari <= @CodeMTo", "") & _
-                                        IIf(txtNameKFrom.Text <> "", " and B_Kala >= @CodeKFrom", "") & _
-                                            IIf(txtNameKTo.Text <> "", " and B_Kala <= @CodeKTo", "") & _
+                                IIf(txtCodeMFrom.Text <> "", " and B2_Moshtari >= @CodeMFrom", "") & _
+                                    IIf(txtCodeMTo.Text <> "", " and B2_Moshtari <= @CodeMTo", "") & _
+                                        IIf(txtCodeKFrom.Text <> "", " and B_Kala >= @CodeKFrom", "") & _
+                                            IIf(txtCodeKTo.Text <> "", " and B_Kala <= @CodeKTo", "") & _
                                                 IIf(InStr(txtDateFrom.Text, "_") <> 1, " and B2_DateF >= @DateFrom", "") & _
                                                         IIf(InStr(txtDateTo.Text, "_") <> 1, " and B2_DateF <= @DateTo", "")
             If commandText <> "" Then commandText = commandText.Substring(4, commandText.Length - 4)
@@ -272,6 +272,8 @@ Public Class barRptIO
             pvc.Add(pdv)
             ' The parameter names must match those defined in rptBarIn and rptBarOut.
             rptDoc.DataDefinition.ParameterFields("DateTime").ApplyCurrentValues(pvc)
+            pvc = New ParameterValues
+            pdv = New ParameterDiscreteValue
             '------
             If Prn_Msg.rowStr("PM_Title") = True Then
                 pdv.Value = sysLogin.CompanyName
@@ -281,6 +283,8 @@ Public Class barRptIO
             End If
             pvc.Add(pdv)
             rptDoc.DataDefinition.ParameterFields("SystemName").ApplyCurrentValues(pvc)
+            pvc = New ParameterValues
+            pdv = New ParameterDiscreteValue
             '------
             If Prn_Msg.rowStr("PM_up_Yes") = True Then
                 pdv.Value = Prn_Msg.rowStr("PM_up_txt")
@@ -289,6 +293,8 @@ Public Class barRptIO
             End If
             pvc.Add(pdv)
             rptDoc.DataDefinition.ParameterFields("pvBalanevis").ApplyCurrentValues(pvc)
+            pvc = New ParameterValues
+            pdv = New ParameterDiscreteValue
             '------
             If Prn_Msg.rowStr("PM_dn_Yes") = True Then
                 pdv.Value = Prn_Msg.rowStr("PM_dn_txt")
