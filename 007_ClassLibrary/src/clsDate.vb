@@ -204,11 +204,11 @@ Public Module clsDate
     ''' <remarks></remarks>
     Public Function MIToGH(ByRef SD As DateTime, ByVal dayDiff As Integer) As String
         Dim hijriCal As New HijriCalendar()
-        Dim todayHjr As New DateTime(hijriCal.GetYear(SD), _
-                                    hijriCal.GetMonth(SD), _
-                                    hijriCal.GetDayOfMonth(SD))
         ' A negative dayDiff moves backwards.
-        Return hijriCal.AddDays(todayHjr, dayDiff)
+        Dim todayHjr As DateTime = hijriCal.AddDays(SD, dayDiff)
+        Return (hijriCal.GetYear(todayHjr).ToString + "/" + _
+                Format(hijriCal.GetMonth(todayHjr), "00") + "/" + _
+                Format(hijriCal.GetDayOfMonth(todayHjr), "00"))
     End Function
 
     ''' <summary>
