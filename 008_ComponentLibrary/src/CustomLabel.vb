@@ -106,10 +106,21 @@ Partial Public Class CustomLabel
 
 	Public Property LinearGradient() As LinearGradients
 		Get
-			Return mLinearGradient
+			If mLinearGradient = LinearGradientMode.Vertical Then
+				Return LinearGradients.Vertical
+			ElseIf mLinearGradient = LinearGradientMode.Horizontal Then
+				Return LinearGradients.Horizontal
+			End If
+			Return CType(mLinearGradient, LinearGradients)
 		End Get
 		Set(ByVal Value As LinearGradients)
-			mLinearGradient = Value
+			If Value = LinearGradients.Vertical Then
+				mLinearGradient = LinearGradientMode.Vertical
+			ElseIf Value = LinearGradients.Horizontal Then
+				mLinearGradient = LinearGradientMode.Horizontal
+			Else
+				mLinearGradient = CType(Value, LinearGradientMode)
+			End If
 			Me.Invalidate()
 		End Set
 	End Property
@@ -250,6 +261,8 @@ Partial Public Class CustomLabel
 		e.Graphics.DrawString(Me.Text, Me.Font, MyBrush, hPos, vPos)
 		MyBrush.Color = Me.ForeColor
 		e.Graphics.DrawString(Me.Text, Me.Font, MyBrush, hPos + Deplacement, vPos + ampl)
+		MyBrush.Dispose()
+		HLBrush.Dispose()
 	End Sub
 
 #End Region
