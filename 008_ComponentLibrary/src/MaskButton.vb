@@ -237,8 +237,7 @@ Partial Public Class MaskButton
     End Sub
 
     Protected Overrides Sub OnMouseDown(ByVal mevent As System.Windows.Forms.MouseEventArgs)
-        If (mevent.Button And Windows.Forms.MouseButtons.Left) <> Windows.Forms.MouseButtons.Left Then Exit Sub
-        state = States.MouseDown
+        If (mevent.Button And Windows.Forms.MouseButtons.Left) = Windows.Forms.MouseButtons.Left Then state = States.MouseDown
         Me.Invalidate()
         MyBase.OnMouseDown(mevent)
     End Sub
@@ -281,6 +280,7 @@ Partial Public Class MaskButton
                 DrawButton(g)
                 DrawBorder(g, False)
                 DrawText(g)
+                g.Dispose()
 
             ' On gaining focus the control always clears to white, even when disabled, and draws
             ' the border with True.
@@ -291,6 +291,7 @@ Partial Public Class MaskButton
                 DrawButton(g)
                 DrawBorder(g, True)
                 DrawText(g)
+                g.Dispose()
 
             Case &H7 'WM_SETFOCUS
             Case &H8 'WM_KILLFOCUS
