@@ -27,8 +27,11 @@ Partial Public Class MenuPanel
     ''' </summary>
     Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         'Raises the close event...when button is clicked.
+        Dim wasVisible As Boolean = Me.Visible
         Me.Visible = False
-        RaiseEvent OnCloseButtonClicked()
+        If Not wasVisible Then
+            RaiseEvent OnCloseButtonClicked()
+        End If
     End Sub
 
     Private Sub MenuPanel_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
