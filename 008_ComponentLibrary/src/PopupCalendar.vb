@@ -192,6 +192,7 @@ Public Class PopupCalendar
     Public Sub ShowDate(ByVal value As Date)
         Dim shstr As String
 
+        If lblDay(0, 0) Is Nothing Then
         For i = 0 To 5
             For j = 0 To 6
                 lblDay(i, j) = New Label()
@@ -205,6 +206,7 @@ Public Class PopupCalendar
                 Me.Controls.Add(lblDay(i, j))
             Next j
         Next i
+        End If
 
         shstr = MiToSh(value.Year, value.Month, value.Day)
 
@@ -252,7 +254,9 @@ Public Class PopupCalendar
         Write_LastDay(j + 1, Month)
 
         ' From here Month holds the length of the shown month.
-        If Month = 12 Then
+        If Math.Abs(pYear - 1375) Mod 4 = 0 And Month = 12 Then
+            Month = 30
+        ElseIf Month = 12 Then
             Month = 29
         ElseIf Month > 6 Then
             Month = 30
@@ -479,7 +483,7 @@ Public Class PopupCalendar
     Private Sub Write_LastDay(ByVal LastDay As Integer, ByVal Month As Integer)
         pLastDay = LastDay
         If pLastDay = 8 Then pLastDay -= 1
-        If Math.Abs(pYear - 1374) Mod 4 = 0 And Month = 1 Then
+        If Math.Abs(pYear - 1376) Mod 4 = 0 And Month = 1 Then
             Month = 30
         ElseIf Month = 1 Then
             Month = 29
@@ -746,6 +750,7 @@ Public Class PopupCalendar
         pDayofWeek = CInt(Date.Today.DayOfWeek)
         Me.lblMonthYear.Text = clsDate.MonthString(pMonth) & "  - " & pYear.ToString
         ShowDays(pMonth, pDay, pDayofWeek + 1)
+        pDayofWeek = markDay(1)
         mSelectedDate = pYear.ToString & "/" & Format(pMonth, "00") & "/" & Format(pDay, "00")
         mFullDate = DayName(pDayofWeek) & "، " & CStr(pDay) & " " & clsDate.MonthString(pMonth) & "، " & pYear.ToString
         RaiseEvent DayChanged()
