@@ -248,7 +248,8 @@ Partial Public Class PopupComboBox
             btnMenuClick(sender, e)
         ElseIf e.KeyCode = Keys.Enter AndAlso mMoveWithEnter Then
             ' Moves focus forward in the parent's tab order. KeyDown is not raised.
-            Me.Parent.GetNextControl(Me, True).Focus()
+            Dim nextCtl As Control = Me.Parent.GetNextControl(Me, True)
+            If nextCtl IsNot Nothing Then nextCtl.Focus()
         Else
             RaiseEvent KeyDown(Me, e)
         End If
@@ -300,6 +301,7 @@ Partial Public Class PopupComboBox
                 DrawArrow(g)
                 DrawBorder(g)
                 DrawText(g)
+                g.Dispose()
             ' These messages only re-check the state. A repaint follows only if the state changed.
             Case 7, 8, 7, 8, &H200, &H2A3
                 UpdateState()
@@ -349,6 +351,7 @@ Partial Public Class PopupComboBox
 
     Sub DrawArrow(ByVal g As Graphics)
 
+        If ArrowBrush IsNot Nothing Then ArrowBrush.Dispose()
         Select Case state
             Case states.normal
                 ArrowBrush = New SolidBrush(Color.Black)
