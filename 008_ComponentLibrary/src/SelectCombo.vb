@@ -192,7 +192,7 @@ Public Class SelectCombo
     Public ReadOnly Property SelectedItems()
         Get
             Dim i As Integer
-            Dim dest(Me.lstTarget.Items.Count) As String
+            Dim dest(Me.lstTarget.Items.Count - 1) As String
             For i = 0 To Me.lstTarget.Items.Count - 1
                 ' CStr throws for items that cannot convert to String.
                 dest(i) = CStr(Me.lstTarget.Items(i))
@@ -205,7 +205,7 @@ Public Class SelectCombo
     Public ReadOnly Property SelectedTages()
         Get
             Dim i As Integer
-            Dim dest(Me.lstTarget.Items.Count) As String
+            Dim dest(Me.lstTarget.Items.Count - 1) As String
             For i = 0 To Me.lstTarget.Items.Count - 1
                 dest(i) = Me.lstTarget(i)
             Next
@@ -280,7 +280,9 @@ Public Class SelectCombo
 
     Public Sub Clear()
         Me.lstSource.Items.Clear()
+        Me.lstSource.ClearTags()
         Me.lstTarget.Items.Clear()
+        Me.lstTarget.ClearTags()
     End Sub
 
 #Region "Custom Events"
