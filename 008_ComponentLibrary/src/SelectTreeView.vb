@@ -186,7 +186,10 @@ Public Class SelectTreeView
 
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         If Not Me.lstTarget.SelectedNode Is Nothing Then
-            If Me.lstSource.Nodes.Count = 0 Then
+            Dim nodeRemove As System.Windows.Forms.TreeNode = Me.lstTarget.SelectedNode
+            nodeRemove.Remove()
+            Me.lstSource.Nodes.Add(nodeRemove)
+            If Me.lstTarget.Nodes.Count = 0 Then
                 Me.btnRemove.Enabled = False
                 Me.btnClear.Enabled = False
             End If
@@ -205,7 +208,7 @@ Public Class SelectTreeView
             Dim arraySelected() As System.Windows.Forms.TreeNode
 
             'Count Valid List Items
-            ReDim arraySelected(Me.lstTarget.Nodes.Count)
+            ReDim arraySelected(Me.lstTarget.Nodes.Count - 1)
 
             For nIndex = 0 To Me.lstTarget.Nodes.Count - 1
                 arraySelected(nIndex) = Me.lstTarget.Nodes(nIndex)
@@ -219,10 +222,10 @@ Public Class SelectTreeView
     Public ReadOnly Property SelectedTages() As Object
         Get
             Dim nIndex As Integer
-            Dim arraySelected() As System.Windows.Forms.TreeNode
+            Dim arraySelected() As Object
 
             'Count Valid List Items
-            ReDim arraySelected(Me.lstTarget.Nodes.Count)
+            ReDim arraySelected(Me.lstTarget.Nodes.Count - 1)
 
             For nIndex = 0 To Me.lstTarget.Nodes.Count - 1
                 arraySelected(nIndex) = Me.lstTarget.Nodes(nIndex).Tag
