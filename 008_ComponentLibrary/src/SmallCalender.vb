@@ -83,6 +83,7 @@ Partial Public Class SmallCalender
 
     Public Sub ShowDate(ByVal value As Date)
         Dim i, j As Integer
+        If lblDay(0, 0) Is Nothing Then
         For i = 0 To 5
             For j = 0 To 6
                 lblDay(i, j) = New Windows.Forms.Label
@@ -98,6 +99,7 @@ Partial Public Class SmallCalender
                 Me.Controls.Add(lblDay(i, j))
             Next
         Next
+        End If
         Dim sDate As String = Me.MiToSh(value.Year, value.Month, value.Day)
         pYear = CType(sDate.Substring(0, 4), Integer)
         pMonth = CType(sDate.Substring(5, 2), Integer)
@@ -106,6 +108,17 @@ Partial Public Class SmallCalender
         lblMonthYear.Text = Class_Library.clsDate.MonthString(pMonth) & "  - " & pYear.ToString
 
         Me.ShowDays(pMonth, pDay, pDayofWeek + 1)
+        Select Case pDayofWeek
+            Case 6 : pDayofWeek = 6
+            Case 5 : pDayofWeek = 0
+            Case 4 : pDayofWeek = 1
+            Case 3 : pDayofWeek = 2
+            Case 2 : pDayofWeek = 3
+            Case 1 : pDayofWeek = 4
+            Case 0 : pDayofWeek = 5
+        End Select
+        mSelectedDate = pYear.ToString & "/" & Format(pMonth, "00") & "/" & Format(pDay, "00")
+        mFullDate = DayName(pDayofWeek) & "، " & pDay & " " & Class_Library.clsDate.MonthString(pMonth) & "، " & pYear.ToString
         RaiseEvent DayChanged()
     End Sub
 
@@ -135,8 +148,10 @@ Partial Public Class SmallCalender
         f = 0
         Me.Write_LastDay(li + 1, Month)
 
-        ' This path always draws month 12 with 29 days.
-        If Month = 12 Then
+        ' Month 12 has 30 days when |pYear - 1375| is a multiple of 4, otherwise 29.
+        If (System.Math.Abs(pYear - 1375) Mod 4 = 0) And Month = 12 Then
+            Month = 30
+        ElseIf Month = 12 Then
             Month = 29
         ElseIf (Month > 6) Then
             Month = 30
@@ -351,7 +366,7 @@ Partial Public Class SmallCalender
 
         If pLastDay = 8 Then pLastDay = pLastDay - 1
 
-        If System.Math.Abs(pYear - 1374) Mod 4 = 0 And Month = 1 Then
+        If System.Math.Abs(pYear - 1376) Mod 4 = 0 And Month = 1 Then
             Month = 30
         ElseIf (Month = 1) Then
             Month = 29
@@ -581,6 +596,15 @@ Partial Public Class SmallCalender
         pDayofWeek = CType(Date.Today.DayOfWeek(), Integer)
         lblMonthYear.Text = Class_Library.clsDate.MonthString(pMonth) & "  - " & pYear.ToString
         Me.ShowDays(pMonth, pDay, pDayofWeek + 1)
+        Select Case pDayofWeek
+            Case 6 : pDayofWeek = 6
+            Case 5 : pDayofWeek = 0
+            Case 4 : pDayofWeek = 1
+            Case 3 : pDayofWeek = 2
+            Case 2 : pDayofWeek = 3
+            Case 1 : pDayofWeek = 4
+            Case 0 : pDayofWeek = 5
+        End Select
         mSelectedDate = pYear.ToString & "/" & Format(pMonth, "00") & "/" & Format(pDay, "00")
         mFullDate = DayName(pDayofWeek) & "، " & pDay & " " & Class_Library.clsDate.MonthString(pMonth) & "، " & pYear.ToString
         RaiseEvent DayChanged()
@@ -752,7 +776,7 @@ Partial Public Class SmallCalender
 
             ' One past the month's end gives day 1 of the next month, and two past gives day 2.
             ' E.g. 06/30 gives 07/01, and 06/31 gives 07/02.
-            If (pMonth < 7 And NDay = 32) Or (pMonth = 12 And NDay = 30) Or (pMonth > 6 And NDay = 31) Then
+            If (pMonth < 7 And NDay = 32) Or (pMonth = 12 And NDay = 30) Or (pMonth > 6 And pMonth < 12 And NDay = 31) Then
                 NDay = 1
                 NMonth = NMonth + 1
             ElseIf (pMonth < 7 And NDay = 33) Or (pMonth = 12 And NDay = 31) Or (pMonth > 6 And NDay >= 32) Then
@@ -783,7 +807,7 @@ Partial Public Class SmallCalender
             ' Two columns to the left, wrapping: column 1 gives 6.
             NDayofWeek = pDayofWeek - 2
             If NDayofWeek < 0 Then NDayofWeek = 7 + NDayofWeek
-            If (pMonth < 7 And NDay = 32) Or (pMonth = 12 And NDay = 30) Or (pMonth > 6 And NDay = 31) Then
+            If (pMonth < 7 And NDay = 32) Or (pMonth = 12 And NDay = 30) Or (pMonth > 6 And pMonth < 12 And NDay = 31) Then
                 NDay = 1
                 NMonth = NMonth + 1
             ElseIf (pMonth < 7 And NDay = 33) Or (pMonth = 12 And NDay = 31) Or (pMonth > 6 And NDay >= 32) Then
