@@ -36,6 +36,7 @@ Partial Public Class _MaskButton
         End Get
         Set(ByVal Value As Type)
             mMaskType = Value
+            Invalidate()
         End Set
     End Property
 
@@ -46,6 +47,7 @@ Partial Public Class _MaskButton
         End Get
         Set(ByVal Value As Scheme)
             mScheme = Value
+            Invalidate()
         End Set
     End Property
 
@@ -73,10 +75,8 @@ Partial Public Class _MaskButton
     End Sub
 
     Protected Overrides Sub OnMouseDown(ByVal mevent As MouseEventArgs)
-        ' Only the left button changes state. Other buttons return before the base call, so they
-        ' raise no MouseDown event.
-        If (mevent.Button And Windows.Forms.MouseButtons.Left) <> Windows.Forms.MouseButtons.Left Then Exit Sub
-        State = State.MouseDown
+        ' Only the left button changes state; every button still raises MouseDown.
+        If (mevent.Button And Windows.Forms.MouseButtons.Left) = Windows.Forms.MouseButtons.Left Then State = State.MouseDown
         Invalidate()
         MyBase.OnMouseDown(mevent)
     End Sub
@@ -126,6 +126,7 @@ Partial Public Class _MaskButton
         ' behind.
         InvokePaintBackground(Me, New PaintEventArgs(pevent.Graphics, ClientRectangle))
         objGraphics.DrawImage(img, New Point(0, 0))
+        img.Dispose()
 
     End Sub
 
@@ -151,7 +152,11 @@ Partial Public Class _MaskButton
         If stream Is Nothing Then
             Return Nothing
         Else
-            Return New System.Drawing.Bitmap(stream)
+            Using stream
+                Using src As New System.Drawing.Bitmap(stream)
+                    Return New System.Drawing.Bitmap(src)
+                End Using
+            End Using
         End If
     End Function
 
