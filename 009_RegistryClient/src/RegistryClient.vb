@@ -751,6 +751,7 @@ Public Class RegistryClient
         System.Drawing.Drawing2D.LinearGradientMode.Vertical)
         ' Fill the rectangle.
         e.Graphics.FillRectangle(lgBrush, rectGrad)
+        lgBrush.Dispose()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
