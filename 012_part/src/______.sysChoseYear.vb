@@ -128,6 +128,7 @@ Public Class sysChoseYear
 
 
     Private Sub cmbYear_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbYear.SelectedIndexChanged
+        If cmbYear.SelectedIndex = -1 Then Exit Sub
         txtDateF.Text = aryDateF(cmbYear.SelectedIndex)
         txtDateE.Text = aryDateE(cmbYear.SelectedIndex)
     End Sub
@@ -293,7 +294,8 @@ Public Class sysChoseYear
                             cmdDel.Parameters.AddWithValue("@DBName", sDBName)
                             cmdDel.ExecuteNonQuery()
                             accChoseYear_Load(Nothing, Nothing)
-                        Catch
+                        Catch exDel As Exception
+                            Class_Library.MessageBox.ShowMessage(exDel.Message, Class_Library.MessageBox.MessageDlgType.Warning)
                         End Try
                     Case 3702
                         Class_Library.MessageBox.ShowMessage(clsMessages.InUse_DB(cmbYear.Text), Class_Library.MessageBox.MessageDlgType.Warning)
