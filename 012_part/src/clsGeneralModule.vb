@@ -12,7 +12,7 @@ Public Module clsGeneralModule
     Sub New()
         Try
             My.MySettings.Default.xFont = New Font(GetSetting(ProgramRegEdit, "2", "0", "tahoma").ToString, CSng(GetSetting(ProgramRegEdit, "2", "1", "9")), CType(GetSetting(ProgramRegEdit, "2", "2", "1"), FontStyle))
-        Catch ex As SqlException
+        Catch ex As Exception
             Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Error)
         End Try
     End Sub
@@ -39,6 +39,7 @@ Public Module clsGeneralModule
             cmdVar.Parameters.AddWithValue("@dbName", If(dbName, ""))
             cmdVar.ExecuteNonQuery()
             ' DBYear is repointed only after the attach command has run without error.
+            If DBYear.State <> ConnectionState.Closed Then DBYear.Close()
             DBYear.ConnectionString = ConnString + dbName
             System.Windows.Forms.Application.DoEvents()
             DBYear.Open()
