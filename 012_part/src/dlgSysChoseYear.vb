@@ -49,17 +49,18 @@ Public Class dlgSysChoseYear
         Dim cmd As New SqlCommand("", الماس.DBBase)
         Dim DBName As String, DaftarID As Integer
         Try
-            ' A non-numeric ledger tag throws here, and the function then returns False without a
+            ' A non-numeric ledger tag throws here, and the function then returns False after a
             ' message.
-            If CDbl(cmbDaftar.IteamTag) <= 0 Then
+            If cmbDaftar.SelectedIndex <> -1 AndAlso CDbl(cmbDaftar.IteamTag) <= 0 Then
                 Class_Library.MessageBox.ShowMessage("دفتر انتخاب نشده است", 0)
                 Exit Function
             End If
         Catch ex As Exception
+            Class_Library.MessageBox.ShowMessage("دفتر انتخاب نشده است", 0)
             Exit Function
         End Try
 
-        If CDbl(cmbDaftar.IteamTag) <= 0 Then
+        If cmbDaftar.SelectedIndex <> -1 AndAlso CDbl(cmbDaftar.IteamTag) <= 0 Then
             Class_Library.MessageBox.ShowMessage("دفتر انتخاب نشده است", 0)
             Exit Function
         End If
