@@ -15,7 +15,7 @@ Public Class dlgSysDateDiff
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' An incomplete mask still contains "_".
-        If (InStr(txtDate.Text, "_") > 0 Or InStr(txtDate.Text, "00") > 0) Then
+        If (InStr(txtDate.Text, "_") > 0 Or InStr(txtDate.Text, "/00") > 0) Then
             txtDate.Focus()
             Exit Sub
         End If
@@ -37,7 +37,7 @@ Public Class dlgSysDateDiff
 
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
         If grd.CurrentRowIndex < 0 Or grd.CurrentRowIndex >= tbl.Rows.Count Then Exit Sub
-        tbl.Rows(grd.CurrentRowIndex).Delete()
+        CType(Me.BindingContext(grd.DataSource, grd.DataMember).Current, DataRowView).Row.Delete()
         ' Removes the deleted row from Rows at once, so grid indexes stay aligned and the save
         ' loop never reads a deleted row, which would throw.
         tbl.AcceptChanges()
@@ -45,8 +45,11 @@ Public Class dlgSysDateDiff
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim Cmd As New SqlClient.SqlCommand("Delete From DateDiff", DBBase)
+        Dim Tr As SqlClient.SqlTransaction = Nothing
 
         Try
+            Tr = DBBase.BeginTransaction()
+            Cmd.Transaction = Tr
             Dim r As DataRow
             Dim i As Integer = 0
             For Each r In tbl.Rows
@@ -58,9 +61,12 @@ Public Class dlgSysDateDiff
                 i += 1
             Next
             Cmd.ExecuteNonQuery()
+            Tr.Commit()
 
         Catch Ex As Exception
+            If Tr IsNot Nothing Then Tr.Dispose()
             MessageBox.ShowMessage(Ex.Message, MessageBox.MessageDlgType.Warning)
+            Exit Sub
         End Try
 
         DialogResult = Windows.Forms.DialogResult.OK
