@@ -174,7 +174,7 @@ Friend Class dlgSysPhoneBook
     Private Sub txtEmail_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEmail.Enter
         ' The layout is switched while the e-mail box has focus and switched back when it loses
         ' focus. Flag 1 activates the loaded layout.
-        LoadKeyboardLayout("00000430", 1)
+        LoadKeyboardLayout("00000409", 1)
     End Sub
 
     Private Declare Function LoadKeyboardLayoutA Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Integer
