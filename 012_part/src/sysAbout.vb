@@ -11,9 +11,8 @@ Public NotInheritable Class sysAbout
         Dim lret As Boolean
         Try
             lblTitle.Text = My.Application.Info.Title
-            ' Owner is Nothing when the dialog is shown without an owner; the Catch then skips the
-            ' version line, leaving its designer text.
-            Me.Icon = Owner.Icon
+            ' Owner is Nothing when the dialog is shown without an owner; the form then keeps its own icon.
+            If Owner IsNot Nothing Then Me.Icon = Owner.Icon
             lblVersion.Text = String.Format("نسخه  {0}", 10.0) & "    تولید سال 1385"
         Catch ex As Exception
         End Try
