@@ -109,6 +109,7 @@ Public Class sysBackup
                 Me.Close()
             End If
         Catch ex As SqlException
+            ShowMessage(ex.Message, MessageDlgType.Warning)
         End Try
         Me.Cursor = Cursors.Default
     End Sub
