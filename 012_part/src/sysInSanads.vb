@@ -65,12 +65,14 @@ Public Class sysInSanads
         UseWaitCursor = False
     End Sub
     Private Sub SetDataInSanads()
-        ' The Catch here is empty. A failed query stops the fill with no message and leaves the
+        ' A failed query stops the fill, shows its message and leaves the
         ' lists cleared or partly filled.
         Try
             lstSanad.Items.Clear()
             lstFactor.Items.Clear()
             lstPayment.Items.Clear()
+            If lstFactor.Groups.Item("30") IsNot Nothing Then lstFactor.Groups.Remove(lstFactor.Groups.Item("30"))
+            If lstPayment.Groups.Item("10") IsNot Nothing Then lstPayment.Groups.Remove(lstPayment.Groups.Item("10"))
             Dim dt As New DataTable
             Dim da As New SqlClient.SqlDataAdapter("", DBYear)
 
@@ -153,12 +155,14 @@ Public Class sysInSanads
             End If
 
         Catch ex As Exception
+            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Warning)
         End Try
     End Sub
     Private Sub SetDataHaveNotSanad()
         Try
             lstFactor2.Items.Clear()
             lstPayment2.Items.Clear()
+            If lstPayment2.Groups.Item("10") IsNot Nothing Then lstPayment2.Groups.Remove(lstPayment2.Groups.Item("10"))
             Dim dt As New DataTable
             Dim da As New SqlClient.SqlDataAdapter("", DBYear)
 
@@ -219,15 +223,17 @@ Public Class sysInSanads
 
             End If
         Catch ex As Exception
+            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Warning)
         End Try
     End Sub
     ''' <summary>
-    ''' This is the only mode whose errors reach the user.
+    ''' Errors in this mode are shown to the user.
     ''' </summary>
     Private Sub SetDataMoghayerat()
         Try
             lstFactor3.Items.Clear()
             lstPayment3.Items.Clear()
+            lstMoshtari.Items.Clear()
             Dim dt As New DataTable
             Dim da As New SqlClient.SqlDataAdapter("", DBYear)
 
