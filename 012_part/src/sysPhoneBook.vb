@@ -118,9 +118,8 @@ Public Class sysPhoneBook
 
 #Region "ButtonsEvent"
     Private Sub grdPhone_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdPhone.DoubleClick
-        ' dv.Table.DefaultView is a different view from dv, so this checks the whole table, not
-        ' the rows left by the tree filter.
-        If dv.Table.DefaultView.Count = 0 Then Exit Sub
+        ' dv is the view the grid shows, so this checks the rows left by the tree filter.
+        If dv.Count = 0 Then Exit Sub
         btnEdit_Click(Nothing, Nothing)
     End Sub
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
@@ -136,7 +135,7 @@ Public Class sysPhoneBook
         End With
     End Sub
     Private Sub btnEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        If dv.Table.DefaultView.Count = 0 Then Exit Sub
+        If dv.Count = 0 Then Exit Sub
         With New dlgSysPhoneBook(Me)
             .Text = "ویرایش تماس"
             .txtName.Text = grdPhone.CurrentItem(0)
@@ -167,7 +166,7 @@ Public Class sysPhoneBook
         End With
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        If dv.Table.DefaultView.Count = 0 Then Exit Sub
+        If dv.Count = 0 Then Exit Sub
         If MessageBox.ShowMessage("آیا مطمئن به حذف اطلاعات '" & grdPhone.CurrentItem(0) & " ' می باشید؟", MessageBox.MessageDlgType.Question) = DialogResult.OK Then
             Try
                 Dim cmd As New SqlClient.SqlCommand("Delete From Phone Where Name = @Name", DBBase)
@@ -316,9 +315,11 @@ Public Class sysPhoneBook
         With dv.Table
             Dim dr() As DataRow
             If chkInText.Checked Then
-                dr = .Select(Search_Field & " like '*" & txtValue.Text.Replace("'", "''") & "*'")
+                dr = .Select(Search_Field & " like '*" & txtValue.Text.Replace("'", "''") & "*'" & _
+                    IIf(dv.RowFilter <> "", " and " & dv.RowFilter, ""))
             Else
-                dr = .Select(Search_Field & " Like '" & txtValue.Text.Replace("ی", "ي").Replace("'", "''") & "%'")
+                dr = .Select(Search_Field & " Like '" & txtValue.Text.Replace("ی", "ي").Replace("'", "''") & "%'" & _
+                    IIf(dv.RowFilter <> "", " and " & dv.RowFilter, ""))
             End If
             ' p walks through the matches starting at index 1; index 0 is only reached by typing.
             ' With 3 matches, clicks select 1, then 2, then reset p to 0 without moving, then
@@ -406,9 +407,9 @@ Public Class sysPhoneBook
         Dim objExcel As Microsoft.Office.Interop.Excel.Application
         Dim objWorkBook As Microsoft.Office.Interop.Excel.Workbook
         Dim objWorkSheet As Microsoft.Office.Interop.Excel.Worksheet
+        Dim currentCultureInfo As System.Globalization.CultureInfo = Thread.CurrentThread.CurrentCulture
         Try
             objExcel = New Microsoft.Office.Interop.Excel.ApplicationClass()
-            Dim currentCultureInfo As System.Globalization.CultureInfo = Thread.CurrentThread.CurrentCulture
             ' Calls into Excel run under en-US, and the previous culture is put back after the
             ' sheet is filled.
             Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-US")
@@ -418,9 +419,10 @@ Public Class sysPhoneBook
             ' The whole table is exported, not the filtered view. Data starts at row 2 because row
             ' 1 holds the headers, and a start column of 0 fills columns 1 to 5.
             DataTableToExcelSheet(dsPhone.Tables(0), objWorkSheet, 2, 0)
-            Thread.CurrentThread.CurrentCulture = currentCultureInfo
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Error populating workbook")
+        Finally
+            Thread.CurrentThread.CurrentCulture = currentCultureInfo
         End Try
     End Sub
     Public Sub DataTableToExcelSheet(ByVal dt As DataTable, ByVal objSheet As Microsoft.Office.Interop.Excel.Worksheet, ByVal nStartRow As Integer, ByVal nStartCol As Integer)
