@@ -106,18 +106,22 @@ Partial Public Class sysPrintCheck
                 ' An empty fontSize leaves "= ," here, which becomes null. FontStyle is quoted in
                 ' this statement, so an empty one is stored as ''.
                 cmdAdd.CommandText = cmdAdd.CommandText.Replace("= ,", "= null,")
-                cmdAdd.ExecuteNonQuery()
+                If cmdAdd.ExecuteNonQuery() = 0 Then
+                    Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Warning) : Exit Sub
+                End If
                 txtCode.Enabled = True
                 Class_Library.MessageBox.ShowMessage(".تغييرات ثبت شد", Class_Library.MessageBox.MessageDlgType.Information) : Exit Sub
             Catch SqlEx As SqlClient.SqlException
                 ' 2627 is SQL Server's unique-key violation and 547 a constraint conflict. Other
-                ' error numbers show no message, and a non-SQL exception from the update leaves
-                ' this handler.
+                ' error numbers show the server's message, and a non-SQL exception from the update
+                ' leaves this handler.
                 Select Case SqlEx.Number
                     Case 2627
                         Class_Library.MessageBox.ShowMessage("!کد وارد شده، تکراری می باشد", Class_Library.MessageBox.MessageDlgType.Warning)
                     Case 547
                         Class_Library.MessageBox.ShowMessage("!حساب در سند حسابداری،فاکتور،چک و یا اشخاص دارای گردش می باشد، نمی توان آن را حذف نمود", Class_Library.MessageBox.MessageDlgType.Warning)
+                    Case Else
+                        Class_Library.MessageBox.ShowMessage(SqlEx.Message, Class_Library.MessageBox.MessageDlgType.Warning)
                 End Select
             End Try
         End Try
@@ -234,10 +238,11 @@ Partial Public Class sysPrintCheck
     Private Sub txtMab_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMab.TextChanged
         Try
             lblMabNum.Text = "*" + CType(txtMab, TextBox).Text + "*"
-            ' IIf evaluates both branches, so the Substring runs even when chToman is unchecked.
-            ' An empty ValueOfMoney makes Substring(0, -1) throw, and the positions below are then
-            ' skipped. The toman figure drops the last digit: 125000 becomes 12500.
-            lblMabStr.Text = Num2Str(txtMab.ValueOfMoney) + "ريال" + IIf(chToman.Checked, " معادل " + Num2Str(txtMab.ValueOfMoney.Substring(0, Len(txtMab.ValueOfMoney) - 1)) + "تومان", "")
+            ' The toman part is built only when chToman is checked and an amount is present.
+            ' The toman figure drops the last digit: 125000 becomes 12500.
+            Dim toman As String = ""
+            If chToman.Checked AndAlso Len(txtMab.ValueOfMoney) > 0 Then toman = " معادل " + Num2Str(txtMab.ValueOfMoney.Substring(0, Len(txtMab.ValueOfMoney) - 1)) + "تومان"
+            lblMabStr.Text = Num2Str(txtMab.ValueOfMoney) + "ريال" + toman
             ' The English label is blank unless chEng is checked.
             lblEng.Text = IIf(chEng.Checked, "*" + CType(txtMab, TextBox).Text + "*", "")
             lblMabNum.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(LStMab, TextBox).Text, Integer)) - lblMabNum.Width, mm2Loc(CType(CType(RStMab, TextBox).Text, Integer)) - lblMabNum.Height / 2)
@@ -275,12 +280,16 @@ Partial Public Class sysPrintCheck
     End Sub
 
     ''' <summary>
-    ''' No Try here: an empty or non-numeric txtLBabt or txtRBabt raises out of this handler.
+    ''' An empty or non-numeric txtLBabt or txtRBabt throws in CType, is caught, and the label
+    ''' stays where it was.
     ''' </summary>
     Private Sub txtbabt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbabt.TextChanged
 
-        lblBabat.Text = CType(txtbabt, TextBox).Text
-        lblBabat.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(txtLBabt, TextBox).Text, Integer)) - lblBabat.Width, mm2Loc(CType(CType(txtRBabt, TextBox).Text, Integer)) - lblBabat.Height / 2)
+        Try
+            lblBabat.Text = CType(txtbabt, TextBox).Text
+            lblBabat.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(txtLBabt, TextBox).Text, Integer)) - lblBabat.Width, mm2Loc(CType(CType(txtRBabt, TextBox).Text, Integer)) - lblBabat.Height / 2)
+        Catch ex As Exception
+        End Try
 
     End Sub
 
