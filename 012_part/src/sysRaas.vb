@@ -107,7 +107,7 @@ Public Class sysRaas
 
         dt.Rows.Add(row)
         grd.Focus()
-        grd.FocusCell(row("Radif") - 1, 0)
+        grd.FocusCell(row("Radif") - 1, nDate)
         colDate.TextBox.Focus()
     End Sub
     Private Sub btnRowDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRowDel.Click
@@ -277,7 +277,7 @@ Public Class sysRaas
             indx = dt.Rows.Count - 1
             ' Roz is still 0 only for a row never given a full date. Such a trailing row is
             ' dropped before printing and is also gone from the screen after AcceptChanges.
-            If indx > 0 AndAlso grd(indx, nRoz) = "" Or grd(indx, nRoz) = "0" Then
+            If indx > 0 AndAlso (grd(indx, nRoz) = "" Or grd(indx, nRoz) = "0") Then
                 dt.Rows(indx).Delete()
             End If
             dt.AcceptChanges()
