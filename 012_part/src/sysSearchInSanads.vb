@@ -169,82 +169,83 @@ Public Class sysSearchInSanads
             btnView.Visible = Me.dt.Rows.Count > 0
 
         Catch ex As Exception
+            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Warning)
         End Try
-        ' This sits outside the Try, and the Catch swallows errors, so the wait cursor is cleared
+        ' This sits outside the Try, and the Catch only reports errors, so the wait cursor is cleared
         ' even when a query fails.
         Me.UseWaitCursor = False
     End Sub
 
     Private Sub btnView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnView.Click
         If dt.Rows.Count = 0 Or Not btnView.Visible Then Exit Sub
-        ' cm.Position indexes dv, but the row is read from the table's DefaultView. The two line
-        ' up because neither view has a sort or a filter applied here.
-        If Me.dv.Table.DefaultView(cm.Position).Item("KindType") = "F" Then
+        ' cm.Position indexes dv, and the row is read from dv at that position, so any sort
+        ' applied through the grid is followed.
+        If Me.dv(cm.Position).Item("KindType") = "F" Then
             With frmMain
                 ' KindOfFactor reads KindNo from the current row, so it must run before the
                 ' selection changes.
                 .frmFactor = New strFactor(KindOfFactor)
                 .frmFactor.MdiParent = frmMain
-                .frmFactor.F_Factor = dv.Table.DefaultView(cm.Position).Item("F_Factor")
+                .frmFactor.F_Factor = dv(cm.Position).Item("F_Factor")
                 .frmFactor.Show()
             End With
-        ElseIf Me.dv.Table.DefaultView(cm.Position).Item("KindType") = "S" Then
+        ElseIf Me.dv(cm.Position).Item("KindType") = "S" Then
             With frmMain
                 .frmSanad = New accSanad()
                 .frmSanad.MdiParent = frmMain
-                .frmSanad.S_Sanad = dv.Table.DefaultView(cm.Position).Item("No")
+                .frmSanad.S_Sanad = dv(cm.Position).Item("No")
                 .frmSanad.Show()
             End With
-        ElseIf Me.dv.Table.DefaultView(cm.Position).Item("KindType") = "B" Then
+        ElseIf Me.dv(cm.Position).Item("KindType") = "B" Then
             With New TelveVik.barInputOutput(2)
                 .MdiParent = frmMain
-                .B_NO = dv.Table.DefaultView(cm.Position).Item("No")
+                .B_NO = dv(cm.Position).Item("No")
                 .Show()
             End With
-        ElseIf Me.dv.Table.DefaultView(cm.Position).Item("KindType") = "DP" Then
+        ElseIf Me.dv(cm.Position).Item("KindType") = "DP" Then
             ' The case numbers here are the P1_Kind codes from the CASE in btnSearch_Click. Kind 7
             ' opens nothing.
-            Select Case dv.Table.DefaultView(cm.Position).Item("KindNo")
+            Select Case dv(cm.Position).Item("KindNo")
                 Case 1 'D
                     With frmMain
                         .frmD = New cbnDP(0)
                         .frmD.MdiParent = frmMain
-                        .frmD.P_No = dv.Table.DefaultView(cm.Position).Item("No")
+                        .frmD.P_No = dv(cm.Position).Item("No")
                         .frmD.Show()
                     End With
                 Case 2  'P
                     With frmMain
                         .frmP = New cbnDP(1)
                         .frmP.MdiParent = frmMain
-                        .frmP.P_No = dv.Table.DefaultView(cm.Position).Item("No")
+                        .frmP.P_No = dv(cm.Position).Item("No")
                         .frmP.Show()
                     End With
                 Case 3  'Ashkhas
                     With frmMain
                         .frmAshkhas = New cbnEnteghal(0)
                         .frmAshkhas.MdiParent = frmMain
-                        .frmAshkhas.P_No = dv.Table.DefaultView(cm.Position).Item("No")
+                        .frmAshkhas.P_No = dv(cm.Position).Item("No")
                         .frmAshkhas.Show()
                     End With
                 Case 4  'CheckD
                     With frmMain
                         .frmCheckDP = New cbnCheckDP(0)
                         .frmCheckDP.MdiParent = frmMain
-                        .frmCheckDP.P_No = dv.Table.DefaultView(cm.Position).Item("No")
+                        .frmCheckDP.P_No = dv(cm.Position).Item("No")
                         .frmCheckDP.Show()
                     End With
                 Case 5  'CheckP
                     With frmMain
                         .frmCheckDP = New cbnCheckDP(1)
                         .frmCheckDP.MdiParent = frmMain
-                        .frmCheckDP.P_No = dv.Table.DefaultView(cm.Position).Item("No")
+                        .frmCheckDP.P_No = dv(cm.Position).Item("No")
                         .frmCheckDP.Show()
                     End With
                 Case 6  'hesabha
                     With frmMain
                         .frmHesabha = New cbnEnteghal(1)
                         .frmHesabha.MdiParent = frmMain
-                        .frmHesabha.P_No = dv.Table.DefaultView(cm.Position).Item("No")
+                        .frmHesabha.P_No = dv(cm.Position).Item("No")
                         .frmHesabha.Show()
                     End With
                 Case 7 'DaftarcheGhesat
@@ -252,7 +253,7 @@ Public Class sysSearchInSanads
                     With frmMain
                         .frmPCheckM = New cbnEnteghal(2)
                         .frmPCheckM.MdiParent = frmMain
-                        .frmPCheckM.P_No = dv.Table.DefaultView(cm.Position).Item("No")
+                        .frmPCheckM.P_No = dv(cm.Position).Item("No")
                         .frmPCheckM.Show()
                     End With
             End Select
@@ -264,7 +265,7 @@ Public Class sysSearchInSanads
     ''' enum's default value.
     ''' </summary>
     Private Function KindOfFactor() As strFactor.FactorKinds
-        Select Case dv.Table.DefaultView(cm.Position).Item("KindNo")
+        Select Case dv(cm.Position).Item("KindNo")
             Case 1
                 Return strFactor.FactorKinds.BuyFactor
             Case 2
