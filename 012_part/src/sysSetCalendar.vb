@@ -67,6 +67,7 @@ Public Class sysSetCalendar
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        If cm.Position < 0 Then Exit Sub
         Dim dlg As New dlgSysCalendar
         ' A row index equals the grid position only while dv has no sort or filter. Sorting is off
         ' in the table style.
@@ -100,7 +101,7 @@ Public Class sysSetCalendar
             cmdDelete.ExecuteNonQuery()
             btnRefresh_Click()
         Catch ex As Exception
-
+            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Error)
         End Try
     End Sub
 
