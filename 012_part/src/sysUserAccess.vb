@@ -166,7 +166,7 @@ Public Class sysUserAccess
         End If
 
         status = Type.Edit
-        Me.lblStatus.Text = "  ويرايش اطلاعات کاربر  '" + dsUser.Tables(0).Rows(Me.grdUser.CurrentRowIndex).Item("U_Name") + "'"
+        Me.lblStatus.Text = "  ويرايش اطلاعات کاربر  '" + CurrentUserRow().Item("U_Name") + "'"
         If Me.tabpage.SelectedIndex = 0 Then Me.tabpage.SelectedIndex = 1
         Me.EnabledForm(True)
 
@@ -178,8 +178,8 @@ Public Class sysUserAccess
             Exit Sub
         End If
 
-        Dim id As Integer = dsUser.Tables(0).Rows(Me.grdUser.CurrentRowIndex).Item("U_NO")
-        Dim name As String = dsUser.Tables(0).Rows(Me.grdUser.CurrentRowIndex).Item("U_Name")
+        Dim id As Integer = CurrentUserRow().Item("U_NO")
+        Dim name As String = CurrentUserRow().Item("U_Name")
 
         If id = sysLogin.UserID Then
             Class_Library.MessageBox.ShowMessage(clsMessages.Error_UserIsOnLine(sysLogin.UserName), MessageDlgType.OK)
@@ -192,10 +192,14 @@ Public Class sysUserAccess
                 cmd.ExecuteNonQuery()
                 SetData()
             Catch ex As Exception
-
+                Class_Library.MessageBox.ShowMessage(ex.Message, MessageDlgType.OK)
             End Try
         End If
     End Sub
+
+    Private Function CurrentUserRow() As DataRow
+        Return CType(Me.BindingContext(dsUser, dsUser.Tables(0).TableName).Current, DataRowView).Row
+    End Function
 
 #End Region
 
@@ -268,7 +272,7 @@ Public Class sysUserAccess
 
     Private Function CheckInformation() As Boolean
         Dim da As New SqlDataAdapter("Select * From [User] Where U_Name = @U_Name and " & _
-                                        "U_No <>" & dsUser.Tables(0).Rows(Me.grdUser.CurrentRowIndex).Item("U_No"), DBBase)
+                                        "U_No <>" & CurrentUserRow().Item("U_No"), DBBase)
         da.SelectCommand.Parameters.AddWithValue("@U_Name", Me.txtUserName.Text)
         Dim dt As New DataTable
         da.Fill(dt)
@@ -303,7 +307,7 @@ Public Class sysUserAccess
         If Me.tabpage.SelectedIndex = 1 Or Me.tabpage.SelectedIndex = 2 Then
             If Me.status = Type.Show And dsUser.Tables(0).Rows.Count > 0 Then
                 SetUserInformation()
-                Me.lblStatus.Text = "  نمايش اطلاعات کاربر  '" + dsUser.Tables(0).Rows(Me.grdUser.CurrentRowIndex).Item("U_Name") + "'"
+                Me.lblStatus.Text = "  نمايش اطلاعات کاربر  '" + CurrentUserRow().Item("U_Name") + "'"
                 Me.trvMenu.ExpandAll()
                 Me.EnabledForm(False)
             ElseIf Me.status = Type.New Then
@@ -354,7 +358,7 @@ Public Class sysUserAccess
         End If
     End Sub
     Private Sub SetUserInformation()
-        Dim dr As DataRow = dsUser.Tables(0).Rows(Me.grdUser.CurrentRowIndex)
+        Dim dr As DataRow = CurrentUserRow()
         Dim Ramz As String = IIf(Trim(Decrypt(dr.Item("U_Ramz"))) = "", "", Decrypt(dr.Item("U_Ramz")))
 
         Me.txtUserName.Text = dr.Item("U_Name")
@@ -426,7 +430,7 @@ Public Class sysUserAccess
                 id = dr.Item(0)
                 dr.Close()
             Else
-                id = dsUser.Tables(0).Rows(Me.grdUser.CurrentRowIndex).Item("U_No")
+                id = CurrentUserRow().Item("U_No")
                 cmd.CommandText = "Update [User] Set " & _
                                   "U_Ramz = @U_Ramz, " & _
                                   "U_Name = @U_Name, " & _
