@@ -135,6 +135,7 @@ Public Class sysUserAction
             Next
 
         Catch ex As Exception
+            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Warning)
         End Try
         Me.UseWaitCursor = False
     End Sub
