@@ -36,6 +36,25 @@ Public Class AnbarGardaniTests
     End Sub
 
     <Fact>
+    Public Sub CountIsSavedToTheWarehouseShown()
+        Exec("Insert Into KalaM (KM_Code, KM_Anbar, KM_Moj, KM_Arzesh, KM_MinMoj, KM_Sefaresh) Values (71001, 72, 0, 0, 0, 0)")
+        UI.Run(Sub()
+                   Dim f As strListAnbarGardani = Open(New strListAnbarGardani(strListAnbarGardani.frmName.None))
+                   SetText(f, "txtAnbar", "71")
+                   Raise(f, "txtAnbar_Leave")
+                   Ctl(Of RadioButton)(f, "rbMoj").Checked = True
+                   Click(f, "btnBrws")
+                   ' another warehouse is typed in, but the list shown is still warehouse 71's
+                   SetText(f, "txtAnbar", "72")
+                   Raise(f, "txtAnbar_Leave")
+                   Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Assert.Equal(15.0, CDbl(Value("Select KM_Shomaresh From KalaM Where KM_Code = 71001 And KM_Anbar = 71")))
+        Assert.Equal(0.0, CDbl(Value("Select Coalesce(KM_Shomaresh, 0) From KalaM Where KM_Code = 71001 And KM_Anbar = 72")))
+    End Sub
+
+    <Fact>
     Public Sub StockOnHandWithItsValue()
         UI.Run(Sub()
                    Dim f As strListAnbarGardani = Open(New strListAnbarGardani(strListAnbarGardani.frmName.Mojodi))
