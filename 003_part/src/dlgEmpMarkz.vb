@@ -348,7 +348,7 @@ Public Class dlgEmpMarkz
 
     Private Sub PopupMenuK_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuK.Closed
 
-        If PopupMenuK.returnCode <> "" And txtCodeM.Text <> PopupMenuK.returnCode Then
+        If PopupMenuK.returnCode <> "" And txtCodeK.Text <> PopupMenuK.returnCode Then
 
             txtCodeK.Text = PopupMenuK.returnCode
             txtTitleK.Text = PopupMenuK.returnTitle
@@ -360,7 +360,7 @@ Public Class dlgEmpMarkz
     End Sub
 
     Private Sub PopupMenuM_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuM.Closed
-        If PopupMenuM.returnCode <> "" And txtCodeT.Text <> PopupMenuM.returnCode Then
+        If PopupMenuM.returnCode <> "" And txtCodeK.Text & txtCodeM.Text <> PopupMenuM.returnCode Then
             ' The picker returns the general and subsidiary parts joined; characters 2 to 3 are
             ' the subsidiary part, e.g. "1203" gives "03".
             txtCodeM.Text = PopupMenuM.returnCode.Substring(2, 2)
