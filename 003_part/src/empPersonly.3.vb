@@ -364,7 +364,7 @@ Partial Public Class empPersonly
         ' ShowCurrentRecord.
         If TabControl1.SelectedTab IsNot tpTakfol Then Exit Sub
         ' An empty table or a blank first cell clears the panel instead of looking up a row.
-        If dtTakfol.Rows.Count = 0 Or grdTakfol.CurrentItem(0).ToString = "" Then
+        If dtTakfol.Rows.Count = 0 OrElse grdTakfol.CurrentItem(0).ToString = "" Then
             ClearTakfol()
         Else
             ' Radif is unique because the load numbers every row, so dr(0) is the row the grid
@@ -400,7 +400,7 @@ Partial Public Class empPersonly
 
     Private Sub grdMorkhsi_CurrentRowChange(ByVal e As System.EventArgs) Handles grdMorkhsi.CurrentRowChange
         If TabControl1.SelectedTab IsNot tpMorkhsi Then Exit Sub
-        If dtMorkhsi.Rows.Count = 0 Or grdMorkhsi.CurrentItem(0).ToString = "" Then
+        If dtMorkhsi.Rows.Count = 0 OrElse grdMorkhsi.CurrentItem(0).ToString = "" Then
             ClearMorkhsi()
         Else
             Dim dr() As DataRow = dtMorkhsi.Select("Radif = " & grdMorkhsi.CurrentItem(0))
@@ -417,7 +417,7 @@ Partial Public Class empPersonly
 
     Private Sub grdMamoriat_CurrentRowChange(ByVal e As System.EventArgs) Handles grdMamoriat.CurrentRowChange
         If TabControl1.SelectedTab IsNot tpMamoriat Then Exit Sub
-        If dtMamoriat.Rows.Count = 0 Or grdMamoriat.CurrentItem(0).ToString = "" Then
+        If dtMamoriat.Rows.Count = 0 OrElse grdMamoriat.CurrentItem(0).ToString = "" Then
             ClearMamoriat()
         Else
             Dim dr() As DataRow = dtMamoriat.Select("Radif = " & grdMamoriat.CurrentItem(0))
@@ -440,7 +440,7 @@ Partial Public Class empPersonly
 
     Private Sub grdTahsil_CurrentRowChange(ByVal e As System.EventArgs) Handles grdTahsil.CurrentRowChange
         If TabControl1.SelectedTab IsNot tpTahsil Then Exit Sub
-        If dtTahsil.Rows.Count = 0 Or grdTahsil.CurrentItem(0).ToString = "" Then
+        If dtTahsil.Rows.Count = 0 OrElse grdTahsil.CurrentItem(0).ToString = "" Then
             ClearTahsil()
         Else
             Dim dr() As DataRow = dtTahsil.Select("Radif = " & grdTahsil.CurrentItem(0))
