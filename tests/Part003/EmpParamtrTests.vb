@@ -36,6 +36,24 @@ Public Class EmpParamtrTests
         AddCodeName(empParamtr.frmName.Post, "Post", "Pos_Code", "Pos_Name", "مدیر آزمون")
     End Sub
 
+    ''' <summary>J308: a post no one holds is deleted from the list, its row clicked and «حذف» confirmed.</summary>
+    <Fact>
+    Public Sub J308_AnUnusedPostIsDeleted()
+        Hgh.Exec("Delete From Post Where Pos_Code = 95; Insert Into Post Values (95, N'پست حذفی')")
+        UI.Run(Sub()
+                   Dim f As empParamtr = Hgh.Open(New empParamtr(empParamtr.frmName.Post))
+                   Dim grd As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grd")
+                   Dim row As Integer = 0
+                   While CInt(grd(row, 0)) <> 95
+                       row += 1
+                   End While
+                   Hgh.ClickRow(f, "grd", row)
+                   Hgh.Click(f, "btnDelete")
+                   f.Close()
+               End Sub)
+        Assert.Equal(0, CInt(Hgh.Value("Select Count(*) From Post Where Pos_Code = 95")))
+    End Sub
+
     <Fact>
     Public Sub J309_LeaveTypeIsAddedWithItsCoefficients()
         Hgh.Exec("Delete From Morkhsy Where Mor_Code = 95 Or Mor_Name = N'استحقاقی جدید'")
