@@ -56,6 +56,32 @@ Public Class EmpKarkrd2Tests
         Assert.True(CInt(k1("K_EzafKar")) >= 2)
     End Sub
 
+    ''' <summary>J323: a person with no days saved yet shows none of the previous person's totals, and is saved with none.</summary>
+    <Fact>
+    Public Sub J323_APersonWithoutDaysTakesNoneOfThePreviousPersonsTotals()
+        ' 901's month as saved: three days of 8 hours, 2 hours of overtime on the third
+        Hgh.Exec("Insert Into Karkrd2 (K2_Year, K2_Mon, K2_Code, D01_Start1, D01_End1, D01_Modat1, D02_Start1, D02_End1, D02_Modat1, D03_Start1, D03_End1, D03_Modat1, D03_Start2, D03_End2, D03_Modat2, " & _
+                 "K_Date1, K_Date2, K_Date3, K_Date4, K_Karkrd, K_EzafKar) Values (1403, 0, 901, '08:00', '16:00', '08:00', '08:00', '16:00', '08:00', '08:00', '16:00', '08:00', '16:00', '18:00', '02:00', " & _
+                 "'____/__/__', '____/__/__', '____/__/__', '____/__/__', 3, 2)")
+        UI.Run(Sub()
+                   Dim f As empKarkrd2 = Hgh.Open(New empKarkrd2)
+                   Hgh.Ctl(Of NumericUpDown)(f, "txtYear").Value = 1403
+                   Hgh.Ctl(Of ComboBox)(f, "cmbMonth").SelectedIndex = 0
+                   Hgh.SetText(f, "cmbPrson", "901")
+                   Hgh.Leave(f, "cmbPrson")
+                   Assert.Equal("3", Hgh.Ctl(Of Control)(f, "txtDay").Text)
+                   Hgh.SetText(f, "cmbPrson", "902")
+                   Hgh.Leave(f, "cmbPrson")
+                   Assert.Equal("", Hgh.Ctl(Of Control)(f, "txtDay").Text)
+                   Hgh.Click(f, "btnEdit")
+                   Hgh.Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Dim k2 As DataRow = Hgh.Rows("Select * From Karkrd2 Where K2_Code = 902 and K2_Year = 1403 and K2_Mon = 0").Rows(0)
+        Assert.True(IsDBNull(k2("K_Karkrd")))
+        Assert.True(IsDBNull(k2("K_EzafKar")))
+    End Sub
+
     ''' <summary>
     ''' J323 as the user types it: a day's cells entered, digits alone typed into each as the keyboard
     ''' does (KeyDown, then KeyPress), each cell left with Tab. A half-typed cell left ends nothing,
