@@ -85,6 +85,28 @@ Public Class PayrollTests
         Assert.Equal(900000.0, CDbl(inst.Compute("Sum(Vam2_Mab)", "")))
     End Sub
 
+    ''' <summary>J324: a loan granted in 1400, its instalments starting in the run year, is saved.</summary>
+    <Fact>
+    Public Sub J324_ALoanGrantedInTheYear1400IsSaved()
+        UI.Run(Sub()
+                   Dim f As empVamPerson = Hgh.Open(New empVamPerson)
+                   Hgh.OnNextDialog(Sub(d)
+                                        Hgh.SetText(d, "txtVCode", "90")
+                                        Hgh.Leave(d, "txtVCode")
+                                        Hgh.SetText(d, "txtPCode", "901")
+                                        Hgh.Leave(d, "txtPCode")
+                                        Hgh.SetText(d, "txtDate", "1400/11/10")
+                                        Hgh.SetText(d, "txtDateS", "1403/01/15")
+                                        Hgh.SetText(d, "txtMabKol", "600000")
+                                        Hgh.SetText(d, "txtNo", "2")
+                                    End Sub, "btnOK")
+                   Hgh.Click(f, "btnAdd")
+                   f.Close()
+               End Sub)
+        Assert.Equal("", String.Join(" | ", Dialogs.Messages))
+        Assert.Equal("1400/11/10", Hgh.Value("Select Vam1_Date From VamPerson1 Where Vam1_Code = 901"))
+    End Sub
+
     <Fact>
     Public Sub J325_ClosingTheMonthCarriesRecurringAmountsToTheNext()
         SeedMonth()
