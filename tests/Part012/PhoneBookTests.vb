@@ -45,4 +45,30 @@ Public Class PhoneBookTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EditInAnEmptyGroupDoesNothing()
+        Db.Execute("FentedorMain", "Delete From Phone Where Name = N'رضا آزمون'; Delete From PhoneGrp Where Title = N'گروه خالی آزمون'; " & _
+                   "Insert Into Phone (GrpID, Name, Tel1) Values (0, N'رضا آزمون', '05130000000')")
+        UI.Run(Sub()
+                   Dim f As Form = Open(Menu("sysPhoneBook"))
+                   Dim tree As TreeView = Ctl(Of TreeView)(f, "TreeView")
+                   tree.SelectedNode = tree.Nodes(0)
+                   OnNextDialog(Sub(d As Form)
+                                    d.Controls.Find("txtName", True)(0).Text = "گروه خالی آزمون"
+                                    Click(d, "btnOK")
+                                End Sub)
+                   Click(f, "btnNewGrp")
+                   ' the group has no contact, so the grid shows none while the table holds some
+                   tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "گروه خالی آزمون")
+                   Dim opened As Boolean = False
+                   OnNextDialog(Sub(d As Form) opened = True)
+                   Click(f, "btnEdit")
+                   Assert.False(opened)
+                   Dialogs.OnModal = Nothing
+                   tree.SelectedNode = tree.Nodes(0)
+                   f.Close()
+               End Sub)
+        Db.Execute("FentedorMain", "Delete From Phone Where Name = N'رضا آزمون'; Delete From PhoneGrp Where Title = N'گروه خالی آزمون'")
+    End Sub
+
 End Class
