@@ -57,4 +57,20 @@ Public Class PrintCheckTests
         Assert.Equal(12.0, CDbl(pc.Rows(0)("RDate")))
     End Sub
 
+    <Fact>
+    Public Sub LayoutWithNoBankIsNotReportedSaved()
+        Dim before As Integer = CInt(Db.Scalar("FentedorMain", "Select Count(*) From PrintCheck"))
+        UI.Run(Sub()
+                   Dim f As Form = Open(Menu("sysPrintCheck"))
+                   ' no bank code is chosen
+                   SetText(f, "txtWidth", "80")
+                   SetText(f, "txtHeight", "175")
+                   Click(f, "btnSave")
+                   Assert.NotEqual(".تغييرات ثبت شد", Dialogs.Last)
+                   Assert.NotEqual(".اطلاعات ذخيره شد", Dialogs.Last)
+                   f.Close()
+               End Sub)
+        Assert.Equal(before, CInt(Db.Scalar("FentedorMain", "Select Count(*) From PrintCheck")))
+    End Sub
+
 End Class
