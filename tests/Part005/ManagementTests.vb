@@ -52,9 +52,9 @@ Public Class ManagementTests
                    "Delete From [Check] Where C_Check Between 24505001 And 24505099; Delete From Moshtari Where M_Code = 24505")
         PartUI.Exec("Delete From Factor2 Where FK_Factor Between 2450601 And 2450699; Delete From Factor1 Where F_Factor Between 2450601 And 2450699; " & _
                    "Delete From Tashaboh Where T_Code = 2451; Delete From GorohT Where T_Code = 2451; Delete From KalaM Where KM_Anbar = 2451; " & _
-                   "Delete From Kala Where K_Code In (24511, 24512); Delete From Anbar Where A_Code = 2451; Delete From GorohK Where GK_Code = 2451")
+                   "Delete From Kala Where K_Code In (24511, 24512); Delete From Anbar Where A_Code In (2451, 2452); Delete From GorohK Where GK_Code = 2451")
         PartUI.Exec("Delete From SanadITM Where S_Sanad Between 2450501 And 2450599; Delete From Sanad Where S_Sanad Between 2450501 And 2450599; " & _
-                   "Delete From Onvan Where O_Acc In ('9701', '97010001', '9702', '97020001'); Delete From Goroh Where GH_Code In (2451, 2452)")
+                   "Delete From Onvan Where O_Acc In ('9701', '97010001', '9702', '97020001', '9703', '9704'); Delete From Goroh Where GH_Code In (2451, 2452)")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -243,6 +243,17 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
+    Public Sub J508_EveryChequeMovesWhenNoChequeIsChosen()
+        Dim rows As DataRowView() = UI.Run(Function()
+                                               Dim f As Form = PartUI.OpenLeaf(508)
+                                               Dim r As DataRowView() = GridRows(f, "grdCbtAnbar")
+                                               f.Close()
+                                               Return r
+                                           End Function)
+        Assert.Equal(2, rows.Count(Function(r) r("C_Check").ToString = "24505001"))
+    End Sub
+
+    <Fact>
     Public Sub J509_DailyTurnoverOfEachAccount()
         Dim rows As DataRowView() = UI.Run(Function()
                                                Dim f As Form = PartUI.OpenLeaf(509)
@@ -400,6 +411,25 @@ Public Class ManagementTests
         Assert.Equal("-500000", income(head.IndexOf("Mande")))
         Assert.Equal("1", income(head.IndexOf("ID")))
         Assert.Equal("500000", rows.Single(Function(r) r(head.IndexOf("O_Acc")) = "9702")(head.IndexOf("Mande")))
+    End Sub
+
+    <Fact>
+    Public Sub J515_StockIsNegativeAfterAnEmptyWarehouse()
+        ' warehouse 2452 (stock account 9703) holds no goods, 2451 (9704) holds item 24511
+        PartUI.Exec("Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Sub) Values ('9703', N'موجودی انبار خالی آزمون', 2452, 0); Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Sub) Values ('9704', N'موجودی انبار آزمون', 2452, 0); " & _
+                   "Insert Into Anbar (A_Code, A_Name, A_Flag, A_Acc19) Values (2452, N'انبار خالی آزمون', 0, '9703'); Update Anbar Set A_Acc19 = '9704' Where A_Code = 2451")
+        Dim rows As List(Of String()) = Nothing
+        UI.Run(Sub()
+                   PartUI.CloseReports()
+                   PartUI.OnNextDialog(Sub(d)
+                                          PartUI.SetText(d, "txtDateTo", "1403/07/31")
+                                          PartUI.Click(d, "btnOK")
+                                          rows = PartUI.ReportRows(PartUI.LastReport())
+                                      End Sub)
+                   PartUI.OpenLeaf(515)
+               End Sub)
+        Dim head As List(Of String) = rows(0).ToList
+        Assert.True(Double.Parse(rows.Single(Function(r) r(head.IndexOf("O_Acc")) = "9704")(head.IndexOf("Mande"))) < 0)
     End Sub
 
     <Fact>
