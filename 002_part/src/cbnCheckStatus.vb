@@ -154,8 +154,8 @@ Public Class cbnCheckStatus
         If dv Is Nothing Then Exit Sub
         Dim rowfilter As String = ""
 
-        If txtAccName1.Text <> "" Then rowfilter = "C_Hesab = '" & txtAcc1.Text.Replace("'", "''") & "' and "
-        If txtAccName2.Text <> "" Then rowfilter = rowfilter & "p2_Acc2 = '" & txtAcc2.Text.Replace("'", "''") & "' and "
+        If txtAcc1.Text <> "" Then rowfilter = "C_Hesab = '" & txtAcc1.Text.Replace("'", "''") & "' and "
+        If txtAcc2.Text <> "" Then rowfilter = rowfilter & "p2_Acc2 = '" & txtAcc2.Text.Replace("'", "''") & "' and "
         If cmbKindC.SelectedIndex > 0 Then rowfilter = rowfilter & " c_Kind = " & cmbKindC.SelectedIndex - 1 & " and "
         If txtNoJary.Text <> "" Then rowfilter = rowfilter & "C_NoJary = '" & Trim(txtNoJary.Text).Replace("'", "''") & "' and "
         If InStr(txtDateFrom.Text, "_") = 0 AndAlso txtDateFrom.Text <> "" Then rowfilter = rowfilter & "C_DateC >= '" & txtDateFrom.Text.Replace("'", "''") & "' and "
