@@ -25,6 +25,8 @@ Public Module GeneralModule
             If exp.Number = 4060 Then
                 Class_Library.MessageBox.ShowMessage(exp.Message, Class_Library.MessageBox.MessageDlgType.Information)
             End If
+        Catch exp As Exception
+            Class_Library.MessageBox.ShowMessage(exp.Message, Class_Library.MessageBox.MessageDlgType.Information)
         End Try
     End Sub
 
