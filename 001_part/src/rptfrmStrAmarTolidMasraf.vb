@@ -157,9 +157,8 @@ Public Class rptfrmStrAmarTolidMasraf
             Dim ds As New DataSet
             Dim PV As New CrystalDecisions.Shared.ParameterValues
             Dim DV As New CrystalDecisions.Shared.ParameterDiscreteValue
-            ' IIf evaluates both arms, so both report objects are constructed every time and only
-            ' the one matching mformName is used.
-            Dim xRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = IIf(mformName = frmName.AmarTolid, New rptStrAmarTolid, New rptStrAmarMasraf)
+            ' Only the report object matching mformName is constructed.
+            Dim xRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = If(mformName = frmName.AmarTolid, New rptStrAmarTolid, New rptStrAmarMasraf)
 
             da.Fill(ds)
             If mformName = frmName.AmarTolid Then
