@@ -72,7 +72,7 @@ Public Class rptfrmStrAnbar
         ' Every clause ends in " and " except the F_Kind clause, which is always last. The
         ' trailing " and " is trimmed below. With no filter at all, the text stays exactly " Where
         ' " and is not appended. Index 2 filters on F_Anbar2 instead of F_Anbar. The date fields
-        ' are masked, and a "_" in the first position means the date was not entered, so that
+        ' are masked, and a "_" left anywhere means the date was not fully entered, so that
         ' bound is dropped. The tax option needs both F_maliat and F_avarez to be above zero. When
         ' no other option is checked, rbPSanad applies and the filter is a non-null F_MabPorsant.
         ' F_Kind is added as a literal from GetKind, not as a parameter.
@@ -80,8 +80,8 @@ Public Class rptfrmStrAnbar
                                 IIf(cmbMarkaz.Text <> "", " F_Mrkaz = @Markaz and ", "") & _
                                 IIf(cmbPrsn.Text <> "", " F_Moshtari = @Prsn and ", "") & _
                                 IIf(rbAll.Checked, "", IIf(rbBSanad.Checked, " F_MabPorsant is null  and ", IIf(rbAvazrez.Checked, " F_maliat>0 and F_avarez>0  and ", IIf(rbKosorat.Checked, " F_kosor>0   and ", IIf(rbEzafat.Checked, "   F_ezafat>0  and ", " not(F_MabPorsant is null )  and "))))) & _
-                                IIf(InStr(txtDateFrom.Text, "_") = 1, "", " F_Date >= @DateFrom and ") & _
-                                IIf(InStr(txtDateTo.Text, "_") = 1, "", " F_Date <= @DateTo and ") & _
+                                IIf(InStr(txtDateFrom.Text, "_") <> 0, "", " F_Date >= @DateFrom and ") & _
+                                IIf(InStr(txtDateTo.Text, "_") <> 0, "", " F_Date <= @DateTo and ") & _
                                 IIf(cmbKindSanad.SelectedIndex = 0, "", " F_Kind = " & GetKind())
         ' All five parameters are always added, even when their clause was left out of StrSearch.
         ' The dates go in as the raw masked text.
@@ -141,12 +141,12 @@ Public Class rptfrmStrAnbar
             oRpt.DataDefinition.ParameterFields("K_Float").ApplyCurrentValues(crParameterValues)
 
             ' An unentered date is passed to the report as "" rather than the mask text.
-            crParameterDiscreteValue.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text)
+            crParameterDiscreteValue.Value = IIf(InStr(txtDateFrom.Text, "_") <> 0, "", txtDateFrom.Text)
             crParameterValues.Add(crParameterDiscreteValue)
             oRpt.DataDefinition.ParameterFields("pvDateFrom").ApplyCurrentValues(crParameterValues)
 
 
-            crParameterDiscreteValue.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+            crParameterDiscreteValue.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
             crParameterValues.Add(crParameterDiscreteValue)
             oRpt.DataDefinition.ParameterFields("pvDateTo").ApplyCurrentValues(crParameterValues)
 
@@ -277,11 +277,10 @@ Public Class rptfrmStrAnbar
             Dim Standard As Boolean = RadioButton3.Checked
             Dim crParameterValues As New CrystalDecisions.Shared.ParameterValues()
             Dim crParameterDiscreteValue As New CrystalDecisions.Shared.ParameterDiscreteValue()
-            ' IIf evaluates all of its arguments, so every report object named in this expression
-            ' is constructed, though only one is kept. Standard (RadioButton3) picks by K_Vahed.
+            ' Only the report object chosen below is constructed. Standard (RadioButton3) picks by K_Vahed.
             ' Otherwise PM_F23 picks the 8 cm layouts. After that, K_Vahed 1, 2 or other picks the
             ' layout, with PM_F29 and PM_F31 choosing the variants.
-            Dim This_RPT As CrystalDecisions.CrystalReports.Engine.ReportDocument = IIf(PrintMoshtari, IIf(Prn_Msg.rowStr("PM_F35"), New rptStr8cmEstandardLeft, New rptStr8cmEstandard), IIf(Standard, IIf(KindVahed.K_Vahed = 1, New rptStr1VEstandard, New rptStr2VEstandard), IIf(PrintLastMande, IIf(KindVahed.K_Vahed = 1, New rptStr1VArz, New rptStr2VArz), IIf(Prn_Msg.rowStr("PM_F23"), IIf(Prn_Msg.rowStr("PM_F35"), New rptStr8cmEstandardLeft, New rptStr8cmEstandard), IIf(KindVahed.K_Vahed = 1, IIf(Prn_Msg.rowStr("PM_F29"), New rptStr1VFani, IIf(Prn_Msg.rowStr("PM_F31"), New rptStr1VDrsd, New rptStr1V)), IIf(KindVahed.K_Vahed = 2, IIf(Prn_Msg.rowStr("PM_F31"), New rptStr2VDrsd, New rptStr2V), New rptStr3V))))))
+            Dim This_RPT As CrystalDecisions.CrystalReports.Engine.ReportDocument = If(PrintMoshtari, If(Prn_Msg.rowStr("PM_F35"), New rptStr8cmEstandardLeft, New rptStr8cmEstandard), If(Standard, If(KindVahed.K_Vahed = 1, New rptStr1VEstandard, New rptStr2VEstandard), If(PrintLastMande, If(KindVahed.K_Vahed = 1, New rptStr1VArz, New rptStr2VArz), If(Prn_Msg.rowStr("PM_F23"), If(Prn_Msg.rowStr("PM_F35"), New rptStr8cmEstandardLeft, New rptStr8cmEstandard), If(KindVahed.K_Vahed = 1, If(Prn_Msg.rowStr("PM_F29"), New rptStr1VFani, If(Prn_Msg.rowStr("PM_F31"), New rptStr1VDrsd, New rptStr1V)), If(KindVahed.K_Vahed = 2, If(Prn_Msg.rowStr("PM_F31"), New rptStr2VDrsd, New rptStr2V), New rptStr3V))))))
             ' The report's table 0 takes the lines (ds table 1) and its table 1 takes the header
             ' (ds table 0), the reverse of the batch order.
             This_RPT.Database.Tables(0).SetDataSource(ds.Tables(1))
