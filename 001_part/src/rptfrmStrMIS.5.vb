@@ -167,19 +167,18 @@ Partial Public Class rptfrmStrMIS
             ' be set before each Add and ApplyCurrentValues.
             Dim rptNewParam As New ParameterValues
             Dim rptNewParamDef As New ParameterDiscreteValue
-            ' IIf evaluates all of its arguments, so every report object here is constructed on
-            ' each call and only the matching one is kept. Any name not listed gets
+            ' Only the matching report object is constructed. Any name not listed gets
             ' rptStrMISHsbPrsn.
-            Dim rpt As ReportDocument = IIf(cName = RptName.RptMizanForosh, New rptStrMizanForosh, _
-                        IIf(cName = RptName.RptMISForosh, New rptStrMISFMonth, _
-                        IIf(cName = RptName.RptDiffKhridFrshPishbini, New rptStrMISFMonthKhrdFrsh, _
-                        IIf(cName = RptName.RptKhMonth, New rptStrFrshKhrdMonth, _
-                        IIf(cName = RptName.RptFMonth, New rptStrFrshKhrdMonth, _
-                        IIf(cName = RptName.RptKharidForosh, New rptStrMISKhridForosh, _
-                        IIf(cName = RptName.RptSodKala, New rptStrMISSodKala, _
-                        IIf(cName = RptName.RptSefareshKala, New rptStrSefareshKala, _
-                        IIf(cName = RptName.RptSefareshMonth, New rptStrSefareshMonth, _
-                        IIf(cName = RptName.RptDiffForsoh, New rptStrDiffForosh, _
+            Dim rpt As ReportDocument = If(cName = RptName.RptMizanForosh, New rptStrMizanForosh, _
+                        If(cName = RptName.RptMISForosh, New rptStrMISFMonth, _
+                        If(cName = RptName.RptDiffKhridFrshPishbini, New rptStrMISFMonthKhrdFrsh, _
+                        If(cName = RptName.RptKhMonth, New rptStrFrshKhrdMonth, _
+                        If(cName = RptName.RptFMonth, New rptStrFrshKhrdMonth, _
+                        If(cName = RptName.RptKharidForosh, New rptStrMISKhridForosh, _
+                        If(cName = RptName.RptSodKala, New rptStrMISSodKala, _
+                        If(cName = RptName.RptSefareshKala, New rptStrSefareshKala, _
+                        If(cName = RptName.RptSefareshMonth, New rptStrSefareshMonth, _
+                        If(cName = RptName.RptDiffForsoh, New rptStrDiffForosh, _
                         New rptStrMISHsbPrsn))))))))))
             ' The table order must match the two result sets: Tables(0) carries the Num1xx columns
             ' and Tables(1) the Num2xx columns.
@@ -200,12 +199,12 @@ Partial Public Class rptfrmStrMIS
             rptNewParamDef.Value = KindVahed.K_RGHM
             rptNewParam.Add(rptNewParamDef)
             rpt.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(rptNewParam)
-            ' A mask whose first character is "_" means no date was typed, so the report gets ""
-            ' instead of "____/__/__".
-            rptNewParamDef.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text)
+            ' A mask with any "_" means no full date was typed, so the report gets "" instead of
+            ' "____/__/__" or "1403/__/__".
+            rptNewParamDef.Value = IIf(InStr(txtDateFrom.Text, "_") <> 0, "", txtDateFrom.Text)
             rptNewParam.Add(rptNewParamDef)
             rpt.DataDefinition.ParameterFields("pvDateFrom").ApplyCurrentValues(rptNewParam)
-            rptNewParamDef.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+            rptNewParamDef.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
             rptNewParam.Add(rptNewParamDef)
             rpt.DataDefinition.ParameterFields("pvDate").ApplyCurrentValues(rptNewParam)
             If cName = RptName.RptMISHsbPrsn Then
