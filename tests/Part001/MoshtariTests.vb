@@ -58,4 +58,24 @@ Public Class MoshtariTests
         Assert.Contains(".عنوان شخص را وارد نمایید", Dialogs.Messages)
     End Sub
 
+    <Fact>
+    Public Sub NameWithAnApostropheIsFoundAndF3GoesToTheNext()
+        Exec("Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Acc) Values (10001, 1, N'd''Arc A', '13010001'); " & _
+             "Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Acc) Values (10002, 1, N'd''Arc B', '13010002')")
+        Dim found As New List(Of Integer)
+        UI.Run(Sub()
+                   Dim f As strMoshtaris = Open(New strMoshtaris)
+                   Dim dv As DataView = CType(Member(f, "dvMoshtari"), DataView)
+                   Dim cm As CurrencyManager = CType(Member(f, "cm"), CurrencyManager)
+                   FocusOn(f, "txtSearch")
+                   TypeIn(f, "txtSearch", "d'Arc")
+                   found.Add(CInt(dv(cm.Position)("M_Code")))
+                   ' F3 (the search button) goes on to the next match
+                   PartUI.PressKey(f, Keys.F3)
+                   found.Add(CInt(dv(cm.Position)("M_Code")))
+                   f.Close()
+               End Sub)
+        Assert.Equal(New Integer() {10001, 10002}, found.ToArray())
+    End Sub
+
 End Class
