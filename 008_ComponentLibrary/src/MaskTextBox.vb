@@ -590,8 +590,9 @@ Public Class MaskTextBox
             e.Handled = True
 
         ElseIf e.KeyCode = Keys.Enter AndAlso mMoveWithEnter Then
-            ' Needs a parent and a next control in the tab order.
-            Me.Parent.GetNextControl(Me, True).Focus()
+            ' Needs a parent; the last control in the tab order stays focused.
+            Dim nextCtl As Control = Me.Parent.GetNextControl(Me, True)
+            If nextCtl IsNot Nothing Then nextCtl.Focus()
         End If
     End Sub
 
@@ -887,6 +888,7 @@ Public Class MaskTextBox
                 End If
                 DrawBorder(g)
                 DrawText(g)
+                g.Dispose()
 
             ' Focus, mouse-move and mouse-leave messages may change the drawing state.
             Case &H7 _
