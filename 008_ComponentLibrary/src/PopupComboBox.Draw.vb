@@ -7,6 +7,7 @@ Partial Public Class PopupComboBox
     Sub DrawButton(ByVal g As Graphics)
         ButtonRect = New Rectangle(0, 0, Me.Width - MaskTextBox1.Width, Me.Height - 1)
         If ButtonRect.Width <= 0 Then Exit Sub
+        If ButtonBrush IsNot Nothing Then ButtonBrush.Dispose()
         Select Case state
             Case states.disabled
                 ButtonBrush = New SolidBrush(Color.FromName("control"))
@@ -22,6 +23,7 @@ Partial Public Class PopupComboBox
     ''' One frame round the whole control and a line between the button and the box.
     ''' </summary>
     Sub DrawBorder(ByVal g As Graphics)
+        If BorderPen IsNot Nothing Then BorderPen.Dispose()
         If state = states.disabled Then
             BorderPen = New Pen(Color.DarkGray)
         Else
