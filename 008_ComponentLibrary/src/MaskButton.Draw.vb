@@ -24,6 +24,7 @@ Partial Public Class MaskButton
                 top = Color.White
                 bottom = StyleColor.Light(mScheme.ToString, 0.65)
         End Select
+        If ButtonBrush IsNot Nothing Then ButtonBrush.Dispose()
         ButtonBrush = New Drawing2D.LinearGradientBrush(MainRect, top, bottom, Drawing2D.LinearGradientMode.Vertical)
         g.FillRectangle(ButtonBrush, MainRect)
     End Sub
@@ -32,6 +33,7 @@ Partial Public Class MaskButton
     ''' A one-pixel frame in the scheme colour; a focused button gets a second, inner frame.
     ''' </summary>
     Sub DrawBorder(ByVal g As Graphics, ByVal focused As Boolean)
+        If BorderPen IsNot Nothing Then BorderPen.Dispose()
         If Me.Enabled Then
             BorderPen = New Pen(StyleColor.Border(mScheme.ToString))
         Else
@@ -47,6 +49,7 @@ Partial Public Class MaskButton
     ''' The Text centred on the face, shifted by a pixel while pressed.
     ''' </summary>
     Sub DrawText(ByVal g As Graphics)
+        If TextBrush IsNot Nothing Then TextBrush.Dispose()
         If Me.Enabled Then
             TextBrush = New SolidBrush(Me.ForeColor)
         Else
