@@ -127,4 +127,38 @@ Public Class ComponentLibraryTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Enter in a box that moves with Enter, last in its group box (the collection date of the cheque
+    ''' status dialog dlgCbnCheckStatus, the invoice number of rptfrmStrAnbar), keeps the focus there.
+    ''' </summary>
+    <Fact>
+    Public Sub EnterInTheLastBoxOfAGroupThatMovesWithEnterStaysThere()
+        UI.Run(Sub()
+                   Dim form As New Form With {.ShowInTaskbar = False}
+                   Dim grpDate As New GroupBox With {.Bounds = New Rectangle(0, 0, 200, 60)}
+                   Dim grpNo As New GroupBox With {.Bounds = New Rectangle(0, 70, 200, 60)}
+                   Dim txtDateV As New PopupComboBox With {.MaskType = MaskTextBox.Type.LongDate, .MoveWithEnter = True}
+                   Dim txtNo As New TypedMaskTextBox With {.MaskType = MaskTextBox.Type.Numeric, .MoveWithEnter = True}
+                   grpDate.Controls.Add(txtDateV)
+                   grpNo.Controls.Add(txtNo)
+                   form.Controls.Add(grpDate)
+                   form.Controls.Add(grpNo)
+                   form.Show()
+                   UI.Pump()
+
+                   Dim inner As MaskTextBox = PartUI.Ctl(Of MaskTextBox)(txtDateV, "MaskTextBox1")
+                   inner.Focus()
+                   PartUI.SetText(txtDateV, "MaskTextBox1", "1403/05/12")
+                   PartUI.PressKey(inner, Keys.Enter)
+                   Assert.Equal("1403/05/12", txtDateV.Text)
+                   txtNo.Focus()
+                   txtNo.Type("125")
+                   PartUI.PressKey(txtNo, Keys.Enter)
+                   Assert.Equal("125", txtNo.Text)
+
+                   form.Close()
+                   form.Dispose()
+               End Sub)
+    End Sub
+
 End Class
