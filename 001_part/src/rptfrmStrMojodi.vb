@@ -225,11 +225,10 @@ Public Class rptfrmStrMojodi
             If rd_group_kala.Checked Then
                 CRD = New rptStrMojGroup
             ElseIf WOPrice.Checked Then
-                ' IIf evaluates both arguments, so both report classes are constructed and one is
-                ' discarded.
-                CRD = IIf(KindVahed.K_Vahed = 2, New rptStrMojWO, New rptStrMojWO_1Vahed)
+                ' Only the report class matching K_Vahed is constructed.
+                CRD = If(KindVahed.K_Vahed = 2, New rptStrMojWO, New rptStrMojWO_1Vahed)
             Else
-                CRD = IIf(KindVahed.K_Vahed = 2, New rptStrMoj, New rptStrMoj_1Vahed)
+                CRD = If(KindVahed.K_Vahed = 2, New rptStrMoj, New rptStrMoj_1Vahed)
             End If
 
             CRD.Database.Tables(0).SetDataSource(DS.Tables(0))
