@@ -41,12 +41,12 @@ Public Class rptfrmStrFasli
     ''' </summary>
     Function GetCommandText() As String
         Dim strCond As String
-        ' A date counts as unset only when its mask text starts with "_". A partly typed date
-        ' still adds its condition.
+        ' A date counts as unset unless fully typed (no "_" in its mask text). A partly typed
+        ' date adds no condition.
         strCond = IIf(cmbAnbar.Text <> "", " and F_Anbar = @Anbar", "") & _
                       IIf(cmbMrkz.Text <> "", " and F_Mrkaz = @Mrkz", "") & _
-                      IIf(InStr(txtDateFrom.Text, "_") <> 1, " and F_Date >= @DateFrom", "") & _
-                      IIf(InStr(txtDateTo.Text, "_") <> 1, " and F_Date <= @DateTo", "")
+                      IIf(InStr(txtDateFrom.Text, "_") = 0, " and F_Date >= @DateFrom", "") & _
+                      IIf(InStr(txtDateTo.Text, "_") = 0, " and F_Date <= @DateTo", "")
 
         ' Mab sums the main kind (10 for sales, 1 for purchases) and MabMrjo the return kind (6 or
         ' 14). Each subquery yields NULL for a customer with no rows of that kind.
@@ -118,11 +118,11 @@ Public Class rptfrmStrFasli
 
             ' Uses the same unset-date rule as GetCommandText, so the report header and the filter
             ' agree.
-            discrete.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text)
+            discrete.Value = IIf(InStr(txtDateFrom.Text, "_") <> 0, "", txtDateFrom.Text)
             params.Add(discrete)
             report.DataDefinition.ParameterFields("pvDateFrom").ApplyCurrentValues(params)
 
-            discrete.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+            discrete.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
             params.Add(discrete)
             report.DataDefinition.ParameterFields("pvDate").ApplyCurrentValues(params)
 
