@@ -107,9 +107,9 @@ Public Class rptfrmStrAmarKalaPrsn
              IIf(cmbKindSanad.SelectedIndex = 0, "", " F_Kind = " & LTrim(Str(GetKind)) & " and   ") & _
             IIf(txtFromGrp.Text = "", "", " FK_Kala >= @FromGrp and   ") + _
             IIf(txtToGrp.Text = "", "", " FK_Kala <= @ToGrp and   ") + _
-            IIf(InStr(txtDateFrom.Text, "_") = 1, "", " F_Date >= @DateFrom and   ") & _
+            IIf(InStr(txtDateFrom.Text, "_") <> 0, "", " F_Date >= @DateFrom and   ") & _
             IIf(pnlArz.Visible = True, " FK_KindArz = @KindArz and   ", "") & _
-            IIf(InStr(txtDateTo.Text, "_") = 1, "", " F_Date <= @DateTo and   ") & _
+            IIf(InStr(txtDateTo.Text, "_") <> 0, "", " F_Date <= @DateTo and   ") & _
             IIf(cmbAcc.Text = "", "", " F_AccAnbar = @Acc and   ")
         ' Every condition ends in " and   ", and the last six characters of that are "and   ".
         ' With no filter at all the text ends in " WHERE ", and the last six characters are "WHERE
@@ -123,7 +123,7 @@ Public Class rptfrmStrAmarKalaPrsn
         If cmbPrsn.Text <> "" Then commandParams.Add(New SqlParameter("@Prsn", cmbPrsn.Text))
         If txtFromGrp.Text <> "" Then commandParams.Add(New SqlParameter("@FromGrp", txtFromGrp.Text))
         If txtToGrp.Text <> "" Then commandParams.Add(New SqlParameter("@ToGrp", txtToGrp.Text))
-        If InStr(txtDateFrom.Text, "_") <> 1 Then commandParams.Add(New SqlParameter("@DateFrom", txtDateFrom.Text))
+        If InStr(txtDateFrom.Text, "_") = 0 Then commandParams.Add(New SqlParameter("@DateFrom", txtDateFrom.Text))
         If pnlArz.Visible = True Then commandParams.Add(New SqlParameter("@KindArz", cmbArz.IteamTag))
         ' Always added, even when no date-to filter is set, because the GetMojodi call in the
         ' stock query refers to @DateTo on its own.
@@ -182,10 +182,10 @@ Public Class rptfrmStrAmarKalaPrsn
             CrParamDiscreteValue.Value = kindSanad
             CrParamValues.Add(CrParamDiscreteValue)
             oRpt.DataDefinition.ParameterFields("pvSanad").ApplyCurrentValues(CrParamValues)
-            CrParamDiscreteValue.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text)
+            CrParamDiscreteValue.Value = IIf(InStr(txtDateFrom.Text, "_") <> 0, "", txtDateFrom.Text)
             CrParamValues.Add(CrParamDiscreteValue)
             oRpt.DataDefinition.ParameterFields("pvDateFrom").ApplyCurrentValues(CrParamValues)
-            CrParamDiscreteValue.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+            CrParamDiscreteValue.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
             CrParamValues.Add(CrParamDiscreteValue)
             oRpt.DataDefinition.ParameterFields("pvDateTo").ApplyCurrentValues(CrParamValues)
             CrParamDiscreteValue.Value = prsn
