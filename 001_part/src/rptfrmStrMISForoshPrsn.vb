@@ -91,15 +91,15 @@ Public Class rptfrmStrMISForoshPrsn
                     ' and returns (F_Kind 6) subtract it. For example, 3 × 100 invoiced and 1 ×
                     ' 100 returned in the same month gives 200. The month is matched on characters
                     ' 6 and 7 of F_Date, since SQL SubString is 1-based. The date filters apply
-                    ' only when the masked text does not start with "_", which is how the empty
-                    ' mask shows. cmbMoshtari holds a product code here, so it filters FK_Kala.
+                    ' only when the masked text has no "_", so an empty or partly typed mask
+                    ' adds none. cmbMoshtari holds a product code here, so it filters FK_Kala.
                     CommandText += "(Select Sum( (Case F_Kind When 10 Then (FK_Num * FK_Mab) Else 0 End) - (Case F_Kind When 6 Then (FK_Num * FK_Mab) Else 0 End)) From Factor2 Join Factor1 ON FK_Factor = F_Factor Join Kala On K_Code = FK_Kala Where F_Kind In (6, 10) and F_Moshtari = M_Code and SubString(F_Date, 6, 2) = '" & Functions.SetCode(vahed.ToString, 2) & "' " & _
                                                             CStr(IIf(cmbAnbar.Text <> "", " and F_Anbar = @Anbar", "")) & _
                                                             CStr(IIf(txtFromGrpKala.Text <> "", " and K_Goroh >= @FromGrpKala", "")) & _
                                                             CStr(IIf(txtToGrpKala.Text <> "", " and K_Goroh <= @ToGrpKala", "")) & _
                                                             CStr(IIf(cmbMoshtari.Text <> "", " and FK_Kala = @Kala", "")) & _
-                                                            CStr(IIf(InStr(txtDateFrom.Text, "_") <> 1, " and F_Date >= @DateFrom", "")) & _
-                                                            CStr(IIf(InStr(txtDateTo.Text, "_") <> 1, " and F_Date <= @DateTo", "")) & _
+                                                            CStr(IIf(InStr(txtDateFrom.Text, "_") = 0, " and F_Date >= @DateFrom", "")) & _
+                                                            CStr(IIf(InStr(txtDateTo.Text, "_") = 0, " and F_Date <= @DateTo", "")) & _
                                                             ") AS 'Mab" & vahed & "', "
 
                 Next
@@ -193,13 +193,13 @@ Public Class rptfrmStrMISForoshPrsn
             uParameterValues.Add(uParameterDiscreteValue)
             objRpt.DataDefinition.ParameterFields("K_RGHM").ApplyCurrentValues(uParameterValues)
 
-            ' A date field starting with "_" is treated as unset. The same test decides whether
+            ' A date field with any "_" is treated as unset. The same test decides whether
             ' GetCommandText adds the date condition, so the heading matches the filter.
-            uParameterDiscreteValue.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text)
+            uParameterDiscreteValue.Value = IIf(InStr(txtDateFrom.Text, "_") <> 0, "", txtDateFrom.Text)
             uParameterValues.Add(uParameterDiscreteValue)
             objRpt.DataDefinition.ParameterFields("pvDateFrom").ApplyCurrentValues(uParameterValues)
 
-            uParameterDiscreteValue.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
+            uParameterDiscreteValue.Value = IIf(InStr(txtDateTo.Text, "_") <> 0, "", txtDateTo.Text)
             uParameterValues.Add(uParameterDiscreteValue)
             objRpt.DataDefinition.ParameterFields("pvDate").ApplyCurrentValues(uParameterValues)
 
