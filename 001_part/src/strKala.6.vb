@@ -64,7 +64,7 @@ Partial Public Class strKala
     Private Sub txtBarcode_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBarcode.Enter
         ' Enter and Leave work as a pair. The layout loaded here stays active only until the box
         ' loses focus.
-        Dim strCode As String = "00000430"
+        Dim strCode As String = "00000409"
         LoadKeyboardLayout(strCode, 1)
     End Sub
 
