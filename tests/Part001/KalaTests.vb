@@ -1,6 +1,6 @@
 Imports انبار
 
-''' <summary>J101: goods through strKala: a new item refused with its maximum below its minimum or its price outside them, then saved under its group and edited straight away, edited, an empty name refused, deleted; units from their pickers and the two-unit list's columns; a weighted barcode checked against the item's code; an item on a document kept.</summary>
+''' <summary>J101: goods through strKala: a new item refused with its maximum below its minimum or its price outside them, then saved under its group and edited straight away, edited, an empty name refused, deleted; units from their pickers and the two-unit list's columns; a weighted barcode checked against the item's code; an item on a document kept; the list filtered on a name with an apostrophe.</summary>
 Public Class KalaTests
 
     Public Sub New()
@@ -192,6 +192,33 @@ Public Class KalaTests
                End Sub)
         Assert.Equal(1, CInt(Value("Select Count(*) From Kala Where K_Code = 61001")))
         Assert.Contains("!کالا دارای گردش می باشد، نمی توان آن را حذف نمود", Dialogs.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub FilterOnANameWithAnApostropheShowsThatItem()
+        Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed) Values (61001, 61, N'd''Arc', N'عدد'); " & _
+             "Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed) Values (61002, 61, N'مهره آزمون', N'عدد')")
+        Dim shown As New List(Of Integer)
+        UI.Run(Sub()
+                   Dim f As strKala = Open(New strKala)
+                   Dim cmb As ComboBox = Ctl(Of ComboBox)(f, "cmbSearch")
+                   Dim old As Integer = cmb.SelectedIndex
+                   cmb.SelectedIndex = 1
+                   ' "filter" ticked: typing filters the list (this threw from TextChanged and closed the program)
+                   Click(f, "chlFilter")
+                   FocusOn(f, "txtSearch")
+                   TypeIn(f, "txtSearch", "d'Arc")
+                   Dim dv As DataView = CType(Member(f, "dvKala"), DataView)
+                   For Each r As DataRowView In dv
+                       shown.Add(CInt(r("K_Code")))
+                   Next
+                   ' the ticks are kept in the registry: put them back
+                   Click(f, "chlFilter")
+                   cmb.SelectedIndex = old
+                   f.Close()
+               End Sub)
+        Exec("Delete From Kala Where K_Code In (61001, 61002)")
+        Assert.Equal(New Integer() {61001}, shown.ToArray())
     End Sub
 
 End Class
