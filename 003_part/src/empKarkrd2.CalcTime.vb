@@ -25,7 +25,7 @@ Partial Public Class empKarkrd2
     End Sub
 
     Private Sub col1_txtLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles colStart1.txtLeave, colEnd1.txtLeave
-        If grd1.CurrentRowIndex = -1 Or grd1.ReadOnly Or tmp1 Then Exit Sub
+        If grd1.CurrentRowIndex = -1 Or grd1.ReadOnly Or skipLeave1 Then Exit Sub
 
         ' An underscore means the mask is not filled, so the length stays a placeholder and is
         ' left out of the totals.
@@ -66,7 +66,7 @@ Partial Public Class empKarkrd2
         dt.Rows(grd2.CurrentRowIndex)("End2") = txtEnd2.Text
     End Sub
     Private Sub col2_txtLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles colStart2.txtLeave, colEnd2.txtLeave
-        If grd2.CurrentRowIndex = -1 Or grd2.ReadOnly Or tmp2 Then Exit Sub
+        If grd2.CurrentRowIndex = -1 Or grd2.ReadOnly Or skipLeave2 Then Exit Sub
 
         If InStr(colStart2.txt, "_") > 0 Or InStr(colEnd2.txt, "_") > 0 Then
             colModat2.txt = "__:__"

@@ -170,13 +170,13 @@ Partial Public Class empKarkrd2
 
         ' The flags are raised only while focus moves between the grids and are lowered straight
         ' after.
-        tmp2 = True
+        skipLeave2 = True
 
         Me.grd2.FocusCell(Me.grd1.CurrentRowIndex, 0)
         Me.grd2.Focus()
         Me.colStart2.TextBox.Focus()
 
-        tmp2 = False
+        skipLeave2 = False
     End Sub
     Private Sub grd2_EnterKeyPressed(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) Handles grd2.EnterKeyPressed
         If Me.grd2.CurrentCell.ColumnNumber < 1 Then
@@ -188,14 +188,14 @@ Partial Public Class empKarkrd2
         ' row.
         Me.dt.Rows(Me.grd2.CurrentRowIndex).Item("End2") = Me.colEnd2.txt
 
-        tmp1 = True
-        tmp2 = True
+        skipLeave1 = True
+        skipLeave2 = True
         ' After the second period, Enter goes to the next row of grd1 at column 2.
         Me.grd1.FocusCell(Me.grd1.CurrentRowIndex + 1, 2)
         Me.grd1.Focus()
         Me.colStart1.TextBox.Focus()
-        tmp1 = False
-        tmp2 = False
+        skipLeave1 = False
+        skipLeave2 = False
     End Sub
 
     Public Overrides Sub btnPrint_Click()

@@ -58,8 +58,8 @@ Partial Public Class empKarkrd2 : Inherits clsForm
     ''' Both menus share one WithEvents declaration, and each stays Nothing until assigned.
     ''' </summary>
     Private WithEvents PopupMenuEs, PopupMenuP As dlgEmpMenuCode
-    Dim tmp1 As Boolean = False
-    Dim tmp2 As Boolean = False
+    Dim skipLeave1 As Boolean = False
+    Dim skipLeave2 As Boolean = False
     Dim indxRpt As ToolStripItem
     Dim newThread As System.Threading.Thread
     ''' <summary>
