@@ -43,7 +43,7 @@ Partial Public Class empHokm
             End Select
         End If
     End Sub
-    Private Sub strAnalizTolid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown, _
+    Private Sub empHokm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown, _
            btnEdit.KeyDown, btnDelete.KeyDown, btnNew.KeyDown, TabPage.KeyDown, txtPost.KeyDown, txtVahed.KeyDown, _
            txtMarkz.KeyDown, txtTkhsoss.KeyDown, txtMdrak.KeyDown, txtKindE.KeyDown, txtNo.KeyDown, txtDate.KeyDown, _
            txtYear2.KeyDown, txtMon2.KeyDown, txtYear1.KeyDown, txtMon1.KeyDown, btnOK.KeyDown, btnAddRow.KeyDown, _
