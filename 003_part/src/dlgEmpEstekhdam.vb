@@ -19,7 +19,7 @@ Public Class dlgEmpEstekhdam
 
     End Sub
 
-    Private Sub dlgEmpParamtr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dlgEmpEstekhdam_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim dr() As DataRow
 

@@ -19,7 +19,7 @@ Public Class dlgEmpFiled
     End Sub
 #End Region
 
-    Private Sub dlgEmpMaliyat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dlgEmpFiled_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If KindVahed.K_Float <> 0 Then
             txtMab.MaskType = Component_Library.MaskTextBox.Type.Numeric
             txtMab.MaxFloatLength = KindVahed.K_Float

@@ -33,7 +33,7 @@ Public Class dlgEmpKarkard1
 
 #Region "User Functions"
 
-    Private Sub dlgEmpMaliat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dlgEmpKarkard1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' When the currency unit has decimal places, the four amount fields accept that many
         ' decimals instead of whole money values.

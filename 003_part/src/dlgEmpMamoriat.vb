@@ -15,7 +15,7 @@ Public Class dlgEmpMamoriat
 
     End Sub
 
-    Private Sub dlgEmpParamtr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dlgEmpMamoriat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A non-zero K_Float lets the amount take that many decimal digits.
         If KindVahed.K_Float <> 0 Then
             txtMab.MaskType = Component_Library.MaskTextBox.Type.MoneyNumeric

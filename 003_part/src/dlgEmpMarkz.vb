@@ -22,7 +22,7 @@ Public Class dlgEmpMarkz
     Private WithEvents PopupMenuM As الماس.dlgAccMenuAcc
     Private WithEvents PopupMenuT As الماس.dlgAccMenuAcc
 
-    Private Sub dlgEmpParamtr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dlgEmpMarkz_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim drv As DataRow
         ' An empty code on the parent form means a new record; otherwise the current grid row is

@@ -56,7 +56,7 @@ Partial Public Class dlgEmpMenuCode
         Me.FindForm.Invalidate()
     End Sub
 
-    Private Sub AccMenuCode_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dlgEmpMenuCode_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dv As DataView
 
         Select Case _BnkName
@@ -199,7 +199,7 @@ Partial Public Class dlgEmpMenuCode
         ' Focus returns to the grid so keystrokes reach grdCode_KeyPress.
         Me.grdCode.Focus()
     End Sub
-    Private Sub dlgAccMenuCode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub dlgEmpMenuCode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             popup.Close()
         ElseIf e.KeyCode = Keys.F3 Then

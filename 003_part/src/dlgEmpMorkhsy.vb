@@ -15,7 +15,7 @@ Public Class dlgEmpMorkhsy
 #End Region
 
 #Region " Form Event "
-    Private Sub dlgEmpParamtr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dlgEmpMorkhsy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A non-zero K_Float lets the cap take that many decimal places.
         If KindVahed.K_Float <> 0 Then
             txtSghfSal.MaskType = Component_Library.MaskTextBox.Type.Numeric

@@ -14,7 +14,7 @@ Public Class dlgEmpVamPerson
       Me.frmVamPerson = Form
       Me.InitializeComponent()
    End Sub
-   Private Sub dlgEmpParamtr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+   Private Sub dlgEmpVamPerson_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
       If _code <> "" Then
          Dim ItemRows() As DataRow
          ' Fills the fields from the owner's loaded row whose Vam1 equals the code being edited.

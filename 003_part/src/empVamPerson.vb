@@ -11,7 +11,7 @@ Public Class empVamPerson
     Private cm As CurrencyManager
     Private frmLoad As Boolean = False
 
-    Private Sub empParamtr_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
+    Private Sub empVamPerson_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
         ' Setup runs only once. A second run of SetDataTable would add the same column names
         ' again, and Columns.Add throws on a duplicate name.
         If frmLoad Then Exit Sub
@@ -22,12 +22,12 @@ Public Class empVamPerson
         btnRefreshEnabled = True
         btnPrintEnabled = False
     End Sub
-    Private Sub empParamtr_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub empVamPerson_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Maximized
         Me.Cursor = Cursors.Default
         Me.grd.Tip = الماس.clsGeneralModule.Tip
     End Sub
-    Private Sub empParamtr_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub empVamPerson_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F4 : Me.Close()
             Case Keys.Insert : btnAdd_Click(Nothing, Nothing)
