@@ -26,9 +26,9 @@ Public Class dlgEmpMamoriat
         If frmParamtr.code <> "" Then
             txtCode.Text = CType(frmParamtr.grd.CurrentItem(0), String)
             txtName.Text = CType(frmParamtr.grd.CurrentItem(1), String)
-            txtMab.Text = CType(frmParamtr.grd.CurrentItem(2), Object).ToString()
-            chkBimeh.Checked = CType(CType(frmParamtr.grd.CurrentItem(3), Object).ToString(), Boolean)
-            chkMaliat.Checked = CType(CType(frmParamtr.grd.CurrentItem(4), Object).ToString(), Boolean)
+            txtMab.Text = frmParamtr.grd.CurrentItem(2).ToString()
+            chkBimeh.Checked = CType(frmParamtr.grd.CurrentItem(3).ToString(), Boolean)
+            chkMaliat.Checked = CType(frmParamtr.grd.CurrentItem(4).ToString(), Boolean)
             ' EditRecord matches on frmParamtr.code, not on this box, so the code must stay
             ' unchangeable.
             txtCode.Enabled = False
