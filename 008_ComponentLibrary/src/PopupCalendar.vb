@@ -109,7 +109,7 @@ Public Class PopupCalendar
 #End Region
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        CType(Me.FindForm, Form).Invalidate()
+        Me.FindForm.Invalidate()
     End Sub
 
     Private Sub popup_DropDownClosed(ByVal Sender As Object, ByVal e As System.EventArgs) Handles popup.DropDownClosed
@@ -143,7 +143,7 @@ Public Class PopupCalendar
                 Next j
             Next i
 
-            Me.lblToday.Text = MiToSh(CInt(Date.Today.Year), CInt(Date.Today.Month), CInt(Date.Today.Day))
+            Me.lblToday.Text = MiToSh(Date.Today.Year, Date.Today.Month, Date.Today.Day)
             ' A Nothing _Date also compares equal to "" in VB, so it falls back to today.
             If _Date = "" Then
                 pYear = CInt(lblToday.Text.Substring(0, 4))
@@ -341,7 +341,7 @@ Public Class PopupCalendar
 
         i = 0
         sFirstDay = pFirstDay
-        Write_LastDay(CInt(sFirstDay) + 1, tempMonth)
+        Write_LastDay(sFirstDay + 1, tempMonth)
 
         For xx = 1 To Month
 
@@ -423,7 +423,7 @@ Public Class PopupCalendar
             If sLastDay = 7 Then sLastDay = 0
         End While
 
-        Write_LastDay(CInt(sLastDay) + 1, tempMonth)
+        Write_LastDay(sLastDay + 1, tempMonth)
 
         Dim j As Integer = 0
 
