@@ -18,48 +18,48 @@ Public Class rptfrmStrMojodi
 
     'Load Info
     Private Sub Load_Info()
-        Dim xx As Int32
+        Dim savedValue As Int32
         ' GetSetting returns text, which is converted to Int32 on assignment.
-        xx = GetSetting(ProgramRegEdit, "rpt" & Me.Name, "0", "0")
-        If xx = 0 Then
+        savedValue = GetSetting(ProgramRegEdit, "rpt" & Me.Name, "0", "0")
+        If savedValue = 0 Then
             rbAll.Checked = True
-        ElseIf xx = 1 Then
+        ElseIf savedValue = 1 Then
             rbPos.Checked = True
-        ElseIf xx = 2 Then
+        ElseIf savedValue = 2 Then
             rbNeg.Checked = True
-        ElseIf xx = 4 Then
+        ElseIf savedValue = 4 Then
             rbbig.Checked = True
         Else
             rbLess.Checked = True
         End If
 
-        xx = GetSetting(ProgramRegEdit, "rpt" & Me.Name, "1", "0")
-        If xx = 0 Then
+        savedValue = GetSetting(ProgramRegEdit, "rpt" & Me.Name, "1", "0")
+        If savedValue = 0 Then
             WOPrice.Checked = True
         Else
             WPrice.Checked = True
         End If
 
-        xx = GetSetting(ProgramRegEdit, "rpt" & Me.Name, "2", "0")
-        If xx = 0 Then
+        savedValue = GetSetting(ProgramRegEdit, "rpt" & Me.Name, "2", "0")
+        If savedValue = 0 Then
             rbAvgVzn.Checked = True
         Else
             rbEndPrice.Checked = True
         End If
 
-        xx = GetSetting(ProgramRegEdit, "rpt" & Me.Name, "3", "0")
-        If xx = 0 Then
+        savedValue = GetSetting(ProgramRegEdit, "rpt" & Me.Name, "3", "0")
+        If savedValue = 0 Then
             rbCode.Checked = True
-        ElseIf xx = 1 Then
+        ElseIf savedValue = 1 Then
             rbName.Checked = True
         Else
             rbFani.Checked = True
         End If
 
-        xx = GetSetting(ProgramRegEdit, "rpt" & Me.Name, "4", "0")
-        If xx = 0 Then
+        savedValue = GetSetting(ProgramRegEdit, "rpt" & Me.Name, "4", "0")
+        If savedValue = 0 Then
             rbZarib.Checked = True
-        ElseIf xx = 1 Then
+        ElseIf savedValue = 1 Then
             rbVorodi.Checked = True
         Else
             rbVKoli.Checked = True
