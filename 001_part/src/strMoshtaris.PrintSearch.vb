@@ -319,7 +319,7 @@ Partial Public Class strMoshtaris
             cmbtp2GrpMoshtari.Text = zlDr("M_Goroh").ToString
             ' Only the last four characters of M_Code are shown; for example "1020005" becomes
             ' "0005". A shorter code throws and the catch abandons the load.
-            txtCode.Text = zlDr("M_Code").ToString.Substring((zlDr("M_Code").ToString.Length) - 4, 4).ToString
+            txtCode.Text = zlDr("M_Code").ToString.Substring((zlDr("M_Code").ToString.Length) - 4, 4)
             txtName.Text = zlDr("M_Name").ToString
             txtTel1.Text = zlDr("M_Tel1").ToString
             txtTel2.Text = zlDr("M_Tel2").ToString

@@ -29,7 +29,7 @@ Partial Public Class strMoshtaris
 
         ' Keeps only the last four characters of the code, so "1020035" shows as "0035". The full
         ' code goes to Tag. A code shorter than four characters makes Substring throw.
-        txtCode.Text = dr("M_Code").ToString.Substring(dr("M_Code").ToString.Length - 4, 4).ToString
+        txtCode.Text = dr("M_Code").ToString.Substring(dr("M_Code").ToString.Length - 4, 4)
         txtCode.Tag = dr("M_Code").ToString
         txtName.Text = dr("M_Name").ToString
         txtName.Tag = txtName.Text
