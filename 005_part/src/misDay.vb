@@ -209,10 +209,10 @@ Partial Public Class misDay
             pValues.Add(pDiscreteValue)
             rptDocument.DataDefinition.ParameterFields.Item("K_Float").ApplyCurrentValues(pValues)
             ' An empty mask reaches the report as an empty string.
-            pDiscreteValue.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", CStr(txtDateFrom.Text))
+            pDiscreteValue.Value = IIf(InStr(txtDateFrom.Text, "_") = 1, "", txtDateFrom.Text)
             pValues.Add(pDiscreteValue)
             rptDocument.DataDefinition.ParameterFields.Item("DateFrom").ApplyCurrentValues(pValues)
-            pDiscreteValue.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", CStr(txtDateTo.Text))
+            pDiscreteValue.Value = IIf(InStr(txtDateTo.Text, "_") = 1, "", txtDateTo.Text)
             pValues.Add(pDiscreteValue)
             rptDocument.DataDefinition.ParameterFields.Item("DateTo").ApplyCurrentValues(pValues)
 

@@ -50,8 +50,8 @@ Public Class misManageCheck
 
             ' A mask underscore means the date was not fully entered, so the range falls back to
             ' sysLogin.DateF or DateE.
-            FromDate = IIf(InStr(txtDateFrom.Text, "_") >= 1, sysLogin.DateF, CType(txtDateFrom.Text, String))
-            ToDate = IIf(InStr(txtDateTo.Text, "_") >= 1, sysLogin.DateE, CType(txtDateTo.Text, String))
+            FromDate = IIf(InStr(txtDateFrom.Text, "_") >= 1, sysLogin.DateF, txtDateFrom.Text)
+            ToDate = IIf(InStr(txtDateTo.Text, "_") >= 1, sysLogin.DateE, txtDateTo.Text)
 
             Dim DAdapter As New SqlClient.SqlDataAdapter(" acc_ManageCheck @DateFrom, @DateTo, @DaySt", DBYear)
             DAdapter.SelectCommand.Parameters.AddWithValue("@DateFrom", CStr(Class_Library.clsDate.ShToMi(FromDate)))
@@ -117,8 +117,8 @@ Public Class misManageCheck
 
     Private Sub ShowCheck()
 
-        FromDate = IIf(InStr(txtDateFrom.Text, "_") >= 1, sysLogin.DateF, CType(txtDateFrom.Text, String))
-        ToDate = IIf(InStr(txtDateTo.Text, "_") >= 1, sysLogin.DateE, CType(txtDateTo.Text, String))
+        FromDate = IIf(InStr(txtDateFrom.Text, "_") >= 1, sysLogin.DateF, txtDateFrom.Text)
+        ToDate = IIf(InStr(txtDateTo.Text, "_") >= 1, sysLogin.DateE, txtDateTo.Text)
         Dim DAdapter As New SqlClient.SqlDataAdapter(" acc_ManageCheck @DateFrom, @DateTo, @DaySt", DBYear)
         DAdapter.SelectCommand.Parameters.AddWithValue("@DateFrom", CStr(Class_Library.clsDate.ShToMi(FromDate)))
         DAdapter.SelectCommand.Parameters.AddWithValue("@DateTo", CStr(Class_Library.clsDate.ShToMi(ToDate)))

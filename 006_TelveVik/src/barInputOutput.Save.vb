@@ -22,9 +22,9 @@ Partial Public Class barInputOutput
         grdOutput_CurrentRowChange(Nothing)
         CalcSum(Nothing, Nothing)
         'Check Form
-        If (CType(txtNo, TextBox).Text = "") Then
+        If (txtNo.Text = "") Then
             MessageBox.ShowMessage(clsMessages.EnterX("شماره بار"))
-            CType(txtNo, TextBox).Focus()
+            txtNo.Focus()
             Return False
         End If
         ' A masked date that still contains "_" or "0000" counts as not entered.

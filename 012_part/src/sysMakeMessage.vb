@@ -181,13 +181,13 @@ Public Class sysMakeMessage
 
         If InStr(txtTime.Text, "_") > 0 Then
             ' Hour and Minute are not zero-padded, so 9:05 becomes "9:5" here and in timein below.
-            timeNow = CStr(System.DateTime.Now.Hour & ":" & CStr(System.DateTime.Now.Minute))
+            timeNow = System.DateTime.Now.Hour & ":" & CStr(System.DateTime.Now.Minute)
         Else
-            timeNow = CStr(txtTime.Text)
+            timeNow = txtTime.Text
         End If
 
         Dim datein As String = sysInfo.today.Substring(0, 10)
-        Dim timein As String = CStr(System.DateTime.Now.Hour & ":" & CStr(System.DateTime.Now.Minute))
+        Dim timein As String = System.DateTime.Now.Hour & ":" & CStr(System.DateTime.Now.Minute)
         ' This is a string comparison, so the order is right only while both dates share one
         ' fixed-width, zero-padded layout. A later send date gives Type 2, and today or earlier
         ' gives Type 1.

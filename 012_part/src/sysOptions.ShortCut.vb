@@ -91,7 +91,7 @@ Partial Public Class sysOptions
     End Sub
 
     Private Sub txtAnbar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAnbar.Leave
-        If CStr(txtAnbar.Text) = "" Then
+        If txtAnbar.Text = "" Then
             txtAnbarName.Text = ""
         Else
             ' Only warehouses with A_Flag = 1 are accepted. Any other code leaves the name blank.
@@ -114,7 +114,7 @@ Partial Public Class sysOptions
     End Sub
 
     Private Sub txtMoshtari_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMoshtari.Leave
-        If CStr(txtMoshtari.Text) = "" Then
+        If txtMoshtari.Text = "" Then
             txtMoshtariName.Text = ""
         Else
             ' Only customers with both M_Log and M_LogHsab equal to 1 are accepted.

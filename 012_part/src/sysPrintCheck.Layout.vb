@@ -152,7 +152,7 @@ Partial Public Class sysPrintCheck
     Private Sub RDate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RDate.TextChanged
         Try
             ' "/" yields a Double here, and its conversion to Integer rounds half to even.
-            lblDateNum.Location = New Point(lblDateNum.Location.X, mm2Loc(CType(CType(RDate, TextBox).Text, Integer)) - lblDateNum.Height / 2)
+            lblDateNum.Location = New Point(lblDateNum.Location.X, mm2Loc(CType(RDate.Text, Integer)) - lblDateNum.Height / 2)
         Catch ex As Exception
         End Try
     End Sub
@@ -163,7 +163,7 @@ Partial Public Class sysPrintCheck
     ''' </summary>
     Private Sub LDate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LDate.TextChanged
         Try
-            lblDateNum.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(LDate, TextBox).Text, Integer)) - lblDateNum.Width, lblDateNum.Location.Y)
+            lblDateNum.Location = New Point(pnlPrint.Width - mm2Loc(CType(LDate.Text, Integer)) - lblDateNum.Width, lblDateNum.Location.Y)
         Catch ex As Exception
         End Try
     End Sub
@@ -188,7 +188,7 @@ Partial Public Class sysPrintCheck
         Try
             lblDateNum.Text = txtDate.Text
             lblDateStr.Text = Date2Str(txtDate.Text)
-            lblDateNum.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(LDate, TextBox).Text, Integer)) - lblDateNum.Width, mm2Loc(CType(CType(RDate, TextBox).Text, Integer)) - lblDateNum.Height / 2)
+            lblDateNum.Location = New Point(pnlPrint.Width - mm2Loc(CType(LDate.Text, Integer)) - lblDateNum.Width, mm2Loc(CType(RDate.Text, Integer)) - lblDateNum.Height / 2)
             lblDateStr.Location = New Point(pnlPrint.Width - mm2Loc(CType(txtLmDate.Text, Integer)) - lblDateStr.Width, mm2Loc(CType(txtRmDate.Text, Integer)) - lblDateStr.Height / 2)
         Catch ex As Exception
         End Try
@@ -196,28 +196,28 @@ Partial Public Class sysPrintCheck
 
     Private Sub RStMab_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RStMab.TextChanged
         Try
-            lblMabNum.Location = New Point(lblMabNum.Location.X, mm2Loc(CType(CType(RStMab, TextBox).Text, Integer)) - lblMabNum.Height / 2)
+            lblMabNum.Location = New Point(lblMabNum.Location.X, mm2Loc(CType(RStMab.Text, Integer)) - lblMabNum.Height / 2)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub LStMab_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LStMab.TextChanged
         Try
-            lblMabNum.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(LStMab, TextBox).Text, Integer)) - lblMabNum.Width, lblMabNum.Location.Y)
+            lblMabNum.Location = New Point(pnlPrint.Width - mm2Loc(CType(LStMab.Text, Integer)) - lblMabNum.Width, lblMabNum.Location.Y)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub RnmMab_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RnmMab.TextChanged
         Try
-            lblMabStr.Location = New Point(lblMabStr.Location.X, mm2Loc(CType(CType(RnmMab, TextBox).Text, Integer)) - lblMabStr.Height / 2)
+            lblMabStr.Location = New Point(lblMabStr.Location.X, mm2Loc(CType(RnmMab.Text, Integer)) - lblMabStr.Height / 2)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub LnmMab_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LnmMab.TextChanged
         Try
-            lblMabStr.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(LnmMab, TextBox).Text, Integer)) - lblMabStr.Width, lblMabStr.Location.Y)
+            lblMabStr.Location = New Point(pnlPrint.Width - mm2Loc(CType(LnmMab.Text, Integer)) - lblMabStr.Width, lblMabStr.Location.Y)
         Catch ex As Exception
         End Try
     End Sub
@@ -237,16 +237,16 @@ Partial Public Class sysPrintCheck
 
     Private Sub txtMab_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMab.TextChanged
         Try
-            lblMabNum.Text = "*" + CType(txtMab, TextBox).Text + "*"
+            lblMabNum.Text = "*" + txtMab.Text + "*"
             ' The toman part is built only when chToman is checked and an amount is present.
             ' The toman figure drops the last digit: 125000 becomes 12500.
             Dim toman As String = ""
             If chToman.Checked AndAlso Len(txtMab.ValueOfMoney) > 0 Then toman = " معادل " + Num2Str(txtMab.ValueOfMoney.Substring(0, Len(txtMab.ValueOfMoney) - 1)) + "تومان"
             lblMabStr.Text = Num2Str(txtMab.ValueOfMoney) + "ريال" + toman
             ' The English label is blank unless chEng is checked.
-            lblEng.Text = IIf(chEng.Checked, "*" + CType(txtMab, TextBox).Text + "*", "")
-            lblMabNum.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(LStMab, TextBox).Text, Integer)) - lblMabNum.Width, mm2Loc(CType(CType(RStMab, TextBox).Text, Integer)) - lblMabNum.Height / 2)
-            lblMabStr.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(LnmMab, TextBox).Text, Integer)) - lblMabStr.Width, mm2Loc(CType(CType(RnmMab, TextBox).Text, Integer)) - lblMabStr.Height / 2)
+            lblEng.Text = IIf(chEng.Checked, "*" + txtMab.Text + "*", "")
+            lblMabNum.Location = New Point(pnlPrint.Width - mm2Loc(CType(LStMab.Text, Integer)) - lblMabNum.Width, mm2Loc(CType(RStMab.Text, Integer)) - lblMabNum.Height / 2)
+            lblMabStr.Location = New Point(pnlPrint.Width - mm2Loc(CType(LnmMab.Text, Integer)) - lblMabStr.Width, mm2Loc(CType(RnmMab.Text, Integer)) - lblMabStr.Height / 2)
             lblEng.Location = New Point(pnlPrint.Width - mm2Loc(CType(txtLEn.Text, Integer)) - lblEng.Width, mm2Loc(CType(txtREn.Text, Integer)) - lblEng.Height / 2)
         Catch ex As Exception
         End Try
@@ -254,27 +254,27 @@ Partial Public Class sysPrintCheck
 
     Private Sub txtRBackWirte_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRBackWirte.TextChanged
         Try
-            lblFaghed.Location = New Point(lblFaghed.Location.X, mm2Loc(CType(CType(txtRBackWirte, TextBox).Text, Integer)) - lblFaghed.Height / 2)
+            lblFaghed.Location = New Point(lblFaghed.Location.X, mm2Loc(CType(txtRBackWirte.Text, Integer)) - lblFaghed.Height / 2)
         Catch ex As Exception
         End Try
     End Sub
     Private Sub txtLBackWirte_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLBackWirte.TextChanged
         Try
-            lblFaghed.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(txtLBackWirte, TextBox).Text, Integer)) - lblFaghed.Width, lblFaghed.Location.Y)
+            lblFaghed.Location = New Point(pnlPrint.Width - mm2Loc(CType(txtLBackWirte.Text, Integer)) - lblFaghed.Width, lblFaghed.Location.Y)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub RBabt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRBabt.TextChanged
         Try
-            lblBabat.Location = New Point(lblBabat.Location.X, mm2Loc(CType(CType(txtRBabt, TextBox).Text, Integer)) - lblBabat.Height / 2)
+            lblBabat.Location = New Point(lblBabat.Location.X, mm2Loc(CType(txtRBabt.Text, Integer)) - lblBabat.Height / 2)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub LBabt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLBabt.TextChanged
         Try
-            lblBabat.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(txtLBabt, TextBox).Text, Integer)) - lblBabat.Width, lblBabat.Location.Y)
+            lblBabat.Location = New Point(pnlPrint.Width - mm2Loc(CType(txtLBabt.Text, Integer)) - lblBabat.Width, lblBabat.Location.Y)
         Catch ex As Exception
         End Try
     End Sub
@@ -286,8 +286,8 @@ Partial Public Class sysPrintCheck
     Private Sub txtbabt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbabt.TextChanged
 
         Try
-            lblBabat.Text = CType(txtbabt, TextBox).Text
-            lblBabat.Location = New Point(pnlPrint.Width - mm2Loc(CType(CType(txtLBabt, TextBox).Text, Integer)) - lblBabat.Width, mm2Loc(CType(CType(txtRBabt, TextBox).Text, Integer)) - lblBabat.Height / 2)
+            lblBabat.Text = txtbabt.Text
+            lblBabat.Location = New Point(pnlPrint.Width - mm2Loc(CType(txtLBabt.Text, Integer)) - lblBabat.Width, mm2Loc(CType(txtRBabt.Text, Integer)) - lblBabat.Height / 2)
         Catch ex As Exception
         End Try
 
