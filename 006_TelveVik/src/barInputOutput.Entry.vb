@@ -238,12 +238,12 @@ Partial Public Class barInputOutput
         ' leaves the grid; otherwise it moves one cell right.
         Dim const_colDiscount As Integer = 9
 
-        If grdOutput.CurrentCell.ColumnNumber = 1 And col2Moshtari.txt = "" Then
-            grdOutput.FocusCell(grdOutput.CurrentRowIndex, 1)
+        If grdOutput.CurrentCell.ColumnNumber = n2Mshtri And col2Moshtari.txt = "" Then
+            grdOutput.FocusCell(grdOutput.CurrentRowIndex, n2Mshtri)
             col2Moshtari.TextBox.Focus()
             colMoshtari_btnClick(Nothing, Nothing)
-        ElseIf grdOutput.CurrentCell.ColumnNumber = 3 And col2DateF.txt = "____/__/__" Then
-            grdOutput.FocusCell(grdOutput.CurrentRowIndex, 3)
+        ElseIf grdOutput.CurrentCell.ColumnNumber = n2Date And col2DateF.txt = "____/__/__" Then
+            grdOutput.FocusCell(grdOutput.CurrentRowIndex, n2Date)
             col2DateF.TextBox.Focus()
             col2DateF.DropDownCalendar()
 
@@ -264,8 +264,8 @@ Partial Public Class barInputOutput
 
         ' The input grid is always worked on row 0; Enter in an empty item cell opens the item
         ' popup instead of moving on.
-        If grdInput.CurrentCell.ColumnNumber = 0 And colKala.txt = "" Then
-            grdInput.FocusCell(0, 0)
+        If grdInput.CurrentCell.ColumnNumber = nKala And colKala.txt = "" Then
+            grdInput.FocusCell(0, nKala)
             colKala.TextBox.Focus()
             colKala_btnClick(Nothing, Nothing)
 
@@ -295,7 +295,7 @@ Partial Public Class barInputOutput
             Call btnNew_Click(Nothing, Nothing)
 
         ElseIf (e.KeyCode = Keys.F10 Or e.KeyCode = Keys.Space) And Not grdInput.ReadOnly Then
-            If grdInput.CurrentCell.ColumnNumber = 0 Then
+            If grdInput.CurrentCell.ColumnNumber = nKala Then
                 Call colKala_btnClick(Nothing, Nothing)
             End If
         ElseIf e.Control And e.KeyCode = Keys.E And btnEdit.Visible Then
@@ -319,7 +319,7 @@ Partial Public Class barInputOutput
                 ' codeK collects what is typed into the item column so the lookup on leaving the
                 ' cell runs only when something new was typed. Key values 8, 13 and 46 (Backspace,
                 ' Enter, Delete) pass this filter as well as digits.
-                If grdInput.CurrentCell.ColumnNumber = 0 AndAlso (Functions.KeyIsNumber(e.KeyValue) Or e.KeyValue = 8 Or e.KeyValue = 13 Or e.KeyValue = 46) Then
+                If grdInput.CurrentCell.ColumnNumber = nKala AndAlso (Functions.KeyIsNumber(e.KeyValue) Or e.KeyValue = 8 Or e.KeyValue = 13 Or e.KeyValue = 46) Then
                     Select Case e.KeyCode
 
                         Case Keys.OemMinus : codeK = codeK & "-"
@@ -375,7 +375,7 @@ Partial Public Class barInputOutput
             Call btnNew_Click(Nothing, Nothing)
 
         ElseIf (e.KeyCode = Keys.F10 Or e.KeyCode = Keys.Space) And Not grdOutput.ReadOnly Then
-            If grdOutput.CurrentCell.ColumnNumber = 1 Then
+            If grdOutput.CurrentCell.ColumnNumber = n2Mshtri Then
                 Call colMoshtari_btnClick(Nothing, Nothing)
             End If
         ElseIf e.Control And e.KeyCode = Keys.E And btnEdit.Visible Then
@@ -395,7 +395,7 @@ Partial Public Class barInputOutput
 
             If Not colKala.ReadOnly Then
 
-                If grdOutput.CurrentCell.ColumnNumber = 1 AndAlso (Functions.KeyIsNumber(e.KeyValue) Or e.KeyValue = 8 Or e.KeyValue = 13 Or e.KeyValue = 46) Then
+                If grdOutput.CurrentCell.ColumnNumber = n2Mshtri AndAlso (Functions.KeyIsNumber(e.KeyValue) Or e.KeyValue = 8 Or e.KeyValue = 13 Or e.KeyValue = 46) Then
                     Select Case e.KeyCode
 
                         Case Keys.OemMinus : codeM = codeM & "-"

@@ -6,34 +6,34 @@ Partial Public Class barInputOutput
         ' while any row lacks a buyer, gross weight, net weight or price. Focus goes to the first
         ' such cell. A zero discount is allowed.
         If dtOutput.Rows.Count > 0 Then
-            If grdOutput.CurrentCell.ColumnNumber = 1 Then
-                grdOutput.Item(grdOutput.CurrentRowIndex, 1) = grdOutput.CurrentItem(1)
-            ElseIf grdOutput.CurrentCell.ColumnNumber = 6 Then
-                grdOutput.Item(grdOutput.CurrentRowIndex, 6) = col2Num.txt
-            ElseIf grdOutput.CurrentCell.ColumnNumber = 7 Then
-                grdOutput.Item(grdOutput.CurrentRowIndex, 7) = col2Num2.txt
-            ElseIf grdOutput.CurrentCell.ColumnNumber = 9 Then
-                grdOutput.Item(grdOutput.CurrentRowIndex, 9) = col2Discount.txt
-            ElseIf grdOutput.CurrentCell.ColumnNumber = 8 Then
-                grdOutput.Item(grdOutput.CurrentRowIndex, 8) = col2Mab.txt
+            If grdOutput.CurrentCell.ColumnNumber = n2Mshtri Then
+                grdOutput.Item(grdOutput.CurrentRowIndex, n2Mshtri) = grdOutput.CurrentItem(n2Mshtri)
+            ElseIf grdOutput.CurrentCell.ColumnNumber = n2Num Then
+                grdOutput.Item(grdOutput.CurrentRowIndex, n2Num) = col2Num.txt
+            ElseIf grdOutput.CurrentCell.ColumnNumber = n2Num2 Then
+                grdOutput.Item(grdOutput.CurrentRowIndex, n2Num2) = col2Num2.txt
+            ElseIf grdOutput.CurrentCell.ColumnNumber = n2Discount Then
+                grdOutput.Item(grdOutput.CurrentRowIndex, n2Discount) = col2Discount.txt
+            ElseIf grdOutput.CurrentCell.ColumnNumber = n2Mab Then
+                grdOutput.Item(grdOutput.CurrentRowIndex, n2Mab) = col2Mab.txt
             End If
 
             For i As Integer = 0 To dtOutput.Rows.Count - 1
-                If grdOutput.Item(i, 1) Is DBNull.Value Then grdOutput.Item(i, 1) = ""
-                If grdOutput.Item(i, 6) Is DBNull.Value Then grdOutput.Item(i, 6) = 0
-                If grdOutput.Item(i, 7) Is DBNull.Value Then grdOutput.Item(i, 7) = 0
-                If grdOutput.Item(i, 9) Is DBNull.Value Then grdOutput.Item(i, 9) = 0
-                If grdOutput.Item(i, 8) Is DBNull.Value Then grdOutput.Item(i, 8) = 0
+                If grdOutput.Item(i, n2Mshtri) Is DBNull.Value Then grdOutput.Item(i, n2Mshtri) = ""
+                If grdOutput.Item(i, n2Num) Is DBNull.Value Then grdOutput.Item(i, n2Num) = 0
+                If grdOutput.Item(i, n2Num2) Is DBNull.Value Then grdOutput.Item(i, n2Num2) = 0
+                If grdOutput.Item(i, n2Discount) Is DBNull.Value Then grdOutput.Item(i, n2Discount) = 0
+                If grdOutput.Item(i, n2Mab) Is DBNull.Value Then grdOutput.Item(i, n2Mab) = 0
 
-                If grdOutput.Item(i, 6) = "" Then grdOutput.Item(i, 6) = 0
-                If grdOutput.Item(i, 7) = "" Then grdOutput.Item(i, 7) = 0
-                If grdOutput.Item(i, 9) = "" Then grdOutput.Item(i, 9) = 0
-                If grdOutput.Item(i, 8) = "" Then grdOutput.Item(i, 8) = 0
+                If grdOutput.Item(i, n2Num) = "" Then grdOutput.Item(i, n2Num) = 0
+                If grdOutput.Item(i, n2Num2) = "" Then grdOutput.Item(i, n2Num2) = 0
+                If grdOutput.Item(i, n2Discount) = "" Then grdOutput.Item(i, n2Discount) = 0
+                If grdOutput.Item(i, n2Mab) = "" Then grdOutput.Item(i, n2Mab) = 0
 
-                If grdOutput.Item(i, 1) = "" Then grdOutput.Focus() : grdOutput.FocusCell(i, 1) : Exit Sub
-                If grdOutput.Item(i, 6) = 0 Then grdOutput.Focus() : grdOutput.FocusCell(i, 6) : Exit Sub
-                If grdOutput.Item(i, 7) = 0 Then grdOutput.Focus() : grdOutput.FocusCell(i, 7) : Exit Sub
-                If grdOutput.Item(i, 8) = 0 Then grdOutput.Focus() : grdOutput.FocusCell(i, 8) : Exit Sub
+                If grdOutput.Item(i, n2Mshtri) = "" Then grdOutput.Focus() : grdOutput.FocusCell(i, n2Mshtri) : Exit Sub
+                If grdOutput.Item(i, n2Num) = 0 Then grdOutput.Focus() : grdOutput.FocusCell(i, n2Num) : Exit Sub
+                If grdOutput.Item(i, n2Num2) = 0 Then grdOutput.Focus() : grdOutput.FocusCell(i, n2Num2) : Exit Sub
+                If grdOutput.Item(i, n2Mab) = 0 Then grdOutput.Focus() : grdOutput.FocusCell(i, n2Mab) : Exit Sub
             Next i
         End If
 
@@ -85,11 +85,11 @@ Partial Public Class barInputOutput
                 ' The column editor still shows the deleted row's text, so it is reloaded from the
                 ' row now at the cursor.
                 Select Case grdOutput.CurrentCell.ColumnNumber
-                    Case 1 : col2Moshtari.txt = grdOutput.Item(grdOutput.CurrentRowIndex, 1).ToString
-                    Case 6 : col2Num.txt = grdOutput.Item(grdOutput.CurrentRowIndex, 6).ToString
-                    Case 7 : col2Num2.txt = grdOutput.Item(grdOutput.CurrentRowIndex, 7).ToString
-                    Case 9 : col2Discount.txt = grdOutput.Item(grdOutput.CurrentRowIndex, 9).ToString
-                    Case 8 : col2Mab.txt = grdOutput.Item(grdOutput.CurrentRowIndex, 8).ToString
+                    Case n2Mshtri : col2Moshtari.txt = grdOutput.Item(grdOutput.CurrentRowIndex, n2Mshtri).ToString
+                    Case n2Num : col2Num.txt = grdOutput.Item(grdOutput.CurrentRowIndex, n2Num).ToString
+                    Case n2Num2 : col2Num2.txt = grdOutput.Item(grdOutput.CurrentRowIndex, n2Num2).ToString
+                    Case n2Discount : col2Discount.txt = grdOutput.Item(grdOutput.CurrentRowIndex, n2Discount).ToString
+                    Case n2Mab : col2Mab.txt = grdOutput.Item(grdOutput.CurrentRowIndex, n2Mab).ToString
                 End Select
             End If
             grdOutput.Focus() : grdOutput.FocusCell(grdOutput.CurrentRowIndex, grdOutput.CurrentCell.ColumnNumber)
@@ -108,7 +108,7 @@ Partial Public Class barInputOutput
             If grdOutput.CurrentRowIndex = dtOutput.Rows.Count - 1 Then
                 Call btnRowNew_Click(Nothing, Nothing)
             Else
-                grdOutput.FocusCell(grdOutput.CurrentRowIndex + 1, 1)
+                grdOutput.FocusCell(grdOutput.CurrentRowIndex + 1, n2Mshtri)
             End If
         End If
     End Sub
@@ -138,8 +138,8 @@ Partial Public Class barInputOutput
     End Sub
     Private Sub colNum_txtLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles colMab.txtLeave, colNum2.txtLeave
         Try
-            If grdInput.Item(0, 6) Is DBNull.Value Then grdInput.Item(0, 6) = 0
-            If grdInput.Item(0, 5) Is DBNull.Value Then grdInput.Item(0, 5) = 0
+            If grdInput.Item(0, nMab) Is DBNull.Value Then grdInput.Item(0, nMab) = 0
+            If grdInput.Item(0, nNum2) Is DBNull.Value Then grdInput.Item(0, nNum2) = 0
 
             ' Sum is price times net weight, rounded. Errors from empty or non-numeric cells are
             ' swallowed, leaving Sum as it was.
@@ -151,8 +151,8 @@ Partial Public Class barInputOutput
     End Sub
 
     Private Sub colNumKoli_txtLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles colNum.txtLeave, colNumKoli.txtLeave
-        If grdInput.Item(0, 2) Is DBNull.Value Then grdInput.Item(0, 2) = 0
-        If grdInput.Item(0, 4) Is DBNull.Value Then grdInput.Item(0, 4) = 0
+        If grdInput.Item(0, nNumKoli) Is DBNull.Value Then grdInput.Item(0, nNumKoli) = 0
+        If grdInput.Item(0, nNum) Is DBNull.Value Then grdInput.Item(0, nNum) = 0
 
         If (txtVznZrf.Text.ToString <> "" And txtVznZrf.Text.ToString <> "0") And dtInput.Rows(0).Item("NumKoli") <> "0" And dtInput.Rows(0).Item("Num") <> "0" Then
             ' Net weight is the gross weight less the container weight of every package. For
@@ -164,8 +164,8 @@ Partial Public Class barInputOutput
     End Sub
     Private Sub col2NumKoli_txtLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles col2NumKoli.txtLeave, col2Num.txtLeave
         Dim i As Integer = grdOutput.CurrentRowIndex
-        If grdOutput.Item(i, 4) Is DBNull.Value Then grdOutput.Item(i, 4) = 0
-        If grdOutput.Item(i, 6) Is DBNull.Value Then grdOutput.Item(i, 6) = 0
+        If grdOutput.Item(i, n2NumKoli) Is DBNull.Value Then grdOutput.Item(i, n2NumKoli) = 0
+        If grdOutput.Item(i, n2Num) Is DBNull.Value Then grdOutput.Item(i, n2Num) = 0
 
         If (txtVznZrf.Text.ToString <> "" And txtVznZrf.Text.ToString <> "0") And dtOutput.Rows(i).Item("NumKoli") <> "0" And dtOutput.Rows(i).Item("Num") <> "0" Then
             ' This applies the same net-weight rule as the incoming load, but only to the output
@@ -178,14 +178,14 @@ Partial Public Class barInputOutput
         Dim sumNumKoli, sumNum, sumNum2, fnlSum As Double
         If dtOutput.Rows.Count > 0 Then
             If grdOutput.Item(0, 5) Is DBNull.Value Then grdOutput.Item(0, 5) = 0
-            If grdOutput.Item(0, 6) Is DBNull.Value Then grdOutput.Item(0, 6) = 0
+            If grdOutput.Item(0, n2Num) Is DBNull.Value Then grdOutput.Item(0, n2Num) = 0
             For i As Integer = 0 To dtOutput.Rows.Count - 1
-                If grdOutput.Item(i, 8) Is DBNull.Value Then grdOutput.Item(i, 8) = 0
-                If grdOutput.Item(i, 4) Is DBNull.Value Then grdOutput.Item(i, 4) = 0
-                If grdOutput.Item(i, 6) Is DBNull.Value Then grdOutput.Item(i, 6) = 0
-                If grdOutput.Item(i, 7) Is DBNull.Value Then grdOutput.Item(i, 7) = 0
-                If grdOutput.Item(i, 9) Is DBNull.Value Then grdOutput.Item(i, 9) = 0
-                If grdOutput.Item(i, 10) Is DBNull.Value Then grdOutput.Item(i, 10) = 0
+                If grdOutput.Item(i, n2Mab) Is DBNull.Value Then grdOutput.Item(i, n2Mab) = 0
+                If grdOutput.Item(i, n2NumKoli) Is DBNull.Value Then grdOutput.Item(i, n2NumKoli) = 0
+                If grdOutput.Item(i, n2Num) Is DBNull.Value Then grdOutput.Item(i, n2Num) = 0
+                If grdOutput.Item(i, n2Num2) Is DBNull.Value Then grdOutput.Item(i, n2Num2) = 0
+                If grdOutput.Item(i, n2Discount) Is DBNull.Value Then grdOutput.Item(i, n2Discount) = 0
+                If grdOutput.Item(i, n2Sum) Is DBNull.Value Then grdOutput.Item(i, n2Sum) = 0
                 ' The row total is price times net weight less the discount, rounded to a whole
                 ' amount. For example, 12 * 900 - 300 = 10500.
                 dtOutput.Rows(i).Item("Sum") = Class_Library.Functions.Int2Money(Math.Round((dtOutput.Rows(i).Item("Mab") * dtOutput.Rows(i).Item("Num2")) - dtOutput.Rows(i).Item("Discount"), 0))

@@ -62,19 +62,19 @@ Partial Public Class barInputOutput
         If (dtInput.Rows(0).Item("Kala").ToString = "") Then
             MessageBox.ShowMessage(".كد كالا را وارد نمایید")
             Me.TabControl1.SelectedIndex = 0
-            Me.grdInput.FocusCell(0, 0)
+            Me.grdInput.FocusCell(0, nKala)
             Return False
         End If
         If (dtInput.Rows(0).Item("KalaName").ToString = "") Then
             MessageBox.ShowMessage(clsMessages.NotValidX("کد کالا"))
             Me.TabControl1.SelectedIndex = 0
-            Me.grdInput.FocusCell(0, 0)
+            Me.grdInput.FocusCell(0, nKala)
             Return False
         End If
         If CDbl(dtInput.Rows(0).Item("Num")) < CDbl(dtInput.Rows(0).Item("Num2")) Then
             MessageBox.ShowMessage(".مقدار خالص نمی تواند از مقدار ناخالص بیشتر باشد")
             Me.TabControl1.SelectedIndex = 0
-            Me.grdInput.FocusCell(0, 5)
+            Me.grdInput.FocusCell(0, nNum2)
             Return False
         End If
         'Output Data
@@ -82,11 +82,11 @@ Partial Public Class barInputOutput
         ' With no output rows there is nothing more to check, and the consignment is valid.
         If NumOutput < 0 Then Return True
         ' DBNull cells are set to "" so the string comparisons below have a value to compare.
-        If grdOutput.Item(NumOutput, 1) Is DBNull.Value Then grdOutput.Item(NumOutput, 1) = ""
+        If grdOutput.Item(NumOutput, n2Mshtri) Is DBNull.Value Then grdOutput.Item(NumOutput, n2Mshtri) = ""
         If grdOutput.Item(NumOutput, 2) Is DBNull.Value Then grdOutput.Item(NumOutput, 2) = ""
         ' A last row with empty columns 1 and 2 and "0" in column 8 is treated as the grid's blank
         ' new row and removed before the rows are checked.
-        If (grdOutput.Item(NumOutput, 1) = "" AndAlso grdOutput.Item(NumOutput, 2) = "" AndAlso grdOutput.Item(NumOutput, 8) = "0") Then
+        If (grdOutput.Item(NumOutput, n2Mshtri) = "" AndAlso grdOutput.Item(NumOutput, 2) = "" AndAlso grdOutput.Item(NumOutput, n2Mab) = "0") Then
             dtOutput.Rows(NumOutput).Delete()
         End If
         ' From here NumOutput is the row index, so focus lands on the row that failed.
@@ -95,39 +95,39 @@ Partial Public Class barInputOutput
             If drOutput("Moshtari").ToString = "" Then
                 MessageBox.ShowMessage(".كد شخص را وارد نمایید")
                 Me.TabControl1.SelectedIndex = 1
-                Me.grdOutput.FocusCell(NumOutput, 1)
+                Me.grdOutput.FocusCell(NumOutput, n2Mshtri)
                 Return False
             End If
             If drOutput("MName").ToString = "" Then
                 MessageBox.ShowMessage("!کد شخص معتبر نمی باشد")
                 Me.TabControl1.SelectedIndex = 1
-                Me.grdOutput.FocusCell(NumOutput, 1)
+                Me.grdOutput.FocusCell(NumOutput, n2Mshtri)
                 Return False
             End If
             ' A net amount of "0" is rejected the same as an empty one.
             If (drOutput("Num2").ToString = "" Or drOutput("Num2").ToString = "0") Then
                 MessageBox.ShowMessage(clsMessages.EnterX("مقدار خالص"))
                 Me.TabControl1.SelectedIndex = 1
-                Me.grdOutput.FocusCell(NumOutput, 7)
+                Me.grdOutput.FocusCell(NumOutput, n2Num2)
                 Return False
             End If
             If CDbl(drOutput("Num")) < CDbl(drOutput("Num2")) Then
                 MessageBox.ShowMessage(".مقدار خالص نمی تواند از مقدار ناخالص بیشتر باشد")
                 Me.TabControl1.SelectedIndex = 1
-                Me.grdOutput.FocusCell(NumOutput, 7)
+                Me.grdOutput.FocusCell(NumOutput, n2Num2)
                 Return False
             End If
             ' A price of "0" is rejected the same as an empty one.
             If (drOutput("Mab").ToString = "" Or drOutput("Mab").ToString = "0") Then
                 MessageBox.ShowMessage(clsMessages.EnterX("فی"))
                 Me.TabControl1.SelectedIndex = 1
-                Me.grdOutput.FocusCell(NumOutput, 8)
+                Me.grdOutput.FocusCell(NumOutput, n2Mab)
                 Return False
             End If
             If (InStr(drOutput("DateF").ToString, "_") > 0) Or (InStr(drOutput("DateF").ToString, "0000") > 0) Then
                 MessageBox.ShowMessage(clsMessages.EnterX("تاریخ"))
                 Me.TabControl1.SelectedIndex = 1
-                Me.grdOutput.FocusCell(NumOutput, 3)
+                Me.grdOutput.FocusCell(NumOutput, n2Date)
                 Return False
             End If
             NumOutput += 1
