@@ -236,7 +236,7 @@ Partial Public Class barInputOutput
         ' Enter on an empty customer cell (column 1) opens the customer popup, and on an unfilled
         ' date mask (column 3) opens the calendar. From column 9 onward it stores the discount and
         ' leaves the grid; otherwise it moves one cell right.
-        Dim const_colDiscount As Integer = 9
+        Dim const_colDiscount As Integer = n2Discount
 
         If grdOutput.CurrentCell.ColumnNumber = n2Mshtri And col2Moshtari.txt = "" Then
             grdOutput.FocusCell(grdOutput.CurrentRowIndex, n2Mshtri)
@@ -260,7 +260,7 @@ Partial Public Class barInputOutput
         End If
     End Sub
     Private Sub grdInput_EnterKeyPressed(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) Handles grdInput.EnterKeyPressed
-        Dim const_colMab = 6
+        Dim const_colMab = nMab
 
         ' The input grid is always worked on row 0; Enter in an empty item cell opens the item
         ' popup instead of moving on.
@@ -518,7 +518,7 @@ Partial Public Class barInputOutput
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        Dim X As SqlTransaction
+        Dim trnDel As SqlTransaction
         If IsClosedYear() Then Exit Sub
         ' As with edit, a shortcut can reach this while the button is hidden or disabled.
         If Not btnDelete.Enabled Or Not btnDelete.Visible Then Exit Sub
@@ -535,15 +535,15 @@ Partial Public Class barInputOutput
 
             ' The delete command runs inside a transaction on DBYear and is committed only after
             ' it succeeds; the form is cleared only after the commit.
-            X = DBYear.BeginTransaction
-            cmdDelBar.Transaction = X
+            trnDel = DBYear.BeginTransaction
+            cmdDelBar.Transaction = trnDel
             Try
                 cmdDelBar.Parameters("@B_Bar").Value = txtNo.Text
                 cmdDelBar.Parameters("@B_User").Value = sysLogin.UserID
 
                 cmdDelBar.ExecuteNonQuery()
 
-                X.Commit()
+                trnDel.Commit()
 
                 NewBar()
 
@@ -564,10 +564,10 @@ Partial Public Class barInputOutput
 
                 ' Any SQL failure rolls back the delete, leaving the waybill and the form as they
                 ' were.
-                X.Rollback()
+                trnDel.Rollback()
 
             Finally
-                X.Dispose()
+                trnDel.Dispose()
 
             End Try
         End If
