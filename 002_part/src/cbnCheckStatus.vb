@@ -260,15 +260,15 @@ Public Class cbnCheckStatus
     Private Sub btnChangeStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeStatus.Click
         If lblCount.Text = "" Or lblCount.Text = "0" Then Exit Sub
 
-        Dim test As dlgCbnCheckStatus = New dlgCbnCheckStatus(Me)
-        test.txtDateV.Text = grd.CurrentItem(6)
-        test.ShowDialog()
-        If test.DialogResult = Windows.Forms.DialogResult.OK Then
+        Dim dlg As dlgCbnCheckStatus = New dlgCbnCheckStatus(Me)
+        dlg.txtDateV.Text = grd.CurrentItem(6)
+        dlg.ShowDialog()
+        If dlg.DialogResult = Windows.Forms.DialogResult.OK Then
             ds.Clear()
             sda.Fill(ds)
             CalcCounts()
         End If
-        test.Dispose()
+        dlg.Dispose()
     End Sub
 
     Public Overrides Sub btnHelp_Click()
