@@ -9,7 +9,7 @@ Public Class rptfrmSerialCheck
     Dim dsPrint As New DataSet
     Dim indxRpt As System.Windows.Forms.ToolStripItem
     Dim newThread As Threading.Thread
-    Private Sub rptfrmCbnCheckDP_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub rptfrmSerialCheck_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cmbKindC.SelectedIndex = 0
     End Sub
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

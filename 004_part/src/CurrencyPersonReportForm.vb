@@ -15,7 +15,7 @@ Public Class CurrencyPersonReportForm
     Dim KindSanad As String
     Dim cArz As String
 
-    Private Sub rptfrmAccHsbTafPrsn_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CurrencyPersonReportForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cmbKindSanad.SelectedIndex = 0
         CheckForMarkazCount()
 

@@ -213,7 +213,7 @@ Public Class rptfrmArzHsbTafPrsn
         rd.Close()
     End Sub
 
-    Private Sub rptfrmAccHsbTafPrsn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub rptfrmArzHsbTafPrsn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cmbKindSanad.SelectedIndex = 0
 
         Dim cmd As New SqlCommand("SELECT A_Name, A_Code From Arz ", DBBase)

@@ -20,7 +20,7 @@ Public Class misAccChart
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
-    Private Sub misAccChartGrpHsb_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub misAccChart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The cases use the integer values of frmName (0 to 4), so reordering the enum changes
         ' which chart each caller gets.
         Select Case mformName

@@ -13,7 +13,7 @@ Public Class misChartDiffDate
         mformName = formName
     End Sub
 
-    Private Sub misAccChartGrpHsb_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub misChartDiffDate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Add columns
         dt.Columns.Add("cMonth")
         dt.Columns.Add("Sum1", GetType(Int64))

@@ -54,7 +54,7 @@ Public Class misCheck
         End Try
     End Sub
 
-    Private Sub strlistAnbarGardani_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub misCheck_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         Me.WindowState = FormWindowState.Maximized
 
@@ -72,7 +72,7 @@ Public Class misCheck
 
     End Sub
 
-    Private Sub strlistAnbarGardani_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbCheck.KeyDown
+    Private Sub cmbCheck_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbCheck.KeyDown
         ' F2 moves focus to the grid, matching the "(F2)" shown in its caption.
         If e.KeyCode = System.Windows.Forms.Keys.F2 Then
             grdCbtAnbar.Focus()

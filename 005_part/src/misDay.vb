@@ -40,7 +40,7 @@ Partial Public Class misDay
         btnRefreshEnabled = True
     End Sub
 
-    Private Sub strlistPrsnGardani_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub misDay_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor
         SetDataTable()
         grdCbtPrsn.Tip = Tip

@@ -47,7 +47,7 @@ Public Class misKalaTsh
         Catch
         End Try
     End Sub
-    Private Sub strlistAnbarGardani_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub misKalaTsh_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor
         Me.WindowState = FormWindowState.Maximized
         Try
@@ -62,7 +62,7 @@ Public Class misKalaTsh
     ''' Handles only cmbTsh. F2 jumps to the grid as its caption says, and Ctrl+Enter runs the
     ''' report like the button.
     ''' </summary>
-    Private Sub strlistAnbarGardani_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbTsh.KeyDown
+    Private Sub cmbTsh_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbTsh.KeyDown
         If e.KeyCode = Keys.F2 Then
             grdCbtAnbar.Focus()
         ElseIf e.Control And e.KeyCode = Keys.Enter Then

@@ -65,7 +65,7 @@ Partial Class misMojodiKala
         da = Nothing
     End Sub
 
-    Private Sub strlistAnbarGardani_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub misMojodiKala_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor
         Me.WindowState = FormWindowState.Maximized
         SetDataTable()
@@ -73,7 +73,7 @@ Partial Class misMojodiKala
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub strlistAnbarGardani_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbKala.KeyDown
+    Private Sub cmbKala_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbKala.KeyDown
         If e.KeyCode = Keys.F2 Then
             grdCbtAnbar.Focus()
         ElseIf e.Control And e.KeyCode = Keys.Enter Then

@@ -40,7 +40,7 @@ Public Class sysInSanads
             SetDataMoghayerat()
         End If
     End Sub
-    Private Sub accSearchInSanads_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub sysInSanads_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         UseWaitCursor = True
         btnRefreshEnabled = True
         btnPrintEnabled = False
