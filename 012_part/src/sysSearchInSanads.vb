@@ -197,7 +197,7 @@ Public Class sysSearchInSanads
                 .frmSanad.Show()
             End With
         ElseIf Me.dv(cm.Position).Item("KindType") = "B" Then
-            With New TelveVik.barInputOutput(2)
+            With New TelveVik.barInputOutput(TelveVik.barInputOutput.Type.Show)
                 .MdiParent = frmMain
                 .B_NO = dv(cm.Position).Item("No")
                 .Show()
