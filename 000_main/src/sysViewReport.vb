@@ -39,6 +39,18 @@ Public Class sysViewReport
         MyBase.Show()
     End Sub
 
+    ''' <summary>
+    ''' FormClosed handler for a window shown with Show: releases the report the window showed.
+    ''' </summary>
+    Public Shared Sub CloseReport(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = _
+            TryCast(CType(sender, sysViewReport).CrView.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
+
     Private Sub InitializeComponent()
         Me.CrView = New ReportViewer
         Me.SuspendLayout()

@@ -217,7 +217,7 @@ Public Class rptfrmStrSadere
             '======================================================================================
             rptView = New sysViewReport("")
             rptView.CrView.ReportSource = cryRpt
-            AddHandler rptView.FormClosed, AddressOf CloseReport
+            AddHandler rptView.FormClosed, AddressOf sysViewReport.CloseReport
             ' The loading indicator ends before the viewer opens, so another report can be
             ' requested while this one is on screen.
             frmMain.EndLoadReport(indxRpt)
@@ -234,14 +234,6 @@ Public Class rptfrmStrSadere
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
         newThread = Nothing
-    End Sub
-
-    Private Sub CloseReport(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
-        Dim rpt As ReportDocument = TryCast(CType(sender, sysViewReport).CrView.ReportSource, ReportDocument)
-        If rpt IsNot Nothing Then
-            rpt.Close()
-            rpt.Dispose()
-        End If
     End Sub
 #End Region
 

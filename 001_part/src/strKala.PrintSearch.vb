@@ -214,7 +214,7 @@ Partial Public Class strKala
 
             Dim frm As New sysViewReport("")
             frm.CrView.ReportSource = r
-            AddHandler frm.FormClosed, AddressOf CloseReport
+            AddHandler frm.FormClosed, AddressOf sysViewReport.CloseReport
             frm.Text = "گزارش کالا"
 
             frmMain.EndLoadReport(indxRpt)
@@ -230,15 +230,6 @@ Partial Public Class strKala
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
         newThread = Nothing
-    End Sub
-
-    Private Sub CloseReport(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
-        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = _
-            TryCast(CType(sender, sysViewReport).CrView.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-        If rpt IsNot Nothing Then
-            rpt.Close()
-            rpt.Dispose()
-        End If
     End Sub
 
     Private Sub strKala_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
