@@ -1,7 +1,7 @@
 Public Class dlgEmpVamMabInsert
     Private Function CheckInformation() As Boolean
         ' Date is checked before amount, so only the first missing field is reported and focused.
-        If InStr(txtDate.Text, "_") > 0 Or Array.IndexOf(txtDate.Text.Split("/"c), "00") >= 0 Then
+        If InStr(txtDate.Text, "_") > 0 Or InStr(txtDate.Text, "/00") > 0 Then
             Class_Library.MessageBox.ShowMessage(الماس.clsMessages.EnterX("تاریخ وام"), Class_Library.MessageBox.MessageDlgType.Information)
             txtDate.Focus()
         ElseIf txtMab.Text = "" Then

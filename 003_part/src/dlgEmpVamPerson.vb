@@ -45,7 +45,7 @@ Public Class dlgEmpVamPerson
       ElseIf txtPName.Text = "" Then
          Class_Library.MessageBox.ShowMessage(clsMessages.NotValidX("کد پرسنل"))
          txtPName.Focus()
-      ElseIf InStr(txtDate.Text, "_") > 0 Or Array.IndexOf(txtDate.Text.Split("/"c), "00") >= 0 Then
+      ElseIf InStr(txtDate.Text, "_") > 0 Or InStr(txtDate.Text, "/00") > 0 Then
          Class_Library.MessageBox.ShowMessage(clsMessages.EnterX("تاریخ وام"))
          txtDate.Focus()
       ElseIf txtMabKol.ValueOfMoney() = 0 Then
@@ -54,7 +54,7 @@ Public Class dlgEmpVamPerson
       ElseIf txtNo.ValueOfMoney() = 0 Then
          Class_Library.MessageBox.ShowMessage(clsMessages.EnterX("تعداد قسط"))
          txtNo.Focus()
-      ElseIf InStr(txtDateS.Text, "_") > 0 Or Array.IndexOf(txtDateS.Text.Split("/"c), "00") >= 0 Then
+      ElseIf InStr(txtDateS.Text, "_") > 0 Or InStr(txtDateS.Text, "/00") > 0 Then
          Class_Library.MessageBox.ShowMessage(clsMessages.EnterX("تاریخ شروع قسط"))
          txtDateS.Focus()
       Else
