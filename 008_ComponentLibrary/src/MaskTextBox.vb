@@ -444,7 +444,7 @@ Public Class MaskTextBox
                 Else
                     If tmpText = "" Then tmpText = Me.Text.Substring(pos, 1)
                 End If
-                If tmpText = ":" Then
+                If tmpText.StartsWith(":") Then
                     If len = 1 Then Return 0
                     pos = pos + 1
                     If len = 0 Then

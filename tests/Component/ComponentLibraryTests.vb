@@ -54,6 +54,19 @@ Public Class ComponentLibraryTests
     End Sub
 
     <Fact>
+    Public Sub TimeBoxKeepsItsColonWhenASelectionFromItIsTypedOver()
+        UI.Run(Sub()
+                   Dim box As New TypedMaskTextBox With {.MaskType = MaskTextBox.Type.HMTime}
+                   box.Type("1234")
+                   Assert.Equal("12:34", box.Text)
+                   box.Select(2, 3)
+                   box.Type("5")
+                   Assert.Equal("12:5_", box.Text)
+                   box.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GridBoundToTableMovesRowsAndRaisesItsEvents()
         UI.Run(Sub()
                    Dim table As New DataTable("Kala")
