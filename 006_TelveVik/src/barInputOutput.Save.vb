@@ -237,7 +237,7 @@ Partial Public Class barInputOutput
                     "B_ZNum2 = @ZNum2, B_DrsdPorsant = @DrsdPorsant, B_MabPorsant = @MabPorsant, " & _
                     "B_User =@User, B_DateU =@DateU, " & _
                     "B_VznZrf = @VznZrf, B_InputBar = @InputBar, B_InputBarGry = @InputBarGry Where B_No = @No"
-                AddBar1Parameters(cmd, Money2Int(lblMab.Text))
+                AddBar1Parameters(cmd, Money2Float(lblMab.Text))
                 cmd.ExecuteNonQuery()
             End If
             'Output Information
