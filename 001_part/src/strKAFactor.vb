@@ -537,10 +537,10 @@ Public Class strKAFactor
 
 
     ''' <summary>
-    ''' This handler also covers the grid and the buttons, so the shortcuts work wherever focus is.
+    ''' This handler covers the grid and the buttons (the form and its tabs have strAddSubFactor_KeyDown), so the shortcuts work wherever focus is.
     ''' Each shortcut acts only while its button is visible.
     ''' </summary>
-    Private Sub strKAFactor_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown, tabpage.KeyDown, grdKAFactor.KeyDown, btnNew.KeyDown, btnEdit.KeyDown, btnDelete.KeyDown, btnCancel.KeyDown, btnOK.KeyDown
+    Private Sub strKAFactor_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdKAFactor.KeyDown, btnNew.KeyDown, btnEdit.KeyDown, btnDelete.KeyDown, btnCancel.KeyDown, btnOK.KeyDown
         If e.KeyCode = Keys.Insert And btnNew.Visible Then
             btnNew_Click(Nothing, Nothing)
         ElseIf e.Control And e.KeyCode = Keys.Delete And btnDelete.Visible Then

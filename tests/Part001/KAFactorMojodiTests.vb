@@ -38,6 +38,24 @@ Public Class KAFactorMojodiTests
     End Sub
 
     <Fact>
+    Public Sub CtrlDeleteOnTheTabsAsksOnceAndDeletesOneEntry()
+        Exec("Delete From KAFactor Where KA_Factor In (7, 8); " & _
+             "Insert Into KAFactor (KA_Factor, KA_Name, KA_Kind, KA_Darsad, KA_Sabet, KA_Acc) Values (7, N'هزینه بیمه', 1, 2, 0, '80020007'); " & _
+             "Insert Into KAFactor (KA_Factor, KA_Name, KA_Kind, KA_Darsad, KA_Sabet, KA_Acc) Values (8, N'هزینه بسته بندی', 1, 3, 0, '80020008')")
+        UI.Run(Sub()
+                   Dim f As Form = PartUI.OpenLeaf(109)
+                   SelectRow(f, "grdKAFactor", "dvAddSub", "KA_Factor", 7)
+                   Dim tabs As Control = Ctl(Of Control)(f, "tabpage")
+                   tabs.Select()
+                   PartUI.PressKey(tabs, Keys.Control Or Keys.Delete)
+                   f.Close()
+               End Sub)
+        Assert.Equal(New String() {"آیا کسورات و اضافات با کد '7' حذف شود؟"}, Dialogs.Messages.ToArray())
+        Assert.Equal(0, CInt(Value("Select Count(*) From KAFactor Where KA_Factor = 7")))
+        Assert.Equal(1, CInt(Value("Select Count(*) From KAFactor Where KA_Factor = 8")))
+    End Sub
+
+    <Fact>
     Public Sub OpeningStockIsSavedOncePerWarehouse()
         SeedStock()
         Exec("Delete From KalaM Where KM_Code = 72001 And KM_Anbar = 71")
