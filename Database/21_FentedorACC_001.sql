@@ -545,13 +545,13 @@ BEGIN
 END
 GO
 CREATE PROCEDURE str_EditMoshtari
-    @Code varchar(6), @GrpHsb int, @Kind int, @Title nvarchar(30), @Acc varchar(8), @Grp int,
-    @Name nvarchar(30), @Kol varchar(2), @Mon varchar(2), @Taf varchar(4), @Atbar int,
+    @Code varchar(6), @GrpHsb int, @Kind int, @Title nvarchar(300), @Acc varchar(8), @Grp int,
+    @Name nvarchar(300), @Kol varchar(2), @Mon varchar(2), @Taf varchar(4), @Atbar int,
     @Tel1 varchar(15), @Tel2 varchar(15), @Mob varchar(11), @Tel3 varchar(15), @Tel4 varchar(15),
     @Mob2 varchar(11), @Meli varchar(24), @Economy nvarchar(50), @Sabt nvarchar(20), @Log tinyint,
-    @Loghsb tinyint, @Hamkar tinyint, @Adress nvarchar(50), @Sharh nvarchar(max), @picture varbinary(max),
+    @Loghsb tinyint, @Hamkar tinyint, @Adress nvarchar(100), @Sharh nvarchar(max), @picture varbinary(max),
     @Lan int, @NameL nvarchar(30), @Onvan int, @SMS tinyint,
-    @TitleTaf nvarchar(30) OUTPUT, @CodeTaf varchar(4) OUTPUT
+    @TitleTaf nvarchar(300) OUTPUT, @CodeTaf varchar(4) OUTPUT
 AS
 BEGIN
     SET @Acc = @Kol + @Mon + @Taf

@@ -59,6 +59,29 @@ Public Class MoshtariTests
     End Sub
 
     <Fact>
+    Public Sub LongNameIsKeptWhenAnEditMovesTheAccount()
+        Dim name As String = "شرکت بازرگانی و پخش مواد غذایی تهران"
+        Dim address As String = "تهران، خیابان ولیعصر، بالاتر از میدان ونک، کوچه نگار، پلاک ۱۲، واحد ۳"
+        Exec("Delete From Onvan Where O_Acc = '30010001'; " & _
+             "Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Kol, M_Moein, M_Tfzili, M_Acc) Values (10001, 1, N'رضا', '13', '01', '0001', '13010001'); " & _
+             "Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Kind, O_Sub, O_Kol, O_Moein, O_Tfzili, O_InUsed) Values ('13010001', N'رضا', 1, 10, 0, '13', '1301', '0001', 1)")
+        UI.Run(Sub()
+                   Dim f As Form = PartUI.OpenLeaf(102)
+                   SelectRow(f, "grdMoshtari", "dvMoshtari", "M_Code", 10001)
+                   Click(f, "btnEdit")
+                   SetText(f, "txtName", name)
+                   SetText(f, "txtAdress", address)
+                   SetText(f, "txtCodeK", "30")
+                   PartUI.Leave(f, "txtCodeK")
+                   Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Assert.Equal(name, Value("Select M_Name From Moshtari Where M_Code = 10001"))
+        Assert.Equal(name, Value("Select O_Name From Onvan Where O_Acc = '30010001'"))
+        Assert.Equal(address, Value("Select M_Address From Moshtari Where M_Code = 10001"))
+    End Sub
+
+    <Fact>
     Public Sub NameWithAnApostropheIsFoundAndF3GoesToTheNext()
         Exec("Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Acc) Values (10001, 1, N'd''Arc A', '13010001'); " & _
              "Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Acc) Values (10002, 1, N'd''Arc B', '13010002')")
