@@ -194,7 +194,8 @@ Public Class misReminder
         Dim mandP() As String = {"برگه دریافت", "برگه پرداخت", "انتقال حساب اشخاص", _
                                  "وصول و واگذاري چک دريافتي", "پرداخت چک هاي سررسيد شده", _
                                  "انتقال به حسابها", "دفترچه قسط", "پرداخت چک های مدت دار"}
-        indexAn = 0
+        ' The roots were removed above, so every kept index is cleared until its root is added again.
+        indexAn = 0 : indexkh = 0 : indexh = 0
         Dim dta As New DataTable
         Dim da As New SqlClient.SqlDataAdapter("", DBYear)
         Dim drw As DataRow
