@@ -293,6 +293,8 @@ Public Class misReminder
                     indexPe = node.Index
                 Else
                     node.Nodes.Clear()
+                    ' The discrepancy roots were removed and added again after this root, so its index is taken anew.
+                    indexPe = node.Index
                 End If
                 For Each drw In dta.Rows
 

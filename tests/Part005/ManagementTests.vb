@@ -55,6 +55,7 @@ Public Class ManagementTests
                    "Delete From Kala Where K_Code In (24511, 24512); Delete From Anbar Where A_Code In (2451, 2452); Delete From GorohK Where GK_Code = 2451")
         PartUI.Exec("Delete From SanadITM Where S_Sanad Between 2450501 And 2450599; Delete From Sanad Where S_Sanad Between 2450501 And 2450599; " & _
                    "Delete From Onvan Where O_Acc In ('9701', '97010001', '9702', '97020001', '9703', '9704'); Delete From Goroh Where GH_Code In (2451, 2452)")
+        Db.Execute("FentedorEMP", "Delete From Payment1 Where P1_Code = 24590; Delete From Personly Where P_Code = 24590")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -391,6 +392,37 @@ Public Class ManagementTests
                                              Return r
                                          End Function)
         Assert.Contains(payable, Function(t) t.StartsWith("24505010  " & Today) AndAlso t.Contains("120,000"))
+    End Sub
+
+    <Fact>
+    Public Sub J514_RootsThatGoOrMoveOnRefreshDoNotBreakTheBlinking()
+        ' an unbalanced ledger document gives the last discrepancy root, and balancing it takes the root away
+        Dim unbalance As String = "Insert Into Sanad (S_Sanad, S_Date) Values (2450590, '1403/07/01'); Insert Into SanadITM (S_Sanad, Radif, Acc, Bed, Bes) Values (2450590, 1, '97020001', 1000, 0)"
+        Dim balance As String = "Delete From SanadITM Where S_Sanad = 2450590; Delete From Sanad Where S_Sanad = 2450590"
+        Dim blink As Action = Sub()
+                                  For i As Integer = 1 To 13
+                                      Threading.Thread.Sleep(100)
+                                      UI.Pump()
+                                  Next
+                              End Sub
+        PartUI.Exec(unbalance)
+        UI.Run(Sub()
+                   Dim f As الماس.clsForm = CType(PartUI.OpenLeaf(514), الماس.clsForm)
+                   blink()
+                   PartUI.Exec(balance)
+                   f.btnRefresh_Click()
+                   blink()
+                   ' a staff member paid less than nothing this month gets a root after the discrepancy roots
+                   Db.Execute("FentedorEMP", "Insert Into Personly (P_Code, P_Name, P_Family) Values (24590, N'منفی', N'آزمون'); " & _
+                              "Insert Into Payment1 (P1_Code, P1_Year, P1_Mon, P1_MabPrdkhti) Select 24590, [Year], [Month], -1000 From MonthHgh Where Active = 1")
+                   PartUI.Exec(unbalance)
+                   f.btnRefresh_Click()
+                   Assert.NotNull(PartUI.Ctl(Of TreeView)(f, "trvTodayReminder").Nodes("ndEmp"))
+                   PartUI.Exec(balance)
+                   f.btnRefresh_Click()
+                   blink()
+                   f.Close()
+               End Sub)
     End Sub
 
     <Fact>
