@@ -85,7 +85,7 @@ Public Class misManageCheck
             txtSumMabP.Text = Class_Library.Functions.Float2Money(SumChP)
 
         Catch Exp As Exception
-
+            Class_Library.MessageBox.ShowMessage(Exp.Message, Class_Library.MessageBox.MessageDlgType.Error)
         End Try
     End Sub
 
