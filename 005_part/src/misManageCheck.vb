@@ -116,29 +116,28 @@ Public Class misManageCheck
     End Sub
 
     Private Sub ShowCheck()
-
-        FromDate = IIf(InStr(txtDateFrom.Text, "_") >= 1, sysLogin.DateF, txtDateFrom.Text)
-        ToDate = IIf(InStr(txtDateTo.Text, "_") >= 1, sysLogin.DateE, txtDateTo.Text)
-        Dim DAdapter As New SqlClient.SqlDataAdapter(" acc_ManageCheck @DateFrom, @DateTo, @DaySt", DBYear)
-        DAdapter.SelectCommand.Parameters.AddWithValue("@DateFrom", CStr(Class_Library.clsDate.ShToMi(FromDate)))
-        DAdapter.SelectCommand.Parameters.AddWithValue("@DateTo", CStr(Class_Library.clsDate.ShToMi(ToDate)))
-        DAdapter.SelectCommand.Parameters.AddWithValue("@DaySt", GetDayShSt(Class_Library.clsDate.ShToMi(FromDate).DayOfWeek) & "")
-        Dim ds As New DataSet
-        DAdapter.Fill(ds)
-        ' A result of exactly one row is treated as no data, so the report is not built.
-        If ds.Tables(0).Rows.Count = 1 Then
-            Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
-            frmMain.EndLoadReport(indxRpt)
-            indxRpt = Nothing
-            newThread = Nothing
-            Exit Sub
-        End If
-
-        Dim paramFields As New CrystalDecisions.Shared.ParameterValues
-        Dim dicParamFromField As New CrystalDecisions.Shared.ParameterDiscreteValue
-
-        Dim rep As New rptsysMangeCheck
         Try
+            FromDate = IIf(InStr(txtDateFrom.Text, "_") >= 1, sysLogin.DateF, txtDateFrom.Text)
+            ToDate = IIf(InStr(txtDateTo.Text, "_") >= 1, sysLogin.DateE, txtDateTo.Text)
+            Dim DAdapter As New SqlClient.SqlDataAdapter(" acc_ManageCheck @DateFrom, @DateTo, @DaySt", DBYear)
+            DAdapter.SelectCommand.Parameters.AddWithValue("@DateFrom", CStr(Class_Library.clsDate.ShToMi(FromDate)))
+            DAdapter.SelectCommand.Parameters.AddWithValue("@DateTo", CStr(Class_Library.clsDate.ShToMi(ToDate)))
+            DAdapter.SelectCommand.Parameters.AddWithValue("@DaySt", GetDayShSt(Class_Library.clsDate.ShToMi(FromDate).DayOfWeek) & "")
+            Dim ds As New DataSet
+            DAdapter.Fill(ds)
+            ' A result of exactly one row is treated as no data, so the report is not built.
+            If ds.Tables(0).Rows.Count = 1 Then
+                Class_Library.MessageBox.ShowMessage(".اطلاعاتی موجود نمی باشد", Class_Library.MessageBox.MessageDlgType.Information)
+                frmMain.EndLoadReport(indxRpt)
+                indxRpt = Nothing
+                newThread = Nothing
+                Exit Sub
+            End If
+
+            Dim paramFields As New CrystalDecisions.Shared.ParameterValues
+            Dim dicParamFromField As New CrystalDecisions.Shared.ParameterDiscreteValue
+
+            Dim rep As New rptsysMangeCheck
             rep.Database.Tables(0).SetDataSource(ds.Tables(0))
 
             dicParamFromField.Value = KindVahed.K_Float

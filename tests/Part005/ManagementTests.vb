@@ -364,6 +364,31 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
+    Public Sub J512_ADateNotInTheCalendarIsReportedAndPrintingGoesOn()
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
+        Dim shown As String = Nothing
+        UI.Run(Sub()
+                   PartUI.CloseReports()
+                   Dim f As Form = PartUI.OpenLeaf(512)
+                   ' the date box takes a 31st of Mehr, which has 30 days
+                   Part001.TypeIn(f, "txtDateFrom", "14030731")
+                   Part001.TypeIn(f, "txtDateTo", "14030830")
+                   PartUI.Click(f, "btnOK")
+                   Assert.Equal(1, Dialogs.Messages.Count)
+                   PartUI.OnNextDialog(Sub(box) shown = box.Text)
+                   PartUI.Click(f, "btnPrint")
+                   UI.Pump()
+                   PartUI.SetText(f, "txtDateFrom", "")
+                   Part001.TypeIn(f, "txtDateFrom", "14030801")
+                   PartUI.Click(f, "btnPrint")
+                   rpt = PartUI.LastReport()
+                   f.Close()
+               End Sub)
+        Assert.Equal("General Error", shown)
+        Assert.Equal(3, PartUI.ReportRows(rpt).Count - 1)
+    End Sub
+
+    <Fact>
     Public Sub J513_StockOfAnItemInEachWarehouse()
         Dim rows As DataRowView() = UI.Run(Function()
                                                Dim f As Form = PartUI.OpenLeaf(513)
