@@ -104,6 +104,8 @@ Public Class rptfrmSerialCheck
         Catch ex As Exception
             frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
+            MessageBox.ShowMessage(ex.Message, MessageBox.MessageDlgType.Error)
+            Exit Sub
         End Try
         ' A second load entry is started here. OpenReport ends it on both its success and error
         ' paths.

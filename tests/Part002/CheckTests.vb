@@ -104,6 +104,30 @@ Public Class CheckTests
     End Sub
 
     <Fact>
+    Public Sub SerialReportOfANumberWithADecimalPointIsRefusedNotShownStale()
+        Dim reports As Integer = 0
+        UI.Run(Sub()
+                   PartUI.CloseReports()
+                   PartUI.OnNextDialog(Sub(d)
+                                        PartUI.SetText(d, "txtCheckFrom", "24501001")
+                                        PartUI.SetText(d, "txtCheckTo", "24501005")
+                                        PartUI.Click(d, "btnOK")
+                                        ' the numeric box takes a decimal point; such a number is no cheque number
+                                        PartUI.SetText(d, "txtCheckFrom", "")
+                                        PartUI.SetText(d, "txtCheckTo", "")
+                                        Part001.TypeIn(d, "txtCheckFrom", "24501.1")
+                                        Part001.TypeIn(d, "txtCheckTo", "24501.5")
+                                        PartUI.Click(d, "btnOK")
+                                        reports = Application.OpenForms.OfType(Of الماس.sysViewReport).Count
+                                    End Sub)
+                   PartUI.OpenLeaf(204)
+               End Sub)
+        Assert.Equal(1, reports)
+        Assert.Equal(1, Dialogs.Messages.Count)
+        UI.Run(Sub() PartUI.CloseReports())
+    End Sub
+
+    <Fact>
     Public Sub SerialReportRefusesARangeOfUnequalLength()
         UI.Run(Sub()
                    PartUI.CloseReports()
