@@ -7,8 +7,8 @@ Public Module GeneralModule
     Private yearIn, monthIn As Integer
 
     ''' <summary>
-    ''' A module's constructor runs once, before any of its members is first used. Only SQL error
-    ''' 4060 is shown to the user; other SQL errors are caught without a message.
+    ''' A module's constructor runs once, before any of its members is first used. SQL error 4060
+    ''' (the payroll database cannot be opened) is shown as information, other SQL errors as errors.
     ''' </summary>
     Sub New()
         Try
@@ -24,6 +24,8 @@ Public Module GeneralModule
         Catch exp As SqlClient.SqlException
             If exp.Number = 4060 Then
                 Class_Library.MessageBox.ShowMessage(exp.Message, Class_Library.MessageBox.MessageDlgType.Information)
+            Else
+                Class_Library.MessageBox.ShowMessage(exp.Message, Class_Library.MessageBox.MessageDlgType.Error)
             End If
         Catch exp As Exception
             Class_Library.MessageBox.ShowMessage(exp.Message, Class_Library.MessageBox.MessageDlgType.Information)
