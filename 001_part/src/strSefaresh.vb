@@ -829,8 +829,9 @@ Public Class strSefaresh
             If grdITM.Item(i, 1) Is DBNull.Value Then grdITM.Item(i, 1) = ""
             If grdITM.Item(i, 2) Is DBNull.Value Then grdITM.Item(i, 2) = ""
             ' A trailing line with neither code nor name is dropped unless it is the only line, so
-            ' the blank row left by Enter does not block saving.
-            If i > 0 AndAlso grdITM.Item(i, 1) = "" AndAlso grdITM.Item(i, 2) = "" Then dtITM.Rows(i).Delete()
+            ' the blank row left by Enter does not block saving. Delete only marks a row that a line
+            ' delete has already accepted, so AcceptChanges removes it before the loop below.
+            If i > 0 AndAlso grdITM.Item(i, 1) = "" AndAlso grdITM.Item(i, 2) = "" Then dtITM.Rows(i).Delete() : dtITM.AcceptChanges()
             For i = 0 To dtITM.Rows.Count - 1
                 If dtITM.Rows(i).Item("S2_Num") Is DBNull.Value Then
                     dtITM.Rows(i).Item("S2_Num") = "0"

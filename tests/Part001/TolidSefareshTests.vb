@@ -82,4 +82,58 @@ Public Class TolidSefareshTests
         Assert.Contains("تعداد وارد شده از مقدار سفارش کمتر است. آیا مایل به ادامه کار هستید؟", Dialogs.Messages)
     End Sub
 
+    ''' <summary>Types into the line's cell as the keyboard does (KeyDown, then KeyPress; vbBack erases the character before the caret) and leaves it.</summary>
+    Private Shared Sub TypeInCell(ByVal g As DataGrid, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
+        g.CurrentCell = New DataGridCell(row, column)
+        UI.Pump()
+        Dim box As TextBox = CType(g.TableStyles(0).GridColumnStyles(column), DataGridTextBoxColumn).TextBox
+        Dim onKeyPress As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each k As Char In text
+            PartUI.PressKey(box, CType(AscW(k), Windows.Forms.Keys))
+            Dim press As New KeyPressEventArgs(k)
+            onKeyPress.Invoke(box, New Object() {press})
+            If press.Handled Then Continue For
+            If k = vbBack Then
+                box.Select(box.SelectionStart - 1, 1)
+                box.SelectedText = ""
+            Else
+                box.SelectedText = k
+            End If
+        Next
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
+        UI.Pump()
+    End Sub
+
+    ''' <summary>A line of the order typed in: its item code, then its quantity.</summary>
+    Private Shared Sub TypeLine(ByVal g As DataGrid, ByVal row As Integer, ByVal code As String, ByVal num As String)
+        TypeInCell(g, row, 1, code)
+        TypeInCell(g, row, 4, num)
+    End Sub
+
+    <Fact>
+    Public Sub OrderIsSavedAfterALineIsDeletedWithTheBlankLineLeftAtTheEnd()
+        Dim no As Integer
+        UI.Run(Sub()
+                   Dim f As Form = PartUI.OpenLeaf(112)
+                   Click(f, "btnNew")
+                   no = CInt(Ctl(Of Control)(f, "txtNo").Text)
+                   SetText(f, "txtDate", "1403/02/01")
+                   Dim g As DataGrid = Ctl(Of DataGrid)(f, "grdITM")
+                   TypeLine(g, 0, "71001", "5")
+                   Click(f, "btnRowNew")
+                   TypeLine(g, 1, "71002", "3")
+                   Click(f, "btnRowNew")
+                   ' the second line is deleted; the blank third line stays at the end
+                   g.CurrentCell = New DataGridCell(1, 1)
+                   UI.Pump()
+                   Click(f, "btnRowDel")
+                   Click(f, "btnSave")
+                   f.Close()
+               End Sub)
+        Dim s As DataTable = Db.Query(YearDb, "Select S2_Kala, S2_Num From Sefaresh2 Where S2_No = @p0", no)
+        Assert.True(s.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal(71001, CInt(s.Rows(0)("S2_Kala")))
+        Assert.Equal(5.0, CDbl(s.Rows(0)("S2_Num")))
+    End Sub
+
 End Class
