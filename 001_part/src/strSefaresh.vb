@@ -588,18 +588,18 @@ Public Class strSefaresh
 
 #Region " refresh information if kalaCode changed "
     ''' <summary>
-    ''' The typed code is looked up only among items with K_Log = 1. If it is not found, reading the
-    ''' row throws and name and unit are blanked while S2_Kala stays. CheckInformation then rejects
-    ''' that line through its empty K_Name.
+    ''' Once a code has been typed (codeKala), the code the box shows is looked up only among items
+    ''' with K_Log = 1. If it is not found, reading the row throws and name and unit are blanked while
+    ''' S2_Kala stays. CheckInformation then rejects that line through its empty K_Name.
     ''' </summary>
     Private Sub colKala_txtLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles colKala.txtLeave
         If swDelRow Then Exit Sub
 
         If codeKala <> "" Then
-            If ExistKala(codeKala, grdITM.CurrentRowIndex) Then Exit Sub
+            If ExistKala(colKala.txt, grdITM.CurrentRowIndex) Then Exit Sub
             Dim cmd As New SqlClient.SqlCommand("Select K_Code, K_Name, K_Vahed From Kala Where K_Log = 1 " & _
                                                 " and K_Code = @Code", DBYear)
-            cmd.Parameters.AddWithValue("@Code", codeKala)
+            cmd.Parameters.AddWithValue("@Code", colKala.txt)
             Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
             Try
                 dr.Read()

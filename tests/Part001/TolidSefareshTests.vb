@@ -111,6 +111,20 @@ Public Class TolidSefareshTests
     End Sub
 
     <Fact>
+    Public Sub ItemCodeCorrectedWithBackspaceIsTheOneLookedUp()
+        UI.Run(Sub()
+                   Dim f As Form = PartUI.OpenLeaf(112)
+                   Click(f, "btnNew")
+                   Dim g As DataGrid = Ctl(Of DataGrid)(f, "grdITM")
+                   TypeInCell(g, 0, 1, "71001" & vbBack & "2")
+                   Assert.Equal("71002", CStr(g(0, 1)))
+                   Assert.Equal("کالای آزمون دو", CStr(g(0, 2)))
+                   Dialogs.Answer = DialogResult.No
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub OrderIsSavedAfterALineIsDeletedWithTheBlankLineLeftAtTheEnd()
         Dim no As Integer
         UI.Run(Sub()
