@@ -27,7 +27,13 @@ Partial Public Class rptfrmStrAmarKharid
 
         ' The handle returned here must be passed to EndLoadReport on every path.
         indxRpt = frmMain.StartLoadReport("آمار خريد")
-        OpenReport()
+        Try
+            OpenReport()
+        Catch ex As Exception
+            frmMain.EndLoadReport(indxRpt)
+            indxRpt = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        End Try
     End Sub
     Private Sub OpenReport()
         Dim Str_SQL As String = "" & _

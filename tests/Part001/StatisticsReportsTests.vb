@@ -83,6 +83,29 @@ Public Class StatisticsReportsTests
     End Sub
 
     <Fact>
+    Public Sub J120_PurchaseStatisticsRunAgainAfterARunThatFailed()
+        Dim dt As DataTable = Nothing
+        Dim shown As String = ""
+        UI.Run(Sub()
+                   CloseReports()
+                   PartUI.OnNextDialog(Sub(f)
+                                           ' a group code with a decimal point can't be sent as the whole number the query takes
+                                           TypeIn(f, "txtFromGrp", "7.5")
+                                           PartUI.Leave(f, "txtFromGrp")
+                                           PartUI.OnNextDialog(Sub(d) shown = d.Text)
+                                           Click(f, "btnReport")
+                                           SetText(f, "txtFromGrp", "")
+                                           PartUI.Leave(f, "txtFromGrp")
+                                           Click(f, "btnReport")
+                                           dt = ReportData(LastReport())
+                                       End Sub)
+                   PartUI.OpenLeaf(120)
+               End Sub)
+        Assert.Equal("General Error", shown)
+        Assert.True(dt.Rows.Count = 3, Dump(dt))
+    End Sub
+
+    <Fact>
     Public Sub J121_GoodsStatisticsOfSales()
         Dim dt As DataTable = Run(New rptfrmStrAmarKalaPrsn(rptfrmStrAmarKalaPrsn.frmname.frmStrTKala), Sub(f)
                                                                                                             Enter(f, "cmbAnbar", "72")
