@@ -229,7 +229,7 @@ Public Class dlgSysChoseYear
         cmbDaftar.Text = ""
 
 
-        da = New SqlDataAdapter("SELECT D_ID, D_Name FROM SysDaftar  where D_ID=@CompanyID", الماس.DBBase)
+        da = New SqlDataAdapter("SELECT Distinct D_ID, D_Name FROM SysDaftar Inner Join SysYear On Y_Daftar = D_ID where Y_Company=@CompanyID", الماس.DBBase)
         da.SelectCommand.Parameters.AddWithValue("@CompanyID", cmbCompanyName.IteamTag)
         da.Fill(dt)
         cmbDaftar.ClearItems()

@@ -82,4 +82,24 @@ Public Class ChoseYearTests
         Assert.Equal(accounts, CInt(Db.Scalar("FentedorACC14031", "Select Count(*) From Onvan")))
     End Sub
 
+    <Fact>
+    Public Sub EveryLedgerOfTheCompanyIsListed()
+        Db.Execute("FentedorMain", "Insert Into SysDaftar (D_ID, D_Name) Values (2, N'دفتر دوم'); " & _
+                   "Insert Into SysYear (Y_Year, Y_Daftar, Y_Company, Y_DateF, Y_DateE, Y_DBName) Values (1403, 2, 1, '1403/01/01', '1403/12/30', 'FentedorACC14032')")
+        Dim ledgers As New List(Of String)
+        Try
+            UI.Run(Sub()
+                       PartUI.OnNextDialog(Sub(f)
+                                               PartUI.OnNextDialog(Sub(d) ledgers.AddRange(Ctl(Of ComboBox)(d, "cmbDaftar").Items.Cast(Of Object).Select(Function(i) i.ToString)))
+                                               Click(f, "btnCreate")
+                                           End Sub)
+                       PartUI.OpenLeaf(1201)
+                   End Sub)
+        Finally
+            Db.Execute("FentedorMain", "Delete From SysYear Where Y_Daftar = 2; Delete From SysDaftar Where D_ID = 2")
+        End Try
+        ' the company's ledgers are those its years are kept in, whatever their numbers
+        Assert.Equal(New String() {"دفتر اصلی", "دفتر دوم"}, ledgers.OrderBy(Function(l) l, StringComparer.Ordinal).ToArray)
+    End Sub
+
 End Class
