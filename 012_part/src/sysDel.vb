@@ -66,6 +66,9 @@ Public Class sysDel
                     End If
                     If chAnbar.Checked Then Command.CommandText &= DelTblSFP("F")
                     If chDP.Checked Then Command.CommandText &= DelTblSFP("D")
+                    ' Produce-market loads point to goods, warehouses and persons, so they go before them.
+                    If chMidanbar.Checked Then Command.CommandText &= DelTbl("Bar1")
+                    If chMidanbar.Checked Then Command.CommandText &= DelTbl("Bar2")
 
                     ' All statements go into one batch in one transaction. Child tables are
                     ' emptied before the tables they point to (analysis, similarity, stock, then
@@ -93,9 +96,6 @@ Public Class sysDel
                     ' Accounts (Onvan) are deleted before account groups (Goroh).
                     If chCoding.Checked Then Command.CommandText &= DelTbl("Onvan")
                     If chkGoroh.Checked Then Command.CommandText &= DelTbl("Goroh")
-
-                    If chMidanbar.Checked Then Command.CommandText &= DelTbl("Bar1")
-                    If chMidanbar.Checked Then Command.CommandText &= DelTbl("Bar2")
 
                     'Run The Command & Give A Message
 

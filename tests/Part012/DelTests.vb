@@ -48,4 +48,22 @@ Public Class DelTests
         Assert.Equal(1, CInt(Db.Scalar(Target, "Select Count(*) From Moshtari Where M_Code = 940001")))
     End Sub
 
+    <Fact>
+    Public Sub ProduceMarketLoadsArePurgedWithTheGoodsTheyPointTo()
+        If CInt(Db.Scalar("FentedorMain", "Select Count(*) From master..sysdatabases Where name = @p0", Target)) = 0 Then
+            Db.Execute("FentedorMain", "Exec sys_CreateDB @p0", Target)
+        End If
+        Db.Execute(Target, "Delete From Bar1; Delete From Kala Where K_Code = 940001; Delete From GorohK Where GK_Code = 94; " & _
+                   "Delete From Anbar Where A_Code = 94; Delete From Ghest; Delete From Moshtari Where M_Code = 940001; " & _
+                   "Insert Into Moshtari (M_Code, M_Name) Values (940001, N'فروشنده حذف'); " & _
+                   "Insert Into Anbar (A_Code, A_Name) Values (94, N'انبار حذف'); Insert Into GorohK (GK_Code, GK_Name) Values (94, N'گروه حذف'); " & _
+                   "Insert Into Kala (K_Code, K_Goroh, K_Name) Values (940001, 94, N'کالای حذف'); " & _
+                   "Insert Into Bar1 (B_No, B_Date, B_Anbar, B_Prsn, B_Kala) Values (1, '1404/02/01', 94, 940001, 940001)")
+        Dialogs.Reset()
+        Purge("chMidanbar", "chKala")
+        Assert.Equal(". اطلاعات انتخاب شده حذف گردید ", Dialogs.Last)
+        Assert.Equal(0, CInt(Db.Scalar(Target, "Select Count(*) From Bar1")))
+        Assert.Equal(0, CInt(Db.Scalar(Target, "Select Count(*) From Kala Where K_Code = 940001")))
+    End Sub
+
 End Class
