@@ -61,6 +61,26 @@ Friend NotInheritable Class PartUI
         Return down.Handled
     End Function
 
+    ''' <summary>Enters the line's cell as a click does and types keys into its edit box, each through KeyDown and KeyPress; vbBack erases the character before the caret.</summary>
+    Public Shared Function TypeInCell(ByVal grid As DataGrid, ByVal column As Integer, ByVal keys As String) As TextBox
+        grid.CurrentCell = New DataGridCell(grid.CurrentRowIndex, column)
+        UI.Pump()
+        Dim box As TextBox = CType(grid.TableStyles(0).GridColumnStyles(column), DataGridTextBoxColumn).TextBox
+        For Each k As Char In keys
+            PressKey(box, CType(AscW(k), Keys))
+            Dim press As New KeyPressEventArgs(k)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {press})
+            If press.Handled Then Continue For
+            If k = vbBack Then
+                box.Select(box.SelectionStart - 1, 1)
+                box.SelectedText = ""
+            Else
+                box.SelectedText = k
+            End If
+        Next
+        Return box
+    End Function
+
     ''' <summary>Presses the mouse on the middle of r, as a click does (clicks 1) or a double-click (clicks 2, then DoubleClick).</summary>
     Public Shared Sub MouseDown(ByVal c As Control, ByVal r As Rectangle, Optional ByVal clicks As Integer = 1)
         GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, clicks, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})

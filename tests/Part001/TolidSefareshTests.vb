@@ -82,24 +82,10 @@ Public Class TolidSefareshTests
         Assert.Contains("تعداد وارد شده از مقدار سفارش کمتر است. آیا مایل به ادامه کار هستید؟", Dialogs.Messages)
     End Sub
 
-    ''' <summary>Types into the line's cell as the keyboard does (KeyDown, then KeyPress; vbBack erases the character before the caret) and leaves it.</summary>
+    ''' <summary>Types into the line's cell as the keyboard does (PartUI.TypeInCell) and leaves it.</summary>
     Private Shared Sub TypeInCell(ByVal g As DataGrid, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
         g.CurrentCell = New DataGridCell(row, column)
-        UI.Pump()
-        Dim box As TextBox = CType(g.TableStyles(0).GridColumnStyles(column), DataGridTextBoxColumn).TextBox
-        Dim onKeyPress As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each k As Char In text
-            PartUI.PressKey(box, CType(AscW(k), Windows.Forms.Keys))
-            Dim press As New KeyPressEventArgs(k)
-            onKeyPress.Invoke(box, New Object() {press})
-            If press.Handled Then Continue For
-            If k = vbBack Then
-                box.Select(box.SelectionStart - 1, 1)
-                box.SelectedText = ""
-            Else
-                box.SelectedText = k
-            End If
-        Next
+        Dim box As TextBox = PartUI.TypeInCell(g, column, text)
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
         UI.Pump()
     End Sub

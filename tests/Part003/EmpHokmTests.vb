@@ -15,19 +15,6 @@ Public Class EmpHokmTests
         Hgh.Exec("Insert Into Mazaya Values (901, 1403, 0, 1, 500000, 1); Insert Into Mazaya Values (901, 1403, 0, 2, 2000000, 1)")
     End Sub
 
-    ''' <summary>Enters the line's cell as a click does and types keys into its edit box, each through KeyDown and KeyPress.</summary>
-    Friend Shared Sub TypeInCell(ByVal grid As DataGrid, ByVal column As Integer, ByVal keys As String)
-        grid.CurrentCell = New DataGridCell(grid.CurrentRowIndex, column)
-        UI.Pump()
-        Dim box As TextBox = CType(grid.TableStyles(0).GridColumnStyles(column), DataGridTextBoxColumn).TextBox
-        For Each k As Char In keys
-            PartUI.PressKey(box, CType(AscW(k), Keys))
-            Dim press As New KeyPressEventArgs(k)
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {press})
-            If Not press.Handled Then box.SelectedText = k
-        Next
-    End Sub
-
     ''' <summary>«اضافه», a decree of person 901 with the base codes 90 and one line typed in, «تایید».</summary>
     Friend Shared Sub SaveDecree(ByVal f As empHokm, ByVal no As String, ByVal field As String, ByVal amount As String)
         Try
@@ -44,9 +31,9 @@ Public Class EmpHokmTests
             Hgh.Leave(f, c)
         Next
         Dim grid As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grdITM")
-        TypeInCell(grid, 2, field)
-        TypeInCell(grid, 5, amount)
-        TypeInCell(grid, 6, "")
+        PartUI.TypeInCell(grid, 2, field)
+        PartUI.TypeInCell(grid, 5, amount)
+        PartUI.TypeInCell(grid, 6, "")
         Hgh.Click(f, "btnOK")
     End Sub
 
@@ -79,17 +66,17 @@ Public Class EmpHokmTests
                    Hgh.SetText(f, "txtShrh", "افزایش سالانه")
                    ' field 1 typed into the line's «کد فیلد» is looked up as the cell is left
                    Dim grid As DataGrid = Hgh.Ctl(Of DataGrid)(f, "grdITM")
-                   TypeInCell(grid, 2, "1")
-                   TypeInCell(grid, 5, "")
+                   PartUI.TypeInCell(grid, 2, "1")
+                   PartUI.TypeInCell(grid, 5, "")
                    Assert.Equal("حقوق پایه", grid(0, 3).ToString)
                    ' F10 on the code cell opens the field picker, closed again with Esc
-                   TypeInCell(grid, 2, "")
+                   PartUI.TypeInCell(grid, 2, "")
                    PartUI.PressKey(CType(grid.TableStyles(0).GridColumnStyles(2), DataGridTextBoxColumn).TextBox, Keys.F10)
                    Dim picker As Control = f.GetType().GetField("_PopupField", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                    Assert.True(picker IsNot Nothing AndAlso picker.Visible, "no field picker")
                    PartUI.PressKey(Hgh.Ctl(Of Control)(picker, "grdCode"), Keys.Escape)
-                   TypeInCell(grid, 5, "600000")
-                   TypeInCell(grid, 6, "")
+                   PartUI.TypeInCell(grid, 5, "600000")
+                   PartUI.TypeInCell(grid, 6, "")
                    Hgh.Click(f, "btnOK")
                    f.btnPrint_Click()
                    UI.Pump()

@@ -96,7 +96,7 @@ Public Class EmpKarkrd2Tests
                    For d As Integer = 0 To 2
                        grid.CurrentCell = New DataGridCell(d, 2)
                        For c As Integer = 0 To 1
-                           EmpHokmTests.TypeInCell(grid, 2 + c, typed(d)(c))
+                           PartUI.TypeInCell(grid, 2 + c, typed(d)(c))
                            Dim box As TextBox = CType(grid.TableStyles(0).GridColumnStyles(2 + c), DataGridTextBoxColumn).TextBox
                            GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {Message.Create(box.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)})
                            UI.Pump()
