@@ -236,8 +236,6 @@ Partial Public Class barInputOutput
         ' Enter on an empty customer cell (column 1) opens the customer popup, and on an unfilled
         ' date mask (column 3) opens the calendar. From column 9 onward it stores the discount and
         ' leaves the grid; otherwise it moves one cell right.
-        Dim const_colDiscount As Integer = n2Discount
-
         If grdOutput.CurrentCell.ColumnNumber = n2Mshtri And col2Moshtari.txt = "" Then
             grdOutput.FocusCell(grdOutput.CurrentRowIndex, n2Mshtri)
             col2Moshtari.TextBox.Focus()
@@ -248,7 +246,7 @@ Partial Public Class barInputOutput
             col2DateF.DropDownCalendar()
 
         Else
-            If grdOutput.CurrentCell.ColumnNumber >= const_colDiscount Then
+            If grdOutput.CurrentCell.ColumnNumber >= n2Discount Then
 
                 dtOutput.Rows(grdOutput.CurrentRowIndex).Item("Discount") = col2Discount.txt
                 txtShrh2.Focus()
@@ -260,8 +258,6 @@ Partial Public Class barInputOutput
         End If
     End Sub
     Private Sub grdInput_EnterKeyPressed(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) Handles grdInput.EnterKeyPressed
-        Dim const_colMab = nMab
-
         ' The input grid is always worked on row 0; Enter in an empty item cell opens the item
         ' popup instead of moving on.
         If grdInput.CurrentCell.ColumnNumber = nKala And colKala.txt = "" Then
@@ -272,7 +268,7 @@ Partial Public Class barInputOutput
         Else
             ' From column 6 onward Enter stores the amount and moves focus to the description box
             ' instead of to another cell.
-            If grdInput.CurrentCell.ColumnNumber >= const_colMab Then
+            If grdInput.CurrentCell.ColumnNumber >= nMab Then
 
                 dtInput.Rows(grdInput.CurrentRowIndex).Item("Mab") = colMab.txt
                 txtShrh.Focus()
