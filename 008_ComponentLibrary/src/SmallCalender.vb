@@ -108,15 +108,7 @@ Partial Public Class SmallCalender
         lblMonthYear.Text = Class_Library.clsDate.MonthString(pMonth) & "  - " & pYear.ToString
 
         Me.ShowDays(pMonth, pDay, pDayofWeek + 1)
-        Select Case pDayofWeek
-            Case 6 : pDayofWeek = 6
-            Case 5 : pDayofWeek = 0
-            Case 4 : pDayofWeek = 1
-            Case 3 : pDayofWeek = 2
-            Case 2 : pDayofWeek = 3
-            Case 1 : pDayofWeek = 4
-            Case 0 : pDayofWeek = 5
-        End Select
+        pDayofWeek = markDay(1)
         mSelectedDate = pYear.ToString & "/" & Format(pMonth, "00") & "/" & Format(pDay, "00")
         mFullDate = DayName(pDayofWeek) & "، " & pDay & " " & Class_Library.clsDate.MonthString(pMonth) & "، " & pYear.ToString
         RaiseEvent DayChanged()
@@ -596,15 +588,7 @@ Partial Public Class SmallCalender
         pDayofWeek = CType(Date.Today.DayOfWeek(), Integer)
         lblMonthYear.Text = Class_Library.clsDate.MonthString(pMonth) & "  - " & pYear.ToString
         Me.ShowDays(pMonth, pDay, pDayofWeek + 1)
-        Select Case pDayofWeek
-            Case 6 : pDayofWeek = 6
-            Case 5 : pDayofWeek = 0
-            Case 4 : pDayofWeek = 1
-            Case 3 : pDayofWeek = 2
-            Case 2 : pDayofWeek = 3
-            Case 1 : pDayofWeek = 4
-            Case 0 : pDayofWeek = 5
-        End Select
+        pDayofWeek = markDay(1)
         mSelectedDate = pYear.ToString & "/" & Format(pMonth, "00") & "/" & Format(pDay, "00")
         mFullDate = DayName(pDayofWeek) & "، " & pDay & " " & Class_Library.clsDate.MonthString(pMonth) & "، " & pYear.ToString
         RaiseEvent DayChanged()
