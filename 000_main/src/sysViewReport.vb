@@ -43,8 +43,13 @@ Public Class sysViewReport
     ''' FormClosed handler for a window shown with Show: releases the report the window showed.
     ''' </summary>
     Public Shared Sub CloseReport(ByVal sender As Object, ByVal e As FormClosedEventArgs)
-        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = _
-            TryCast(CType(sender, sysViewReport).CrView.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        ReleaseReport(TryCast(CType(sender, sysViewReport).CrView.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument))
+    End Sub
+
+    ''' <summary>
+    ''' Closes and disposes a report, also one whose window was never shown; Nothing is passed over.
+    ''' </summary>
+    Public Shared Sub ReleaseReport(ByVal rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument)
         If rpt IsNot Nothing Then
             rpt.Close()
             rpt.Dispose()

@@ -225,10 +225,7 @@ Public Class rptfrmStrSadere
             rptView.Show()
             rptView = Nothing
         Catch ex As Exception
-            If cryRpt IsNot Nothing Then
-                cryRpt.Close()
-                cryRpt.Dispose()
-            End If
+            sysViewReport.ReleaseReport(cryRpt)
             frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")

@@ -221,10 +221,7 @@ Partial Public Class strKala
             indxRpt = Nothing
             frm.Show()
         Catch ex As Exception
-            If r IsNot Nothing Then
-                r.Close()
-                r.Dispose()
-            End If
+            sysViewReport.ReleaseReport(r)
             frmMain.EndLoadReport(indxRpt)
             indxRpt = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
