@@ -15,14 +15,20 @@ Public Class AnbarGardaniTests
         SeedStock()
     End Sub
 
+    ''' <summary>The stock count (J114) of warehouse 71 from its computed stock, listed.</summary>
+    Private Function OpenCount71() As strListAnbarGardani
+        Dim f As strListAnbarGardani = Open(New strListAnbarGardani(strListAnbarGardani.frmName.None))
+        SetText(f, "txtAnbar", "71")
+        Raise(f, "txtAnbar_Leave")
+        Ctl(Of RadioButton)(f, "rbMoj").Checked = True
+        Click(f, "btnBrws")
+        Return f
+    End Function
+
     <Fact>
     Public Sub CountIsSavedFromTheComputedStock()
         UI.Run(Sub()
-                   Dim f As strListAnbarGardani = Open(New strListAnbarGardani(strListAnbarGardani.frmName.None))
-                   SetText(f, "txtAnbar", "71")
-                   Raise(f, "txtAnbar_Leave")
-                   Ctl(Of RadioButton)(f, "rbMoj").Checked = True
-                   Click(f, "btnBrws")
+                   Dim f As strListAnbarGardani = OpenCount71()
                    Dim dt As DataTable = Member(f, "dtCbtAnbar")
                    Assert.Equal(15.0, CDbl(dt.Select("CodeKala = 71001")(0)("EndNum")))
                    dt.Select("CodeKala = 71001")(0)("EndNum") = 14
@@ -39,11 +45,7 @@ Public Class AnbarGardaniTests
     Public Sub CountIsSavedToTheWarehouseShown()
         Exec("Insert Into KalaM (KM_Code, KM_Anbar, KM_Moj, KM_Arzesh, KM_MinMoj, KM_Sefaresh) Values (71001, 72, 0, 0, 0, 0)")
         UI.Run(Sub()
-                   Dim f As strListAnbarGardani = Open(New strListAnbarGardani(strListAnbarGardani.frmName.None))
-                   SetText(f, "txtAnbar", "71")
-                   Raise(f, "txtAnbar_Leave")
-                   Ctl(Of RadioButton)(f, "rbMoj").Checked = True
-                   Click(f, "btnBrws")
+                   Dim f As strListAnbarGardani = OpenCount71()
                    ' another warehouse is typed in, but the list shown is still warehouse 71's
                    SetText(f, "txtAnbar", "72")
                    Raise(f, "txtAnbar_Leave")

@@ -450,19 +450,25 @@ Public Class ManagementTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub J515_InstantProfitAndLossAtTheIntermediateLevel()
+    ''' <summary>The instant profit and loss (J515) to 1403/07/31, at the intermediate level (rbMon) or the one the dialog opens with; the report's rows.</summary>
+    Private Shared Function ProfitAndLossRows(ByVal intermediate As Boolean) As List(Of String())
         Dim rows As List(Of String()) = Nothing
         UI.Run(Sub()
                    PartUI.CloseReports()
                    PartUI.OnNextDialog(Sub(d)
-                                          PartUI.Ctl(Of RadioButton)(d, "rbMon").Checked = True
+                                          If intermediate Then PartUI.Ctl(Of RadioButton)(d, "rbMon").Checked = True
                                           PartUI.SetText(d, "txtDateTo", "1403/07/31")
                                           PartUI.Click(d, "btnOK")
                                           rows = PartUI.ReportRows(PartUI.LastReport())
                                       End Sub)
                    PartUI.OpenLeaf(515)
                End Sub)
+        Return rows
+    End Function
+
+    <Fact>
+    Public Sub J515_InstantProfitAndLossAtTheIntermediateLevel()
+        Dim rows As List(Of String()) = ProfitAndLossRows(True)
         Dim head As List(Of String) = rows(0).ToList
         Dim income As String() = rows.Single(Function(r) r(head.IndexOf("O_Acc")) = "9701")
         Assert.Equal("-500000", income(head.IndexOf("Mande")))
@@ -475,16 +481,7 @@ Public Class ManagementTests
         ' warehouse 2452 (stock account 9703) holds no goods, 2451 (9704) holds item 24511
         PartUI.Exec("Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Sub) Values ('9703', N'موجودی انبار خالی آزمون', 2452, 0); Insert Into Onvan (O_Acc, O_Name, O_Goroh, O_Sub) Values ('9704', N'موجودی انبار آزمون', 2452, 0); " & _
                    "Insert Into Anbar (A_Code, A_Name, A_Flag, A_Acc19) Values (2452, N'انبار خالی آزمون', 0, '9703'); Update Anbar Set A_Acc19 = '9704' Where A_Code = 2451")
-        Dim rows As List(Of String()) = Nothing
-        UI.Run(Sub()
-                   PartUI.CloseReports()
-                   PartUI.OnNextDialog(Sub(d)
-                                          PartUI.SetText(d, "txtDateTo", "1403/07/31")
-                                          PartUI.Click(d, "btnOK")
-                                          rows = PartUI.ReportRows(PartUI.LastReport())
-                                      End Sub)
-                   PartUI.OpenLeaf(515)
-               End Sub)
+        Dim rows As List(Of String()) = ProfitAndLossRows(False)
         Dim head As List(Of String) = rows(0).ToList
         Assert.True(Double.Parse(rows.Single(Function(r) r(head.IndexOf("O_Acc")) = "9704")(head.IndexOf("Mande"))) < 0)
     End Sub

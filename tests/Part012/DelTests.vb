@@ -27,12 +27,17 @@ Public Class DelTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub ChequesAndInstalmentsArePurgedAndAPurgeThatBreaksAReferenceIsUndone()
+    ''' <summary>Makes year 1404 if it is missing, then runs sql in it.</summary>
+    Private Shared Sub Seed(ByVal sql As String)
         If CInt(Db.Scalar("FentedorMain", "Select Count(*) From master..sysdatabases Where name = @p0", Target)) = 0 Then
             Db.Execute("FentedorMain", "Exec sys_CreateDB @p0", Target)
         End If
-        Db.Execute(Target, "Delete From Ghest; Delete From [Check]; Delete From Moshtari Where M_Code = 940001; " & _
+        Db.Execute(Target, sql)
+    End Sub
+
+    <Fact>
+    Public Sub ChequesAndInstalmentsArePurgedAndAPurgeThatBreaksAReferenceIsUndone()
+        Seed("Delete From Ghest; Delete From [Check]; Delete From Moshtari Where M_Code = 940001; " & _
                    "Insert Into Moshtari (M_Code, M_Name) Values (940001, N'شخص حذف'); " & _
                    "Insert Into Ghest (GH_Moshtari, GH_No, GH_Date, GH_Mab) Values (940001, 1, '1404/02/01', 100); " & _
                    "Insert Into [Check] (C_Check, C_Mab, C_Kind) Values (9401, 100, 1); Insert Into [Check] (C_Check, C_Mab, C_Kind) Values (9402, 200, 6)")
@@ -50,10 +55,7 @@ Public Class DelTests
 
     <Fact>
     Public Sub ProduceMarketLoadsArePurgedWithTheGoodsTheyPointTo()
-        If CInt(Db.Scalar("FentedorMain", "Select Count(*) From master..sysdatabases Where name = @p0", Target)) = 0 Then
-            Db.Execute("FentedorMain", "Exec sys_CreateDB @p0", Target)
-        End If
-        Db.Execute(Target, "Delete From Bar1; Delete From Kala Where K_Code = 940001; Delete From GorohK Where GK_Code = 94; " & _
+        Seed("Delete From Bar1; Delete From Kala Where K_Code = 940001; Delete From GorohK Where GK_Code = 94; " & _
                    "Delete From Anbar Where A_Code = 94; Delete From Ghest; Delete From Moshtari Where M_Code = 940001; " & _
                    "Insert Into Moshtari (M_Code, M_Name) Values (940001, N'فروشنده حذف'); " & _
                    "Insert Into Anbar (A_Code, A_Name) Values (94, N'انبار حذف'); Insert Into GorohK (GK_Code, GK_Name) Values (94, N'گروه حذف'); " & _

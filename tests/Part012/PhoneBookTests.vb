@@ -2,19 +2,24 @@
 Public Class PhoneBookTests
     Inherits Part012Test
 
+    ''' <summary>«گروه جدید» under the root, named title in its dialog; the group's node.</summary>
+    Private Shared Function AddGroup(ByVal f As Form, ByVal tree As TreeView, ByVal title As String) As TreeNode
+        tree.SelectedNode = tree.Nodes(0)
+        OnNextDialog(Sub(d As Form)
+                         d.Controls.Find("txtName", True)(0).Text = title
+                         Click(d, "btnOK")
+                     End Sub)
+        Click(f, "btnNewGrp")
+        Return tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = title)
+    End Function
+
     <Fact>
     Public Sub GroupAndContactAreSavedAndDeletingTheGroupMovesTheContactUp()
         Db.Execute("FentedorMain", "Delete From Phone Where Name = N'علی آزمون'; Delete From PhoneGrp Where Title = N'همکاران آزمون'")
         UI.Run(Sub()
                    Dim f As Form = Open(Menu("sysPhoneBook"))
                    Dim tree As TreeView = Ctl(Of TreeView)(f, "TreeView")
-                   tree.SelectedNode = tree.Nodes(0)
-                   OnNextDialog(Sub(d As Form)
-                                    d.Controls.Find("txtName", True)(0).Text = "همکاران آزمون"
-                                    Click(d, "btnOK")
-                                End Sub)
-                   Click(f, "btnNewGrp")
-                   Dim grp As TreeNode = tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "همکاران آزمون")
+                   Dim grp As TreeNode = AddGroup(f, tree, "همکاران آزمون")
                    tree.SelectedNode = grp
                    OnNextDialog(Sub(d As Form)
                                     d.Controls.Find("txtName", True)(0).Text = "علی آزمون"
@@ -52,14 +57,8 @@ Public Class PhoneBookTests
         UI.Run(Sub()
                    Dim f As Form = Open(Menu("sysPhoneBook"))
                    Dim tree As TreeView = Ctl(Of TreeView)(f, "TreeView")
-                   tree.SelectedNode = tree.Nodes(0)
-                   OnNextDialog(Sub(d As Form)
-                                    d.Controls.Find("txtName", True)(0).Text = "گروه خالی آزمون"
-                                    Click(d, "btnOK")
-                                End Sub)
-                   Click(f, "btnNewGrp")
                    ' the group has no contact, so the grid shows none while the table holds some
-                   tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "گروه خالی آزمون")
+                   tree.SelectedNode = AddGroup(f, tree, "گروه خالی آزمون")
                    Dim opened As Boolean = False
                    OnNextDialog(Sub(d As Form) opened = True)
                    Click(f, "btnEdit")
