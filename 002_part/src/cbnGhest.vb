@@ -145,7 +145,11 @@ Public Class cbnGhest
                 lblTitle.Text = "نمایش دفترچه قسط " & txtMoshtariTitle.Text
                 EnableForm(FormStatus.Show)
             End If
-        Catch
+        Catch ex As Exception
+            ' A failed load shows its error and clears the customer, so a save cannot replace the
+            ' stored booklet with the empty grid.
+            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Error)
+            NewSanad()
         End Try
         txtMeliV.Text = ""
         txtDateV.Text = ""

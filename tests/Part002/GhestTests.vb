@@ -63,6 +63,26 @@ Public Class GhestTests
     End Sub
 
     <Fact>
+    Public Sub BookletThatFailedToLoadIsNotSavedOverTheStoredOne()
+        PartUI.Exec("Insert Into Ghest (GH_Moshtari, GH_No, GH_Date, GH_Mab, GH_DateV, GH_Shrh) Values (24501, 1, '1403/02/01', 1000000, '____/__/__', N'قسط'); " & _
+                 "Insert Into Ghest (GH_Moshtari, GH_No, GH_Date, GH_Mab, GH_DateV, GH_Shrh) Values (24501, 2, '1403/03/01', 1000000, '____/__/__', N'قسط')")
+        UI.Run(Sub()
+                   Dim f As Form = PartUI.OpenLeaf(202)
+                   ' the server fails the booklet's query while the chosen customer is loaded
+                   PartUI.Exec("Exec sp_rename 'Ghest', 'Ghest2'")
+                   Try
+                       PartUI.SetText(f, "txtMoshtari", "24501")
+                       PartUI.Leave(f, "txtMoshtari")
+                   Finally
+                       PartUI.Exec("Exec sp_rename 'Ghest2', 'Ghest'")
+                   End Try
+                   PartUI.Click(f, "btnSave")
+                   f.Close()
+               End Sub)
+        Assert.Equal(2, CInt(PartUI.Value("Select Count(*) From Ghest Where GH_Moshtari = 24501")))
+    End Sub
+
+    <Fact>
     Public Sub PaidDateIsSetOnTheChosenInstalment()
         PartUI.Exec("Insert Into Ghest (GH_Moshtari, GH_No, GH_Date, GH_Mab, GH_DateV, GH_Shrh) Values (24501, 1, '1403/02/01', 1000000, '____/__/__', N'قسط'); " & _
                  "Insert Into Ghest (GH_Moshtari, GH_No, GH_Date, GH_Mab, GH_DateV, GH_Shrh) Values (24501, 2, '1403/03/01', 1000000, '____/__/__', N'قسط'); " & _
