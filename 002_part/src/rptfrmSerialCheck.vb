@@ -156,11 +156,15 @@ Public Class rptfrmSerialCheck
             _Params.Add(_param)
             _rptCbnCheck.DataDefinition.ParameterFields("DateTo").ApplyCurrentValues(_Params)
 
+            _param = New ParameterDiscreteValue
             _param.Value = txtCheckFrom.Text
+            _Params = New ParameterValues()
             _Params.Add(_param)
             _rptCbnCheck.DataDefinition.ParameterFields("CheckFrom").ApplyCurrentValues(_Params)
 
+            _param = New ParameterDiscreteValue
             _param.Value = txtCheckTo.Text
+            _Params = New ParameterValues()
             _Params.Add(_param)
             _rptCbnCheck.DataDefinition.ParameterFields("CheckTo").ApplyCurrentValues(_Params)
             '========================================================= CompanyName 
