@@ -413,6 +413,8 @@ Public Class MaskTextBox
                     KeyAscii = 0
             End Select
         Catch
+            ' A text that cannot be read as a date refuses the key rather than let it in unchecked.
+            KeyAscii = 0
         End Try
         Return KeyAscii
     End Function
@@ -502,7 +504,7 @@ Public Class MaskTextBox
 
 
             txtLength = 8
-            If mMaskType = type.LongDate Then txtLength = 10
+            If mMaskType = type.LongDate Or mMaskType = type.SmallDate Then txtLength = 10
             tmpText = Me.SelectedText
             pos = Me.SelectionStart
 
@@ -677,7 +679,7 @@ Public Class MaskTextBox
             End If
 
             Dim txtLength As Integer = 8
-            If mMaskType = type.LongDate Then txtLength = 10
+            If mMaskType = type.LongDate Or mMaskType = type.SmallDate Then txtLength = 10
 
             ' Any underscore left means the date is incomplete: its first one is selected and
             ' focus is taken back.

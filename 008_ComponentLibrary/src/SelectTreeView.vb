@@ -171,10 +171,13 @@ Public Class SelectTreeView
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
-        'Remove all items from target list
+        'Return all items from target list to the source list
 
         If Not Me.lstTarget.Nodes Is Nothing Then
 
+            For Each nodeTarget As System.Windows.Forms.TreeNode In Me.lstTarget.Nodes
+                Me.lstSource.Nodes.Add(nodeTarget.Clone())
+            Next
             Me.lstTarget.Nodes.Clear()
             Me.btnRemove.Enabled = False
             Me.btnClear.Enabled = False

@@ -53,6 +53,36 @@ Public Class ComponentLibraryTests
                End Sub)
     End Sub
 
+    ''' <summary>A digit typed into a pasted date that cannot be read as one is refused, as other wrong digits are.</summary>
+    <Fact>
+    Public Sub DateBoxRefusesADigitTypedIntoAPastedDateItCannotRead()
+        UI.Run(Sub()
+                   Dim box As New TypedMaskTextBox With {.MaskType = MaskTextBox.Type.LongDate}
+                   box.SelectAll()
+                   box.Paste("1403/o5/12")
+                   box.Select(9, 0)
+                   box.Type("3")
+                   Assert.Equal("1403/o5/12", box.Text)
+                   box.Dispose()
+               End Sub)
+    End Sub
+
+    ''' <summary>A SmallDate box holds the ten-character date its calendar writes: it can be left, and Delete keeps the day.</summary>
+    <Fact>
+    Public Sub SmallDateBoxCanBeLeftAndKeepsItsDayOnDelete()
+        UI.Run(Sub()
+                   Dim form As New Form With {.ShowInTaskbar = False}
+                   Dim box As New TypedMaskTextBox With {.Name = "txtDate", .MaskType = MaskTextBox.Type.SmallDate}
+                   form.Controls.Add(box)
+                   box.Text = "1403/05/12"
+                   PartUI.Leave(form, "txtDate")
+                   box.Select(0, 0)
+                   PartUI.PressKey(box, Keys.Delete)
+                   Assert.Equal("_403/05/12", box.Text)
+                   form.Dispose()
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub TimeBoxKeepsItsColonWhenASelectionFromItIsTypedOver()
         UI.Run(Sub()
@@ -137,6 +167,23 @@ Public Class ComponentLibraryTests
 
                    form.Close()
                    form.Dispose()
+               End Sub)
+    End Sub
+
+    ''' <summary>Clear in the tree picker puts the chosen entries back in the source tree.</summary>
+    <Fact>
+    Public Sub TreePickerClearReturnsTheChosenEntriesToTheSource()
+        UI.Run(Sub()
+                   Dim picker As New SelectTreeView
+                   picker.Add(New TreeNode("انبار"))
+                   picker.Add(New TreeNode("فروشگاه"))
+                   PartUI.Click(picker, "btnAddAll")
+                   PartUI.Click(picker, "btnClear")
+                   Dim source As TreeView = PartUI.Ctl(Of TreeView)(picker, "lstSource")
+                   Assert.Equal(2, source.Nodes.Count)
+                   Assert.Equal("فروشگاه", source.Nodes(1).Text)
+                   Assert.Equal(0, PartUI.Ctl(Of TreeView)(picker, "lstTarget").Nodes.Count)
+                   picker.Dispose()
                End Sub)
     End Sub
 
