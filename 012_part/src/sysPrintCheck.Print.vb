@@ -307,8 +307,8 @@ Partial Public Class sysPrintCheck
                 rptDoc.Section1.ReportObjects("txtstrMab").Border.BackgroundColor = IIf(chTram.Checked, Color.Silver, Color.White)
                 rptDoc.Section1.ReportObjects("txtMab").Border.BorderColor = IIf(chNeg.Checked, Color.White, Color.Black)
                 rptDoc.Section1.ReportObjects("txtstrMab").Border.BorderColor = IIf(chNeg.Checked, Color.White, Color.Black)
-                rptDoc.Section1.ReportObjects("txtMab").Border.BackgroundColor = IIf(chNeg.Checked, Color.Gray, Color.White)
-                rptDoc.Section1.ReportObjects("txtstrMab").Border.BackgroundColor = IIf(chNeg.Checked, Color.Gray, Color.White)
+                rptDoc.Section1.ReportObjects("txtMab").Border.BackgroundColor = IIf(chNeg.Checked, Color.Gray, IIf(chTram.Checked, Color.Silver, Color.White))
+                rptDoc.Section1.ReportObjects("txtstrMab").Border.BackgroundColor = IIf(chNeg.Checked, Color.Gray, IIf(chTram.Checked, Color.Silver, Color.White))
             Catch ex As Exception
             End Try
             Dim fview As New sysViewReport("")

@@ -73,4 +73,24 @@ Public Class PrintCheckTests
         Assert.Equal(before, CInt(Db.Scalar("FentedorMain", "Select Count(*) From PrintCheck")))
     End Sub
 
+    <Fact>
+    Public Sub TramWithoutNegativeShadesTheAmountSilver()
+        UI.Run(Sub()
+                   CloseReports()
+                   Dim f As Form = Open(Menu("sysPrintCheck"))
+                   SetText(f, "txtWidth", "80")
+                   SetText(f, "txtHeight", "175")
+                   Check(f, "chTram", True)
+                   Check(f, "chNeg", False)
+                   SetText(f, "txtMab", "1500000")
+                   Click(f, "btnPrint")
+                   UI.Pump()
+                   Dim rpt As سیستمی.rptSysPrintCheck = CType(LastReport(), سیستمی.rptSysPrintCheck)
+                   Assert.Equal(Color.Silver, rpt.Section1.ReportObjects("txtMab").Border.BackgroundColor)
+                   Assert.Equal(Color.Silver, rpt.Section1.ReportObjects("txtstrMab").Border.BackgroundColor)
+                   CloseReports()
+                   f.Close()
+               End Sub)
+    End Sub
+
 End Class
