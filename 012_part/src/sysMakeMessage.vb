@@ -201,9 +201,10 @@ Public Class sysMakeMessage
             mycommand.Parameters.AddWithValue("@SendDate", dateToday)
             mycommand.Parameters.AddWithValue("@SendTime", timeNow)
 
-            ' Both conditions must hold. With the box checked but no text, the list branch below
-            ' runs instead.
-            If chkMobile.Checked = True And txtMessage.Text <> "" Then
+            ' An empty message is refused, so neither the one number nor the list gets one.
+            If txtMessage.Text = "" Then
+                MessageBox.ShowMessage(".متن پیام را وارد نمایید", MessageBox.MessageDlgType.Information)
+            ElseIf chkMobile.Checked = True Then
                 ' Status 0 marks a message as not sent, matching the CASE used on the second tab.
                 mycommand.CommandText = "Insert Into SMS (CreateDate, CreateTime, Tel, txt, Type, SendDate, SendTime, Status) Values (@CreateDate, @CreateTime, @Tel, @txt, " & _
                          stat & ", @SendDate, @SendTime, 0)"

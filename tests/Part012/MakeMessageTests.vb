@@ -40,4 +40,24 @@ Public Class MakeMessageTests
         Assert.Equal(0, CInt(Value("Select Count(*) From SMS")))
     End Sub
 
+    <Fact>
+    Public Sub AnEmptyMessageIsNotQueued()
+        Exec("Delete From SMS; Delete From Moshtari Where M_Code = 910001; Delete From GorohM Where GM_Code = 91")
+        Exec("Insert Into GorohM (GM_Code, GM_Name) Values (91, N'مشتریان پیامک'); " & _
+             "Insert Into Moshtari (M_Code, M_Goroh, M_Name, M_Mobil, M_TelSMS) Values (910001, 91, N'مشتری یک', '09121110001', 1)")
+        UI.Run(Sub()
+                   Dim f As Form = Open(Menu("sysMakeMessage"))
+                   SetText(f, "txtFromGrp", "91")
+                   Invoke(f, "txtFromGrp_Leave", Nothing, EventArgs.Empty)
+                   ' no text, for the list and for the one number
+                   Click(f, "btnCreate")
+                   Check(f, "chkMobile", True)
+                   SetText(f, "txtMobile", "09121110009")
+                   Click(f, "btnCreate")
+                   Assert.Equal(".متن پیام را وارد نمایید", Dialogs.Last)
+                   f.Close()
+               End Sub)
+        Assert.Equal(0, CInt(Value("Select Count(*) From SMS")))
+    End Sub
+
 End Class
