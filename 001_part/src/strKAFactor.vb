@@ -364,7 +364,11 @@ Public Class strKAFactor
             Else
                 Class_Library.MessageBox.ShowMessage(ex.Number & " : " & ex.Message, Class_Library.MessageBox.MessageDlgType.Information)
             End If
-            ' The rollback runs only for SqlException.
+            t.Rollback()
+        Catch ex As Exception
+            ' Any other error, such as a code that is not a number, is shown and rolled back too,
+            ' so the transaction does not stay open on DBYear.
+            Class_Library.MessageBox.ShowMessage(ex.Message, Class_Library.MessageBox.MessageDlgType.Information)
             t.Rollback()
         End Try
     End Sub

@@ -38,6 +38,28 @@ Public Class KAFactorMojodiTests
     End Sub
 
     <Fact>
+    Public Sub CodeThatIsNotANumberIsRefusedAndTheNextSaveGoesThrough()
+        Exec("Delete From KAFactor Where KA_Factor = 9; Delete From Onvan Where O_Acc = '80020009'")
+        UI.Run(Sub()
+                   Dim f As strKAFactor = Open(New strKAFactor)
+                   Click(f, "btnNew")
+                   ' a code pasted into the box, not a number
+                   SetText(f, "txtCode", "ab")
+                   SetText(f, "txtName", "هزینه حمل")
+                   SetText(f, "txtCodeK", "80")
+                   Raise(f, "txtCodeK_Leave")
+                   SetText(f, "txtCodeM", "02")
+                   Raise(f, "txtCodeM_Leave")
+                   Click(f, "btnOK")
+                   SetText(f, "txtCode", "9")
+                   SetText(f, "txtCodeT", "")
+                   Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Assert.True(CInt(Value("Select Count(*) From KAFactor Where KA_Factor = 9")) = 1, String.Join(" | ", Dialogs.Messages))
+    End Sub
+
+    <Fact>
     Public Sub CtrlDeleteOnTheTabsAsksOnceAndDeletesOneEntry()
         Exec("Delete From KAFactor Where KA_Factor In (7, 8); " & _
              "Insert Into KAFactor (KA_Factor, KA_Name, KA_Kind, KA_Darsad, KA_Sabet, KA_Acc) Values (7, N'هزینه بیمه', 1, 2, 0, '80020007'); " & _
