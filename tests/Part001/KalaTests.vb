@@ -120,6 +120,30 @@ Public Class KalaTests
     End Sub
 
     <Fact>
+    Public Sub ForecastBoxWithOnlyADotIsTakenAsZero()
+        UI.Run(Sub()
+                   Dim f As strKala = Open(New strKala)
+                   Click(f, "btnNew")
+                   SetText(f, "cmbGrp", "61")
+                   Raise(f, "cmbGrp_Leave")
+                   SetText(f, "txtName", "پیچ آزمون")
+                   SetText(f, "cmbVahed", "عدد")
+                   OnNextDialog(Sub(d)
+                                    TypeIn(d, "txtFMonth3", ".")
+                                    TypeIn(d, "txtFMonth4", "9")
+                                    Click(d, "btnOK")
+                                End Sub)
+                   Click(f, "btnFMonth")
+                   Click(f, "btnOK")
+                   f.Close()
+               End Sub)
+        Dim dt As DataTable = Db.Query(YearDb, "Select K_FMonth3, K_FMonth4 From Kala Where K_Goroh = 61")
+        Assert.True(dt.Rows.Count = 1, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal(0.0, CDbl(dt.Rows(0)("K_FMonth3")))
+        Assert.Equal(9.0, CDbl(dt.Rows(0)("K_FMonth4")))
+    End Sub
+
+    <Fact>
     Public Sub UnitsArePickedFromTheirDropDowns()
         Exec("Delete From Vahed Where V_Code = 61; Insert Into Vahed (V_Code, V_Name) Values (61, N'کارتن آزمون')")
         الماس.clsGeneralModule.KindVahed.K_Vahed = 2
