@@ -114,9 +114,9 @@ Public Class dlgMojodiKala
 
     Private WithEvents PopupMenuKala As dlgStrMenuKala
     Private Sub txtCode_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCode.DropDown
-        ' CInt throws on an empty or non-numeric warehouse code, so a warehouse must be chosen
-        ' before the item list can open.
-        PopupMenuKala = New dlgStrMenuKala(dlgStrMenuKala.BankName.Kala, "", CInt(cmbtp2Anbar.Text), txtCode)
+        ' An empty warehouse code gives 0, as in strMojodi, so the item list opens before a
+        ' warehouse is chosen.
+        PopupMenuKala = New dlgStrMenuKala(dlgStrMenuKala.BankName.Kala, "", Money2Int(cmbtp2Anbar.Text), txtCode)
     End Sub
 
     Private Sub PopupMenuKala_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuKala.Closed

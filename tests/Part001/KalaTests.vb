@@ -179,6 +179,31 @@ Public Class KalaTests
     End Sub
 
     <Fact>
+    Public Sub StockDialogsItemListOpensBeforeAWarehouseIsChosen()
+        Exec("Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed) Values (61001, 61, N'مهره آزمون', N'عدد'); " & _
+             "Insert Into Kala (K_Code, K_Goroh, K_Name, K_Vahed) Values (61002, 61, N'پیچ آزمون', N'عدد')")
+        Dim picked As String = ""
+        UI.Run(Sub()
+                   Dim f As strKala = Open(New strKala)
+                   SelectRow(f, "grdKala", "dvKala", "K_Code", 61001)
+                   Click(f, "btnEdit")
+                   OnNextDialog(Sub(d)
+                                    ' Down in the item box opens its list; the item is found by its name and taken with Enter
+                                    PartUI.PressKey(Ctl(Of Control)(Ctl(Of Control)(d, "txtCode"), "MaskTextBox1"), Keys.Down)
+                                    Dim picker As Form = CType(Member(d, "PopupMenuKala"), Form)
+                                    TypeIn(picker, "txtFilter", "پیچ")
+                                    PartUI.PressKey(picker, Keys.Enter)
+                                    UI.Pump()
+                                    picked = Ctl(Of Control)(d, "txtName").Text
+                                End Sub)
+                   Click(f, "btnMojodi")
+                   Click(f, "btnCancel")
+                   f.Close()
+               End Sub)
+        Assert.Equal("پیچ آزمون", picked)
+    End Sub
+
+    <Fact>
     Public Sub WeightedBarcodeMustHoldTheItemsCode()
         UI.Run(Sub()
                    Dim f As strKala = Open(New strKala)
