@@ -596,7 +596,7 @@ Public Class strSefaresh
         If swDelRow Then Exit Sub
 
         If codeKala <> "" Then
-            If ExistKala(colKala.txt, grdITM.CurrentRowIndex) Then Exit Sub
+            If ExistKala(colKala.txt, grdITM.CurrentRowIndex) Then codeKala = "" : Exit Sub
             Dim cmd As New SqlClient.SqlCommand("Select K_Code, K_Name, K_Vahed From Kala Where K_Log = 1 " & _
                                                 " and K_Code = @Code", DBYear)
             cmd.Parameters.AddWithValue("@Code", colKala.txt)

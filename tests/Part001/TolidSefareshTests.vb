@@ -136,4 +136,40 @@ Public Class TolidSefareshTests
         Assert.Equal(5.0, CDbl(s.Rows(0)("S2_Num")))
     End Sub
 
+    ''' <summary>Order 900 with two lines whose fulfilment is recorded.</summary>
+    Private Shared Sub SeedOrder()
+        Exec("Insert Into Sefaresh1 (S1_No, S1_Mrkaz, S1_Date, S1_Vahed, S1_Foroshande, S1_Kind, S1_User) Values (900, 1, '1403/02/01', N'', N'', 1, 1); " & _
+             "Insert Into Sefaresh2 (S2_No, S2_Radif, S2_Kala, S2_Num, S2_Shrh, S2_DateR, S2_Kind, S2_DateE) Values (900, 1, 71001, 5, N'', '1403/02/20', 2, '____/__/__'); " & _
+             "Insert Into Sefaresh2 (S2_No, S2_Radif, S2_Kala, S2_Num, S2_Shrh, S2_DateR, S2_Kind, S2_DateE) Values (900, 2, 71002, 3, N'', '1403/02/20', 2, '____/__/__')")
+    End Sub
+
+    <Fact>
+    Public Sub LineWithARepeatedItemDeletedLeavesTheOtherLinesAsTheyWere()
+        SeedOrder()
+        Dim row As DataRow = الماس.clsGeneralModule.Prn_Msg.rowStr
+        Dim old As Object = row("PM_F22")
+        row("PM_F22") = True
+        Try
+            UI.Run(Sub()
+                       Dim f As Form = PartUI.OpenLeaf(112)
+                       Click(f, "btnPreview")
+                       Click(f, "btnEdit")
+                       Dim g As DataGrid = Ctl(Of DataGrid)(f, "grdITM")
+                       Click(f, "btnRowNew")
+                       TypeInCell(g, 2, 1, "71001")
+                       g.CurrentCell = New DataGridCell(2, 1)
+                       UI.Pump()
+                       Click(f, "btnRowDel")
+                       Click(f, "btnSave")
+                       f.Close()
+                   End Sub)
+        Finally
+            row("PM_F22") = old
+        End Try
+        Assert.Contains(".کالا تکراری است", Dialogs.Messages)
+        Dim s As DataTable = Db.Query(YearDb, "Select S2_Kind, S2_DateR From Sefaresh2 Where S2_No = 900 Order By S2_Radif")
+        Assert.True(s.Rows.Count = 2, String.Join(" | ", Dialogs.Messages))
+        Assert.Equal("2 1403/02/20|2 1403/02/20", String.Join("|", s.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & " " & r(1).ToString)))
+    End Sub
+
 End Class
