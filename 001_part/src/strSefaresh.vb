@@ -1074,9 +1074,12 @@ Public Class strSefaresh
             Select Case MessageBox.ShowMessage("اطلاعات وارد شده ذخیره شود؟", MessageBox.MessageDlgType.YesNoCancel)
                 Case DialogResult.Yes
                     If Not CheckInformation() Then
-                        e.Cancel = True
+                        e.Cancel = True : Exit Sub
                     Else
                         btnSave_Click(Nothing, Nothing)
+                        ' A save that failed leaves the status as it was: the form stays open and
+                        ' keeps its lock or reserved number.
+                        If status <> Type.Show Then e.Cancel = True : Exit Sub
                     End If
                 Case DialogResult.No
                 Case DialogResult.Cancel : e.Cancel = True : Exit Sub

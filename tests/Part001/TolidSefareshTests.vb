@@ -172,4 +172,32 @@ Public Class TolidSefareshTests
         Assert.Equal("2 1403/02/20|2 1403/02/20", String.Join("|", s.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & " " & r(1).ToString)))
     End Sub
 
+    <Fact>
+    Public Sub ClosingWithASaveRefusedForItsNumberKeepsTheOrderOpen()
+        SeedOrder()
+        Dim no As String = ""
+        Dim stayed As Boolean
+        UI.Run(Sub()
+                   Dim f As Form = PartUI.OpenLeaf(112)
+                   Click(f, "btnNew")
+                   no = Ctl(Of Control)(f, "txtNo").Text
+                   SetText(f, "txtDate", "1403/02/01")
+                   TypeLine(Ctl(Of DataGrid)(f, "grdITM"), 0, "71001", "5")
+                   Click(f, "btnRowNew")
+                   ' the number of an order already saved
+                   SetText(f, "txtNo", "900")
+                   Dialogs.Answer = DialogResult.Yes
+                   f.Close()
+                   UI.Pump()
+                   stayed = Not f.IsDisposed AndAlso f.Visible
+                   If stayed Then
+                       SetText(f, "txtNo", no)
+                       f.Close()
+                   End If
+               End Sub)
+        Assert.Contains(".شماره سند تکراری است", Dialogs.Messages)
+        Assert.True(stayed)
+        Assert.Equal(5.0, CDbl(Value("Select S2_Num From Sefaresh2 Where S2_No = @p0", CInt(no))))
+    End Sub
+
 End Class
