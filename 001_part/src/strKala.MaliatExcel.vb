@@ -42,20 +42,20 @@ Partial Public Class strKala
 
             ' On Cancel the stored factors are left unchanged. Only OK copies the boxes back.
             If .ShowDialog = DialogResult.OK Then
-                ' A blank box is read back as 0. Any other text is read with Val, so a box
-                ' holding only "-" or "." also gives 0 instead of raising an error here.
-                fMonth1 = IIf(.txtFMonth1.Text = "", 0, Val(.txtFMonth1.Text))
-                fMonth2 = IIf(.txtFMonth2.Text = "", 0, Val(.txtFMonth2.Text))
-                fMonth3 = IIf(.txtFMonth3.Text = "", 0, Val(.txtFMonth3.Text))
-                fMonth4 = IIf(.txtFMonth4.Text = "", 0, Val(.txtFMonth4.Text))
-                fMonth5 = IIf(.txtFMonth5.Text = "", 0, Val(.txtFMonth5.Text))
-                fMonth6 = IIf(.txtFMonth6.Text = "", 0, Val(.txtFMonth6.Text))
-                fMonth7 = IIf(.txtFMonth7.Text = "", 0, Val(.txtFMonth7.Text))
-                fMonth8 = IIf(.txtFMonth8.Text = "", 0, Val(.txtFMonth8.Text))
-                fMonth9 = IIf(.txtFMonth9.Text = "", 0, Val(.txtFMonth9.Text))
-                fMonth10 = IIf(.txtFMonth10.Text = "", 0, Val(.txtFMonth10.Text))
-                fMonth11 = IIf(.txtFMonth11.Text = "", 0, Val(.txtFMonth11.Text))
-                fMonth12 = IIf(.txtFMonth12.Text = "", 0, Val(.txtFMonth12.Text))
+                ' Each box is read with Val, so a blank box, or one holding only "-" or ".",
+                ' gives 0 instead of raising an error here.
+                fMonth1 = Val(.txtFMonth1.Text)
+                fMonth2 = Val(.txtFMonth2.Text)
+                fMonth3 = Val(.txtFMonth3.Text)
+                fMonth4 = Val(.txtFMonth4.Text)
+                fMonth5 = Val(.txtFMonth5.Text)
+                fMonth6 = Val(.txtFMonth6.Text)
+                fMonth7 = Val(.txtFMonth7.Text)
+                fMonth8 = Val(.txtFMonth8.Text)
+                fMonth9 = Val(.txtFMonth9.Text)
+                fMonth10 = Val(.txtFMonth10.Text)
+                fMonth11 = Val(.txtFMonth11.Text)
+                fMonth12 = Val(.txtFMonth12.Text)
             End If
         End With
         strFMonth.Dispose()
