@@ -11,18 +11,24 @@ Public Class KAFactorMojodiTests
         Dialogs.Reset()
     End Sub
 
+    ''' <summary>strKAFactor opened on a new entry «هزینه حمل» with the given code, under accounts 80 and 02.</summary>
+    Private Shared Function NewAddition(ByVal code As String) As strKAFactor
+        Dim f As strKAFactor = Open(New strKAFactor)
+        Click(f, "btnNew")
+        SetText(f, "txtCode", code)
+        SetText(f, "txtName", "هزینه حمل")
+        SetText(f, "txtCodeK", "80")
+        Raise(f, "txtCodeK_Leave")
+        SetText(f, "txtCodeM", "02")
+        Raise(f, "txtCodeM_Leave")
+        Return f
+    End Function
+
     <Fact>
     Public Sub AdditionIsSavedWithItsAccount()
         Exec("Delete From KAFactor Where KA_Factor = 9; Delete From Onvan Where O_Acc = '80020009'")
         UI.Run(Sub()
-                   Dim f As strKAFactor = Open(New strKAFactor)
-                   Click(f, "btnNew")
-                   SetText(f, "txtCode", "9")
-                   SetText(f, "txtName", "هزینه حمل")
-                   SetText(f, "txtCodeK", "80")
-                   Raise(f, "txtCodeK_Leave")
-                   SetText(f, "txtCodeM", "02")
-                   Raise(f, "txtCodeM_Leave")
+                   Dim f As strKAFactor = NewAddition("9")
                    SetText(f, "txtDarsad", "5")
                    Ctl(Of RadioButton)(f, "txtkind").Checked = True
                    Click(f, "btnOK")
@@ -41,15 +47,8 @@ Public Class KAFactorMojodiTests
     Public Sub CodeThatIsNotANumberIsRefusedAndTheNextSaveGoesThrough()
         Exec("Delete From KAFactor Where KA_Factor = 9; Delete From Onvan Where O_Acc = '80020009'")
         UI.Run(Sub()
-                   Dim f As strKAFactor = Open(New strKAFactor)
-                   Click(f, "btnNew")
                    ' a code pasted into the box, not a number
-                   SetText(f, "txtCode", "ab")
-                   SetText(f, "txtName", "هزینه حمل")
-                   SetText(f, "txtCodeK", "80")
-                   Raise(f, "txtCodeK_Leave")
-                   SetText(f, "txtCodeM", "02")
-                   Raise(f, "txtCodeM_Leave")
+                   Dim f As strKAFactor = NewAddition("ab")
                    Click(f, "btnOK")
                    SetText(f, "txtCode", "9")
                    SetText(f, "txtCodeT", "")

@@ -11,6 +11,14 @@ Public Class KalaTests
         Exec("Insert Into GorohK Values (61, N'گروه کالای آزمون', 1, 1, 0)")
     End Sub
 
+    ''' <summary>Starts a new item named name in the test group 61, as the user does: New, the group, then the name.</summary>
+    Private Shared Sub NewItem(ByVal f As strKala, ByVal name As String)
+        Click(f, "btnNew")
+        SetText(f, "cmbGrp", "61")
+        Raise(f, "cmbGrp_Leave")
+        SetText(f, "txtName", name)
+    End Sub
+
     <Fact>
     Public Sub NewItemIsSavedEditedAndDeleted()
         UI.Run(Sub()
@@ -95,10 +103,7 @@ Public Class KalaTests
                    SelectRow(f, "grdKala", "dvKala", "K_Code", 61001)
                    Raise(f, "grdKala_DoubleClick")
                    For i As Integer = 0 To 1
-                       Click(f, "btnNew")
-                       SetText(f, "cmbGrp", "61")
-                       Raise(f, "cmbGrp_Leave")
-                       SetText(f, "txtName", "پیچ آزمون " & i)
+                       NewItem(f, "پیچ آزمون " & i)
                        SetText(f, "cmbVahed", "عدد")
                        ' the second new item gets its forecast through the form's dialog
                        If i = 1 Then
@@ -123,10 +128,7 @@ Public Class KalaTests
     Public Sub ForecastBoxWithOnlyADotIsTakenAsZero()
         UI.Run(Sub()
                    Dim f As strKala = Open(New strKala)
-                   Click(f, "btnNew")
-                   SetText(f, "cmbGrp", "61")
-                   Raise(f, "cmbGrp_Leave")
-                   SetText(f, "txtName", "پیچ آزمون")
+                   NewItem(f, "پیچ آزمون")
                    SetText(f, "cmbVahed", "عدد")
                    OnNextDialog(Sub(d)
                                     TypeIn(d, "txtFMonth3", ".")
@@ -150,10 +152,7 @@ Public Class KalaTests
         Try
             UI.Run(Sub()
                        Dim f As strKala = Open(New strKala)
-                       Click(f, "btnNew")
-                       SetText(f, "cmbGrp", "61")
-                       Raise(f, "cmbGrp_Leave")
-                       SetText(f, "txtName", "پیچ آزمون")
+                       NewItem(f, "پیچ آزمون")
                        ' Down in the unit box opens its list; the unit is found by its name and taken with Enter
                        For Each n As String In {"", "2"}
                            PartUI.PressKey(Ctl(Of Control)(Ctl(Of Control)(f, "cmbVahed" & n), "MaskTextBox1"), Keys.Down)
@@ -209,10 +208,7 @@ Public Class KalaTests
                    Dim f As strKala = Open(New strKala)
                    ' an empty barcode box, then a barcode with another code at CodeStart, then one with the item's own
                    For Each barcode As String In {"", "2099999900000000000"}
-                       Click(f, "btnNew")
-                       SetText(f, "cmbGrp", "61")
-                       Raise(f, "cmbGrp_Leave")
-                       SetText(f, "txtName", "ترازو آزمون " & barcode)
+                       NewItem(f, "ترازو آزمون " & barcode)
                        SetText(f, "cmbVahed", "کیلو")
                        Click(f, "chkBarcode")
                        TypeIn(f, "txtBarcode", barcode)
